@@ -1,0 +1,5 @@
+Partial Public Class DSLetter
+    Partial Public Class QryCompanyDataTable
+
+    End Class
+End Class

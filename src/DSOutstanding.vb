@@ -1,0 +1,6 @@
+Partial Class DSOutstanding
+    Partial Class QryOutstandingDataTable
+
+    End Class
+
+End Class

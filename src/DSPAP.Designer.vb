@@ -1,0 +1,733 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("DSPAP"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class DSPAP
+    Inherits Global.System.Data.DataSet
+    
+    Private tableQryBodyFluid As QryBodyFluidDataTable
+    
+    Private tableQryCompany As QryCompanyDataTable
+    
+    Private tableQryFNAC As QryFNACDataTable
+    
+    Private tableQryInvestigationMaster As QryInvestigationMasterDataTable
+    
+    Private tableQryPAP As QryPAPDataTable
+    
+    Private tableQryCBC As QryCBCDataTable
+    
+    Private tableQry24Hrs As Qry24HrsDataTable
+    
+    Private tableQryUrineMaster As QryUrineMasterDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("QryBodyFluid")) Is Nothing) Then
+                MyBase.Tables.Add(New QryBodyFluidDataTable(ds.Tables("QryBodyFluid")))
+            End If
+            If (Not (ds.Tables("QryCompany")) Is Nothing) Then
+                MyBase.Tables.Add(New QryCompanyDataTable(ds.Tables("QryCompany")))
+            End If
+            If (Not (ds.Tables("QryFNAC")) Is Nothing) Then
+                MyBase.Tables.Add(New QryFNACDataTable(ds.Tables("QryFNAC")))
+            End If
+            If (Not (ds.Tables("QryInvestigationMaster")) Is Nothing) Then
+                MyBase.Tables.Add(New QryInvestigationMasterDataTable(ds.Tables("QryInvestigationMaster")))
+            End If
+            If (Not (ds.Tables("QryPAP")) Is Nothing) Then
+                MyBase.Tables.Add(New QryPAPDataTable(ds.Tables("QryPAP")))
+            End If
+            If (Not (ds.Tables("QryCBC")) Is Nothing) Then
+                MyBase.Tables.Add(New QryCBCDataTable(ds.Tables("QryCBC")))
+            End If
+            If (Not (ds.Tables("Qry24Hrs")) Is Nothing) Then
+                MyBase.Tables.Add(New Qry24HrsDataTable(ds.Tables("Qry24Hrs")))
+            End If
+            If (Not (ds.Tables("QryUrineMaster")) Is Nothing) Then
+                MyBase.Tables.Add(New QryUrineMasterDataTable(ds.Tables("QryUrineMaster")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QryBodyFluid() As QryBodyFluidDataTable
+        Get
+            Return Me.tableQryBodyFluid
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QryCompany() As QryCompanyDataTable
+        Get
+            Return Me.tableQryCompany
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QryFNAC() As QryFNACDataTable
+        Get
+            Return Me.tableQryFNAC
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QryInvestigationMaster() As QryInvestigationMasterDataTable
+        Get
+            Return Me.tableQryInvestigationMaster
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QryPAP() As QryPAPDataTable
+        Get
+            Return Me.tableQryPAP
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QryCBC() As QryCBCDataTable
+        Get
+            Return Me.tableQryCBC
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Qry24Hrs() As Qry24HrsDataTable
+        Get
+            Return Me.tableQry24Hrs
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QryUrineMaster() As QryUrineMasterDataTable
+        Get
+            Return Me.tableQryUrineMaster
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DSPAP = CType(MyBase.Clone,DSPAP)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("QryBodyFluid")) Is Nothing) Then
+                MyBase.Tables.Add(New QryBodyFluidDataTable(ds.Tables("QryBodyFluid")))
+            End If
+            If (Not (ds.Tables("QryCompany")) Is Nothing) Then
+                MyBase.Tables.Add(New QryCompanyDataTable(ds.Tables("QryCompany")))
+            End If
+            If (Not (ds.Tables("QryFNAC")) Is Nothing) Then
+                MyBase.Tables.Add(New QryFNACDataTable(ds.Tables("QryFNAC")))
+            End If
+            If (Not (ds.Tables("QryInvestigationMaster")) Is Nothing) Then
+                MyBase.Tables.Add(New QryInvestigationMasterDataTable(ds.Tables("QryInvestigationMaster")))
+            End If
+            If (Not (ds.Tables("QryPAP")) Is Nothing) Then
+                MyBase.Tables.Add(New QryPAPDataTable(ds.Tables("QryPAP")))
+            End If
+            If (Not (ds.Tables("QryCBC")) Is Nothing) Then
+                MyBase.Tables.Add(New QryCBCDataTable(ds.Tables("QryCBC")))
+            End If
+            If (Not (ds.Tables("Qry24Hrs")) Is Nothing) Then
+                MyBase.Tables.Add(New Qry24HrsDataTable(ds.Tables("Qry24Hrs")))
+            End If
+            If (Not (ds.Tables("QryUrineMaster")) Is Nothing) Then
+                MyBase.Tables.Add(New QryUrineMasterDataTable(ds.Tables("QryUrineMaster")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableQryBodyFluid = CType(MyBase.Tables("QryBodyFluid"),QryBodyFluidDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQryBodyFluid) Is Nothing) Then
+                Me.tableQryBodyFluid.InitVars
+            End If
+        End If
+        Me.tableQryCompany = CType(MyBase.Tables("QryCompany"),QryCompanyDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQryCompany) Is Nothing) Then
+                Me.tableQryCompany.InitVars
+            End If
+        End If
+        Me.tableQryFNAC = CType(MyBase.Tables("QryFNAC"),QryFNACDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQryFNAC) Is Nothing) Then
+                Me.tableQryFNAC.InitVars
+            End If
+        End If
+        Me.tableQryInvestigationMaster = CType(MyBase.Tables("QryInvestigationMaster"),QryInvestigationMasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQryInvestigationMaster) Is Nothing) Then
+                Me.tableQryInvestigationMaster.InitVars
+            End If
+        End If
+        Me.tableQryPAP = CType(MyBase.Tables("QryPAP"),QryPAPDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQryPAP) Is Nothing) Then
+                Me.tableQryPAP.InitVars
+            End If
+        End If
+        Me.tableQryCBC = CType(MyBase.Tables("QryCBC"),QryCBCDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQryCBC) Is Nothing) Then
+                Me.tableQryCBC.InitVars
+            End If
+        End If
+        Me.tableQry24Hrs = CType(MyBase.Tables("Qry24Hrs"),Qry24HrsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQry24Hrs) Is Nothing) Then
+                Me.tableQry24Hrs.InitVars
+            End If
+        End If
+        Me.tableQryUrineMaster = CType(MyBase.Tables("QryUrineMaster"),QryUrineMasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQryUrineMaster) Is Nothing) Then
+                Me.tableQryUrineMaster.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "DSPAP"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DSPAP.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableQryBodyFluid = New QryBodyFluidDataTable()
+        MyBase.Tables.Add(Me.tableQryBodyFluid)
+        Me.tableQryCompany = New QryCompanyDataTable()
+        MyBase.Tables.Add(Me.tableQryCompany)
+        Me.tableQryFNAC = New QryFNACDataTable()
+        MyBase.Tables.Add(Me.tableQryFNAC)
+        Me.tableQryInvestigationMaster = New QryInvestigationMasterDataTable()
+        MyBase.Tables.Add(Me.tableQryInvestigationMaster)
+        Me.tableQryPAP = New QryPAPDataTable()
+        MyBase.Tables.Add(Me.tableQryPAP)
+        Me.tableQryCBC = New QryCBCDataTable()
+        MyBase.Tables.Add(Me.tableQryCBC)
+        Me.tableQry24Hrs = New Qry24HrsDataTable()
+        MyBase.Tables.Add(Me.tableQry24Hrs)
+        Me.tableQryUrineMaster = New QryUrineMasterDataTable()
+        MyBase.Tables.Add(Me.tableQryUrineMaster)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQryBodyFluid() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQryCompany() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQryFNAC() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQryInvestigationMaster() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQryPAP() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQryCBC() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQry24Hrs() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQryUrineMaster() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As DSPAP = New DSPAP()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class QryBodyFluidDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnFirmId As Global.System.Data.DataColumn
+        
+        Private columnid As Global.System.Data.DataColumn
+        
+        Private columnInvNo As Global.System.Data.DataColumn
+        
+        Private columnDated As Global.System.Data.DataColumn
+        
+        Private columnPatient As Global.System.Data.DataColumn
+        
+        Private columnResult As Global.System.Data.DataColumn
+        
+        Private columnTypeOfFluid As Global.System.Data.DataColumn
+        
+        Private columnQuantity As Global.System.Data.DataColumn
+        
+        Private columnColour As Global.System.Data.DataColumn
+        
+        Private columnConsistency As Global.System.Data.DataColumn
+        
+        Private columnSadiments As Global.System.Data.DataColumn
+        
+        Private columnOthers As Global.System.Data.DataColumn
+        
+        Private columnProtein As Global.System.Data.DataColumn
+        
+        Private columnSugar As Global.System.Data.DataColumn
+        
+        Private columnCellCount As Global.System.Data.DataColumn
+        
+        Private columnCellType As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "QryBodyFluid"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirmIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirmId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property InvNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PatientColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPatient
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ResultColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnResult
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TypeOfFluidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTypeOfFluid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QuantityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuantity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ColourColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnColour
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ConsistencyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnConsistency
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SadimentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSadiments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OthersColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOthers
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ProteinColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProtein
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SugarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSugar
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CellCountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCellCount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CellTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCellType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As QryBodyFluidRow
+            Get
+                Return CType(Me.Rows(index),QryBodyFluidRow)
+            End Get
+        End Property
+        
+        Public Event QryBodyFluidRowChanging As QryBodyFluidRowChangeEventHandler
+        
+        Public Event QryBodyFluidRowChanged As QryBodyFluidRowChangeEventHandler
+        
+        Public Event QryBodyFluidRowDeleting As QryBodyFluidRowChangeEventHandler
+        
+        Public Event QryBodyFluidRowDeleted As QryBodyFluidRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddQryBodyFluidRow(ByVal row As QryBodyFluidRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddQryBodyFluidRow( _
+                    ByVal FirmId As String,  _
+                    ByVal id As Integer,  _
+                    ByVal InvNo As String,  _
+                    ByVal Dated As Date,  _
+                    ByVal Patient As String,  _
+                    ByVal Result As String,  _
+                    ByVal TypeOfFluid As String,  _
+                    ByVal Quantity As String,  _
+                    ByVal Colour As String,  _
+                    ByVal Consistency As String,  _
+                    ByVal Sadiments As String,  _
+                    ByVal Others As String,  _
+                    ByVal Protein As String,  _
+                    ByVal Sugar As String,  _
+                    ByVal CellCount As String,  _
+                    ByVal CellType As String) As QryBodyFluidRow
+            Dim rowQryBodyFluidRow As QryBodyFluidRow = CType(Me.NewRow,QryBodyFluidRow)
+            Dim columnValuesArray() As Object = New Object() {FirmId, id, InvNo, Dated, Patient, Result, TypeOfFluid, Quantity, Colour, Consistency, Sadiments, Others, Protein, Sugar, CellCount, CellType}
+            rowQryBodyFluidRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowQryBodyFluidRow)
+            Return rowQryBodyFluidRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As QryBodyFluidDataTable = CType(MyBase.Clone,QryBodyFluidDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New QryBodyFluidDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnFirmId = MyBase.Columns("FirmId")
+            Me.columnid = MyBase.Columns("id")
+            Me.columnInvNo = MyBase.Columns("InvNo")
+            Me.columnDated = MyBase.Columns("Dated")
+            Me.columnPatient = MyBase.Columns("Patient")
+            Me.columnResult = MyBase.Columns("Result")
+            Me.columnTypeOfFluid = MyBase.Columns("TypeOfFluid")
+            Me.columnQuantity = MyBase.Columns("Quantity")
+            Me.columnColour = MyBase.Columns("Colour")
+            Me.columnConsistency = MyBase.Columns("Consistency")
+            Me.columnSadiments = MyBase.Columns("Sadiments")
+            Me.columnOthers = MyBase.Columns("Others")
+            Me.columnProtein = MyBase.Columns("Protein")
+            Me.columnSugar = MyBase.Columns("Sugar")
+            Me.columnCellCount = MyBase.Columns("CellCount")
+            Me.columnCellType = MyBase.Columns("CellType")
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,684 @@
+Partial Public Class DataSet2
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class QryCompanyRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.StatusColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetStatusNull()
+            Me(Me.tableQryCompany.StatusColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QryInvestigationMasterRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableQryInvestigationMaster As QryInvestigationMasterDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableQryInvestigationMaster = CType(Me.Table,QryInvestigationMasterDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FirmId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.FirmIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FirmId' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.FirmIdColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property InvNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.InvNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'InvNo' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.InvNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Id() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.IdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Id' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.IdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Dated() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.DatedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dated' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.DatedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Patient() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.PatientColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Patient' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.PatientColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Address() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.AddressColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Address' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.AddressColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Doctor() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.DoctorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Doctor' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.DoctorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Items() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.ItemsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Items' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.ItemsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Remarks() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.RemarksColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Remarks' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.RemarksColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R1' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R2' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R3' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R4' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R5' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Total() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.TotalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.TotalColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Advance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.AdvanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Advance' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.AdvanceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PaybleAmount() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.PaybleAmountColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PaybleAmount' in table 'QryInvestigationMaster' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.PaybleAmountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFirmIdNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.FirmIdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFirmIdNull()
+            Me(Me.tableQryInvestigationMaster.FirmIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsInvNoNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.InvNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetInvNoNull()
+            Me(Me.tableQryInvestigationMaster.InvNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsIdNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.IdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetIdNull()
+            Me(Me.tableQryInvestigationMaster.IdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDatedNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.DatedColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDatedNull()
+            Me(Me.tableQryInvestigationMaster.DatedColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPatientNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.PatientColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPatientNull()
+            Me(Me.tableQryInvestigationMaster.PatientColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAddressNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.AddressColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAddressNull()
+            Me(Me.tableQryInvestigationMaster.AddressColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDoctorNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.DoctorColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDoctorNull()
+            Me(Me.tableQryInvestigationMaster.DoctorColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsItemsNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.ItemsColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetItemsNull()
+            Me(Me.tableQryInvestigationMaster.ItemsColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRemarksNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.RemarksColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRemarksNull()
+            Me(Me.tableQryInvestigationMaster.RemarksColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR1Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR1Null()
+            Me(Me.tableQryInvestigationMaster.R1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR2Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR2Null()
+            Me(Me.tableQryInvestigationMaster.R2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR3Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR3Null()
+            Me(Me.tableQryInvestigationMaster.R3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR4Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR4Null()
+            Me(Me.tableQryInvestigationMaster.R4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR5Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR5Null()
+            Me(Me.tableQryInvestigationMaster.R5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTotalNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.TotalColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTotalNull()
+            Me(Me.tableQryInvestigationMaster.TotalColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAdvanceNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.AdvanceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAdvanceNull()
+            Me(Me.tableQryInvestigationMaster.AdvanceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPaybleAmountNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.PaybleAmountColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPaybleAmountNull()
+            Me(Me.tableQryInvestigationMaster.PaybleAmountColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class QruDrugMasterRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableQruDrugMaster As QruDrugMasterDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableQruDrugMaster = CType(Me.Table,QruDrugMasterDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FirmId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster.FirmIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FirmId' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster.FirmIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Id() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster.IdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Id' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster.IdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property InvNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster.InvNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'InvNo' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster.InvNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Dated() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster.DatedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dated' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster.DatedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Patient() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster.PatientColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Patient' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster.PatientColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Culture() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster.CultureColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Culture' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster.CultureColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Sl() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster.SlColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sl' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster.SlColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Organism() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster.OrganismColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Organism' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster.OrganismColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster._1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column '1' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster._1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _1S() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster._1SColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column '1S' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster._1SColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _1R() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster._1RColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column '1R' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster._1RColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster._2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column '2' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster._2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _2S() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster._2SColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column '2S' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster._2SColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _2R() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster._2RColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column '2R' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster._2RColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster._3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column '3' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster._3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _3S() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQruDrugMaster._3SColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column '3S' in table 'QruDrugMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQruDrugMaster._3SColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

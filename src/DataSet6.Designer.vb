@@ -1,0 +1,3873 @@
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("DataSet6"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
+ Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+Public Class DataSet6
+    Inherits Global.System.Data.DataSet
+    
+    Private tableQryCompany As QryCompanyDataTable
+    
+    Private tableQryInvestigationMaster As QryInvestigationMasterDataTable
+    
+    Private tableQrySeminalFluid As QrySeminalFluidDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("QryCompany")) Is Nothing) Then
+                MyBase.Tables.Add(New QryCompanyDataTable(ds.Tables("QryCompany")))
+            End If
+            If (Not (ds.Tables("QryInvestigationMaster")) Is Nothing) Then
+                MyBase.Tables.Add(New QryInvestigationMasterDataTable(ds.Tables("QryInvestigationMaster")))
+            End If
+            If (Not (ds.Tables("QrySeminalFluid")) Is Nothing) Then
+                MyBase.Tables.Add(New QrySeminalFluidDataTable(ds.Tables("QrySeminalFluid")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QryCompany() As QryCompanyDataTable
+        Get
+            Return Me.tableQryCompany
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QryInvestigationMaster() As QryInvestigationMasterDataTable
+        Get
+            Return Me.tableQryInvestigationMaster
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property QrySeminalFluid() As QrySeminalFluidDataTable
+        Get
+            Return Me.tableQrySeminalFluid
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DataSet6 = CType(MyBase.Clone,DataSet6)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("QryCompany")) Is Nothing) Then
+                MyBase.Tables.Add(New QryCompanyDataTable(ds.Tables("QryCompany")))
+            End If
+            If (Not (ds.Tables("QryInvestigationMaster")) Is Nothing) Then
+                MyBase.Tables.Add(New QryInvestigationMasterDataTable(ds.Tables("QryInvestigationMaster")))
+            End If
+            If (Not (ds.Tables("QrySeminalFluid")) Is Nothing) Then
+                MyBase.Tables.Add(New QrySeminalFluidDataTable(ds.Tables("QrySeminalFluid")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableQryCompany = CType(MyBase.Tables("QryCompany"),QryCompanyDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQryCompany) Is Nothing) Then
+                Me.tableQryCompany.InitVars
+            End If
+        End If
+        Me.tableQryInvestigationMaster = CType(MyBase.Tables("QryInvestigationMaster"),QryInvestigationMasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQryInvestigationMaster) Is Nothing) Then
+                Me.tableQryInvestigationMaster.InitVars
+            End If
+        End If
+        Me.tableQrySeminalFluid = CType(MyBase.Tables("QrySeminalFluid"),QrySeminalFluidDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQrySeminalFluid) Is Nothing) Then
+                Me.tableQrySeminalFluid.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "DataSet6"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DataSet6.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableQryCompany = New QryCompanyDataTable()
+        MyBase.Tables.Add(Me.tableQryCompany)
+        Me.tableQryInvestigationMaster = New QryInvestigationMasterDataTable()
+        MyBase.Tables.Add(Me.tableQryInvestigationMaster)
+        Me.tableQrySeminalFluid = New QrySeminalFluidDataTable()
+        MyBase.Tables.Add(Me.tableQrySeminalFluid)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQryCompany() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQryInvestigationMaster() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeQrySeminalFluid() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As DataSet6 = New DataSet6()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    Public Delegate Sub QryCompanyRowChangeEventHandler(ByVal sender As Object, ByVal e As QryCompanyRowChangeEvent)
+    
+    Public Delegate Sub QryInvestigationMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryInvestigationMasterRowChangeEvent)
+    
+    Public Delegate Sub QrySeminalFluidRowChangeEventHandler(ByVal sender As Object, ByVal e As QrySeminalFluidRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QryCompanyDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnFirmId As Global.System.Data.DataColumn
+        
+        Private columnFirmCode As Global.System.Data.DataColumn
+        
+        Private columnFirmName As Global.System.Data.DataColumn
+        
+        Private columnPrefix As Global.System.Data.DataColumn
+        
+        Private columnProprietor As Global.System.Data.DataColumn
+        
+        Private columnPartner As Global.System.Data.DataColumn
+        
+        Private columnAddress1 As Global.System.Data.DataColumn
+        
+        Private columnAddress2 As Global.System.Data.DataColumn
+        
+        Private columnCity As Global.System.Data.DataColumn
+        
+        Private columnDistric As Global.System.Data.DataColumn
+        
+        Private columnState As Global.System.Data.DataColumn
+        
+        Private columnPincode As Global.System.Data.DataColumn
+        
+        Private columnTinNo As Global.System.Data.DataColumn
+        
+        Private columnCstNo As Global.System.Data.DataColumn
+        
+        Private columnPhoneNo As Global.System.Data.DataColumn
+        
+        Private columnMobileNo As Global.System.Data.DataColumn
+        
+        Private columnDlNo1 As Global.System.Data.DataColumn
+        
+        Private columnDlNo2 As Global.System.Data.DataColumn
+        
+        Private columnFaxNo As Global.System.Data.DataColumn
+        
+        Private columnEmailId As Global.System.Data.DataColumn
+        
+        Private columnWebsite As Global.System.Data.DataColumn
+        
+        Private columnNature As Global.System.Data.DataColumn
+        
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        Private columnFYear1 As Global.System.Data.DataColumn
+        
+        Private columnFYear2 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "QryCompany"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirmIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirmId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirmCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirmCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirmNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirmName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ProprietorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProprietor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PartnerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartner
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Address1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Address2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DistricColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDistric
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PincodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPincode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TinNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTinNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CstNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCstNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PhoneNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPhoneNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MobileNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMobileNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DlNo1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDlNo1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DlNo2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDlNo2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FaxNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFaxNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EmailIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmailId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property WebsiteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWebsite
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NatureColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNature
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FYear1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFYear1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FYear2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFYear2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As QryCompanyRow
+            Get
+                Return CType(Me.Rows(index),QryCompanyRow)
+            End Get
+        End Property
+        
+        Public Event QryCompanyRowChanging As QryCompanyRowChangeEventHandler
+        
+        Public Event QryCompanyRowChanged As QryCompanyRowChangeEventHandler
+        
+        Public Event QryCompanyRowDeleting As QryCompanyRowChangeEventHandler
+        
+        Public Event QryCompanyRowDeleted As QryCompanyRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddQryCompanyRow(ByVal row As QryCompanyRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddQryCompanyRow(ByVal FirmId As String, ByVal FirmCode As String, ByVal FirmName As String, ByVal Prefix As String, ByVal Proprietor As String, ByVal Partner As String, ByVal Address1 As String, ByVal Address2 As String, ByVal City As String, ByVal Distric As String, ByVal State As String, ByVal Pincode As String, ByVal TinNo As String, ByVal CstNo As String, ByVal PhoneNo As String, ByVal MobileNo As String, ByVal DlNo1 As String, ByVal DlNo2 As String, ByVal FaxNo As String, ByVal EmailId As String, ByVal Website As String, ByVal Nature As String, ByVal Status As String, ByVal FYear1 As Date, ByVal FYear2 As Date) As QryCompanyRow
+            Dim rowQryCompanyRow As QryCompanyRow = CType(Me.NewRow,QryCompanyRow)
+            Dim columnValuesArray() As Object = New Object() {FirmId, FirmCode, FirmName, Prefix, Proprietor, Partner, Address1, Address2, City, Distric, State, Pincode, TinNo, CstNo, PhoneNo, MobileNo, DlNo1, DlNo2, FaxNo, EmailId, Website, Nature, Status, FYear1, FYear2}
+            rowQryCompanyRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowQryCompanyRow)
+            Return rowQryCompanyRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As QryCompanyDataTable = CType(MyBase.Clone,QryCompanyDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New QryCompanyDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnFirmId = MyBase.Columns("FirmId")
+            Me.columnFirmCode = MyBase.Columns("FirmCode")
+            Me.columnFirmName = MyBase.Columns("FirmName")
+            Me.columnPrefix = MyBase.Columns("Prefix")
+            Me.columnProprietor = MyBase.Columns("Proprietor")
+            Me.columnPartner = MyBase.Columns("Partner")
+            Me.columnAddress1 = MyBase.Columns("Address1")
+            Me.columnAddress2 = MyBase.Columns("Address2")
+            Me.columnCity = MyBase.Columns("City")
+            Me.columnDistric = MyBase.Columns("Distric")
+            Me.columnState = MyBase.Columns("State")
+            Me.columnPincode = MyBase.Columns("Pincode")
+            Me.columnTinNo = MyBase.Columns("TinNo")
+            Me.columnCstNo = MyBase.Columns("CstNo")
+            Me.columnPhoneNo = MyBase.Columns("PhoneNo")
+            Me.columnMobileNo = MyBase.Columns("MobileNo")
+            Me.columnDlNo1 = MyBase.Columns("DlNo1")
+            Me.columnDlNo2 = MyBase.Columns("DlNo2")
+            Me.columnFaxNo = MyBase.Columns("FaxNo")
+            Me.columnEmailId = MyBase.Columns("EmailId")
+            Me.columnWebsite = MyBase.Columns("Website")
+            Me.columnNature = MyBase.Columns("Nature")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnFYear1 = MyBase.Columns("FYear1")
+            Me.columnFYear2 = MyBase.Columns("FYear2")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnFirmId = New Global.System.Data.DataColumn("FirmId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirmId)
+            Me.columnFirmCode = New Global.System.Data.DataColumn("FirmCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirmCode)
+            Me.columnFirmName = New Global.System.Data.DataColumn("FirmName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirmName)
+            Me.columnPrefix = New Global.System.Data.DataColumn("Prefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrefix)
+            Me.columnProprietor = New Global.System.Data.DataColumn("Proprietor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProprietor)
+            Me.columnPartner = New Global.System.Data.DataColumn("Partner", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPartner)
+            Me.columnAddress1 = New Global.System.Data.DataColumn("Address1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAddress1)
+            Me.columnAddress2 = New Global.System.Data.DataColumn("Address2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAddress2)
+            Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity)
+            Me.columnDistric = New Global.System.Data.DataColumn("Distric", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDistric)
+            Me.columnState = New Global.System.Data.DataColumn("State", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnState)
+            Me.columnPincode = New Global.System.Data.DataColumn("Pincode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPincode)
+            Me.columnTinNo = New Global.System.Data.DataColumn("TinNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTinNo)
+            Me.columnCstNo = New Global.System.Data.DataColumn("CstNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCstNo)
+            Me.columnPhoneNo = New Global.System.Data.DataColumn("PhoneNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPhoneNo)
+            Me.columnMobileNo = New Global.System.Data.DataColumn("MobileNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMobileNo)
+            Me.columnDlNo1 = New Global.System.Data.DataColumn("DlNo1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDlNo1)
+            Me.columnDlNo2 = New Global.System.Data.DataColumn("DlNo2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDlNo2)
+            Me.columnFaxNo = New Global.System.Data.DataColumn("FaxNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFaxNo)
+            Me.columnEmailId = New Global.System.Data.DataColumn("EmailId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmailId)
+            Me.columnWebsite = New Global.System.Data.DataColumn("Website", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWebsite)
+            Me.columnNature = New Global.System.Data.DataColumn("Nature", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNature)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnFYear1 = New Global.System.Data.DataColumn("FYear1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFYear1)
+            Me.columnFYear2 = New Global.System.Data.DataColumn("FYear2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFYear2)
+            Me.columnFirmId.MaxLength = 50
+            Me.columnFirmCode.MaxLength = 50
+            Me.columnFirmName.MaxLength = 50
+            Me.columnPrefix.MaxLength = 50
+            Me.columnProprietor.MaxLength = 50
+            Me.columnPartner.MaxLength = 50
+            Me.columnAddress1.MaxLength = 50
+            Me.columnAddress2.MaxLength = 50
+            Me.columnCity.MaxLength = 50
+            Me.columnDistric.MaxLength = 50
+            Me.columnState.MaxLength = 50
+            Me.columnPincode.MaxLength = 50
+            Me.columnTinNo.MaxLength = 50
+            Me.columnCstNo.MaxLength = 50
+            Me.columnPhoneNo.MaxLength = 50
+            Me.columnMobileNo.MaxLength = 50
+            Me.columnDlNo1.MaxLength = 50
+            Me.columnDlNo2.MaxLength = 50
+            Me.columnFaxNo.MaxLength = 255
+            Me.columnEmailId.MaxLength = 50
+            Me.columnWebsite.MaxLength = 50
+            Me.columnNature.MaxLength = 50
+            Me.columnStatus.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewQryCompanyRow() As QryCompanyRow
+            Return CType(Me.NewRow,QryCompanyRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New QryCompanyRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(QryCompanyRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.QryCompanyRowChangedEvent) Is Nothing) Then
+                RaiseEvent QryCompanyRowChanged(Me, New QryCompanyRowChangeEvent(CType(e.Row,QryCompanyRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.QryCompanyRowChangingEvent) Is Nothing) Then
+                RaiseEvent QryCompanyRowChanging(Me, New QryCompanyRowChangeEvent(CType(e.Row,QryCompanyRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.QryCompanyRowDeletedEvent) Is Nothing) Then
+                RaiseEvent QryCompanyRowDeleted(Me, New QryCompanyRowChangeEvent(CType(e.Row,QryCompanyRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.QryCompanyRowDeletingEvent) Is Nothing) Then
+                RaiseEvent QryCompanyRowDeleting(Me, New QryCompanyRowChangeEvent(CType(e.Row,QryCompanyRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveQryCompanyRow(ByVal row As QryCompanyRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSet6 = New DataSet6()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "QryCompanyDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QryInvestigationMasterDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnFirmId As Global.System.Data.DataColumn
+        
+        Private columnUserIdNew As Global.System.Data.DataColumn
+        
+        Private columnUserIdUpdate As Global.System.Data.DataColumn
+        
+        Private columnDetailsFrom As Global.System.Data.DataColumn
+        
+        Private columnId As Global.System.Data.DataColumn
+        
+        Private columnInvNo As Global.System.Data.DataColumn
+        
+        Private columnDated As Global.System.Data.DataColumn
+        
+        Private columnDated2 As Global.System.Data.DataColumn
+        
+        Private columnDeliveryDateTime As Global.System.Data.DataColumn
+        
+        Private columnPatient As Global.System.Data.DataColumn
+        
+        Private columnAddress As Global.System.Data.DataColumn
+        
+        Private columnDr As Global.System.Data.DataColumn
+        
+        Private columnDoc As Global.System.Data.DataColumn
+        
+        Private columnDoctor As Global.System.Data.DataColumn
+        
+        Private columnAgeSex As Global.System.Data.DataColumn
+        
+        Private columnSampleType As Global.System.Data.DataColumn
+        
+        Private columnTestName As Global.System.Data.DataColumn
+        
+        Private columnItems As Global.System.Data.DataColumn
+        
+        Private columnRemarks As Global.System.Data.DataColumn
+        
+        Private columnR1 As Global.System.Data.DataColumn
+        
+        Private columnR2 As Global.System.Data.DataColumn
+        
+        Private columnR3 As Global.System.Data.DataColumn
+        
+        Private columnR4 As Global.System.Data.DataColumn
+        
+        Private columnR5 As Global.System.Data.DataColumn
+        
+        Private columnTotal As Global.System.Data.DataColumn
+        
+        Private columnAdvance As Global.System.Data.DataColumn
+        
+        Private columnPaybleAmount As Global.System.Data.DataColumn
+        
+        Private columnFullPaid As Global.System.Data.DataColumn
+        
+        Private columnPrint As Global.System.Data.DataColumn
+        
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        Private columnLess As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "QryInvestigationMaster"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirmIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirmId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UserIdNewColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserIdNew
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UserIdUpdateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserIdUpdate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DetailsFromColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDetailsFrom
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property InvNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Dated2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDated2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DeliveryDateTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeliveryDateTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PatientColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPatient
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DocColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDoc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DoctorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDoctor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AgeSexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAgeSex
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SampleTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSampleType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TestNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTestName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ItemsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItems
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RemarksColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRemarks
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property R1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnR1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property R2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnR2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property R3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnR3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property R4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnR4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property R5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnR5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AdvanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAdvance
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PaybleAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPaybleAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FullPaidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFullPaid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PrintColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrint
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LessColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLess
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As QryInvestigationMasterRow
+            Get
+                Return CType(Me.Rows(index),QryInvestigationMasterRow)
+            End Get
+        End Property
+        
+        Public Event QryInvestigationMasterRowChanging As QryInvestigationMasterRowChangeEventHandler
+        
+        Public Event QryInvestigationMasterRowChanged As QryInvestigationMasterRowChangeEventHandler
+        
+        Public Event QryInvestigationMasterRowDeleting As QryInvestigationMasterRowChangeEventHandler
+        
+        Public Event QryInvestigationMasterRowDeleted As QryInvestigationMasterRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddQryInvestigationMasterRow(ByVal row As QryInvestigationMasterRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddQryInvestigationMasterRow(ByVal FirmId As String, ByVal UserIdNew As String, ByVal UserIdUpdate As String, ByVal DetailsFrom As String, ByVal Id As Integer, ByVal InvNo As String, ByVal Dated As Date, ByVal Dated2 As Date, ByVal DeliveryDateTime As String, ByVal Patient As String, ByVal Address As String, ByVal Dr As Boolean, ByVal Doc As String, ByVal Doctor As String, ByVal AgeSex As String, ByVal SampleType As String, ByVal TestName As String, ByVal Items As String, ByVal Remarks As String, ByVal R1 As String, ByVal R2 As String, ByVal R3 As String, ByVal R4 As String, ByVal R5 As String, ByVal Total As Decimal, ByVal Advance As Decimal, ByVal PaybleAmount As Decimal, ByVal FullPaid As String, ByVal Print As String, ByVal Status As String, ByVal Less As Decimal) As QryInvestigationMasterRow
+            Dim rowQryInvestigationMasterRow As QryInvestigationMasterRow = CType(Me.NewRow,QryInvestigationMasterRow)
+            Dim columnValuesArray() As Object = New Object() {FirmId, UserIdNew, UserIdUpdate, DetailsFrom, Id, InvNo, Dated, Dated2, DeliveryDateTime, Patient, Address, Dr, Doc, Doctor, AgeSex, SampleType, TestName, Items, Remarks, R1, R2, R3, R4, R5, Total, Advance, PaybleAmount, FullPaid, Print, Status, Less}
+            rowQryInvestigationMasterRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowQryInvestigationMasterRow)
+            Return rowQryInvestigationMasterRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As QryInvestigationMasterDataTable = CType(MyBase.Clone,QryInvestigationMasterDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New QryInvestigationMasterDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnFirmId = MyBase.Columns("FirmId")
+            Me.columnUserIdNew = MyBase.Columns("UserIdNew")
+            Me.columnUserIdUpdate = MyBase.Columns("UserIdUpdate")
+            Me.columnDetailsFrom = MyBase.Columns("DetailsFrom")
+            Me.columnId = MyBase.Columns("Id")
+            Me.columnInvNo = MyBase.Columns("InvNo")
+            Me.columnDated = MyBase.Columns("Dated")
+            Me.columnDated2 = MyBase.Columns("Dated2")
+            Me.columnDeliveryDateTime = MyBase.Columns("DeliveryDateTime")
+            Me.columnPatient = MyBase.Columns("Patient")
+            Me.columnAddress = MyBase.Columns("Address")
+            Me.columnDr = MyBase.Columns("Dr")
+            Me.columnDoc = MyBase.Columns("Doc")
+            Me.columnDoctor = MyBase.Columns("Doctor")
+            Me.columnAgeSex = MyBase.Columns("AgeSex")
+            Me.columnSampleType = MyBase.Columns("SampleType")
+            Me.columnTestName = MyBase.Columns("TestName")
+            Me.columnItems = MyBase.Columns("Items")
+            Me.columnRemarks = MyBase.Columns("Remarks")
+            Me.columnR1 = MyBase.Columns("R1")
+            Me.columnR2 = MyBase.Columns("R2")
+            Me.columnR3 = MyBase.Columns("R3")
+            Me.columnR4 = MyBase.Columns("R4")
+            Me.columnR5 = MyBase.Columns("R5")
+            Me.columnTotal = MyBase.Columns("Total")
+            Me.columnAdvance = MyBase.Columns("Advance")
+            Me.columnPaybleAmount = MyBase.Columns("PaybleAmount")
+            Me.columnFullPaid = MyBase.Columns("FullPaid")
+            Me.columnPrint = MyBase.Columns("Print")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnLess = MyBase.Columns("Less")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnFirmId = New Global.System.Data.DataColumn("FirmId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirmId)
+            Me.columnUserIdNew = New Global.System.Data.DataColumn("UserIdNew", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserIdNew)
+            Me.columnUserIdUpdate = New Global.System.Data.DataColumn("UserIdUpdate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserIdUpdate)
+            Me.columnDetailsFrom = New Global.System.Data.DataColumn("DetailsFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDetailsFrom)
+            Me.columnId = New Global.System.Data.DataColumn("Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId)
+            Me.columnInvNo = New Global.System.Data.DataColumn("InvNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvNo)
+            Me.columnDated = New Global.System.Data.DataColumn("Dated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDated)
+            Me.columnDated2 = New Global.System.Data.DataColumn("Dated2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDated2)
+            Me.columnDeliveryDateTime = New Global.System.Data.DataColumn("DeliveryDateTime", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDeliveryDateTime)
+            Me.columnPatient = New Global.System.Data.DataColumn("Patient", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPatient)
+            Me.columnAddress = New Global.System.Data.DataColumn("Address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAddress)
+            Me.columnDr = New Global.System.Data.DataColumn("Dr", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDr)
+            Me.columnDoc = New Global.System.Data.DataColumn("Doc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDoc)
+            Me.columnDoctor = New Global.System.Data.DataColumn("Doctor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDoctor)
+            Me.columnAgeSex = New Global.System.Data.DataColumn("AgeSex", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAgeSex)
+            Me.columnSampleType = New Global.System.Data.DataColumn("SampleType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSampleType)
+            Me.columnTestName = New Global.System.Data.DataColumn("TestName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTestName)
+            Me.columnItems = New Global.System.Data.DataColumn("Items", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItems)
+            Me.columnRemarks = New Global.System.Data.DataColumn("Remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemarks)
+            Me.columnR1 = New Global.System.Data.DataColumn("R1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR1)
+            Me.columnR2 = New Global.System.Data.DataColumn("R2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR2)
+            Me.columnR3 = New Global.System.Data.DataColumn("R3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR3)
+            Me.columnR4 = New Global.System.Data.DataColumn("R4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR4)
+            Me.columnR5 = New Global.System.Data.DataColumn("R5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR5)
+            Me.columnTotal = New Global.System.Data.DataColumn("Total", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotal)
+            Me.columnAdvance = New Global.System.Data.DataColumn("Advance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAdvance)
+            Me.columnPaybleAmount = New Global.System.Data.DataColumn("PaybleAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPaybleAmount)
+            Me.columnFullPaid = New Global.System.Data.DataColumn("FullPaid", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFullPaid)
+            Me.columnPrint = New Global.System.Data.DataColumn("Print", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrint)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnLess = New Global.System.Data.DataColumn("Less", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLess)
+            Me.columnFirmId.MaxLength = 50
+            Me.columnUserIdNew.MaxLength = 50
+            Me.columnUserIdUpdate.MaxLength = 50
+            Me.columnDetailsFrom.MaxLength = 50
+            Me.columnInvNo.MaxLength = 50
+            Me.columnDeliveryDateTime.MaxLength = 50
+            Me.columnPatient.MaxLength = 50
+            Me.columnAddress.MaxLength = 50
+            Me.columnDoc.MaxLength = 255
+            Me.columnDoctor.MaxLength = 50
+            Me.columnAgeSex.MaxLength = 255
+            Me.columnSampleType.MaxLength = 255
+            Me.columnTestName.MaxLength = 255
+            Me.columnItems.MaxLength = 50
+            Me.columnRemarks.MaxLength = 536870910
+            Me.columnR1.MaxLength = 536870910
+            Me.columnR2.MaxLength = 536870910
+            Me.columnR3.MaxLength = 536870910
+            Me.columnR4.MaxLength = 536870910
+            Me.columnR5.MaxLength = 536870910
+            Me.columnFullPaid.MaxLength = 50
+            Me.columnPrint.MaxLength = 50
+            Me.columnStatus.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewQryInvestigationMasterRow() As QryInvestigationMasterRow
+            Return CType(Me.NewRow,QryInvestigationMasterRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New QryInvestigationMasterRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(QryInvestigationMasterRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.QryInvestigationMasterRowChangedEvent) Is Nothing) Then
+                RaiseEvent QryInvestigationMasterRowChanged(Me, New QryInvestigationMasterRowChangeEvent(CType(e.Row,QryInvestigationMasterRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.QryInvestigationMasterRowChangingEvent) Is Nothing) Then
+                RaiseEvent QryInvestigationMasterRowChanging(Me, New QryInvestigationMasterRowChangeEvent(CType(e.Row,QryInvestigationMasterRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.QryInvestigationMasterRowDeletedEvent) Is Nothing) Then
+                RaiseEvent QryInvestigationMasterRowDeleted(Me, New QryInvestigationMasterRowChangeEvent(CType(e.Row,QryInvestigationMasterRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.QryInvestigationMasterRowDeletingEvent) Is Nothing) Then
+                RaiseEvent QryInvestigationMasterRowDeleting(Me, New QryInvestigationMasterRowChangeEvent(CType(e.Row,QryInvestigationMasterRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveQryInvestigationMasterRow(ByVal row As QryInvestigationMasterRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSet6 = New DataSet6()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "QryInvestigationMasterDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QrySeminalFluidDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnFirmId As Global.System.Data.DataColumn
+        
+        Private columnId As Global.System.Data.DataColumn
+        
+        Private columnInvNo As Global.System.Data.DataColumn
+        
+        Private columnDated As Global.System.Data.DataColumn
+        
+        Private columnPatient As Global.System.Data.DataColumn
+        
+        Private columnExamAfter As Global.System.Data.DataColumn
+        
+        Private columnQuantity As Global.System.Data.DataColumn
+        
+        Private columnColour As Global.System.Data.DataColumn
+        
+        Private columnConsistency As Global.System.Data.DataColumn
+        
+        Private columnOdour As Global.System.Data.DataColumn
+        
+        Private columnReaction As Global.System.Data.DataColumn
+        
+        Private columnTotalCount As Global.System.Data.DataColumn
+        
+        Private columnMotility As Global.System.Data.DataColumn
+        
+        Private columnAetive As Global.System.Data.DataColumn
+        
+        Private columnSluggish As Global.System.Data.DataColumn
+        
+        Private columnDead As Global.System.Data.DataColumn
+        
+        Private columnWbc As Global.System.Data.DataColumn
+        
+        Private columnRemarks1 As Global.System.Data.DataColumn
+        
+        Private columnRemarks2 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "QrySeminalFluid"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirmIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirmId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property InvNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PatientColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPatient
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ExamAfterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExamAfter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QuantityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuantity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ColourColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnColour
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ConsistencyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnConsistency
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OdourColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOdour
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ReactionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReaction
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TotalCountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotalCount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MotilityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMotility
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AetiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAetive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SluggishColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSluggish
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DeadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDead
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property WbcColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWbc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Remarks1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRemarks1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Remarks2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRemarks2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As QrySeminalFluidRow
+            Get
+                Return CType(Me.Rows(index),QrySeminalFluidRow)
+            End Get
+        End Property
+        
+        Public Event QrySeminalFluidRowChanging As QrySeminalFluidRowChangeEventHandler
+        
+        Public Event QrySeminalFluidRowChanged As QrySeminalFluidRowChangeEventHandler
+        
+        Public Event QrySeminalFluidRowDeleting As QrySeminalFluidRowChangeEventHandler
+        
+        Public Event QrySeminalFluidRowDeleted As QrySeminalFluidRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddQrySeminalFluidRow(ByVal row As QrySeminalFluidRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddQrySeminalFluidRow(ByVal FirmId As String, ByVal Id As Integer, ByVal InvNo As String, ByVal Dated As Date, ByVal Patient As String, ByVal ExamAfter As String, ByVal Quantity As String, ByVal Colour As String, ByVal Consistency As String, ByVal Odour As String, ByVal Reaction As String, ByVal TotalCount As String, ByVal Motility As String, ByVal Aetive As String, ByVal Sluggish As String, ByVal Dead As String, ByVal Wbc As String, ByVal Remarks1 As String, ByVal Remarks2 As String) As QrySeminalFluidRow
+            Dim rowQrySeminalFluidRow As QrySeminalFluidRow = CType(Me.NewRow,QrySeminalFluidRow)
+            Dim columnValuesArray() As Object = New Object() {FirmId, Id, InvNo, Dated, Patient, ExamAfter, Quantity, Colour, Consistency, Odour, Reaction, TotalCount, Motility, Aetive, Sluggish, Dead, Wbc, Remarks1, Remarks2}
+            rowQrySeminalFluidRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowQrySeminalFluidRow)
+            Return rowQrySeminalFluidRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As QrySeminalFluidDataTable = CType(MyBase.Clone,QrySeminalFluidDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New QrySeminalFluidDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnFirmId = MyBase.Columns("FirmId")
+            Me.columnId = MyBase.Columns("Id")
+            Me.columnInvNo = MyBase.Columns("InvNo")
+            Me.columnDated = MyBase.Columns("Dated")
+            Me.columnPatient = MyBase.Columns("Patient")
+            Me.columnExamAfter = MyBase.Columns("ExamAfter")
+            Me.columnQuantity = MyBase.Columns("Quantity")
+            Me.columnColour = MyBase.Columns("Colour")
+            Me.columnConsistency = MyBase.Columns("Consistency")
+            Me.columnOdour = MyBase.Columns("Odour")
+            Me.columnReaction = MyBase.Columns("Reaction")
+            Me.columnTotalCount = MyBase.Columns("TotalCount")
+            Me.columnMotility = MyBase.Columns("Motility")
+            Me.columnAetive = MyBase.Columns("Aetive")
+            Me.columnSluggish = MyBase.Columns("Sluggish")
+            Me.columnDead = MyBase.Columns("Dead")
+            Me.columnWbc = MyBase.Columns("Wbc")
+            Me.columnRemarks1 = MyBase.Columns("Remarks1")
+            Me.columnRemarks2 = MyBase.Columns("Remarks2")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnFirmId = New Global.System.Data.DataColumn("FirmId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirmId)
+            Me.columnId = New Global.System.Data.DataColumn("Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId)
+            Me.columnInvNo = New Global.System.Data.DataColumn("InvNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvNo)
+            Me.columnDated = New Global.System.Data.DataColumn("Dated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDated)
+            Me.columnPatient = New Global.System.Data.DataColumn("Patient", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPatient)
+            Me.columnExamAfter = New Global.System.Data.DataColumn("ExamAfter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExamAfter)
+            Me.columnQuantity = New Global.System.Data.DataColumn("Quantity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuantity)
+            Me.columnColour = New Global.System.Data.DataColumn("Colour", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnColour)
+            Me.columnConsistency = New Global.System.Data.DataColumn("Consistency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConsistency)
+            Me.columnOdour = New Global.System.Data.DataColumn("Odour", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOdour)
+            Me.columnReaction = New Global.System.Data.DataColumn("Reaction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReaction)
+            Me.columnTotalCount = New Global.System.Data.DataColumn("TotalCount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalCount)
+            Me.columnMotility = New Global.System.Data.DataColumn("Motility", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMotility)
+            Me.columnAetive = New Global.System.Data.DataColumn("Aetive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAetive)
+            Me.columnSluggish = New Global.System.Data.DataColumn("Sluggish", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSluggish)
+            Me.columnDead = New Global.System.Data.DataColumn("Dead", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDead)
+            Me.columnWbc = New Global.System.Data.DataColumn("Wbc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWbc)
+            Me.columnRemarks1 = New Global.System.Data.DataColumn("Remarks1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemarks1)
+            Me.columnRemarks2 = New Global.System.Data.DataColumn("Remarks2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemarks2)
+            Me.columnFirmId.MaxLength = 50
+            Me.columnInvNo.MaxLength = 255
+            Me.columnPatient.MaxLength = 255
+            Me.columnExamAfter.MaxLength = 255
+            Me.columnQuantity.MaxLength = 255
+            Me.columnColour.MaxLength = 255
+            Me.columnConsistency.MaxLength = 255
+            Me.columnOdour.MaxLength = 255
+            Me.columnReaction.MaxLength = 255
+            Me.columnTotalCount.MaxLength = 255
+            Me.columnMotility.MaxLength = 255
+            Me.columnAetive.MaxLength = 255
+            Me.columnSluggish.MaxLength = 255
+            Me.columnDead.MaxLength = 255
+            Me.columnWbc.MaxLength = 255
+            Me.columnRemarks1.MaxLength = 255
+            Me.columnRemarks2.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewQrySeminalFluidRow() As QrySeminalFluidRow
+            Return CType(Me.NewRow,QrySeminalFluidRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New QrySeminalFluidRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(QrySeminalFluidRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.QrySeminalFluidRowChangedEvent) Is Nothing) Then
+                RaiseEvent QrySeminalFluidRowChanged(Me, New QrySeminalFluidRowChangeEvent(CType(e.Row,QrySeminalFluidRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.QrySeminalFluidRowChangingEvent) Is Nothing) Then
+                RaiseEvent QrySeminalFluidRowChanging(Me, New QrySeminalFluidRowChangeEvent(CType(e.Row,QrySeminalFluidRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.QrySeminalFluidRowDeletedEvent) Is Nothing) Then
+                RaiseEvent QrySeminalFluidRowDeleted(Me, New QrySeminalFluidRowChangeEvent(CType(e.Row,QrySeminalFluidRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.QrySeminalFluidRowDeletingEvent) Is Nothing) Then
+                RaiseEvent QrySeminalFluidRowDeleting(Me, New QrySeminalFluidRowChangeEvent(CType(e.Row,QrySeminalFluidRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveQrySeminalFluidRow(ByVal row As QrySeminalFluidRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSet6 = New DataSet6()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "QrySeminalFluidDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QryCompanyRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableQryCompany As QryCompanyDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableQryCompany = CType(Me.Table,QryCompanyDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FirmId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.FirmIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FirmId' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.FirmIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FirmCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.FirmCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FirmCode' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.FirmCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FirmName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.FirmNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FirmName' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.FirmNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Prefix() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.PrefixColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Prefix' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.PrefixColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Proprietor() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.ProprietorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Proprietor' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.ProprietorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Partner() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.PartnerColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Partner' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.PartnerColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Address1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.Address1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Address1' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.Address1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Address2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.Address2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Address2' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.Address2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property City() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.CityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'City' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.CityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Distric() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.DistricColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Distric' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.DistricColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property State() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.StateColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'State' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.StateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Pincode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.PincodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pincode' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.PincodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TinNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.TinNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TinNo' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.TinNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CstNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.CstNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CstNo' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.CstNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PhoneNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.PhoneNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PhoneNo' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.PhoneNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MobileNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.MobileNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MobileNo' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.MobileNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DlNo1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.DlNo1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DlNo1' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.DlNo1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DlNo2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.DlNo2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DlNo2' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.DlNo2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FaxNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.FaxNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FaxNo' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.FaxNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property EmailId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.EmailIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EmailId' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.EmailIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Website() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.WebsiteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Website' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.WebsiteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Nature() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.NatureColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nature' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.NatureColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Status() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.StatusColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Status' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FYear1() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.FYear1Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FYear1' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.FYear1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FYear2() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryCompany.FYear2Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FYear2' in table 'QryCompany' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryCompany.FYear2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFirmIdNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.FirmIdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFirmIdNull()
+            Me(Me.tableQryCompany.FirmIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFirmCodeNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.FirmCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFirmCodeNull()
+            Me(Me.tableQryCompany.FirmCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFirmNameNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.FirmNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFirmNameNull()
+            Me(Me.tableQryCompany.FirmNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPrefixNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.PrefixColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPrefixNull()
+            Me(Me.tableQryCompany.PrefixColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsProprietorNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.ProprietorColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetProprietorNull()
+            Me(Me.tableQryCompany.ProprietorColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPartnerNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.PartnerColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPartnerNull()
+            Me(Me.tableQryCompany.PartnerColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAddress1Null() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.Address1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAddress1Null()
+            Me(Me.tableQryCompany.Address1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAddress2Null() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.Address2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAddress2Null()
+            Me(Me.tableQryCompany.Address2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCityNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.CityColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCityNull()
+            Me(Me.tableQryCompany.CityColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDistricNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.DistricColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDistricNull()
+            Me(Me.tableQryCompany.DistricColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsStateNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.StateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetStateNull()
+            Me(Me.tableQryCompany.StateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPincodeNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.PincodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPincodeNull()
+            Me(Me.tableQryCompany.PincodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTinNoNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.TinNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTinNoNull()
+            Me(Me.tableQryCompany.TinNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCstNoNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.CstNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCstNoNull()
+            Me(Me.tableQryCompany.CstNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPhoneNoNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.PhoneNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPhoneNoNull()
+            Me(Me.tableQryCompany.PhoneNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMobileNoNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.MobileNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMobileNoNull()
+            Me(Me.tableQryCompany.MobileNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDlNo1Null() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.DlNo1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDlNo1Null()
+            Me(Me.tableQryCompany.DlNo1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDlNo2Null() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.DlNo2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDlNo2Null()
+            Me(Me.tableQryCompany.DlNo2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFaxNoNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.FaxNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFaxNoNull()
+            Me(Me.tableQryCompany.FaxNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsEmailIdNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.EmailIdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetEmailIdNull()
+            Me(Me.tableQryCompany.EmailIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsWebsiteNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.WebsiteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetWebsiteNull()
+            Me(Me.tableQryCompany.WebsiteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNatureNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.NatureColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNatureNull()
+            Me(Me.tableQryCompany.NatureColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.StatusColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetStatusNull()
+            Me(Me.tableQryCompany.StatusColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFYear1Null() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.FYear1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFYear1Null()
+            Me(Me.tableQryCompany.FYear1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFYear2Null() As Boolean
+            Return Me.IsNull(Me.tableQryCompany.FYear2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFYear2Null()
+            Me(Me.tableQryCompany.FYear2Column) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QryInvestigationMasterRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableQryInvestigationMaster As QryInvestigationMasterDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableQryInvestigationMaster = CType(Me.Table,QryInvestigationMasterDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FirmId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.FirmIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FirmId' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.FirmIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UserIdNew() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.UserIdNewColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UserIdNew' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.UserIdNewColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UserIdUpdate() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.UserIdUpdateColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UserIdUpdate' in table 'QryInvestigationMaster' is D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.UserIdUpdateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DetailsFrom() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.DetailsFromColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DetailsFrom' in table 'QryInvestigationMaster' is DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.DetailsFromColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Id() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.IdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Id' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.IdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property InvNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.InvNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'InvNo' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.InvNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Dated() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.DatedColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dated' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.DatedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Dated2() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.Dated2Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dated2' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.Dated2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DeliveryDateTime() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.DeliveryDateTimeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DeliveryDateTime' in table 'QryInvestigationMaster' is "& _ 
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.DeliveryDateTimeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Patient() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.PatientColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Patient' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.PatientColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Address() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.AddressColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Address' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.AddressColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Dr() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.DrColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dr' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.DrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Doc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.DocColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Doc' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.DocColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Doctor() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.DoctorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Doctor' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.DoctorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property AgeSex() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.AgeSexColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AgeSex' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.AgeSexColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SampleType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.SampleTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SampleType' in table 'QryInvestigationMaster' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.SampleTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TestName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.TestNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TestName' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.TestNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Items() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.ItemsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Items' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.ItemsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Remarks() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.RemarksColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Remarks' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.RemarksColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R1' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R2' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R3' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R4' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property R5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.R5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'R5' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.R5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Total() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.TotalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.TotalColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Advance() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.AdvanceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Advance' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.AdvanceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PaybleAmount() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.PaybleAmountColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PaybleAmount' in table 'QryInvestigationMaster' is DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.PaybleAmountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FullPaid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.FullPaidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FullPaid' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.FullPaidColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Print() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.PrintColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Print' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.PrintColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Status() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.StatusColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Status' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Less() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryInvestigationMaster.LessColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Less' in table 'QryInvestigationMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryInvestigationMaster.LessColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFirmIdNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.FirmIdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFirmIdNull()
+            Me(Me.tableQryInvestigationMaster.FirmIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUserIdNewNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.UserIdNewColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUserIdNewNull()
+            Me(Me.tableQryInvestigationMaster.UserIdNewColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUserIdUpdateNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.UserIdUpdateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUserIdUpdateNull()
+            Me(Me.tableQryInvestigationMaster.UserIdUpdateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDetailsFromNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.DetailsFromColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDetailsFromNull()
+            Me(Me.tableQryInvestigationMaster.DetailsFromColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsIdNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.IdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetIdNull()
+            Me(Me.tableQryInvestigationMaster.IdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsInvNoNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.InvNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetInvNoNull()
+            Me(Me.tableQryInvestigationMaster.InvNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDatedNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.DatedColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDatedNull()
+            Me(Me.tableQryInvestigationMaster.DatedColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDated2Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.Dated2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDated2Null()
+            Me(Me.tableQryInvestigationMaster.Dated2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDeliveryDateTimeNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.DeliveryDateTimeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDeliveryDateTimeNull()
+            Me(Me.tableQryInvestigationMaster.DeliveryDateTimeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPatientNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.PatientColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPatientNull()
+            Me(Me.tableQryInvestigationMaster.PatientColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAddressNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.AddressColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAddressNull()
+            Me(Me.tableQryInvestigationMaster.AddressColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDrNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.DrColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDrNull()
+            Me(Me.tableQryInvestigationMaster.DrColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDocNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.DocColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDocNull()
+            Me(Me.tableQryInvestigationMaster.DocColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDoctorNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.DoctorColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDoctorNull()
+            Me(Me.tableQryInvestigationMaster.DoctorColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAgeSexNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.AgeSexColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAgeSexNull()
+            Me(Me.tableQryInvestigationMaster.AgeSexColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSampleTypeNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.SampleTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSampleTypeNull()
+            Me(Me.tableQryInvestigationMaster.SampleTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTestNameNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.TestNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTestNameNull()
+            Me(Me.tableQryInvestigationMaster.TestNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsItemsNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.ItemsColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetItemsNull()
+            Me(Me.tableQryInvestigationMaster.ItemsColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRemarksNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.RemarksColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRemarksNull()
+            Me(Me.tableQryInvestigationMaster.RemarksColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR1Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR1Null()
+            Me(Me.tableQryInvestigationMaster.R1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR2Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR2Null()
+            Me(Me.tableQryInvestigationMaster.R2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR3Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR3Null()
+            Me(Me.tableQryInvestigationMaster.R3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR4Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR4Null()
+            Me(Me.tableQryInvestigationMaster.R4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsR5Null() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.R5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetR5Null()
+            Me(Me.tableQryInvestigationMaster.R5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTotalNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.TotalColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTotalNull()
+            Me(Me.tableQryInvestigationMaster.TotalColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAdvanceNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.AdvanceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAdvanceNull()
+            Me(Me.tableQryInvestigationMaster.AdvanceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPaybleAmountNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.PaybleAmountColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPaybleAmountNull()
+            Me(Me.tableQryInvestigationMaster.PaybleAmountColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFullPaidNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.FullPaidColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFullPaidNull()
+            Me(Me.tableQryInvestigationMaster.FullPaidColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPrintNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.PrintColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPrintNull()
+            Me(Me.tableQryInvestigationMaster.PrintColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.StatusColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetStatusNull()
+            Me(Me.tableQryInvestigationMaster.StatusColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsLessNull() As Boolean
+            Return Me.IsNull(Me.tableQryInvestigationMaster.LessColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetLessNull()
+            Me(Me.tableQryInvestigationMaster.LessColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QrySeminalFluidRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableQrySeminalFluid As QrySeminalFluidDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableQrySeminalFluid = CType(Me.Table,QrySeminalFluidDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FirmId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.FirmIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FirmId' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.FirmIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Id() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.IdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Id' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.IdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property InvNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.InvNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'InvNo' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.InvNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Dated() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.DatedColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dated' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.DatedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Patient() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.PatientColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Patient' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.PatientColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ExamAfter() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.ExamAfterColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ExamAfter' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.ExamAfterColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Quantity() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.QuantityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Quantity' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.QuantityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Colour() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.ColourColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Colour' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.ColourColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Consistency() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.ConsistencyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Consistency' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.ConsistencyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Odour() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.OdourColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Odour' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.OdourColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Reaction() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.ReactionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Reaction' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.ReactionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TotalCount() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.TotalCountColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TotalCount' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.TotalCountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Motility() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.MotilityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Motility' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.MotilityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Aetive() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.AetiveColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Aetive' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.AetiveColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Sluggish() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.SluggishColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sluggish' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.SluggishColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Dead() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.DeadColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dead' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.DeadColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Wbc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.WbcColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Wbc' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.WbcColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Remarks1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.Remarks1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Remarks1' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.Remarks1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Remarks2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQrySeminalFluid.Remarks2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Remarks2' in table 'QrySeminalFluid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQrySeminalFluid.Remarks2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFirmIdNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.FirmIdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFirmIdNull()
+            Me(Me.tableQrySeminalFluid.FirmIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsIdNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.IdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetIdNull()
+            Me(Me.tableQrySeminalFluid.IdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsInvNoNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.InvNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetInvNoNull()
+            Me(Me.tableQrySeminalFluid.InvNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDatedNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.DatedColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDatedNull()
+            Me(Me.tableQrySeminalFluid.DatedColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPatientNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.PatientColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPatientNull()
+            Me(Me.tableQrySeminalFluid.PatientColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsExamAfterNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.ExamAfterColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetExamAfterNull()
+            Me(Me.tableQrySeminalFluid.ExamAfterColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsQuantityNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.QuantityColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetQuantityNull()
+            Me(Me.tableQrySeminalFluid.QuantityColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsColourNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.ColourColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetColourNull()
+            Me(Me.tableQrySeminalFluid.ColourColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsConsistencyNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.ConsistencyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetConsistencyNull()
+            Me(Me.tableQrySeminalFluid.ConsistencyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsOdourNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.OdourColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetOdourNull()
+            Me(Me.tableQrySeminalFluid.OdourColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsReactionNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.ReactionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetReactionNull()
+            Me(Me.tableQrySeminalFluid.ReactionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTotalCountNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.TotalCountColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTotalCountNull()
+            Me(Me.tableQrySeminalFluid.TotalCountColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMotilityNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.MotilityColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMotilityNull()
+            Me(Me.tableQrySeminalFluid.MotilityColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAetiveNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.AetiveColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAetiveNull()
+            Me(Me.tableQrySeminalFluid.AetiveColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSluggishNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.SluggishColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSluggishNull()
+            Me(Me.tableQrySeminalFluid.SluggishColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDeadNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.DeadColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDeadNull()
+            Me(Me.tableQrySeminalFluid.DeadColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsWbcNull() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.WbcColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetWbcNull()
+            Me(Me.tableQrySeminalFluid.WbcColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRemarks1Null() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.Remarks1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRemarks1Null()
+            Me(Me.tableQrySeminalFluid.Remarks1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRemarks2Null() As Boolean
+            Return Me.IsNull(Me.tableQrySeminalFluid.Remarks2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRemarks2Null()
+            Me(Me.tableQrySeminalFluid.Remarks2Column) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QryCompanyRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As QryCompanyRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As QryCompanyRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As QryCompanyRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QryInvestigationMasterRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As QryInvestigationMasterRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As QryInvestigationMasterRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As QryInvestigationMasterRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class QrySeminalFluidRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As QrySeminalFluidRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As QrySeminalFluidRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As QrySeminalFluidRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

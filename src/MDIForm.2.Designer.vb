@@ -1,0 +1,55 @@
+Partial Class MDIForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ContentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndexToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBackup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents mnuMoneyReceipt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSalesInv As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPurchaseInv As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents ViewMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuProductMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAccountMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuGeneralMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUserMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuScrolling As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRemarksSet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuControlRoom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUserRights As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCloseYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFinancialYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLogOff As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRepairDatabase As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRestore As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCompanyInformation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmdSalesInv As System.Windows.Forms.Button
+    Friend WithEvents cmdPurchaseInv As System.Windows.Forms.Button
+    Friend WithEvents cmdAccount As System.Windows.Forms.Button
+    Friend WithEvents cmdProduct As System.Windows.Forms.Button
+    Friend WithEvents cmdMoneyReceipy As System.Windows.Forms.Button
+    Friend WithEvents cmdUser As System.Windows.Forms.Button
+    Friend WithEvents cmdLetterPad As System.Windows.Forms.Button
+    Friend WithEvents cmdTest As System.Windows.Forms.Button
+    Friend WithEvents cmdReporting As System.Windows.Forms.Button
+    Friend WithEvents cmdTurnOff As System.Windows.Forms.Button
+    Friend WithEvents cmdNetPurchase As System.Windows.Forms.Button
+End Class

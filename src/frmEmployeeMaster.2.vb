@@ -1,0 +1,4 @@
+Partial Public Class frmEmployeeMaster
+    Inherits System.Windows.Forms.Form
+
+End Class

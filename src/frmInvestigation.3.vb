@@ -1,0 +1,4 @@
+Partial Public Class frmInvestigation
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmInvestigation
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtQuantity2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents PanelStool As System.Windows.Forms.Panel
+    Friend WithEvents txtOccult As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtOthers2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents txtOthers As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents txtResult As System.Windows.Forms.TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents txtResult2 As System.Windows.Forms.TextBox
+    Friend WithEvents cboColour As System.Windows.Forms.ComboBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents cboConsistency As System.Windows.Forms.ComboBox
+    Friend WithEvents cboPhosphates As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAlbumen As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSugar As System.Windows.Forms.ComboBox
+    Friend WithEvents cboReaction As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSadiments As System.Windows.Forms.ComboBox
+    Friend WithEvents cboHyaline As System.Windows.Forms.ComboBox
+    Friend WithEvents cboGranular As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCellular As System.Windows.Forms.ComboBox
+    Friend WithEvents cboReaction2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboConsistency2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboNaked As System.Windows.Forms.ComboBox
+    Friend WithEvents cboOthers As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCellularElements As System.Windows.Forms.ComboBox
+    Friend WithEvents cboTape As System.Windows.Forms.ComboBox
+    Friend WithEvents cboThread As System.Windows.Forms.ComboBox
+    Friend WithEvents cboRound As System.Windows.Forms.ComboBox
+    Friend WithEvents cboHook As System.Windows.Forms.ComboBox
+End Class

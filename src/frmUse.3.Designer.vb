@@ -1,0 +1,4 @@
+Partial Class frmUse
+    Inherits System.Windows.Forms.Form
+
+End Class
