@@ -5,7 +5,6 @@ Imports CrystalDecisions.CrystalReports.Engine
 Partial Public Class frmFeeBook
     Inherits System.Windows.Forms.Form
 
-    Dim flagInsert As Boolean
 
     Private Sub frmFeeBook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MaxCode()

@@ -3,8 +3,6 @@ Imports System.Data.OleDb
 Partial Public Class frmFeeBook
     Inherits System.Windows.Forms.Form
 
-    Dim Status As String
-    Dim dbSqlCommand As OleDbCommand
 
 #Region "Delete Mode"
     Private Sub DeleteMode()

@@ -1,7 +1,6 @@
 Partial Public Class frmFeeBook
     Inherits System.Windows.Forms.Form
 
-    Dim FeeMonth As String
 
     Private Sub txtComputer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtComputer.KeyPress
         If nonNumberEntered = True Then

@@ -11,7 +11,6 @@ Imports Word = Microsoft.Office.Interop.Word
 Partial Public Class frmFeeBook
     Inherits System.Windows.Forms.Form
 
-    Dim ContactNo As String
 
     Private Sub cboPrev_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPrev.LostFocus
         ' An empty choice or "No" means no previous dues, and "Prev" with a zero amount falls back

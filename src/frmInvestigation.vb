@@ -28,7 +28,6 @@ Partial Public Class frmInvestigation
     ''' matched.
     ''' </summary>
     Dim dbSqlCommand As OleDbCommand
-    Dim FlagcomboProduct As Boolean
     ''' <summary>
     ''' String fields start as Nothing, not as an empty string. The = operator treats Nothing as
     ''' equal to an empty string, but calling a member on it, such as Dr.Length, throws

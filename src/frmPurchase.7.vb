@@ -254,10 +254,5 @@ Partial Public Class frmPurchase
     End Sub
 #End Region
 
-    Private Function SqlText(ByVal value As String) As String
-        ' Doubles each single quote so the value can sit inside a quoted SQL literal, for example
-        ' it's becomes it''s.
-        Return Replace(value, "'", "''")
-    End Function
 
 End Class
