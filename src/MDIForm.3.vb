@@ -259,7 +259,8 @@ Partial Public Class MDIForm
         mnuUserMaster_Click(Me, e)
     End Sub
     Private Sub mnuUserRights_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUserRights.Click
-        UserRights.Show()
+        FrmUserAllow.MdiParent = Me
+        FrmUserAllow.Show()
     End Sub
     Private Sub mnuLogOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLogOff.Click
         ' All child forms are closed before the login dialog is shown. ShowDialog blocks here
