@@ -1,0 +1,21 @@
+''' <summary>The start: frmLogin checks the user in tblUserMaster and opens MDIForm.</summary>
+Public Class LoginTests
+
+    <Fact>
+    Public Sub AdministratorLogsInAndMdiFormOpens()
+        NewDatabase()
+        Login()
+        Assert.Equal("ADMIN", Soft.ModFunction.UserId)
+        Assert.Equal("Admin", Soft.ModFunction.UserCategory)
+        Assert.True(Soft.My.MyProject.Forms.MDIForm.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordIsRefusedAndSaysSo()
+        NewDatabase()
+        Dim frm = Login("ADMIN", "wrong")
+        Assert.Contains("Wrong User Code or Password.", Messages)
+        Assert.True(frm.Visible)
+        Assert.False(Soft.ModFunction.MdiShow)
+    End Sub
+End Class

@@ -1,0 +1,97 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What every test needs: a fresh database made from src/Soft.sql that the program is pointed at,
+''' the login as the program starts it, and the texts of the message boxes the program shows,
+''' which a timer closes so that the modal boxes do not stop a test.
+''' </summary>
+Public Module TestSupport
+    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Answers As New Queue(Of String)
+    Private WithEvents Closer As New Timer With {.Interval = 50}
+
+    ''' <summary>Makes a fresh Soft.Accdb in a new folder, with DbPath.txt and User.txt, and points the program at it.</summary>
+    Public Function NewDatabase() As String
+        ResetProgram()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "soft-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Using con As New SqliteConnection("Data Source=" & Path.Combine(folder, "Soft.Accdb"))
+            con.Open()
+            Using cmd As New SqliteCommand(File.ReadAllText(SchemaFile()), con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        File.WriteAllText(Path.Combine(folder, "DbPath.txt"), folder & vbLf)
+        File.WriteAllText(Path.Combine(folder, "User.txt"), "Single" & vbLf)
+        Soft.ModConnectivity.apppath = folder
+        Soft.ModFunction.appath = folder
+        Messages.Clear()
+        Answers.Clear()
+        Closer.Stop()
+        Closer.Start()
+        Return folder
+    End Function
+
+    ''' <summary>Logs in through frmLogin as a user does; the seeded administrator by default.</summary>
+    Public Function Login(Optional ByVal user As String = "ADMIN", Optional ByVal pass As String = "admin") As Soft.frmLogin
+        Dim frm As New Soft.frmLogin
+        frm.Show()
+        frm.txtUserCode.Text = user
+        frm.txtPassword.Text = pass
+        frm.cmdOk.PerformClick()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>Rows of a query on the program's own connection.</summary>
+    Public Function Query(ByVal sql As String) As DataTable
+        Return Soft.ModFunction.getSQLResult(sql)
+    End Function
+
+    ''' <summary>Closes every form of the last test, so the next starts as the program does.</summary>
+    Private Sub ResetProgram()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Soft.ModFunction.MdiShow = False
+        If Soft.ModConnectivity.conSoft IsNot Nothing Then Soft.ModConnectivity.conSoft.Close()
+        If Soft.ModConnectivity.conSoftStart IsNot Nothing Then Soft.ModConnectivity.conSoftStart.Close()
+    End Sub
+
+    Private Function SchemaFile() As String
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(dir, "src", "Soft.sql"))
+            dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
+        Loop
+        Return Path.Combine(dir, "src", "Soft.sql")
+    End Function
+
+    ''' <summary>
+    ''' Records a message box the program shows and closes it, pressing the button named next in
+    ''' Answers (Yes, No, OK) when there is one; an InputBox gets the next answer typed, then OK.
+    ''' </summary>
+    Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Dim prompt As Label = f.Controls.OfType(Of Label)().FirstOrDefault()
+            Dim button As Button = Nothing
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                If Answers.Count > 0 Then button = FindButton(f, Answers.Dequeue())
+            ElseIf f.Modal AndAlso f.GetType() Is GetType(Form) AndAlso prompt IsNot Nothing Then
+                Messages.Add(prompt.Text)
+                If Answers.Count > 0 Then f.Controls.OfType(Of TextBox)().First().Text = Answers.Dequeue()
+                button = FindButton(f, "OK")
+            Else
+                Continue For
+            End If
+            If button IsNot Nothing Then button.PerformClick() Else f.Close()
+        Next
+    End Sub
+
+    Private Function FindButton(ByVal f As Form, ByVal name As String) As Button
+        Return f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = name)
+    End Function
+End Module
