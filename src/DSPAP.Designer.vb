@@ -452,6 +452,22 @@ Partial Public Class DSPAP
         Return type
     End Function
     
+    Public Delegate Sub QryBodyFluidRowChangeEventHandler(ByVal sender As Object, ByVal e As QryBodyFluidRowChangeEvent)
+    
+    Public Delegate Sub QryCompanyRowChangeEventHandler(ByVal sender As Object, ByVal e As QryCompanyRowChangeEvent)
+    
+    Public Delegate Sub QryFNACRowChangeEventHandler(ByVal sender As Object, ByVal e As QryFNACRowChangeEvent)
+    
+    Public Delegate Sub QryInvestigationMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryInvestigationMasterRowChangeEvent)
+    
+    Public Delegate Sub QryPAPRowChangeEventHandler(ByVal sender As Object, ByVal e As QryPAPRowChangeEvent)
+    
+    Public Delegate Sub QryCBCRowChangeEventHandler(ByVal sender As Object, ByVal e As QryCBCRowChangeEvent)
+    
+    Public Delegate Sub Qry24HrsRowChangeEventHandler(ByVal sender As Object, ByVal e As Qry24HrsRowChangeEvent)
+    
+    Public Delegate Sub QryUrineMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryUrineMasterRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

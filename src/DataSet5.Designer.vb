@@ -569,6 +569,30 @@ Partial Public Class DataSet5
         Return type
     End Function
     
+    Public Delegate Sub QruDrugMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QruDrugMasterRowChangeEvent)
+    
+    Public Delegate Sub QryCBCRowChangeEventHandler(ByVal sender As Object, ByVal e As QryCBCRowChangeEvent)
+    
+    Public Delegate Sub QryCompanyRowChangeEventHandler(ByVal sender As Object, ByVal e As QryCompanyRowChangeEvent)
+    
+    Public Delegate Sub QryDtTimeRowChangeEventHandler(ByVal sender As Object, ByVal e As QryDtTimeRowChangeEvent)
+    
+    Public Delegate Sub QryInvestigationRowChangeEventHandler(ByVal sender As Object, ByVal e As QryInvestigationRowChangeEvent)
+    
+    Public Delegate Sub QryInvestigationMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryInvestigationMasterRowChangeEvent)
+    
+    Public Delegate Sub QryLetterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryLetterRowChangeEvent)
+    
+    Public Delegate Sub QrySeminalFluidRowChangeEventHandler(ByVal sender As Object, ByVal e As QrySeminalFluidRowChangeEvent)
+    
+    Public Delegate Sub QrySplReportRowChangeEventHandler(ByVal sender As Object, ByVal e As QrySplReportRowChangeEvent)
+    
+    Public Delegate Sub QryStoolMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryStoolMasterRowChangeEvent)
+    
+    Public Delegate Sub QryUrineMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryUrineMasterRowChangeEvent)
+    
+    Public Delegate Sub QryBookingRowChangeEventHandler(ByVal sender As Object, ByVal e As QryBookingRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

@@ -603,6 +603,32 @@ Partial Public Class DataSetReports
         Return type
     End Function
     
+    Public Delegate Sub QryUrineMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryUrineMasterRowChangeEvent)
+    
+    Public Delegate Sub QryStoolMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryStoolMasterRowChangeEvent)
+    
+    Public Delegate Sub QrySplReportRowChangeEventHandler(ByVal sender As Object, ByVal e As QrySplReportRowChangeEvent)
+    
+    Public Delegate Sub QrySeminalFluidRowChangeEventHandler(ByVal sender As Object, ByVal e As QrySeminalFluidRowChangeEvent)
+    
+    Public Delegate Sub QryPAPRowChangeEventHandler(ByVal sender As Object, ByVal e As QryPAPRowChangeEvent)
+    
+    Public Delegate Sub QryInvestigationMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As QryInvestigationMasterRowChangeEvent)
+    
+    Public Delegate Sub QryInvestigationRowChangeEventHandler(ByVal sender As Object, ByVal e As QryInvestigationRowChangeEvent)
+    
+    Public Delegate Sub QryFNACRowChangeEventHandler(ByVal sender As Object, ByVal e As QryFNACRowChangeEvent)
+    
+    Public Delegate Sub QryDrugRowChangeEventHandler(ByVal sender As Object, ByVal e As QryDrugRowChangeEvent)
+    
+    Public Delegate Sub QryCompanyRowChangeEventHandler(ByVal sender As Object, ByVal e As QryCompanyRowChangeEvent)
+    
+    Public Delegate Sub QryCBCRowChangeEventHandler(ByVal sender As Object, ByVal e As QryCBCRowChangeEvent)
+    
+    Public Delegate Sub QryBodyFluidRowChangeEventHandler(ByVal sender As Object, ByVal e As QryBodyFluidRowChangeEvent)
+    
+    Public Delegate Sub Qry24HrsRowChangeEventHandler(ByVal sender As Object, ByVal e As Qry24HrsRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
