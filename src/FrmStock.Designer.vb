@@ -40,7 +40,7 @@ Partial Class FrmStock
         Me.gridStock.ReadOnly = True
         Me.gridStock.RowHeadersVisible = False
         Me.gridStock.Size = New System.Drawing.Size(520, 391)
-        Me.gridStock.TabIndex = 0
+        Me.gridStock.TabIndex = 2
         '
         'Label1
         '
@@ -57,7 +57,7 @@ Partial Class FrmStock
         Me.cmdPrint.Location = New System.Drawing.Point(428, 8)
         Me.cmdPrint.Name = "cmdPrint"
         Me.cmdPrint.Size = New System.Drawing.Size(49, 23)
-        Me.cmdPrint.TabIndex = 1
+        Me.cmdPrint.TabIndex = 0
         Me.cmdPrint.Text = "&Print"
         Me.cmdPrint.UseVisualStyleBackColor = True
         '
@@ -68,7 +68,7 @@ Partial Class FrmStock
         Me.cmdExit.Location = New System.Drawing.Point(483, 8)
         Me.cmdExit.Name = "cmdExit"
         Me.cmdExit.Size = New System.Drawing.Size(49, 23)
-        Me.cmdExit.TabIndex = 2
+        Me.cmdExit.TabIndex = 1
         Me.cmdExit.Text = "E&xit"
         Me.cmdExit.UseVisualStyleBackColor = True
         '
