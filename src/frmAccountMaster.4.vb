@@ -571,7 +571,7 @@ Partial Public Class frmAccountMaster
 
 #Region "Methods DuesMethods"
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
-        DetailsFromAccount = "Accoumt"
+        DetailsFromAccount = "Account"
         cboUpdate.Enabled = False
         txtInvNo.Text = ""
         dtpDated.Text = ""

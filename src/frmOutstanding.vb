@@ -723,7 +723,7 @@ Public Class frmOutstanding
                     InvNo = mytable.Rows(i)(2).ToString()
                     Dated = mytable.Rows(i)(3).ToString()
                     PaybleAmount = mytable.Rows(i)(4).ToString()
-                    If AccountName <> "" Then
+                    If cboAccountName.Text <> "" Then
                         Dated = Format(CDate(Dated), "dd-MMM-yyyy")
                         ' Same running remainder as the sales version. With 150 paid against 100,
                         ' 80 and 60, rows are written for the last two with DrAmount 50 and 0.

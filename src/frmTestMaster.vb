@@ -323,8 +323,8 @@ Public Class frmTestMaster
                 mydataset.Dispose()
             Else
 
-                GroupId = ""
-                cboGroup.Text = ""
+                SubGroupId = ""
+                cboSubGroup.Text = ""
 
 
             End If
@@ -553,6 +553,7 @@ Public Class frmTestMaster
     End Sub
     Private Sub cboSubGroup_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSubGroup.SelectedIndexChanged
         Try
+            loadSubGroup("select * from tblGeneralMaster where Name='" & SqlText(cboSubGroup.Text) & "' ")
 
         Catch ex As Exception
             MsgBox(ex.Message)
