@@ -170,8 +170,8 @@ Module ModFunction
 
         With Combo
             .Items.Clear()
-            .DataSource = Dt
             .DisplayMember = DisplayMember
+            .DataSource = Dt
             ' An empty ValueMember leaves the combo's current ValueMember unchanged.
             If ValueMember <> "" Then
                 .ValueMember = ValueMember
@@ -193,8 +193,8 @@ Module ModFunction
 
         With Combo
             .Items.Clear()
-            .DataSource = Dt
             .DisplayMember = DisplayMember
+            .DataSource = Dt
             If ValueMember <> "" Then
                 .ValueMember = ValueMember
             End If

@@ -24,12 +24,12 @@ Partial Public Class frmAccountMaster
 
                 DuesId = Rw("DuesId").ToString
                 Me.txtInvNo.Text = Rw("InvoiceNo").ToString
-                Me.dtpDated.Text = Rw("Dated").ToString
-                Me.dtpDueDate.Text = Rw("DueDate").ToString
+                If Not IsDBNull(Rw("Dated")) Then Me.dtpDated.Value = Rw("Dated")
+                If Not IsDBNull(Rw("DueDate")) Then Me.dtpDueDate.Value = Rw("DueDate")
                 Me.txtDrAmt.Text = Rw("DrAmount").ToString
                 Me.txtCrAmt.Text = Rw("CrAmount").ToString
                 Me.txtRemarks.Text = Rw("Remarks").ToString
-                Me.dtpOpDate2.Text = Rw("TransactionDate").ToString
+                If Not IsDBNull(Rw("TransactionDate")) Then Me.dtpOpDate2.Value = Rw("TransactionDate")
 
 
                 da.Dispose()

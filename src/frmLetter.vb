@@ -139,7 +139,7 @@ Public Class frmLetter
                 cboLanguage.Text = dr("Languagee").ToString()
                 txtLetterTo.Text = dr("LetterTo").ToString()
                 txtMatter.Text = dr("Matter").ToString()
-                dtpDate.Text = dr("LetterDate").ToString()
+                If Not IsDBNull(dr("LetterDate")) Then dtpDate.Value = dr("LetterDate")
 
                 da.Dispose()
                 ds.Dispose()

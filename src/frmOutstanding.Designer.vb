@@ -127,6 +127,7 @@ Partial Class frmOutstanding
         Me.GridLegder.SelectionBackColor = System.Drawing.SystemColors.GrayText
         Me.GridLegder.Size = New System.Drawing.Size(758, 357)
         Me.GridLegder.TabIndex = 1008
+        Me.GridLegder.TabStop = False
         '
         'cmdPrint
         '
@@ -427,6 +428,7 @@ Partial Class frmOutstanding
         Me.gridPur.SelectionBackColor = System.Drawing.SystemColors.GrayText
         Me.gridPur.Size = New System.Drawing.Size(758, 357)
         Me.gridPur.TabIndex = 1028
+        Me.gridPur.TabStop = False
         '
         'frmOutstanding
         '

@@ -1,0 +1,385 @@
+''' <summary>
+''' The masters and registers MDIForm's menus open (issue 12, items 1 and 2): Test Master, Remarks,
+''' Drugs List, Account Master, General Master, Phone Master, Letter Pad, Spl Report, Pending Report,
+''' Outstanding and Ledger, each started from its menu as a user does.
+''' </summary>
+Public Class MastersReportsTests
+
+    Private ReadOnly Property Mdi As Soft.MDIForm
+        Get
+            Return Soft.My.MyProject.Forms.MDIForm
+        End Get
+    End Property
+
+    ''' <summary>Picks an entry of a list the screen fills when the list gets the focus.</summary>
+    Private Sub Pick(ByVal combo As ComboBox, ByVal text As String)
+        combo.Focus()
+        Application.DoEvents()
+        combo.SelectedIndex = combo.FindStringExact(text)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A key pressed in a box, as the screen's KeyDown handler gets it.</summary>
+    Private Sub Press(ByVal box As Control, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyEventArgs(key)})
+    End Sub
+
+    ''' <summary>Takes a right from the administrator before he logs in (MDIForm reads the rights at its start).</summary>
+    Private Sub Refuse(ByVal folder As String, ByVal right As String)
+        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(folder, "Soft.Accdb"))
+            con.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand("update tblUserRight set " & right & "='N' where UserId='ADMIN'", con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>The viewer frmReport shows last, with the rows bound under the table name.</summary>
+    Private Function Shown(ByVal table As String) As DataTable
+        Dim rpt = Application.OpenForms.OfType(Of Soft.frmReport)().Last()
+        Dim grid = rpt.CRV1.Controls.Find(table, True).OfType(Of DataGridView)().First()
+        Return CType(grid.DataSource, DataTable)
+    End Function
+
+    ''' <summary>What a click sends to the printer (the stand-in prints to standard output).</summary>
+    Private Function Printed(ByVal button As Button) As String
+        Dim out = Console.Out, sw As New IO.StringWriter
+        Console.SetOut(sw)
+        Try
+            button.PerformClick()
+        Finally
+            Console.SetOut(out)
+        End Try
+        Return sw.ToString()
+    End Function
+
+    <Fact>
+    Public Sub TestMasterAddsFindsChangesAndDeletesATest()
+        NewDatabase()
+        Login()
+        Mdi.mnuTest.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmTestMaster
+        frm.cmdNew.PerformClick()
+        frm.txtTest.Text = "Haemoglobin"
+        frm.txtRange.Text = "12-16 g/dl"
+        frm.txtCharge.Text = "80"
+        frm.cmdSubmit.PerformClick()
+        frm.cmdNew.PerformClick()
+        frm.txtTest.Text = "Bilirubin"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal("T00001", Query("select TestId from tblTestMaster where Test='Haemoglobin'").Rows(0)(0))
+        Assert.Equal("T00002", Query("select TestId from tblTestMaster where Test='Bilirubin'").Rows(0)(0))
+
+        Pick(frm.cboUpdate, "Haemoglobin")
+        Assert.Equal("T00001", frm.txtId.Text)
+        frm.cmdUpdate.PerformClick()
+        frm.txtCharge.Text = "95"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal("Update Successfully.", frm.lblMsg.Text)
+        Assert.Equal(95D, CDec(Query("select Charge from tblTestMaster where TestId='T00001'").Rows(0)(0)))
+
+        Answers.Enqueue("Yes")
+        frm.cmdDelete.PerformClick()
+        Assert.Equal(0, Query("select * from tblTestMaster where TestId='T00001'").Rows.Count)
+        Assert.Equal(1, Query("select * from tblTestMaster").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TestMasterRefusesDeleteWithoutTheRight()
+        Refuse(NewDatabase(), "ProductDelete")
+        Login()
+        Mdi.mnuTest.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmTestMaster
+        frm.cmdNew.PerformClick()
+        frm.txtTest.Text = "Haemoglobin"
+        frm.cmdSubmit.PerformClick()
+        frm.cmdDelete.PerformClick()
+        Assert.Contains("Sorry! You have not right for use this function.", Messages)
+        Assert.Equal(1, Query("select * from tblTestMaster").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub RemarksAddsChangesAndDeletesARemark()
+        NewDatabase()
+        Login()
+        Mdi.RemarksToolStripMenuItem.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmRemarks
+        frm.cmdNew.PerformClick()
+        frm.txtRemarks.Text = "Normal study."
+        frm.cmdSubmit.PerformClick()
+        Dim row = Query("select SlNo, ShortCut, Remarks from tblRemarks").Rows(0)
+        Assert.Equal("R1", row("SlNo"))
+        Assert.Equal("1", row("ShortCut"))
+        Assert.Equal("Normal study.", row("Remarks"))
+
+        Pick(frm.cboUpdate, "R1")
+        frm.cmdUpdate.PerformClick()
+        frm.txtRemarks.Text = "Within normal limits."
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal("Within normal limits.", Query("select Remarks from tblRemarks where SlNo='R1'").Rows(0)(0))
+
+        Answers.Enqueue("Yes")
+        frm.cmdDelete.PerformClick()
+        Assert.Equal(0, Query("select * from tblRemarks").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DrugsListSavesItsLines()
+        NewDatabase()
+        Login()
+        Mdi.DrugsListToolStripMenuItem.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmDrugLIst
+        frm.txt1.Text = "Amoxicillin"
+        frm.txt26.Text = "Cefixime"
+        frm.cmdSave.PerformClick()
+        Assert.Equal("Update succesfully.", frm.lblMsg.Text)
+        Dim row = Query("select * from tblDrugList").Rows(0)
+        Assert.Equal("Amoxicillin", row("1"))
+        Assert.Equal("Cefixime", row("26"))
+    End Sub
+
+    <Fact>
+    Public Sub AccountMasterAddsAnAccountWithItsDuesChangesAndDeletesIt()
+        NewDatabase()
+        Login()
+        Mdi.mnuAccountMaster.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmAccountMaster
+        frm.cmdNew.PerformClick()
+        frm.txtName.Text = "ram traders"
+        frm.txtAddress1.Text = "Agra"
+        frm.cmdSubmit.PerformClick()
+        Dim row = Query("select AccountNo, AccountName, Groupp, DeleteMode from tblAccountMaster").Rows(0)
+        Assert.Equal("A00001", row("AccountNo"))
+        Assert.Equal("Ram Traders", row("AccountName"))
+        Assert.Equal("Sundry Creditor", row("Groupp"))
+
+        frm.cmdAdd.PerformClick()
+        frm.txtInvNo.Text = "b-101"
+        frm.txtCrAmt.Text = "500"
+        frm.cmdOk.PerformClick()
+        Dim due = Query("select DuesId, DetailsFrom, InvoiceNo, CrAmount, FullPaid from tblDuesMaster where AccountNo='A00001'").Rows(0)
+        Assert.Equal("D00001", due("DuesId"))
+        Assert.Equal("Account", due("DetailsFrom"))
+        Assert.Equal("B-101", due("InvoiceNo"))
+        Assert.Equal(500D, CDec(due("CrAmount")))
+
+        Pick(frm.cboUpdate, "Ram Traders")
+        frm.cmdUpdate.PerformClick()
+        frm.txtAddress1.Text = "Station Road, Agra"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal("Station Road, Agra", Query("select Address1 from tblAccountMaster where AccountNo='A00001'").Rows(0)(0))
+
+        Answers.Enqueue("Yes")
+        frm.cmdDelete.PerformClick()
+        Assert.Equal(0, Query("select * from tblAccountMaster").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AccountMasterIsRefusedWithoutTheAccountRight()
+        Refuse(NewDatabase(), "Account")
+        Login()
+        Mdi.mnuAccountMaster.PerformClick()
+        Assert.Contains("Sorry! You have not right for open this product.", Messages)
+        Assert.False(Application.OpenForms.OfType(Of Soft.frmAccountMaster)().Any())
+    End Sub
+
+    <Fact>
+    Public Sub GeneralMasterAddsChangesAndDeletesAName()
+        NewDatabase()
+        Login()
+        Mdi.mnuGeneralMaster.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmGeneralMaster
+        frm.cmdNew.PerformClick()
+        frm.txtName.Text = "haematology"
+        frm.cboGroup.Text = "Group"
+        frm.cmdSubmit.PerformClick()
+        Dim row = Query("select Id, Name, Groupp from tblGeneralMaster").Rows(0)
+        Assert.Equal("G00001", row("Id"))
+        Assert.Equal("Haematology", row("Name"))
+
+        Pick(frm.cboUpdate, "Haematology")
+        frm.cmdUpdate.PerformClick()
+        frm.txtName.Text = "biochemistry"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal("Biochemistry", Query("select Name from tblGeneralMaster where Id='G00001'").Rows(0)(0))
+
+        Answers.Enqueue("Yes")
+        frm.cmdDelete.PerformClick()
+        Assert.Equal(0, Query("select * from tblGeneralMaster").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GeneralMasterIsRefusedWithoutTheMfgNameRight()
+        Refuse(NewDatabase(), "MfgName")
+        Login()
+        Mdi.cmdGeneral.PerformClick()
+        Assert.Contains("Sorry! You have not right for open this product.", Messages)
+    End Sub
+
+    <Fact>
+    Public Sub PhoneMasterAddsChangesAndDeletesANumber()
+        NewDatabase()
+        Login()
+        Mdi.mnuPhone.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmPhone
+        frm.cmdNew.PerformClick()
+        frm.txtName.Text = "Dr. Sharma"
+        frm.txtPh1.Text = "0562-123456"
+        frm.cmdSubmit.PerformClick()
+        Dim row = Query("select PhoneId, Name, Ph1 from tblPhoneMaster").Rows(0)
+        Assert.Equal("P0000001", row("PhoneId"))
+        Assert.Equal("DR. SHARMA", row("Name"))
+
+        Pick(frm.cboUpdate, "DR. SHARMA")
+        frm.cmdUpdate.PerformClick()
+        frm.txtPh2.Text = "9837000000"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal("9837000000", Query("select Ph2 from tblPhoneMaster where PhoneId='P0000001'").Rows(0)(0))
+
+        Answers.Enqueue("Yes")
+        frm.cmdDelete.PerformClick()
+        Assert.Equal(0, Query("select * from tblPhoneMaster").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub LetterPadSavesAndPrintsEnglishAndHindiLetters()
+        NewDatabase()
+        Login()
+        Query("insert into tblCompany (FirmId, FirmName) values ('F00001', 'City Lab')")
+        Mdi.ToolStripMenuItem2.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmLetter
+        frm.cmdNew.PerformClick()
+        frm.txtLetterTo.Text = "the manager, state bank"
+        frm.txtMatter.Text = "Please open an account."
+        frm.cmdSubmit.PerformClick()
+        Dim row = Query("select LetterId, Languagee, LetterTo, DeleteMode from tblLetter").Rows(0)
+        Assert.Equal("L00001", row("LetterId"))
+        Assert.Equal("English", row("Languagee"))
+        Assert.Equal("The Manager, State Bank", row("LetterTo"))
+
+        Dim text = Printed(frm.CmdPrintLetter)
+        Assert.Contains("CryLetterEng.rpt", text)
+        Assert.Contains("Please open an account.", text)
+        Assert.Equal("L00001", Shown("QryLetter").Rows(0)("LetterId"))
+
+        frm.cmdNew.PerformClick()
+        frm.cboLanguage.Text = "Hindi"
+        frm.txtLetterTo.Text = "Pradhan"
+        frm.txtMatter.Text = "Namaste"
+        frm.cmdSubmit.PerformClick()
+        Assert.Contains("CryLetterHindi.rpt", Printed(frm.CmdPrintLetter))
+        Assert.Equal("L00002", Shown("QryLetter").Rows(0)("LetterId"))
+
+        Answers.Enqueue("Yes")
+        frm.cmdDelete.PerformClick()
+        Assert.Equal("Y", Query("select DeleteMode from tblLetter where LetterId='L00002'").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub SplReportAddsChangesAndDeletesAHeader()
+        NewDatabase()
+        Login()
+        Query("insert into tblGeneralMaster (Id, Name, GroupId, Groupp) values ('G00001', 'Haematology', '1', 'Group')")
+        Mdi.mnuSplReport.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmSplReport
+        frm.cmdNew.PerformClick()
+        frm.cboGroup.Text = "Haematology"
+        frm.txtName.Text = "haematology report"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal("Haematology Report", Query("select Header from tblSplReport where Groupp='Haematology'").Rows(0)(0))
+
+        frm.cmdNew.PerformClick()
+        frm.cboGroup.Text = "Serology"
+        frm.cmdSubmit.PerformClick()
+        Assert.Contains("This Name is not found.", Messages)
+        frm.cmdOut2.PerformClick()
+        frm.cmdExit.PerformClick()
+
+        Mdi.mnuSplReport.PerformClick()
+        frm = Soft.My.MyProject.Forms.frmSplReport
+        Pick(frm.cboUpdate, "Haematology")
+        frm.txtName.Text = "blood report"
+        Press(frm.txtName, Keys.Enter)
+        Assert.Equal("Blood Report", Query("select Header from tblSplReport where Groupp='Haematology'").Rows(0)(0))
+
+        Answers.Enqueue("Yes")
+        frm.cmdDelete.PerformClick()
+        Assert.Equal(0, Query("select * from tblSplReport").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub PendingReportListsTheReportsNotYetPrinted()
+        NewDatabase()
+        Login()
+        Query("insert into tblInvestigationMaster (Id, InvNo, Dated, Patient, Print) values (1, '1', '2026-12-14', 'Asha', 'N')")
+        Query("insert into tblInvestigationMaster (Id, InvNo, Dated, Patient, Print) values (2, '2', '2026-12-14', 'Ravi', 'Y')")
+        Mdi.PendingReportToolStripMenuItem.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmPendingReport
+        Dim rows = CType(frm.gridView.DataSource, DataTable)
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal("Asha", rows.Rows(0)("Patient"))
+    End Sub
+
+    ''' <summary>A creditor with two bills, 100 and 80, and 120 paid.</summary>
+    Private Sub Creditor()
+        Query("insert into tblCompany (FirmId, FirmName) values ('F00001', 'City Lab')")
+        Query("insert into tblAccountMaster (AccountNo, AccountName, Groupp, Address1) values ('A00001', 'Ram Traders', 'Sundry Creditor', 'Agra')")
+        Query("insert into tblAccountMaster (AccountNo, AccountName, Groupp, Address1) values ('A00002', 'Shyam Agency', 'Sundry Creditor', 'Agra')")
+        Query("insert into tblDuesMaster (DuesId, AccountNo, AccountName, InvoiceNo, Dated, DrAmount, CrAmount) values ('D00001', 'A00001', 'Ram Traders', 'B1', '2026-11-01', 0, 100)")
+        Query("insert into tblDuesMaster (DuesId, AccountNo, AccountName, InvoiceNo, Dated, DrAmount, CrAmount) values ('D00002', 'A00001', 'Ram Traders', 'B2', '2026-11-20', 0, 80)")
+        Query("insert into tblDuesMaster (DuesId, AccountNo, AccountName, InvoiceNo, Dated, DrAmount, CrAmount) values ('D00003', 'A00002', 'Shyam Agency', 'S1', '2026-11-05', 0, 40)")
+        Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount) values ('R1', '2026-12-01', 'A00001', 'Ram Traders', 'Payment', 'Cash', 120, 0)")
+    End Sub
+
+    <Fact>
+    Public Sub OutstandingShowsAndPrintsWhatIsOwedToAllAndToOneParty()
+        NewDatabase()
+        Login()
+        Creditor()
+        Mdi.mnuOutstanding.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmOutstanding
+        frm.cmdBalance.PerformClick()
+        Dim rows = CType(frm.gridPur.DataSource, DataTable)
+        Assert.Equal(2, rows.Rows.Count)
+        Assert.Equal("B2", rows.Rows(0)("InvNo"))
+        Assert.Equal(20D, CDec(rows.Rows(0)("DrAmount")))
+        Assert.Equal(60D, CDec(rows.Rows(0)("CurrBalance")))
+        Assert.Equal("S1", rows.Rows(1)("InvNo"))
+        Assert.Equal("100.00", frm.LnkBalance.Text)
+
+        frm.rdoAccountWise.Checked = True
+        Pick(frm.cboAccountName, "Shyam Agency")
+        frm.cmdBalance.PerformClick()
+        rows = CType(frm.gridPur.DataSource, DataTable)
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal("Shyam Agency", rows.Rows(0)("AccountName"))
+        Assert.Equal("40.00", frm.LnkBalance.Text)
+        Dim text = Printed(frm.cmdPrint)
+        Assert.Contains("CryOutstandingParty.rpt", text)
+        Assert.Equal("S1", Shown("QryOutstanding").Rows(0)("InvNo"))
+    End Sub
+
+    <Fact>
+    Public Sub LedgerShowsAndPrintsAPartysEntriesForThePeriod()
+        NewDatabase()
+        Login()
+        Creditor()
+        Mdi.mnuLedger.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmLedger2
+        frm.dtpFrom.Value = New Date(2026, 11, 10)
+        frm.dtpTo.Value = New Date(2026, 12, 31)
+        Pick(frm.cboAcName, "Ram Traders")
+        frm.cmdGo.PerformClick()
+        Dim rows = CType(frm.gridLedger.DataSource, DataTable)
+        Assert.Equal(3, rows.Rows.Count)
+        Assert.Equal(".Op", rows.Rows(0)("InvNo"))
+        Assert.Equal(100D, CDec(rows.Rows(0)("CrAmount")))
+        Assert.Equal("B2", rows.Rows(1)("InvNo"))
+        Assert.Equal("R1", rows.Rows(2)("InvNo"))
+        Assert.Equal("60.00 Cr", frm.LnkBalance.Text)
+        Dim text = Printed(frm.cmdPrint)
+        Assert.Contains("CryLedger2.rpt", text)
+        Assert.Equal(3, Shown("QryLedger").Rows.Count)
+    End Sub
+
+End Class
