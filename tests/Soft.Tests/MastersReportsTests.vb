@@ -57,13 +57,19 @@ Public Class MastersReportsTests
     Public Sub TestMasterAddsFindsChangesAndDeletesATest()
         NewDatabase()
         Login()
+        Query("insert into tblGeneralMaster (Id, Name, GroupId, Groupp) values ('G00001', 'Haematology', '1', 'Group')")
+        Query("insert into tblGeneralMaster (Id, Name, GroupId, Groupp) values ('G00002', 'Blood Count', '4', 'Sub Group')")
         Mdi.mnuTest.PerformClick()
         Dim frm = Soft.My.MyProject.Forms.frmTestMaster
         frm.cmdNew.PerformClick()
         frm.txtTest.Text = "Haemoglobin"
         frm.txtRange.Text = "12-16 g/dl"
         frm.txtCharge.Text = "80"
+        Pick(frm.cboSubGroup, "Blood Count")
         frm.cmdSubmit.PerformClick()
+        Dim row = Query("select SubGroupId, SubGroup from tblTestMaster where Test='Haemoglobin'").Rows(0)
+        Assert.Equal("G00002", row("SubGroupId"))
+        Assert.Equal("Blood Count", row("SubGroup"))
         frm.cmdNew.PerformClick()
         frm.txtTest.Text = "Bilirubin"
         frm.cmdSubmit.PerformClick()
