@@ -140,6 +140,37 @@ Module ModFunction
     Public flagInsert As Boolean = False
     Public MdiShow As Boolean = False
     Public Verson As String = "Soft : : Ver 10.1 "
+    ' Settings and shared values of the school, library and staff screens.
+    Public PayAmount, Inwords As String
+    Public SMSUsername, SMSPassword, SenderID As String
+    Public LateFine, IssueStudent, IssueOther As String
+    Public LateFineDays, LateFineDaysOther As Integer
+    Public AdmBus, AdmCat, AdmRebate, code, Days As String
+    Public Flagcombo As Boolean
+
+    ''' <summary>
+    ''' Spells PayAmount in whole rupees into Inwords, in capitals: 1250 gives
+    ''' "ONE THOUSAND TWO HUNDRED AND FIFTY", 250000 gives "TWO LAKH FIFTY THOUSAND".
+    ''' </summary>
+    Public Sub NumToWordNew()
+        Dim N As Long = Val(PayAmount)
+        Inwords = If(N = 0, "ZERO", NumberWords(N))
+    End Sub
+
+    Private Function NumberWords(ByVal N As Long) As String
+        Dim Units() As String = {"", "ONE", "TWO", "THREE", "FOUR", "FIVE", "SIX", "SEVEN", "EIGHT", "NINE", "TEN", "ELEVEN", "TWELVE", "THIRTEEN", "FOURTEEN", "FIFTEEN", "SIXTEEN", "SEVENTEEN", "EIGHTEEN", "NINETEEN"}
+        Dim Tens() As String = {"", "", "TWENTY", "THIRTY", "FORTY", "FIFTY", "SIXTY", "SEVENTY", "EIGHTY", "NINETY"}
+        Dim Words As String = ""
+        If N >= 10000000 Then Words = NumberWords(N \ 10000000) & " CRORE " : N = N Mod 10000000
+        If N >= 100000 Then Words &= NumberWords(N \ 100000) & " LAKH " : N = N Mod 100000
+        If N >= 1000 Then Words &= NumberWords(N \ 1000) & " THOUSAND " : N = N Mod 1000
+        If N >= 100 Then Words &= Units(N \ 100) & " HUNDRED " : N = N Mod 100
+        If N > 0 Then
+            If Words <> "" Then Words &= "AND "
+            Words &= If(N < 20, Units(N), Tens(N \ 10) & " " & Units(N Mod 10))
+        End If
+        Return Trim(Words)
+    End Function
 
     Public Function MsgExitWindow()
 

@@ -87,8 +87,7 @@ Partial Public Class frmEmployeeMaster
 
 
     Private Sub txtBasicPay_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBasicPay.KeyPress
-        ' Blocks the character when the preceding KeyDown flagged a non-digit. This field has no
-        ' KeyDown handler of its own, so it relies on the flag's current value.
+        ' Blocks the character when the preceding KeyDown flagged a non-digit.
         If Not nonNumberEntered Then
         Else
             e.Handled = True

@@ -100,10 +100,10 @@ Partial Public Class frmFeeBook
 
             If flagExit = False Then If Val(txtTotal.Text) = "0" Then MsgBox("Please verify") : txtLateFine.Focus() : Exit Sub
             If flagExit = False Then
-                UpdateFullPaid()
                 If flagInsert = False Then
                     UpdatePaidMonth()
                 End If
+                UpdateFullPaid()
                 If cboPrev.Text <> "" And cboPrev.Text <> "No" Then
                     Against = cboPrev.Text
                 End If
@@ -285,4 +285,163 @@ Partial Public Class frmFeeBook
         End Try
     End Sub
 #End Region ' Delete
+
+#Region "Load"
+    ''' <summary>
+    ''' Shows the first tblFeeBook entry the query returns, and keeps its months, exams, annual
+    ''' and previous dues so UpdatePaidMonth can mark them unpaid again.
+    ''' </summary>
+    Private Sub loadindividual(ByVal strsql As String)
+        Try
+            Dim mydata As New DataSet
+            Dim mydataadapter As New OleDbDataAdapter(strsql, conSoft)
+            mydataadapter.Fill(mydata, "tblFeeBook")
+            If mydata.Tables("tblFeeBook").Rows.Count > 0 Then
+                Dim row As DataRow = mydata.Tables("tblFeeBook").Rows(0)
+                Id = row("Id").ToString
+                txtEntryNo.Text = row("EntryNo").ToString
+                txtSl1.Text = row("Sl1").ToString
+                txtSl2.Text = row("Sl2").ToString
+                dtpDated.Text = row("Dated").ToString
+                txtAdmNo.Text = row("AdmNo").ToString
+                cboName.Text = row("Name").ToString
+                cboFather.Text = row("Father").ToString
+                txtClass.Text = row("Class1").ToString
+                txtSection.Text = row("Section1").ToString
+                txtRoll.Text = row("RollNo").ToString
+                cboCategory.Text = row("Category").ToString
+                M1 = row("M1").ToString : cboM1.Text = M1
+                M2 = row("M2").ToString : cboM2.Text = M2
+                M3 = row("M3").ToString : cboM3.Text = M3
+                M4 = row("M4").ToString : cboM4.Text = M4
+                Prev = row("Prev").ToString : cboPrev.Text = Prev
+                Ann = row("Ann").ToString : cboAnnual.Text = Ann
+                Exa1 = row("Exa1").ToString : cboEx1.Text = Exa1
+                Exa2 = row("Exa2").ToString : cboEx2.Text = Exa2
+                Exa3 = row("Exa3").ToString : cboEx3.Text = Exa3
+                Against = row("Against").ToString
+                txtAdmForm.Text = row("AdmForm").ToString
+                txtAdmFee.Text = row("AdmFee").ToString
+                txtAnnual.Text = row("Annual").ToString
+                txtTution.Text = row("Tution").ToString
+                txtElectric.Text = row("Pupil").ToString
+                txtSports.Text = row("PoorBoys").ToString
+                txtBookStationary.Text = row("BookStationary").ToString
+                txtBus.Text = row("Bus").ToString
+                txtSecurity.Text = row("Donation").ToString
+                txtHealth.Text = row("Health").ToString
+                txtExam.Text = row("Exam").ToString
+                txtFunction.Text = row("Function").ToString
+                txtLibrary.Text = row("Library").ToString
+                txtMisc.Text = row("Misc").ToString
+                txtComputer.Text = row("Computer").ToString
+                txtPrevious.Text = row("Previous").ToString
+                txtLateFine.Text = row("LateFine").ToString
+                txtTotal.Text = row("Total").ToString
+                Inwords = row("Inwords").ToString
+                txtRemarks.Text = row("Remarks").ToString
+                Status = row("Status").ToString : cboStatus.Text = Status
+                ServiceCharge = row("ServiceCharge").ToString
+            End If
+            mydataadapter.Dispose()
+            mydata.Dispose()
+        Catch
+            MsgBox(Err.Description)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the student of the first tblAdm row the query returns; with none the name is cleared,
+    ''' which callers read as "not registered".
+    ''' </summary>
+    Private Sub loadName(ByVal strsql As String)
+        Try
+            Dim mydata As New DataSet
+            Dim mydataadapter As New OleDbDataAdapter(strsql, conSoft)
+            mydataadapter.Fill(mydata, "tblAdm")
+            If mydata.Tables("tblAdm").Rows.Count > 0 Then
+                Dim row As DataRow = mydata.Tables("tblAdm").Rows(0)
+                txtAdmNo.Text = row("Id").ToString
+                cboName.Text = row("Candidate").ToString
+                cboFather.Text = row("Father").ToString
+                txtClass.Text = row("Class").ToString
+                txtSection.Text = row("Section1").ToString
+                txtRoll.Text = row("RollNo").ToString
+                Conti = row("Continuee").ToString
+                ContactNo = row("Contact1").ToString
+            Else
+                cboName.Text = ""
+                cboFather.Text = ""
+                txtClass.Text = ""
+                txtSection.Text = ""
+                txtRoll.Text = ""
+                Conti = ""
+                ContactNo = ""
+            End If
+            mydataadapter.Dispose()
+            mydata.Dispose()
+        Catch
+            MsgBox(Err.Description)
+        End Try
+    End Sub
+#End Region
+
+#Region "Update Paid Month"
+    ''' <summary>
+    ''' Marks the months, exams, annual and previous dues of the entry as loaded unpaid again in
+    ''' tblFeeStatus, before the entry is changed or deleted.
+    ''' </summary>
+    Private Sub UpdatePaidMonth()
+        Dim Months() As String = {"Apr", "May", "Jun", "Jul", "Aug", "Sep", "Oct", "Nov", "Dec", "Jan", "Feb", "Mar"}
+        Dim Items As New List(Of String)
+        Dim First As Integer = Array.IndexOf(Months, M1)
+        If First >= 0 Then
+            For k As Integer = First To Math.Max(First, Array.IndexOf(Months, M2))
+                Items.Add(Months(k))
+            Next
+        End If
+        For Each Item As String In New String() {Exa1, Exa2, Exa3, Ann, Prev}
+            If Item <> "" And Item <> "No" Then Items.Add(Item)
+        Next
+        For Each Item As String In Items
+            Using cmd As New OleDbCommand("Update tblFeeStatus set [Paid" & Item.Replace("]", "") & "]='N' where AdmNo=? ", conSoft)
+                cmd.Parameters.AddWithValue("@AdmNo", txtAdmNo.Text)
+                cmd.ExecuteNonQuery()
+            End Using
+        Next
+    End Sub
+#End Region
+
+#Region "Total"
+    ''' <summary>
+    ''' Adds the fee boxes and the service charge into txtTotal and spells the total into Inwords.
+    ''' </summary>
+    Private Sub Total()
+        txtTotal.Text = Format(CDec(Val(txtAdmForm.Text) + Val(txtAdmFee.Text) + Val(txtAnnual.Text) + Val(txtTution.Text) + Val(txtElectric.Text) + Val(txtSports.Text) + Val(txtBookStationary.Text) + Val(txtBus.Text) + Val(txtSecurity.Text) + Val(txtHealth.Text) + Val(txtExam.Text) + Val(txtFunction.Text) + Val(txtLibrary.Text) + Val(txtMisc.Text) + Val(txtComputer.Text) + Val(txtPrevious.Text) + Val(txtLateFine.Text) + Val(ServiceCharge)), "0.00")
+        PayAmount = txtTotal.Text
+        NumToWordNew()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the previous balance still owed (Prev in tblFeeStatus less every Previous paid in
+    ''' tblFeeBook) in PrevBal and txtPrevious, then totals.
+    ''' </summary>
+    Private Sub TotalPrevious()
+        Dim Paid As Decimal = 0
+        mytable = getSQLResult("select Prev from tblFeeStatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'", False)
+        If mytable.Rows.Count = 0 Then Exit Sub
+        PrevBal = Val(mytable.Rows(0).Item(0).ToString)
+        mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'", False)
+        For M As Integer = 0 To mytable.Rows.Count - 1
+            Paid = Paid + Val(mytable.Rows(M).Item("Previous").ToString)
+        Next
+        PrevBal = Val(PrevBal) - Paid
+        txtPrevious.Text = Format(CDec(PrevBal), "0.00")
+        Total()
+    End Sub
+#End Region
+
+    Private Sub CmdSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSubmit.Click
+        Submit()
+    End Sub
 End Class
