@@ -147,3 +147,7 @@ INSERT INTO tblControl (Id, BackupMinute, NegativeSales, GoInLoss, LastRateAutoA
 INSERT INTO tblUserMaster (UserId, UserName, Password, Category, DeleteMode) VALUES ('ADMIN', 'Administrator', 'admin', 'Admin', 'N');
 INSERT INTO tblUserRight VALUES ('ADMIN', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y',
   'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y');
+INSERT INTO tblDrugList ("1") VALUES (NULL);
+INSERT INTO tblGroupMaster (Id, GroupId, Groupp) VALUES ('1', '1', 'Group'), ('2', '2', 'Doctor'), ('4', '4', 'Sub Group'), ('6', '6', 'Culture'),
+  ('7', '7', 'Organism'), ('9', '9', 'Sales Man');
+INSERT INTO tblType (Name, Category) VALUES ('English', '1'), ('Hindi', '1');
