@@ -146,7 +146,7 @@ Partial Public Class frmPurchase
         strQuery = "Select max(Sl) from tblPurchaseDetails where PurNo=?  "
         Dim dsFetchAutoCode As New DataSet
         Dim dbSqlCommand As New OleDb.OleDbCommand(strQuery, conSoft)
-        dbSqlCommand.Parameters.AddWithValue("?", txtPurNo.Text & " ")
+        dbSqlCommand.Parameters.AddWithValue("?", txtPurNo.Text)
         Dim dbSqlDataAdapter As New OleDb.OleDbDataAdapter(dbSqlCommand)
         dbSqlDataAdapter.Fill(dsFetchAutoCode)
         Dim strCode As String

@@ -169,13 +169,16 @@ Partial Public Class frmPurchase
     End Sub
 #End Region
 #Region "LoadindividualSave"
-    Private Sub loadindividualSave(ByVal strsql As String)
+    Private Sub loadindividualSave(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim dbSqlDataSet As New DataSet
             Dim dbSqlDataAdapter As OleDbDataAdapter
             Dim drow As DataRow
             dbSqlDataSet.Clear()
             dbSqlDataAdapter = New OleDbDataAdapter(strsql, conSoft)
+            For Each value As Object In values
+                dbSqlDataAdapter.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
             dbSqlDataAdapter.Fill(dbSqlDataSet, "tblPurchaseDetails")
             If dbSqlDataSet.Tables("tblPurchaseDetails").Rows.Count > 0 Then
                 ' Only the first returned row is used, so strsql should select a single purchase

@@ -246,7 +246,7 @@ Partial Public Class frmPurchase
 
 #Region "Events"
 
-    Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
         Me.Close()
         Me.Dispose()
     End Sub
@@ -360,12 +360,15 @@ Partial Public Class frmPurchase
             MsgBox(Err.Description)
         End Try
     End Sub
-    Private Sub loadindividualBatch(ByVal strsql As String)
+    Private Sub loadindividualBatch(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim objDs As New DataSet, tblName As String = "tblStockMaster"
             Dim objDa As OleDbDataAdapter
             objDs.Clear()
             objDa = New OleDbDataAdapter(strsql, conSoft)
+            For Each value As Object In values
+                objDa.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
             objDa.Fill(objDs, tblName)
             Dim objDr As DataRow
             If objDs.Tables(tblName).Rows.Count > 0 Then

@@ -278,7 +278,7 @@ Partial Public Class frmPurchase
     End Sub
 #End Region
 #Region " Grid "
-    Private Sub gridDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub gridDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridDetails.Click
         If flagGridClick = True Then
             GridClick()
             ' This leaves the flags as cmdModify sets them, so a grid pick is handled as a change
@@ -288,7 +288,7 @@ Partial Public Class frmPurchase
         Else
         End If
     End Sub
-    Private Sub gridDetails_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub gridDetails_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridDetails.CurrentCellChanged
         If flagGridClick = True Then
             GridClick()
             ' This leaves the flags as cmdModify sets them, so a grid pick is handled as a change
@@ -518,7 +518,7 @@ Partial Public Class frmPurchase
         Else
             DeleteProduct()
             fillgrid()
-            If mytable.Rows.Count < 0 Then
+            If mytable.Rows.Count = 0 Then
                 Delete()
                 DeleteDues()
             Else
