@@ -11,6 +11,7 @@ Partial Public Class frmCashBook2
     Private flagCrAmount As Boolean
     Private flagDrAmount As Boolean
     Private AcGroup As String
+    Private Ballance As Decimal
 
     Friend WithEvents cmdClose As System.Windows.Forms.Button
     Friend WithEvents cmdPrint As System.Windows.Forms.Button
@@ -95,12 +96,13 @@ Partial Public Class frmCashBook2
     ''' <summary>
     ''' Printing needs CashbookPrint = "Y"; otherwise a permission message is shown.
     ''' </summary>
-    Private Sub PrintMR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintMR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintMR.Click
         If ModFunction.CashbookPrint = "Y" Then
         Else
             Call MsgPermision()
             Exit Sub
         End If
+        Call PrintCashBook("select * from tblCashBook where RNo=?", Me.txtNo.Text)
     End Sub
 
     Private Sub cmdGrid_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGrid.Click
@@ -407,7 +409,7 @@ Partial Public Class frmCashBook2
     ''' <summary>
     ''' Entering the type combo always ends any edit in progress.
     ''' </summary>
-    Private Sub cboDetailsFrom_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboDetailsFrom_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDetailsFrom.GotFocus
         cmdOut_Click(Me, e)
         Me.cboDetailsFrom.DroppedDown = True
     End Sub
@@ -417,7 +419,7 @@ Partial Public Class frmCashBook2
     ''' Sundry Creditor accounts, anything else lists General accounts, and deleted accounts are
     ''' left out.
     ''' </summary>
-    Private Sub cboDetailsFrom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub cboDetailsFrom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboDetailsFrom.KeyDown
         If e.KeyCode = Keys.Enter Then
             If DetailsFromCashBook = "Receipt" Then
                 FillCombo(Me.cboAccountName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Debtor' and  DeleteMode='N' order by AccountName ", "AccountName", "")
@@ -436,7 +438,7 @@ Partial Public Class frmCashBook2
     ''' Stores the chosen type module-wide, since the key handlers on this form branch on
     ''' DetailsFromCashBook.
     ''' </summary>
-    Private Sub cboDetailsFrom_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboDetailsFrom_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDetailsFrom.SelectedIndexChanged
         DetailsFromCashBook = Me.cboDetailsFrom.Text
         Call MoveLast()
         ' Quotes are doubled so the number stays one SQL string literal.
@@ -689,6 +691,286 @@ Partial Public Class frmCashBook2
             MsgBox("Please enter Receipt. No ")
             Me.txtSearch.Focus()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The account's balance before this entry, debit less credit as the ledger counts it: its
+    ''' dues and its other cash book entries (those in the recycle bin left out). Finds the account
+    ''' named in cboAccountName first; lblAcNo stays empty when there is none.
+    ''' </summary>
+    Private Sub CurrentBallance()
+        Try
+            mytable = GetParamResult("select AccountNo,Groupp from tblAccountMaster where AccountName=?", Me.cboAccountName.Text)
+            If mytable.Rows.Count = 0 Then
+                Me.lblAcNo.Text = ""
+                Exit Sub
+            End If
+            Me.lblAcNo.Text = mytable.Rows(0)("AccountNo").ToString
+            AcGroup = mytable.Rows(0)("Groupp").ToString
+            mytable = GetParamResult("select sum(DrAmount),sum(CrAmount) from tblDuesMaster where AccountNo=?", Me.lblAcNo.Text)
+            Ballance = Val(mytable.Rows(0)(0).ToString) - Val(mytable.Rows(0)(1).ToString)
+            mytable = GetParamResult("select sum(DrAmount),sum(CrAmount) from tblCashBook where AccountNo=? and RNo<>? and DeleteMode='N'", Me.lblAcNo.Text, Me.txtNo.Text)
+            Ballance = Ballance + Val(mytable.Rows(0)(0).ToString) - Val(mytable.Rows(0)(1).ToString)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Rows of a query whose "?" markers take the values in order.
+    ''' </summary>
+    Private Function GetParamResult(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim da As New OleDbDataAdapter(sql, conSoft)
+        For Each value As Object In values
+            da.SelectCommand.Parameters.AddWithValue("?", value)
+        Next
+        GetParamResult = New DataTable
+        da.Fill(GetParamResult)
+        da.Dispose()
+    End Function
+
+    ''' <summary>
+    ''' Loads the highest record number of the chosen type that is not in the recycle bin; with none
+    ''' the number is left empty.
+    ''' </summary>
+    Private Function MoveLast() As String
+        Me.txtNo.Text = GetParamResult("Select max(RNo) from tblCashBook where DetailsFrom=? and DeleteMode='N'", If(DetailsFromCashBook, "")).Rows(0)(0).ToString
+        Return Me.txtNo.Text
+    End Function
+
+    ''' <summary>
+    ''' Shows the first row of the query; with none every entry field is cleared.
+    ''' </summary>
+    Private Sub loadindividual(ByVal strsql As String, ByVal ParamArray values() As Object)
+        Try
+            Dim dsCash As New DataSet
+            Dim daCash As New OleDbDataAdapter(strsql, conSoft)
+            For Each value As Object In values
+                daCash.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
+            daCash.Fill(dsCash, "tblCashBook")
+            If dsCash.Tables("tblCashBook").Rows.Count > 0 Then
+                Dim RsCash As DataRow = dsCash.Tables("tblCashBook").Rows(0)
+                Me.txtNo.Text = RsCash("RNo").ToString
+                Me.dtpDate.Text = RsCash("Date1").ToString
+                Me.lblAcNo.Text = RsCash("AccountNo").ToString
+                Me.cboAccountName.Text = RsCash("AccountName").ToString
+                Me.cboPaymentMode.Text = RsCash("PaymentMode").ToString
+                Me.txtBank.Text = RsCash("Bank").ToString
+                Me.txtPaybleAt.Text = RsCash("PaybleAt").ToString
+                Me.txtChqNo.Text = RsCash("ChqNo").ToString
+                Me.dtpChqDate.Text = RsCash("ChqDate").ToString
+                Me.cboAgainstInvNo.Text = RsCash("AgainstInvNo").ToString
+                Me.txtDrAmount.Text = RsCash("DrAmount").ToString
+                Me.txtCrAmount.Text = RsCash("CrAmount").ToString
+                Me.txtDisc.Text = RsCash("Disc").ToString
+                Me.txtRemarks.Text = RsCash("Remarks").ToString
+                Call txtformat()
+            Else
+                Me.txtNo.Text = ""
+                Me.lblAcNo.Text = ""
+                Me.cboAccountName.Text = ""
+                Me.cboPaymentMode.Text = ""
+                Me.txtBank.Text = ""
+                Me.txtPaybleAt.Text = ""
+                Me.txtChqNo.Text = ""
+                Me.cboAgainstInvNo.Text = ""
+                Me.txtDrAmount.Text = ""
+                Me.txtCrAmount.Text = ""
+                Me.txtDisc.Text = ""
+                Me.txtRemarks.Text = ""
+            End If
+            daCash.Dispose()
+        Catch
+            MsgBox(Err.Description)
+        End Try
+    End Sub
+
+    Private Sub txtformat()
+        If Me.txtDrAmount.Text <> "" Then Me.txtDrAmount.Text = Format(CDec(Me.txtDrAmount.Text), "0.00")
+        If Me.txtCrAmount.Text <> "" Then Me.txtCrAmount.Text = Format(CDec(Me.txtCrAmount.Text), "0.00")
+        If Me.txtDisc.Text <> "" Then Me.txtDisc.Text = Format(CDec(Me.txtDisc.Text), "0.00")
+    End Sub
+
+    ''' <summary>
+    ''' Every entry not in the recycle bin, receipts and payments, by date, each with the account's
+    ''' balance after it.
+    ''' </summary>
+    Private Sub fillgrid()
+        Try
+            strQuery = "select RNo,Date1,DetailsFrom,AccountName,AgainstInvNo,PaidAmount,BallanceAmount from tblCashBook where DeleteMode='N' order by Date1,RNo"
+            mytable = getSQLResult(strQuery, False)
+            Me.gridView.DataSource = mytable
+            If mytable.Rows.Count > 0 Then
+                Dim intArray() As Integer = New Integer() {70, 80, 70, 150, 80, 80, 90}
+                SetGridColWidth(mytable, Me.gridView, intArray, "Alex")
+                Me.gridView.ReadOnly = True
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Loads the entry picked in the grid (column 0 is RNo) for Update, Delete or Print MR.
+    ''' </summary>
+    Private Sub GridClick()
+        If Me.gridView.VisibleRowCount > 0 Then
+            Call loadindividual("select * from tblCashBook where RNo=?", Me.gridView(Me.gridView.CurrentRowIndex, 0).ToString)
+            Me.flagInsert = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Sends the shown entry to the recycle bin (DeleteMode 'Y') after a Yes, then shows the last.
+    ''' </summary>
+    Private Sub delete()
+        Try
+            If MessageBox.Show("Do you want to delete the record ?", "Soft", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+                Exit Sub
+            End If
+            If conSoft.State = ConnectionState.Closed Then conSoft.Open()
+            Dim deleteCommand As New OleDbCommand("update tblCashBook set DeleteMode='Y',DateTime1=? where RNo=?", conSoft)
+            deleteCommand.Parameters.AddWithValue("?", Now)
+            deleteCommand.Parameters.AddWithValue("?", Me.txtNo.Text)
+            deleteCommand.ExecuteNonQuery()
+            Me.lblMsg.Text = "Delete successfully."
+            Call MoveLast()
+            Call loadindividual("select * from tblCashBook where RNo=?", Me.txtNo.Text)
+            Call fillgrid()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub frmCashBook2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If DetailsFromCashBook = "" Then DetailsFromCashBook = "Receipt"
+        Me.cboDetailsFrom.Text = DetailsFromCashBook
+        Call MoveLast()
+        Call loadindividual("select * from tblCashBook where RNo=?", Me.txtNo.Text)
+        Call cmdOut_Click(Me, e)
+        Me.lblMsg.Text = ""
+        ' Fills the account list for the type, as Enter on the type does.
+        Call cboDetailsFrom_KeyDown(Me, New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    ''' <summary>
+    ''' Numbers the entry on from the highest of its type (Receipt M, Payment V, General G, then five
+    ''' digits) and opens the amount the type takes: credit for a Receipt, debit for a Payment.
+    ''' </summary>
+    Private Sub CmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdNew.Click
+        Call loadindividual("select * from tblCashBook where RNo=?", "")
+        var = GetParamResult("Select max(RNo) from tblCashBook where DetailsFrom=?", If(DetailsFromCashBook, "")).Rows(0)(0).ToString
+        If var <> "" Then
+            var = Mid(var, 1, 1) & Format(CInt(Mid(var, 2)) + 1, "00000")
+        ElseIf DetailsFromCashBook = "Receipt" Then
+            var = "M00001"
+        ElseIf DetailsFromCashBook = "Payment" Then
+            var = "V00001"
+        Else
+            var = "G00001"
+        End If
+        Me.txtNo.Text = var
+        Me.dtpDate.Value = Today
+        Me.cboPaymentMode.Text = "Cash"
+        Me.txtDrAmount.ReadOnly = (DetailsFromCashBook = "Receipt")
+        Me.txtCrAmount.ReadOnly = (DetailsFromCashBook = "Payment")
+        Me.flagInsert = True
+        Me.CmdNew.Enabled = False
+        Me.CmdUpdate.Enabled = False
+        Me.CmdDelete.Enabled = False
+        Me.cmdGrid.Enabled = False
+        Me.cmdPrintMR.Enabled = False
+        Me.CmdSubmit.Enabled = True
+        Me.lblMsg.Text = ""
+        Me.cboAccountName.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the entry: a new one after New, else the one shown. An account that is not in the
+    ''' account master, or no amount, is refused. PaidAmount is the entry's amount and
+    ''' BallanceAmount the account's balance after it.
+    ''' </summary>
+    Private Sub CmdSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSubmit.Click
+        Try
+            Call CurrentBallance()
+            If Me.lblAcNo.Text = "" Then
+                MsgBox("Please select Account Name.")
+                Me.cboAccountName.Focus()
+                Exit Sub
+            ElseIf Val(Me.txtDrAmount.Text) + Val(Me.txtCrAmount.Text) = 0 Then
+                MsgBox("Please enter Amount.")
+                Exit Sub
+            End If
+            Dim values As New List(Of Object)(New Object() {Me.dtpDate.Text, Me.lblAcNo.Text, Me.cboAccountName.Text, Me.cboPaymentMode.Text, Me.txtBank.Text, Me.txtPaybleAt.Text, Me.txtChqNo.Text, Me.dtpChqDate.Text, Me.cboAgainstInvNo.Text, Val(Me.txtDrAmount.Text), Val(Me.txtCrAmount.Text), Val(Me.txtDisc.Text), Me.txtRemarks.Text, Val(Me.txtDrAmount.Text) + Val(Me.txtCrAmount.Text), Ballance + Val(Me.txtDrAmount.Text) - Val(Me.txtCrAmount.Text), If(UserId, "")})
+            strQuery = "Date1=?,AccountNo=?,AccountName=?,PaymentMode=?,Bank=?,PaybleAt=?,ChqNo=?,ChqDate=?,AgainstInvNo=?,DrAmount=?,CrAmount=?,Disc=?,Remarks=?,PaidAmount=?,BallanceAmount=?"
+            If Me.flagInsert = True Then
+                values.AddRange(New Object() {DetailsFromCashBook, DetailsFromCashBook, Me.txtNo.Text})
+                strQuery = "insert into tblCashBook(" & Replace(strQuery, "=?", "") & ",UserIdNew,DetailsFrom,Category,RNo) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+            Else
+                values.Add(Me.txtNo.Text)
+                strQuery = "update tblCashBook set " & strQuery & ",UserIdUpdate=? where RNo=?"
+            End If
+            If conSoft.State = ConnectionState.Closed Then conSoft.Open()
+            Dim submitCommand As New OleDbCommand(strQuery, conSoft)
+            For Each value As Object In values
+                submitCommand.Parameters.AddWithValue("?", value)
+            Next
+            submitCommand.ExecuteNonQuery()
+            Call txtformat()
+            Call cmdOut_Click(Me, e)
+            Me.lblMsg.Text = IIf(Me.flagInsert, "Save Successfully.", "Update Successfully.")
+            Me.flagInsert = False
+            Call fillgrid()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdExit.Click
+        Me.Close()
+        Me.Dispose()
+    End Sub
+
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        Me.gridView.Visible = False
+        Me.cmdClose.Visible = False
+        Me.cmdPrint.Visible = False
+        Me.CancelButton = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Printing needs CashbookPrint = "Y"; it prints the entries the grid lists.
+    ''' </summary>
+    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
+        If ModFunction.CashbookPrint = "Y" Then
+            Call PrintCashBook("select * from tblCashBook where DeleteMode='N' order by Date1,RNo")
+        Else
+            Call MsgPermision()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows and prints the cash book rows of the query, with the company, through CryCashBook2 in
+    ''' the report window.
+    ''' </summary>
+    Private Sub PrintCashBook(ByVal strsql As String, ByVal ParamArray values() As Object)
+        Try
+            Dim rptDoc As New CryCashBook2
+            Dim rptViewer As New frmReport
+            Dim dsPrint As New DataSet
+            dsPrint.Tables.Add(GetParamResult("SELECT * FROM tblCompany"))
+            dsPrint.Tables(0).TableName = "QryCompany"
+            dsPrint.Tables.Add(GetParamResult(strsql, values))
+            dsPrint.Tables(1).TableName = "QryCashBook"
+            rptDoc.Database.Tables(0).SetDataSource(dsPrint)
+            rptViewer.CRV1.ReportSource = rptDoc
+            rptViewer.CRV1.RefreshReport()
+            rptViewer.Show()
+            rptViewer.CRV1.PrintReport()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
 End Class
