@@ -752,14 +752,14 @@ Partial Public Class frmCashBook2
             If dsCash.Tables("tblCashBook").Rows.Count > 0 Then
                 Dim RsCash As DataRow = dsCash.Tables("tblCashBook").Rows(0)
                 Me.txtNo.Text = RsCash("RNo").ToString
-                Me.dtpDate.Text = RsCash("Date1").ToString
+                Me.dtpDate.Value = CDate(RsCash("Date1"))
                 Me.lblAcNo.Text = RsCash("AccountNo").ToString
                 Me.cboAccountName.Text = RsCash("AccountName").ToString
                 Me.cboPaymentMode.Text = RsCash("PaymentMode").ToString
                 Me.txtBank.Text = RsCash("Bank").ToString
                 Me.txtPaybleAt.Text = RsCash("PaybleAt").ToString
                 Me.txtChqNo.Text = RsCash("ChqNo").ToString
-                Me.dtpChqDate.Text = RsCash("ChqDate").ToString
+                Me.dtpChqDate.Value = CDate(RsCash("ChqDate"))
                 Me.cboAgainstInvNo.Text = RsCash("AgainstInvNo").ToString
                 Me.txtDrAmount.Text = RsCash("DrAmount").ToString
                 Me.txtCrAmount.Text = RsCash("CrAmount").ToString

@@ -47,10 +47,8 @@ Partial Public Class frmPurchase
                 txtInvNo.Text = (objDr("InvNo").ToString)
                 txtPurNo.Text = (objDr("PurNo").ToString)
                 cboMode.Text = (objDr("InvMode").ToString)
-                ' DateTimePicker.Text parses the string with the current culture, so the stored
-                ' date's ToString form must read back in that same culture.
-                DtpDate.Text = (objDr("Dated").ToString)
-                dtpDueDate.Text = (objDr("DueDate").ToString)
+                DtpDate.Value = CDate(objDr("Dated"))
+                dtpDueDate.Value = CDate(objDr("DueDate"))
                 txtLrNo.Text = (objDr("LrNo").ToString)
                 txtLrDate.Text = (objDr("LrDate").ToString)
                 txtTransport.Text = (objDr("Transport").ToString)
