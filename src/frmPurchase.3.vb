@@ -231,7 +231,7 @@ Partial Class frmPurchase
     ''' <summary>
     ''' Adds the entered line to the bill, or writes the line picked in the grid back, with its batch
     ''' in stock; then the bill's count, profit, taxes and payable amount and, for a CREDIT bill, the
-    ''' supplier's dues. Enter on txtQty or txtPTD comes here too.
+    ''' supplier's dues. Enter on txtPTD comes here too.
     ''' </summary>
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
         If cboAccountName.Text = "" Or txtAccountNo.Text = "" Then

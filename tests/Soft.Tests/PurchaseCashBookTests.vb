@@ -148,4 +148,16 @@ Public Class PurchaseCashBookTests
         Assert.Contains("Please enter Amount.", Messages)
         Assert.Equal(0, Query("select * from tblCashBook").Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub PurchaseDeleteAndCashBookPrintNeedTheirRights()
+        Start().mnuPurchaseInv.PerformClick()
+        Soft.ModFunction.PurchaseDelete = "N"
+        Soft.ModFunction.CashbookPrint = "N"
+        Soft.My.MyProject.Forms.frmPurchase.cmdDelete.PerformClick()
+        Assert.Contains("Sorry! You have not right for open this product.", Messages)
+        Soft.My.MyProject.Forms.MDIForm.mnuMoneyReceipt.PerformClick()
+        Soft.My.MyProject.Forms.frmCashBook2.cmdPrintMR.PerformClick()
+        Assert.Contains("Sorry! You have not right for use this function.", Messages)
+    End Sub
 End Class
