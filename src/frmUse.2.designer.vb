@@ -1859,6 +1859,7 @@ Partial Class frmUse
         '
         Me.cboDetailsFrom.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboDetailsFrom.FormattingEnabled = True
+        Me.cboDetailsFrom.Items.AddRange(New Object() {"Invoice", "Sales", "Challan", "Net Sales", "Pack Slip"})
         Me.cboDetailsFrom.Location = New System.Drawing.Point(353, 4)
         Me.cboDetailsFrom.Name = "cboDetailsFrom"
         Me.cboDetailsFrom.Size = New System.Drawing.Size(96, 21)

@@ -319,7 +319,7 @@ Partial Public Class frmUse
         GroupLastSale.Visible = False
 
     End Sub
-    Private Sub cboProductName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboProductName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboProductName.SelectedIndexChanged
 
         If FlagcomboProduct = True Then
             loadindividualProductId("select * from tblProductMaster where ProductName='" & cboProductName.Text & "' ")
@@ -338,6 +338,7 @@ Partial Public Class frmUse
                 Exit Sub
             End If
 
+            SqlRun("update tblStockMaster set FullSale='N' where BatchId in (select BatchId from tblSalesDetails where InvNo=?)", txtInvNo.Text)
             strQuery = "delete from tblSalesDetails where InvNo='" & txtInvNo.Text & "' "
             getSQLResult(strQuery, False)
             If mytable.Rows.Count > 0 Then
@@ -363,12 +364,21 @@ Partial Public Class frmUse
         End Try
 
     End Sub
-    Private Sub CmdDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Delete()
+    Private Sub CmdDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
+        If SalesDelete = "Y" Then
+            Delete()
+        Else : MsgBox("Sorry! You have not right for open this product.", MsgBoxStyle.Critical)
+        End If
     End Sub
-    Private Sub cmdPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdPrint.Click
         lblMsg.Text = ""
         PrintSalesReoprtsDirect()
+    End Sub
+    Private Sub PrintSalesReoprtsDirect()
+        If SalesPrint = "Y" Then
+            PrintSalesReoprts()
+        Else : MsgBox("Sorry! You have not right for open this product.", MsgBoxStyle.Critical)
+        End If
     End Sub
     Private Sub PrintSalesReoprts()
 
@@ -452,5 +462,394 @@ Partial Public Class frmUse
 
     End Sub
 
+
+    '*****The screen's buttons, keys and lists************
+    Private Sub frmUse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            DtpDate.MaxDate = MDIForm.dtpFYear2.Value
+            DtpDate.MinDate = MDIForm.dtpFYear1.Value
+            If DetailsFromSales = "" Then DetailsFromSales = "Invoice"
+            cboDetailsFrom.Text = DetailsFromSales
+            MoveLast()
+            ShowInvoice()
+            EntryMode(False)
+            FlagcomboAccount = False
+            FlagcomboProduct = False
+            flagGridClick = False
+            lblMsg.Text = ""
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
+        txtInvNo.Text = AutoCodeInvNo()
+        ShowInvoice()
+        flagSubmit = True
+        flagSave = True
+        flagGridClick = False
+        EntryMode(True)
+        If Today >= DtpDate.MinDate And Today <= DtpDate.MaxDate Then DtpDate.Value = Today
+        lblMsg.Text = ""
+        cboAccountName.Focus()
+    End Sub
+    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
+        flagSubmit = False
+        flagSave = True
+        flagGridClick = False
+        ClearControlsSave()
+        lblMsg.Text = ""
+        cboProductName.Focus()
+    End Sub
+    Private Sub cmdModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModify.Click, cmdEdit.Click
+        flagSubmit = False
+        flagSave = False
+        flagGridClick = True
+        lblMsg.Text = ""
+        gridDetails.Focus()
+    End Sub
+    'The line picked in the grid is loaded for a change (cmdOk) or a delete (cmdCancel).
+    Private Sub gridDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridDetails.Click, gridDetails.CurrentCellChanged
+        If flagGridClick = True And gridDetails.CurrentRowIndex >= 0 And mytable.Rows.Count > 0 Then
+            Sl = gridDetails.Item(gridDetails.CurrentRowIndex, 0)
+            SearchProductFromSales()
+            CurrentQty()
+            flagSave = False
+        End If
+    End Sub
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+        If flagGridClick = False Then
+            flagGridClick = True
+            MsgBox("Please click on Grid and select ProductName for deleting")
+        Else
+            DeleteProduct()
+            fillgrid()
+            SubmitAll()
+        End If
+    End Sub
+    Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
+        Try
+            If cboProductName.Text = "" Then
+                MsgBox("Please enter Product Name.")
+                cboProductName.Focus()
+                Exit Sub
+            End If
+            If txtQty.Text = "" Then
+                MsgBox("Please enter Qty.")
+                txtQty.Focus()
+                Exit Sub
+            End If
+            If NegativeSales <> "Y" And Val(txtQty.Text) + Val(txtFree.Text) + Val(txtRpl.Text) > DuplicateQty Then
+                MsgBox("Stock is not available.")
+                txtQty.Focus()
+                Exit Sub
+            End If
+            PurRate = SqlScalar("select PurchaseRate from tblStockMaster where BatchId=?", BatchId)
+            If GoInLoss <> "Y" And Val(txtRate.Text) < Val(PurRate) Then
+                MsgBox("This sale goes in loss.")
+                txtRate.Focus()
+                Exit Sub
+            End If
+            txtNull()
+            SplDiscOn = Val(txtRate.Text) * Val(txtQty.Text)
+            SplDiscValue = Val(SplDiscOn) * Val(txtDisc.Text) / 100
+            VatOn = Val(SplDiscOn) - Val(SplDiscValue)
+            VatValue = Val(VatOn) * Val(cboVat.Text) / 100
+            txtAmount.Text = Format(Val(VatOn), "0.00")
+            Profit = Val(VatOn) - Val(PurRate) * Val(txtQty.Text)
+            Save()
+            UpdateFullSale(BatchId)
+            SubmitAll()
+            fillgrid()
+            ClearControlsSave()
+            cboProductName.Focus()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
+        If SalesUpdate = "Y" Then
+            EntryMode(True)
+            flagSave = False
+            flagSubmit = False
+            flagGridClick = True
+            cmdAdd.Focus()
+        Else : MsgBox("Sorry! You have not right for open this product.", MsgBoxStyle.Critical)
+        End If
+    End Sub
+    Private Sub cmdOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOut.Click
+        gridBatch.Visible = False
+        EntryMode(False)
+        flagGridClick = True
+    End Sub
+    Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub cmdFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFirst.Click
+        MoveFirst()
+        ShowInvoice()
+    End Sub
+    Private Sub cmdLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLast.Click
+        MoveLast()
+        ShowInvoice()
+    End Sub
+    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click, cmdPrev.Click
+        Dim no As String
+        If sender Is cmdNext Then
+            no = SqlScalar("Select min(InvNo) from tblSalesMaster where DetailsFrom=? and InvNo>?", DetailsFromSales, txtInvNo.Text)
+        Else
+            no = SqlScalar("Select max(InvNo) from tblSalesMaster where DetailsFrom=? and InvNo<?", DetailsFromSales, txtInvNo.Text)
+        End If
+        If no <> "" Then txtInvNo.Text = no
+        ShowInvoice()
+    End Sub
+    'A number alone is taken as one of the current kind: "12" finds I00012 among invoices.
+    Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
+        If txtSearch.Text = "" Then
+            MsgBox("Please enter Inv. No ")
+            txtSearch.Focus()
+            Exit Sub
+        End If
+        txtSearch.Text = UCase(txtSearch.Text)
+        If IsNumeric(txtSearch.Text) Then txtSearch.Text = UCase(Mid(DetailsFromSales, 1, 1)) & Format(CInt(txtSearch.Text), "00000")
+        txtInvNo.Text = txtSearch.Text
+        ShowInvoice()
+    End Sub
+    Private Sub cmdLastInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLastInv.Click
+        Dim no As String = SqlScalar("Select max(InvNo) from tblSalesMaster where AccountNo=?", txtAccountNo.Text)
+        If no = "" Then
+            MsgBox("Last Inv not found of this Account")
+        Else
+            txtInvNo.Text = no
+            ShowInvoice()
+        End If
+    End Sub
+    Private Sub cboUpdate_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboUpdate.GotFocus
+        FillCombo(cboUpdate, conSoft, "Select InvNo from tblSalesMaster order by InvNo", "InvNo", "")
+        cboUpdate.DroppedDown = True
+    End Sub
+    Private Sub cboUpdate_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboUpdate.SelectedIndexChanged
+        If cboUpdate.SelectedIndex < 0 Or cboUpdate.DisplayMember = "" Then Exit Sub
+        txtInvNo.Text = cboUpdate.Text
+        ShowInvoice()
+    End Sub
+    Private Sub cboDetailsFrom_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDetailsFrom.GotFocus
+        cboDetailsFrom.DroppedDown = True
+    End Sub
+    Private Sub cboDetailsFrom_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDetailsFrom.SelectedIndexChanged
+        DetailsFromSales = cboDetailsFrom.Text
+        MoveLast()
+        ShowInvoice()
+        lblMsg.Text = ""
+    End Sub
+
+    Private Sub cboAccountName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboAccountName.GotFocus
+        FillCombo(cboAccountName, conSoft, "Select AccountName from tblAccountMaster order by AccountName", "AccountName", "")
+        FlagcomboAccount = True
+        cboAccountName.DroppedDown = True
+    End Sub
+    Private Sub cboAccountName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboAccountName.SelectedIndexChanged, cboAccountName.LostFocus
+        If FlagcomboAccount = True Then
+            SearchAccountName()
+            CurrentBalance()
+        End If
+    End Sub
+    Private Sub cboMode_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboMode.GotFocus
+        If cboMode.Text = "" Then cboMode.Text = "CREDIT"
+        cboMode.DroppedDown = True
+    End Sub
+    Private Sub cboSalesMan_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSalesMan.GotFocus
+        FillCombo(cboSalesMan, conSoft, "select Name from tblGeneralMaster where GroupId='9' order by Name ", "Name", "")
+        cboSalesMan.DroppedDown = True
+    End Sub
+    Private Sub cboSalesMan_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSalesMan.LostFocus, cboSalesMan.SelectedIndexChanged
+        SalesManId = SqlScalar("select Id from tblGeneralMaster where GroupId='9' and Name=?", cboSalesMan.Text)
+    End Sub
+    Private Sub cboProductName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboProductName.GotFocus
+        FillCombo(cboProductName, conSoft, "Select ProductName from tblProductMaster order by ProductName", "ProductName", "")
+        FlagcomboProduct = True
+        cboProductName.DroppedDown = True
+    End Sub
+    Private Sub cboProductName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboProductName.LostFocus
+        SearchProductFromProductMaster()
+        CurrentQty()
+    End Sub
+
+    'Enter empty shows the product's batches still in stock; a batch number typed is looked up.
+    Private Sub txtBatchNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBatchNo.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        If txtBatchNo.Text = "" Then
+            ShowRegister(gridBatch, "select BatchNo,Exp,Mrp,PTD,BatchId from tblStockMaster where FullSale='N' and ProductId=? order by BatchId", ProductId)
+            Me.CancelButton = cmdVisible
+            cmdVisible.Visible = True
+            gridBatch.Focus()
+        Else
+            Dim dt As DataTable = SqlTable("select BatchNo,Exp,Mrp,PTD,BatchId from tblStockMaster where ProductId=? and BatchNo=?", ProductId, txtBatchNo.Text)
+            If dt.Rows.Count > 0 Then
+                LoadBatch(dt.Rows(0))
+                txtMrp.Focus()
+            End If
+        End If
+    End Sub
+    Private Sub gridBatch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridBatch.Click, gridBatch.CurrentCellChanged
+        If gridBatch.CurrentRowIndex >= 0 Then LoadBatch(CType(gridBatch.DataSource, DataTable).Rows(gridBatch.CurrentRowIndex))
+    End Sub
+    Private Sub cmdVisible_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVisible.Click
+        gridBatch.Visible = False
+        cmdVisible.Visible = False
+        Me.CancelButton = cmdExit
+        txtRate.Focus()
+    End Sub
+    Private Sub gridBatch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gridBatch.KeyDown
+        If e.KeyCode = Keys.Enter Then cmdVisible_Click(Me, e)
+    End Sub
+    'Quantity: the stock it may take, and the account's last rate for the product (LastRateAutoAccept).
+    Private Sub txtQty_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtQty.GotFocus
+        DuplicateQty = Val(txtQty.Text) + Val(txtCurrQty.Text)
+        Dim id As String = SqlScalar("select max(Id) from tblSalesDetails where AccountNo=? and ProductId=?", txtAccountNo.Text, ProductId)
+        If id = "" Then Exit Sub
+        loadindividualLastRate("select * from tblSalesDetails where Id=" & Val(id))
+        GroupLastSale.Visible = True
+        GroupLastSale.BringToFront()
+        If LastRateAutoAccept = "Y" Then txtRate.Text = txtLSRate.Text
+    End Sub
+    'Numbers only (digits, Backspace, the keypad point); Enter goes on, and from the quantity saves.
+    Private Sub Number_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMrp.KeyDown, txtRate.KeyDown, txtQty.KeyDown, txtFree.KeyDown, txtRpl.KeyDown, txtScheme1.KeyDown
+        nonNumberEntered = (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back AndAlso e.KeyCode <> Keys.Decimal
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        If sender Is txtMrp Then
+            txtRate.Focus()
+        ElseIf sender Is txtRate Then
+            txtQty.Focus()
+        Else
+            cmdOk_Click(Me, e)
+        End If
+    End Sub
+    Private Sub Number_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMrp.KeyPress, txtRate.KeyPress, txtQty.KeyPress, txtFree.KeyPress, txtRpl.KeyPress, txtScheme1.KeyPress
+        If nonNumberEntered = True Then e.Handled = True
+    End Sub
+    'Enter moves to the next box; F10 to the kind of invoice.
+    Private Sub Field_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtInvNo.KeyDown, DtpDate.KeyDown, cboAccountName.KeyDown, txtAddress1.KeyDown, cboMode.KeyDown, cboSalesMan.KeyDown, cboProductName.KeyDown, cboDetailsFrom.KeyDown, cboAccountName2.KeyDown, dtpTransferDate.KeyDown, txtLessCNAmount.KeyDown, cmdNew.KeyDown, cmdAdd.KeyDown
+        If e.KeyCode = Keys.F10 Then cboDetailsFrom.Focus()
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        If sender Is txtInvNo Then
+            DtpDate.Focus()
+        ElseIf sender Is DtpDate Then
+            cboAccountName.Focus()
+        ElseIf sender Is cboAccountName Then
+            txtAddress1.Focus()
+        ElseIf sender Is txtAddress1 Then
+            cboMode.Focus()
+        ElseIf sender Is cboMode Then
+            cboSalesMan.Focus()
+        ElseIf sender Is cboSalesMan Then
+            cboProductName.Focus()
+        ElseIf sender Is cboProductName Then
+            txtBatchNo.Focus()
+        ElseIf sender Is cboDetailsFrom Then
+            cmdNew.Focus()
+        ElseIf sender Is cboAccountName2 Then
+            dtpTransferDate.Focus()
+        ElseIf sender Is dtpTransferDate Then
+            cmdSure.Focus()
+        ElseIf sender Is txtLessCNAmount And cmdOk.Enabled Then
+            SubmitAll()
+        End If
+    End Sub
+
+    'Registers and lists, in the register grid (Close) or the pending print grid (Exit).
+    Private Sub cmdRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRegister.Click, cmdTodayRegister.Click, cmdOutstanding.Click, cmdPendingPackSlip.Click, cmdPendPackSlipAllAccount.Click
+        If sender Is cmdRegister Then
+            ShowRegister(gridRegister, "select InvNo,Dated,InvMode,AccountName,ProfitAmount,PaybleAmount from tblSalesMaster where AccountNo=? order by InvNo", txtAccountNo.Text)
+        ElseIf sender Is cmdTodayRegister Then
+            ShowRegister(gridRegister, "select InvNo,Dated,InvMode,AccountName,ProfitAmount,PaybleAmount from tblSalesMaster where Dated=? order by InvNo", DtpDate.Text)
+        ElseIf sender Is cmdOutstanding Then
+            ShowRegister(gridRegister, "select InvoiceNo,Dated,DueDate,DrAmount,CrAmount from tblDuesMaster where FullPaid='N' and AccountNo=? order by Dated", txtAccountNo.Text)
+        ElseIf sender Is cmdPendingPackSlip Then
+            ShowRegister(gridRegister, "select InvNo,Dated,AccountName,PaybleAmount from tblSalesMaster where DetailsFrom='Pack Slip' and AccountNo=? order by InvNo", txtAccountNo.Text)
+        Else
+            ShowRegister(gridRegister, "select InvNo,Dated,AccountName,PaybleAmount from tblSalesMaster where DetailsFrom='Pack Slip' order by AccountName,InvNo")
+        End If
+        GroupBox6.Visible = True
+        GroupBox6.BringToFront()
+    End Sub
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        gridRegister.Visible = False
+        GroupBox6.Visible = False
+    End Sub
+    Private Sub cmdPendingPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPendingPrint.Click
+        ShowRegister(gridPendingPrint, "select InvNo,Dated,AccountName,PaybleAmount from tblSalesMaster where Print='N' order by InvNo")
+        cmdExitPrint.Visible = True
+        cmdExitPrint.BringToFront()
+    End Sub
+    Private Sub cmdExitPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExitPrint.Click
+        gridPendingPrint.Visible = False
+        cmdExitPrint.Visible = False
+    End Sub
+
+    'Transfer: the invoice found by Search, or all pack slips of the account chosen, become one
+    'invoice of the kind chosen.
+    Private Sub cmdTransfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTransfer.Click
+        GroupTransfer.Visible = True
+        GroupTransfer.BringToFront()
+        rdoInvoice.Checked = True
+        dtpTransferDate.Value = Today
+        lblTransferMsg.Text = ""
+        cboTransferMode2.Text = "CREDIT"
+    End Sub
+    Private Sub rdoInvoice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoInvoice.CheckedChanged, rdoSales.CheckedChanged, rdoChallan.CheckedChanged, rdoNetSales.CheckedChanged
+        If CType(sender, RadioButton).Checked Then cboDetailsFrom.Text = CType(sender, RadioButton).Text
+    End Sub
+    Private Sub cboAccountName2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboAccountName2.GotFocus
+        FillCombo(cboAccountName2, conSoft, "Select AccountName from tblAccountMaster order by AccountName", "AccountName", "")
+        cboAccountName2.DroppedDown = True
+    End Sub
+    Private Sub cboAccountName2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAccountName2.SelectedIndexChanged
+        cboAccountName.Text = cboAccountName2.Text
+        SearchAccountName()
+    End Sub
+    Private Sub cmdSure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSure.Click
+        Try
+            Dim no As String = AutoCodeInvNo()
+            If cboAccountName2.Text = "" Then
+                If txtSearch.Text = "" Then
+                    MsgBox("Please search InvNo for Transfer.")
+                    txtSearch.Focus()
+                    Exit Sub
+                End If
+                SqlRun("update tblSalesMaster set DetailsFrom=?,InvNo=? where InvNo=?", DetailsFromSales, no, txtSearch.Text)
+                SqlRun("update tblSalesDetails set DetailsFrom=?,InvNo=? where InvNo=?", DetailsFromSales, no, txtSearch.Text)
+                SqlRun("update tblDuesMaster set InvoiceNo=? where DetailsFrom='Sales' and InvoiceNo=?", no, txtSearch.Text)
+                txtInvNo.Text = no
+                ShowInvoice()
+            Else
+                Dim slips As DataTable = SqlTable("select InvNo from tblSalesMaster where DetailsFrom='Pack Slip' and AccountNo=? order by InvNo", txtAccountNo.Text)
+                If slips.Rows.Count = 0 Then
+                    MsgBox("Pending Pack Slip Not found of this Account.")
+                    Exit Sub
+                End If
+                Dim list As String = ""
+                txtInvNo.Text = no
+                For Each r As DataRow In slips.Rows
+                    list = list & IIf(list = "", "", ", ") & r(0)
+                    SqlRun("update tblSalesDetails set DetailsFrom=?,InvNo=?,Sl=Sl+? where InvNo=?", DetailsFromSales, no, Val(SqlScalar("select max(Sl) from tblSalesDetails where InvNo=?", no)), r(0))
+                    SqlRun("delete from tblSalesMaster where InvNo=?", r(0))
+                Next
+                cboMode.Text = cboTransferMode2.Text
+                DtpDate.Value = dtpTransferDate.Value
+                SubmitAll()
+                SqlRun("update tblSalesMaster set PackSlipNo=? where InvNo=?", list, no)
+                fillgrid()
+            End If
+            lblTransferMsg.Text = "Transfer Successfully."
+            GroupTransfer.Visible = False
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub cmdExitTransfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExitTransfer.Click
+        GroupTransfer.Visible = False
+        lblTransferMsg.Text = ""
+    End Sub
 
 End Class
