@@ -762,7 +762,7 @@ Partial Public Class frmUse
         If sender Is cmdRegister Then
             ShowRegister(gridRegister, "select InvNo,Dated,InvMode,AccountName,ProfitAmount,PaybleAmount from tblSalesMaster where AccountNo=? order by InvNo", txtAccountNo.Text)
         ElseIf sender Is cmdTodayRegister Then
-            ShowRegister(gridRegister, "select InvNo,Dated,InvMode,AccountName,ProfitAmount,PaybleAmount from tblSalesMaster where Dated=? order by InvNo", DtpDate.Text)
+            ShowRegister(gridRegister, "select InvNo,Dated,InvMode,AccountName,ProfitAmount,PaybleAmount from tblSalesMaster where Dated=? order by InvNo", DtpDate.Value.Date)
         ElseIf sender Is cmdOutstanding Then
             ShowRegister(gridRegister, "select InvoiceNo,Dated,DueDate,DrAmount,CrAmount from tblDuesMaster where FullPaid='N' and AccountNo=? order by Dated", txtAccountNo.Text)
         ElseIf sender Is cmdPendingPackSlip Then
@@ -836,7 +836,7 @@ Partial Public Class frmUse
                     SqlRun("delete from tblSalesMaster where InvNo=?", r(0))
                 Next
                 cboMode.Text = cboTransferMode2.Text
-                DtpDate.Value = dtpTransferDate.Value
+                If dtpTransferDate.Value >= DtpDate.MinDate And dtpTransferDate.Value <= DtpDate.MaxDate Then DtpDate.Value = dtpTransferDate.Value
                 SubmitAll()
                 SqlRun("update tblSalesMaster set PackSlipNo=? where InvNo=?", list, no)
                 fillgrid()

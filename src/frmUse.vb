@@ -434,7 +434,7 @@ Partial Public Class frmUse
             SqlRun("insert into tblSalesDetails(UserIdNew,DetailsFrom,InvNo,Sl) values(?,?,?,?)", UserId, DetailsFromSales, txtInvNo.Text, Sl)
         End If
         SqlRun("update tblSalesDetails set UserIdUpdate=?,Dated=?,AccountNo=?,GroupId=?,CompanyId=?,ProductId=?,ProductName=?,BatchId=?,BatchNo=?,Exp=?,Mrp=?,SalesRate=?,Qty=?,Free=?,Plus=?,Rpl=?,RackNo=?,Cases=?,Highlight=?,Scheme1=?,Scheme2=?,Amount=?,Vat=?,VatOn=?,VatValue=?,SplDisc=?,SplDiscOn=?,SplDiscValue=?,Profit=? where InvNo=? and Sl=?", _
-            UserId, DtpDate.Text, txtAccountNo.Text, GroupId, CompanyId, ProductId, cboProductName.Text, BatchId, txtBatchNo.Text, txtExp.Text, Val(txtMrp.Text), Val(txtRate.Text), Val(txtQty.Text), Val(txtFree.Text), Plus, Val(txtRpl.Text), RackNo, Cases, Highlight, Val(txtScheme1.Text), Val(txtScheme2.Text), Val(txtAmount.Text), Val(cboVat.Text), Val(VatOn), Val(VatValue), Val(txtDisc.Text), Val(SplDiscOn), Val(SplDiscValue), Val(Profit), txtInvNo.Text, Sl)
+            UserId, DtpDate.Value.Date, txtAccountNo.Text, GroupId, CompanyId, ProductId, cboProductName.Text, BatchId, txtBatchNo.Text, txtExp.Text, Val(txtMrp.Text), Val(txtRate.Text), Val(txtQty.Text), Val(txtFree.Text), Plus, Val(txtRpl.Text), RackNo, Cases, Highlight, Val(txtScheme1.Text), Val(txtScheme2.Text), Val(txtAmount.Text), Val(cboVat.Text), Val(VatOn), Val(VatValue), Val(txtDisc.Text), Val(SplDiscOn), Val(SplDiscValue), Val(Profit), txtInvNo.Text, Sl)
         lblMsg.Text = IIf(flagSave, "Save successfully", "Update successfully")
     End Sub
 
@@ -453,6 +453,9 @@ Partial Public Class frmUse
         Dim p As Decimal = Val(txtTotal.Text) + Val(txtVatAmount.Text) - Val(txtDiscAmount.Text) - Val(txtLessCNAmount.Text) + Val(txtAddFrightAmount.Text)
         RoundOff = Math.Round(p) - p
         txtPaybleAmount.Text = Format(Math.Round(p), "0.00")
+        PayAmount = txtPaybleAmount.Text
+        NumToWordNew()
+        InWords = ModFunction.Inwords
     End Sub
 
     Private Sub Submit()
@@ -463,8 +466,8 @@ Partial Public Class frmUse
         For Each c As Control In MasterBoxes()
             values.Add(c.Text)
         Next
-        values.AddRange(New Object() {UserId, DtpDate.Text, dtpDueDate.Text, SalesManId, AreaId, BillingOn, CreditAllow, Val(RoundOff), Val(ProfitAmount), txtInvNo.Text})
-        SqlRun("update tblSalesMaster set " & Replace(MasterColumns, ",", "=?,") & "=?,UserIdUpdate=?,Dated=?,DueDate=?,SalesManId=?,AreaId=?,BillingOn=?,CreditAllow=?,RoundOff=?,ProfitAmount=? where InvNo=?", values.ToArray)
+        values.AddRange(New Object() {UserId, DtpDate.Value.Date, dtpDueDate.Value.Date, SalesManId, AreaId, BillingOn, CreditAllow, Val(RoundOff), Val(ProfitAmount), InWords, txtInvNo.Text})
+        SqlRun("update tblSalesMaster set " & Replace(MasterColumns, ",", "=?,") & "=?,UserIdUpdate=?,Dated=?,DueDate=?,SalesManId=?,AreaId=?,BillingOn=?,CreditAllow=?,RoundOff=?,ProfitAmount=?,InWords=? where InvNo=?", values.ToArray)
     End Sub
 
     'A credit invoice is owed by its account: one row in tblDuesMaster, kept in step with it.
@@ -474,9 +477,9 @@ Partial Public Class frmUse
             Exit Sub
         End If
         If Val(SqlScalar("select count(*) from tblDuesMaster where DetailsFrom='Sales' and InvoiceNo=?", txtInvNo.Text)) = 0 Then
-            SqlRun("insert into tblDuesMaster(UserIdNew,DetailsFrom,DuesId,InvoiceNo,TransactionDate) values(?,'Sales',?,?,?)", UserId, NextNo(SqlScalar("Select max(DuesId) from tblDuesMaster"), "D"), txtInvNo.Text, DtpDate.Text)
+            SqlRun("insert into tblDuesMaster(UserIdNew,DetailsFrom,DuesId,InvoiceNo,TransactionDate) values(?,'Sales',?,?,?)", UserId, NextNo(SqlScalar("Select max(DuesId) from tblDuesMaster"), "D"), txtInvNo.Text, DtpDate.Value.Date)
         End If
-        SqlRun("update tblDuesMaster set UserIdUpdate=?,Dated=?,DueDate=?,AccountNo=?,AccountName=?,DrAmount=? where DetailsFrom='Sales' and InvoiceNo=?", UserId, DtpDate.Text, dtpDueDate.Text, txtAccountNo.Text, cboAccountName.Text, Val(txtPaybleAmount.Text), txtInvNo.Text)
+        SqlRun("update tblDuesMaster set UserIdUpdate=?,Dated=?,DueDate=?,AccountNo=?,AccountName=?,DrAmount=? where DetailsFrom='Sales' and InvoiceNo=?", UserId, DtpDate.Value.Date, dtpDueDate.Value.Date, txtAccountNo.Text, cboAccountName.Text, Val(txtPaybleAmount.Text), txtInvNo.Text)
     End Sub
 
     Private Sub DeleteDues()
