@@ -2053,6 +2053,7 @@ Partial Class frmUse
         Me.cmdExitPrint.Size = New System.Drawing.Size(81, 23)
         Me.cmdExitPrint.TabIndex = 588
         Me.cmdExitPrint.Text = "E&xit"
+        Me.cmdExitPrint.Visible = False
         Me.cmdExitPrint.UseVisualStyleBackColor = True
         '
         'GroupLastSale

@@ -484,7 +484,6 @@ Partial Public Class frmUse
     Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
         txtInvNo.Text = AutoCodeInvNo()
         ShowInvoice()
-        flagSubmit = True
         flagSave = True
         flagGridClick = False
         EntryMode(True)
@@ -493,7 +492,6 @@ Partial Public Class frmUse
         cboAccountName.Focus()
     End Sub
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
-        flagSubmit = False
         flagSave = True
         flagGridClick = False
         ClearControlsSave()
@@ -501,7 +499,6 @@ Partial Public Class frmUse
         cboProductName.Focus()
     End Sub
     Private Sub cmdModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModify.Click, cmdEdit.Click
-        flagSubmit = False
         flagSave = False
         flagGridClick = True
         lblMsg.Text = ""
@@ -570,7 +567,6 @@ Partial Public Class frmUse
         If SalesUpdate = "Y" Then
             EntryMode(True)
             flagSave = False
-            flagSubmit = False
             flagGridClick = True
             cmdAdd.Focus()
         Else : MsgBox("Sorry! You have not right for open this product.", MsgBoxStyle.Critical)
@@ -682,6 +678,7 @@ Partial Public Class frmUse
             ShowRegister(gridBatch, "select BatchNo,Exp,Mrp,PTD,BatchId from tblStockMaster where FullSale='N' and ProductId=? order by BatchId", ProductId)
             Me.CancelButton = cmdVisible
             cmdVisible.Visible = True
+            cmdVisible.BringToFront()
             gridBatch.Focus()
         Else
             Dim dt As DataTable = SqlTable("select BatchNo,Exp,Mrp,PTD,BatchId from tblStockMaster where ProductId=? and BatchNo=?", ProductId, txtBatchNo.Text)
@@ -691,10 +688,12 @@ Partial Public Class frmUse
             End If
         End If
     End Sub
-    Private Sub gridBatch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridBatch.Click, gridBatch.CurrentCellChanged
+    Private Sub gridBatch_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridBatch.CurrentCellChanged
         If gridBatch.CurrentRowIndex >= 0 Then LoadBatch(CType(gridBatch.DataSource, DataTable).Rows(gridBatch.CurrentRowIndex))
     End Sub
-    Private Sub cmdVisible_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVisible.Click
+    'A click on a batch, Enter or Visible takes the batch and closes the list.
+    Private Sub cmdVisible_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVisible.Click, gridBatch.Click
+        gridBatch_CurrentCellChanged(Me, e)
         gridBatch.Visible = False
         cmdVisible.Visible = False
         Me.CancelButton = cmdExit

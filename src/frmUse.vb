@@ -491,7 +491,6 @@ Partial Public Class frmUse
         txtNull()
         Submit()
         SaveDues()
-        flagSubmit = False
     End Sub
 
     Private Sub DeleteProduct()

@@ -7,6 +7,7 @@ Public Class UseTests
 
     ''' <summary>A company whose year holds today, an account, two products with a batch each.</summary>
     Private Function Start() As Soft.frmUse
+        Soft.ModFunction.DetailsFromSales = ""
         Dim folder As String = NewDatabase()
         Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & System.IO.Path.Combine(folder, "Soft.Accdb"))
             con.Open()
