@@ -129,7 +129,7 @@ Partial Public Class frmAccountMaster
 					Exit Sub
 				End If
 				If isidexist("select count(DuesId) from tblDuesMaster where   DuesId =  '" & DuesId & "' ") = True Then
-					DuesId = AutoCode()
+					DuesId = AutoCodeDues()
 				End If
 				strQuery = "insert into tblDuesMaster(UserIdNew,AccountNo,AccountName,Detailsfrom,DuesId,InvoiceNo,Dated,DueDate,DrAmount,CrAmount,Remarks,TransactionDate) values('" & UserId & "','" & SqlText(txtNo.Text) & "','" & SqlText(txtName.Text) & "','" & DetailsFromAccount & "','" & DuesId & "','" & SqlText(txtInvNo.Text) & "','" & dtpDated.Text & "','" & dtpDueDate.Text & "','" & SqlText(txtDrAmt.Text) & "','" & SqlText(txtCrAmt.Text) & "','" & SqlText(txtRemarks.Text) & "','" & dtpOpDate2.Text & "')"
 			ElseIf flagInsertDues = False Then 'Update mode
@@ -311,7 +311,7 @@ Partial Public Class frmAccountMaster
 				Me.txtTransport.Text = rowdisplay.Item("Transport").ToString()
 				Me.txtVehicleNo.Text = rowdisplay.Item("VehicleNo").ToString()
 				Me.txtContactNo.Text = rowdisplay.Item("ContactNo").ToString()
-				Me.dtpOpDate.Text = rowdisplay.Item("OpeningDate").ToString()
+				If Not IsDBNull(rowdisplay.Item("OpeningDate")) Then Me.dtpOpDate.Value = rowdisplay.Item("OpeningDate")
 				Me.txtAreaSl.Text = rowdisplay.Item("AreaSl").ToString()
 				Me.txtMarzine.Text = rowdisplay.Item("Marzine").ToString()
 				Me.txtLastRate.Text = rowdisplay.Item("LastRate").ToString()
