@@ -54,24 +54,25 @@ Public Class frmCompany
 
     ''' <summary>
     ''' Updates the row when it exists, else inserts it as FirmId 'F00001'. The values follow the
-    ''' column list in order (positional ? marks), FirmId last.
+    ''' column list in order (positional ? marks), FirmId last. The address and city also go to
+    ''' Address and City1, the names the Use and outstanding reports print.
     ''' </summary>
     Private Sub Save()
         Try
             If isidexist("select count(FirmId) from tblCompany where FirmId='F00001'") Then
                 strQuery = "update tblCompany set FirmCode=?,FirmName=?,Prefix=?,Proprietor=?,Partner=?,Address1=?,Address2=?,City=?,Distric=?,State=?,Pincode=?," & _
-                    "TinNo=?,CstNo=?,PhoneNo=?,MobileNo=?,DlNo1=?,DlNo2=?,FaxNo=?,EmailId=?,Website=?,Nature=?,Status=?,FYear1=?,FYear2=? where FirmId=?"
+                    "TinNo=?,CstNo=?,PhoneNo=?,MobileNo=?,DlNo1=?,DlNo2=?,FaxNo=?,EmailId=?,Website=?,Nature=?,Status=?,FYear1=?,FYear2=?,Address=?,City1=? where FirmId=?"
             Else
                 strQuery = "insert into tblCompany(FirmCode,FirmName,Prefix,Proprietor,Partner,Address1,Address2,City,Distric,State,Pincode," & _
-                    "TinNo,CstNo,PhoneNo,MobileNo,DlNo1,DlNo2,FaxNo,EmailId,Website,Nature,Status,FYear1,FYear2,FirmId) " & _
-                    "values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+                    "TinNo,CstNo,PhoneNo,MobileNo,DlNo1,DlNo2,FaxNo,EmailId,Website,Nature,Status,FYear1,FYear2,Address,City1,FirmId) " & _
+                    "values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
             End If
             Dim values As Object() = New Object() { _
                 txtFirmCode.Text, txtFirmName.Text, txtPrefix.Text, txtProprietor.Text, txtPartner.Text, _
                 txtAddress1.Text, txtAddress2.Text, txtCity.Text, txtDistric.Text, txtState.Text, txtPincode.Text, _
                 txtTinNo.Text, txtCstNo.Text, txtPhoneNo.Text, txtMobileNo.Text, txtDlNo1.Text, txtDlNo2.Text, _
                 txtFaxNo.Text, txtEmailId.Text, txtWebsite.Text, cboNature.Text, txtStatus.Text, _
-                dtpFYear1.Value.Date, dtpFYear2.Value.Date, "F00001"}
+                dtpFYear1.Value.Date, dtpFYear2.Value.Date, txtAddress1.Text, txtCity.Text, "F00001"}
             If conSoft.State = ConnectionState.Closed Then conSoft.Open()
             dbSqlCommand = New OleDb.OleDbCommand(strQuery, conSoft)
             For Each value As Object In values
