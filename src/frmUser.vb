@@ -187,7 +187,6 @@ Public Class frmUser
         cmdClose.Visible = True
         lblMsg.Text = ""
         fillgrid()
-        gridView.Focus()
     End Sub
 
     Private Sub gridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridView.Click
