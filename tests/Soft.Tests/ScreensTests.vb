@@ -81,10 +81,15 @@ Public Class ScreensTests
         Assert.Equal("DEMO COMPANY", row("FirmName"))
         Assert.Equal(New Date(2026, 4, 1), CDate(row("FYear1")))
 
-        Restart("ADMIN", "admin")
-        Assert.Equal("DEMO COMPANY", Mdi.lnkFirm.Text)
-        Assert.Equal("Retail", Soft.ModFunction.CompanyNature)
-        Assert.Contains("12 Station Road", Soft.ModFunction.Scroll2)
+        Try
+            Restart("ADMIN", "admin")
+            Assert.Equal("DEMO COMPANY", Mdi.lnkFirm.Text)
+            Assert.Equal("Retail", Soft.ModFunction.CompanyNature)
+            Assert.Contains("12 Station Road", Soft.ModFunction.Scroll2)
+        Finally
+            ' The nature is the program's global; later tests start with none, as at a first start.
+            Soft.ModFunction.CompanyNature = Nothing
+        End Try
     End Sub
 
     <Fact>
