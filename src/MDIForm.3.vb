@@ -268,12 +268,15 @@ Partial Public Class MDIForm
         Dim frm As New frmLogin()
         frm.txtUserCode.Focus()
         frm.ShowDialog()
+        ' The rights are those of the user now logged in.
+        loadindividualUserAllow("Select * from tblUserRight where UserId= '" & Replace(UserId, "'", "''") & "' ")
         frm.txtUserCode.Focus()
     End Sub
     Private Sub TimerBackup_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerBackup.Tick
         kount = 0
         Select Case kount
             Case 0
+                AutomaticBackup()
             Case Else
                 Timer1.Enabled = False
                 Me.Close()
@@ -284,14 +287,15 @@ Partial Public Class MDIForm
     End Sub
     Private Sub AutomaticBackup()
         Try
-            ' If tblBackup has no rows, max(sl) is null and CInt fails. The catch then shows the
-            ' message and no backup is taken.
+            ' tblBackup has no rows until the first backup from the Backup menu, which also makes
+            ' the backup folders; until then no automatic backup is due.
             strQuery = "Select max(sl) from tblBackup "
             Dim myset As New DataSet
             Dim mycommand As New Data.OleDb.OleDbCommand(strQuery, conSoft)
             Dim myDataAdapter As New Data.OleDb.OleDbDataAdapter(mycommand)
             myDataAdapter.Fill(myset)
             Dim maxSl As String = IIf(IsDBNull(mycommand.ExecuteScalar), "", mycommand.ExecuteScalar)
+            If maxSl = "" Then Exit Sub
             Sl = CInt(maxSl)
             loadindividualLastBackup("Select * from tblBackup where Sl=" & Sl & " ")
             Dim D1 As DateTime = Now
@@ -375,25 +379,29 @@ Partial Public Class MDIForm
             Y = CreateObject("Scripting.FileSystemObject")
             Z = CreateObject("Scripting.FileSystemObject")
 
-            ' The copy next to the program is deleted first, then the copies on C and D. GetFile
-            ' raises an error for a missing file, so later deletes and the row delete are skipped.
-            U = X.GetFile(Application.StartupPath & "\" & LstBackup & ".Accdb")
+            ' The copy in the BackUp folder beside the program is deleted first, then the copies on
+            ' C and D. GetFile raises an error for a missing file, so later deletes and the row
+            ' delete are skipped.
+            U = X.GetFile(Application.StartupPath & "\BackUp\" & LstBackup & ".Accdb")
             U.Delete()
 
-            V = Y.GetFile("C:\MyDbFolder\Backup\" & LstBackup & ".Accdb")
+            V = Y.GetFile("C:/MyDBFolder/BackUp/" & LstBackup & ".Accdb")
             V.Delete()
-            W = Z.GetFile("D:\MyDbFolder\Backup\" & LstBackup & ".Accdb")
+            W = Z.GetFile("D:/MyDBFolder/BackUp/" & LstBackup & ".Accdb")
             W.Delete()
 
-            If Directory.Exists(V) Then
+            If File.Exists(V.Path) Then
                 V.Delete()
             End If
-            If Directory.Exists(W) Then
+            If File.Exists(W.Path) Then
                 W.Delete()
             End If
 
-            strQuery = "Delete * from tblBackup where LastBackupMinute = '" & LastBackup & "' "
-            getSQLResult(strQuery, False)
+            ' The row of the backup whose files were deleted goes with them.
+            strQuery = "Delete * from tblBackup where BackupName = ?"
+            dbSqlCommand = New OleDb.OleDbCommand(strQuery, conSoft)
+            dbSqlCommand.Parameters.AddWithValue("?", LstBackup)
+            dbSqlCommand.ExecuteNonQuery()
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -480,23 +488,26 @@ Partial Public Class MDIForm
         End If
     End Sub
     Private Sub mnuBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBackup.Click
-        Dim dirLocal As String = "C:\MyDBFolder\Backup"
-        Dim dirLocal1 As String = "D:\MyDBFolder\Backup"
+        ' Written with forward slashes, which Windows reads as backslashes: under Mono a drive path
+        ' is the folder C:/MyDBFolder/BackUp below the current folder, and MkDir makes that folder
+        ' (where Backup's copies go) only when it is written this way.
+        Dim dirLocal As String = "C:/MyDBFolder/BackUp"
+        Dim dirLocal1 As String = "D:/MyDBFolder/BackUp"
         ' Both C and D backup folders are created if missing. MkDir makes one level at a time, so
         ' the parent folder is made before Backup.
         If Directory.Exists(dirLocal) Then
             If Directory.Exists(dirLocal1) Then
             Else
-                MkDir("D:\MyDBFolder")
-                MkDir("D:\MyDBFolder\Backup")
+                MkDir("D:/MyDBFolder")
+                MkDir("D:/MyDBFolder/BackUp")
             End If
         Else
-            MkDir("C:\MyDBFolder")
-            MkDir("C:\MyDBFolder\Backup")
+            MkDir("C:/MyDBFolder")
+            MkDir("C:/MyDBFolder/BackUp")
             If Directory.Exists(dirLocal1) Then
             Else
-                MkDir("D:\MyDBFolder")
-                MkDir("D:\MyDBFolder\Backup")
+                MkDir("D:/MyDBFolder")
+                MkDir("D:/MyDBFolder/BackUp")
             End If
         End If
         ' A manual backup is recorded in tblBackup, but unlike AutomaticBackup no older copy is

@@ -91,6 +91,7 @@ Partial Public Class MDIForm
         Dim frm As New frmLogin
         frm.txtYearCode.Focus()
         frm.ShowDialog()
+        loadindividualUserAllow("Select * from tblUserRight where UserId= '" & Replace(UserId, "'", "''") & "' ")
         frm.txtYearCode.Focus()
     End Sub
     Private Sub mnuLetterPad_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -115,7 +116,7 @@ Partial Public Class MDIForm
         mnuLetterPad_Click(Me, e)
     End Sub
     ''' <summary>
-    ''' Kount1 values 0 to 9 show minutes 1 to 10 and then wrap to 0. Minute 11 stops the timer and
+    ''' Kount1 values 0 to 10 show minutes 1 to 11 and then wrap to 0. Minute 11 stops the timer and
     ''' opens the time-over dialog. Any count above 10 closes the main window.
     ''' </summary>
     Private Sub TimerTimeOver_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTimeOver.Tick
@@ -159,7 +160,7 @@ Partial Public Class MDIForm
                 Me.Close()
         End Select
         Kount1 = Kount1 + 1
-        If Kount1 = 10 Then
+        If Kount1 = 11 Then
             Kount1 = 0
         End If
         If Minute = 11 Then
@@ -177,7 +178,7 @@ Partial Public Class MDIForm
     End Sub
     ''' <summary>
     ''' Jet compacts only a closed file, so the connection is closed first. The compacted copy is
-    ''' then written over the live .mdb and the connection is reopened.
+    ''' then written over the live .Accdb and the connection is reopened.
     ''' </summary>
     Public Function Repair()
         Try
@@ -185,23 +186,23 @@ Partial Public Class MDIForm
             Dim JE As JRO.JetEngine = New JRO.JetEngine
 
             ' STEP 2: CREATE CONNECTION STRINGS
-            Dim SourceConString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Jet OLEDB:Database Password='YOUR_DB_PASSWORD';Data Source=" & Application.StartupPath & "\" & dbname & ".mdb"
-            Dim DestinationConString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Jet OLEDB:Database Password='YOUR_DB_PASSWORD';Data Source=" & Application.StartupPath & "\Backup\RpSoft.mdb"
+            Dim SourceConString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Jet OLEDB:Database Password='YOUR_DB_PASSWORD';Data Source=" & Application.StartupPath & "\" & dbname & ".Accdb"
+            Dim DestinationConString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Jet OLEDB:Database Password='YOUR_DB_PASSWORD';Data Source=" & Application.StartupPath & "\BackUp\RpSoft.mdb"
 
             'STEP 3: DELETE TARGET IF ALREADY EXISTED
-            If System.IO.File.Exists(Application.StartupPath & "\Backup\RpSoft.mdb") Then
-                Kill(Application.StartupPath & "\Backup\RpSoft.mdb")
+            If System.IO.File.Exists(Application.StartupPath & "\BackUp\RpSoft.mdb") Then
+                Kill(Application.StartupPath & "\BackUp\RpSoft.mdb")
             End If
 
             ' STEP 4: DO COMPACT AND REPAIR
             JE.CompactDatabase(SourceConString, DestinationConString)
             JE = Nothing
 
-            Dim source As String = Application.StartupPath & "\Backup\RpSoft.mdb"
+            Dim source As String = Application.StartupPath & "\BackUp\RpSoft.mdb"
 
-            Dim destination As String = Application.StartupPath & "\" & dbname & ".mdb"
+            Dim destination As String = Application.StartupPath & "\" & dbname & ".Accdb"
             FileCopy(source, destination)  ' Copy mydatabase.accdb to backup.accdb in another directory.
-            StartingConnection()
+            StartingConnection1()
             MsgBox("Repair successfully.")
         Catch ex As Exception
             MsgBox(Err.Description)

@@ -707,7 +707,7 @@ Partial Class MDIForm
         'TimerTimeOver
         '
         Me.TimerTimeOver.Enabled = True
-        Me.TimerTimeOver.Interval = 5000
+        Me.TimerTimeOver.Interval = 60000
         '
         'Label1
         '
@@ -901,6 +901,7 @@ Partial Class MDIForm
         Me.Controls.Add(Me.StatusStrip)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.IsMdiContainer = True
+        Me.KeyPreview = True
         Me.MainMenuStrip = Me.MenuStrip
         Me.Name = "MDIForm"
         Me.Text = "PATH :: Pathology.Net 16.1"
