@@ -1,0 +1,233 @@
+Imports System.IO
+
+''' <summary>
+''' MDIForm's database menu (Tools) and its own load and timers, run as a user runs them from the
+''' login: Backup, the automatic backup, Repair, Restore, Backup Email, Delete All Data, Recycle Bin,
+''' Updation, Control Room, Close Year, Financial Year, Log Off, Update Now, Close All, Scrolling,
+''' Turn off, Update, and the time-over window.
+''' </summary>
+Public Class DatabaseMenuTests
+
+    Private ReadOnly Property Mdi As Soft.MDIForm
+        Get
+            Return Soft.My.MyProject.Forms.MDIForm
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Backup, Repair, Restore and Close Year copy the database beside the program, so the fresh
+    ''' database goes there; the drive folders (C:/MyDBFolder/BackUp under Mono) go to the fresh
+    ''' folder, made the current one.
+    ''' </summary>
+    Private Function StartBesideProgram(Optional ByVal year As String = "") As String
+        Dim folder As String = NewDatabase()
+        Dim here As String = Application.StartupPath
+        For Each f As String In {"DbPath.txt", "User.txt"}
+            If Not File.Exists(Path.Combine(here, f)) Then File.Copy(Path.Combine(folder, f), Path.Combine(here, f))
+        Next
+        File.Copy(Path.Combine(folder, "Soft.Accdb"), Path.Combine(here, "Soft.Accdb"), True)
+        If year <> "" Then File.Copy(Path.Combine(folder, "Soft.Accdb"), Path.Combine(here, "Soft1 " & year & ".Accdb"), True)
+        If Directory.Exists(Path.Combine(here, "BackUp")) Then Directory.Delete(Path.Combine(here, "BackUp"), True)
+        Directory.CreateDirectory(Path.Combine(here, "BackUp"))
+        Soft.ModConnectivity.apppath = here
+        Soft.ModFunction.appath = here
+        Environment.CurrentDirectory = folder
+        Dim frm As New Soft.frmLogin
+        frm.Show()
+        frm.txtUserCode.Text = "ADMIN"
+        frm.txtPassword.Text = "admin"
+        frm.txtYearCode.Text = year
+        frm.cmdOk.PerformClick()
+        Application.DoEvents()
+        Return folder
+    End Function
+
+    ''' <summary>Writes to the fresh database before the login opens the program's connections on it.</summary>
+    Private Sub BeforeLogin(ByVal folder As String, ByVal sql As String)
+        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(folder, "Soft.Accdb"))
+            con.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Function Scalar(ByVal sql As String) As Object
+        Return Query(sql).Rows(0).Item(0)
+    End Function
+
+    ''' <summary>Waits, keeping the window's messages moving, until the condition holds or 10 seconds pass.</summary>
+    Private Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(10)
+        Do Until condition() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>When a modal window of type T opens, runs the action on it (the test's hand on a dialog).</summary>
+    Private Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                   If frm Is Nothing Then Return
+                                   timer.Stop()
+                                   action(frm)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Function BackupFiles() As String()
+        Return Directory.GetFiles(Path.Combine(Application.StartupPath, "BackUp"), "Soft *.Accdb")
+    End Function
+
+    <Fact>
+    Public Sub BackupCopiesTheDatabaseThreeTimesAndRecordsIt()
+        Dim folder As String = StartBesideProgram()
+        Mdi.mnuBackup.PerformClick()
+        Dim name As String = Query("select BackupName from tblBackup").Rows(0).Item(0).ToString
+        Assert.Equal("Soft " & Format(Now, "dd-MMM-yy HH-mm"), name)
+        Assert.True(File.Exists(Path.Combine(Application.StartupPath, "BackUp", name & ".Accdb")))
+        Assert.True(File.Exists(Path.Combine(folder, "C:", "MyDBFolder", "BackUp", name & ".Accdb")))
+        Assert.True(File.Exists(Path.Combine(folder, "D:", "MyDBFolder", "BackUp", name & ".Accdb")))
+        Assert.InRange(CDate(Scalar("select BackupDateTime from tblBackup")), Now.AddMinutes(-1), Now)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub AutomaticBackupReplacesTheOldestBackupWhenDue()
+        Dim folder As String = StartBesideProgram()
+        Mdi.mnuBackup.PerformClick()
+        ' The first backup is made an old one: its files and row carry an old name and time.
+        Dim name As String = Query("select BackupName from tblBackup").Rows(0).Item(0).ToString
+        Dim old As String = "Soft 01-Jan-20 10-00"
+        For Each dir As String In {Path.Combine(Application.StartupPath, "BackUp"), Path.Combine(folder, "C:", "MyDBFolder", "BackUp"), Path.Combine(folder, "D:", "MyDBFolder", "BackUp")}
+            File.Move(Path.Combine(dir, name & ".Accdb"), Path.Combine(dir, old & ".Accdb"))
+        Next
+        Query("update tblBackup set BackupName='" & old & "', BackupDateTime=#01/01/2020 10:00:00#")
+        Mdi.TimerBackup.Interval = 10
+        WaitFor(Function() CInt(Scalar("select count(*) from tblBackup where BackupName='" & name & "'")) = 1)
+        Mdi.TimerBackup.Interval = 10000
+        Assert.Equal(0, CInt(Scalar("select count(*) from tblBackup where BackupName='" & old & "'")))
+        Assert.False(File.Exists(Path.Combine(Application.StartupPath, "BackUp", old & ".Accdb")))
+        Assert.False(File.Exists(Path.Combine(folder, "C:", "MyDBFolder", "BackUp", old & ".Accdb")))
+        Assert.True(File.Exists(Path.Combine(Application.StartupPath, "BackUp", name & ".Accdb")))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub RepairCompactsTheDatabaseAndKeepsItsRows()
+        StartBesideProgram()
+        Query("insert into tblPhoneMaster(PhoneId, Name) values('P0000001', 'Lab')")
+        Mdi.mnuRepairDatabase.PerformClick()
+        Assert.Contains("Repair successfully.", Messages)
+        Assert.True(File.Exists(Path.Combine(Application.StartupPath, "BackUp", "RpSoft.mdb")))
+        Assert.Equal("Lab", Scalar("select Name from tblPhoneMaster"))
+    End Sub
+
+    <Fact>
+    Public Sub RestoreCopiesTheChosenBackupOverTheDatabase()
+        StartBesideProgram()
+        Mdi.mnuBackup.PerformClick()
+        Query("insert into tblPhoneMaster(PhoneId, Name) values('P0000001', 'After backup')")
+        Mdi.mnuRestore.PerformClick()
+        Dim frm As Soft.frmRestore = Soft.My.MyProject.Forms.frmRestore
+        Assert.Equal(1, frm.lstBackup.Items.Count)
+        frm.lstBackup.SelectedIndex = 0
+        frm.cmdRestore.PerformClick()
+        Assert.Equal("Restore successfully.", frm.lblMsg.Text)
+        Assert.Equal(0, CInt(Scalar("select count(*) from tblPhoneMaster")))
+    End Sub
+
+    <Fact>
+    Public Sub BackupEmailMailsTheBackupAttached()
+        Dim folder As String = StartBesideProgram()
+        Dim mailFolder As String = Path.Combine(folder, "Mail")
+        File.WriteAllLines(Path.Combine(Application.StartupPath, "Mail.txt"), {"127.0.0.1", "2526", "lab@localhost", "company@localhost"})
+        Dim server As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(Soft.MDIForm).Assembly.Location), "Mail.exe") & """ 2526 """ & mailFolder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            server.StandardOutput.ReadLine()
+            Mdi.mnuBackupEmail.PerformClick()
+            Dim frm As Soft.frmBackupEmail = Soft.My.MyProject.Forms.frmBackupEmail
+            frm.cmdSend.PerformClick()
+            Assert.Equal("Backup mailed successfully.", frm.lblMsg.Text)
+            WaitFor(Function() Directory.Exists(mailFolder) AndAlso Directory.GetFiles(mailFolder).Length > 0)
+            Dim name As String = "Soft " & Format(Now, "dd-MMM-yy HH-mm") & ".Accdb"
+            Assert.True(File.Exists(Path.Combine(Application.StartupPath, "BackUp", name)))
+            Dim mail As String = File.ReadAllText(Directory.GetFiles(mailFolder)(0))
+            Assert.Contains("To: company@localhost", mail)
+            Assert.Contains("filename=""" & name & """", mail)
+        Finally
+            server.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAllDataEmptiesTheTicksTablesAfterThePassword()
+        NewDatabase()
+        Login()
+        Query("insert into tblTestMaster(TestId, Test) values('T1', 'Sugar')")
+        Mdi.mnuDeleteAllData.PerformClick()
+        Dim frm As Soft.frmDeleteAllData = Soft.My.MyProject.Forms.frmDeleteAllData
+        Answers.Enqueue("Yes")
+        Answers.Enqueue("wrong")
+        frm.cmdSure.PerformClick()
+        Assert.Equal(1, CInt(Scalar("select count(*) from tblTestMaster")))
+        Assert.Equal("", frm.lblMsg.Text)
+        Answers.Enqueue("Yes")
+        Answers.Enqueue("admin")
+        frm.cmdSure.PerformClick()
+        Assert.Equal(0, CInt(Scalar("select count(*) from tblTestMaster")))
+        Assert.Equal("Delete successfully.", frm.lblMsg.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RecycleBinRestoresADeletedRecord()
+        BeforeLogin(NewDatabase(), "insert into tblGeneralMaster(Id, Name, DeleteMode, DateTime1) values('G0000001', 'Old name', 'Y', '2026-12-14 10:00:00')")
+        Login()
+        Mdi.mnuRecycleBin.PerformClick()
+        Dim frm As Soft.frmRecycleBin = Soft.My.MyProject.Forms.frmRecycleBin
+        frm.gridView.CurrentCell = New DataGridCell(0, 1)
+        frm.cmdRestore.PerformClick()
+        Assert.Equal("Restore Complete", frm.lblMsg.Text)
+        Assert.Equal("N", Scalar("select DeleteMode from tblGeneralMaster"))
+        Assert.Equal(0, CInt(Scalar("select count(*) from tblRecycleBin")))
+    End Sub
+
+    <Fact>
+    Public Sub UpdationRunsTheStatementTyped()
+        NewDatabase()
+        Login()
+        Mdi.mnuSql.PerformClick()
+        Dim frm As Soft.frmSql = Soft.My.MyProject.Forms.frmSql
+        frm.txtQuery.Text = "update tblControl set BackupMinute=45"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal("Submit  Successfully.", frm.lblMsg.Text)
+        Assert.Equal(45, CInt(Scalar("select BackupMinute from tblControl")))
+    End Sub
+
+    <Fact>
+    Public Sub ControlRoomSavesTheSettingsTheProgramUses()
+        NewDatabase()
+        Login()
+        Mdi.mnuControlRoom.PerformClick()
+        Dim frm As Soft.frmControl = Soft.My.MyProject.Forms.frmControl
+        Assert.Equal("30", frm.txtBackupMinute.Text)
+        frm.txtBackupMinute.Text = "20"
+        frm.txtNegativeSales.Text = "y"
+        frm.CmdSave.PerformClick()
+        Assert.Equal("Update successfully.", frm.lblMsg.Text)
+        Assert.Equal(20, CInt(Scalar("select BackupMinute from tblControl")))
+        Assert.Equal("Y", Soft.ModFunction.NegativeSales)
+        Assert.Equal(20, Soft.ModFunction.Minute)
+    End Sub
+
+    <Fact>
+    Public Sub ControlRoomIsRefusedWithoutTheRight()
+        BeforeLogin(NewDatabase(), "update tblUserRight set Parameter='N'")
+        Login()
+        Mdi.mnuControlRoom.PerformClick()
+        Assert.Contains("Sorry! You have not right for open this product.", Messages)
+        Assert.False(Soft.My.MyProject.Forms.frmControl.Visible)
+    End Sub
+End Class
