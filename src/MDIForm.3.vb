@@ -183,8 +183,8 @@ Partial Public Class MDIForm
             MysqlDataAdapter.Fill(MySet, "tblCompany")
             If MySet.Tables("tblCompany").Rows.Count > 0 Then
                 MyDataRow = MySet.Tables("tblCompany").Rows(0)
-                dtpFYear1.Text = MyDataRow.Item("Fyear1").ToString()
-                dtpFYear2.Text = MyDataRow.Item("Fyear2").ToString()
+                dtpFYear1.Value = MyDataRow.Item("Fyear1")
+                dtpFYear2.Value = MyDataRow.Item("Fyear2")
                 CompanyName1 = MyDataRow.Item("FirmName").ToString()
                 ' Columns are read by position: 21 is the nature, 2 the name, 20 the website. The
                 ' tblCompany column order must not change.

@@ -63,8 +63,8 @@ Public Class frmCloseFinancialYear
         conSoft.Dispose()
         StartingConnection1()
         mytable = getSQLResult("Select FYear1,FYear2 from tblCompany", False)
-        dtpFYear1.Text = mytable.Rows(0).Item(0).ToString
-        dtpFYear2.Text = mytable.Rows(0).Item(1).ToString
+        dtpFYear1.Value = mytable.Rows(0).Item(0)
+        dtpFYear2.Value = mytable.Rows(0).Item(1)
         dtpFYear1.Value = DateAdd(DateInterval.Year, 1, dtpFYear1.Value)
         dtpFYear2.Value = DateAdd(DateInterval.Year, 1, dtpFYear2.Value)
         lblFYear.Visible = True

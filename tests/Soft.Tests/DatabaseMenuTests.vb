@@ -230,4 +230,90 @@ Public Class DatabaseMenuTests
         Assert.Contains("Sorry! You have not right for open this product.", Messages)
         Assert.False(Soft.My.MyProject.Forms.frmControl.Visible)
     End Sub
+
+    ''' <summary>Fills in the login window that Log Off and Financial Year show, once it is open.</summary>
+    Private Sub AnswerLogin(ByVal user As String, ByVal pass As String, Optional ByVal year As String = "")
+        WhenShown(Of Soft.frmLogin)(Sub(frm)
+                                        frm.txtUserCode.Text = user
+                                        frm.txtPassword.Text = pass
+                                        frm.txtYearCode.Text = year
+                                        frm.cmdOk.PerformClick()
+                                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LogOffLogsInTheNextUserWithHisRights()
+        BeforeLogin(NewDatabase(), "insert into tblUserMaster(UserId, UserName, Password, Category) values('CLERK', 'Clerk', 'clerk', 'User'); " &
+                    "insert into tblUserRight(UserId, Parameter) values('CLERK', 'N')")
+        Login()
+        AnswerLogin("CLERK", "clerk")
+        Mdi.mnuLogOff.PerformClick()
+        Assert.Equal("CLERK", Soft.ModFunction.UserId)
+        Mdi.mnuControlRoom.PerformClick()
+        Assert.Contains("Sorry! You have not right for open this product.", Messages)
+    End Sub
+
+    <Fact>
+    Public Sub FinancialYearOpensThatYearsDatabase()
+        StartBesideProgram()
+        File.Copy(Path.Combine(Application.StartupPath, "Soft.Accdb"), Path.Combine(Application.StartupPath, "Soft1 2324.Accdb"), True)
+        AnswerLogin("ADMIN", "admin", "2324")
+        Mdi.mnuFinancialYear.PerformClick()
+        Assert.Equal("Soft1 2324", Soft.ModFunction.dbname)
+        Query("insert into tblPhoneMaster(PhoneId, Name) values('P0000001', 'Year 2324')")
+        Assert.Equal(1, CInt(Soft.ModFunction.getSQLResultStart("select count(*) from tblUserMaster").Rows(0).Item(0)))
+        Assert.Equal(0, CInt(Soft.ModFunction.getSQLResultStart("select count(*) from tblPhoneMaster").Rows(0).Item(0)))
+    End Sub
+
+    <Fact>
+    Public Sub CloseYearMakesTheNextYearsDatabase()
+        StartBesideProgram("2324")
+        Soft.ModFunction.getSQLResultStart("insert into tblCategoryType(Id, YearCode, RDDD) values(1, '2324', #04/01/2023#)")
+        Query("insert into tblCompany(FirmId, FirmName, FYear1, FYear2) values('F00001', 'DEMO COMPANY', #04/01/2023#, #03/31/2024#)")
+        Query("insert into tblTestMaster(TestId, Test) values('T1', 'Sugar')")
+        Query("insert into tblSalesMaster(InvNo) values('S1')")
+        Mdi.mnuCloseYear.PerformClick()
+        Dim frm As Soft.frmCloseFinancialYear = Soft.My.MyProject.Forms.frmCloseFinancialYear
+        ' The key's first character is the year code's last digit, its sixteenth the code's second.
+        frm.txtSerialKey.Text = "4abc-defg-hijk-3mno"
+        frm.cmdGo.PerformClick()
+        Assert.Equal("Financial year successfully closed. Please Restart Software.", frm.lblMsg.Text)
+        Assert.Equal("Soft1 2425", Soft.ModFunction.dbname)
+        Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Soft1 2425.Accdb")))
+        Assert.True(File.Exists(Path.Combine(Application.StartupPath, "BackUp", "Soft1 2324 Financial Backup .Accdb")))
+        Assert.Equal(#4/1/2024#, CDate(Scalar("select FYear1 from tblCompany")))
+        Assert.Equal(0, CInt(Scalar("select count(*) from tblSalesMaster")))
+        Assert.Equal("Sugar", Scalar("select Test from tblTestMaster"))
+        Assert.Equal("2425", Soft.ModFunction.getSQLResultStart("select YearCode from tblCategoryType").Rows(0).Item(0))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateNowAddsTheNewColumn()
+        NewDatabase()
+        Login()
+        Mdi.mnuUpdateNow.PerformClick()
+        Soft.My.MyProject.Forms.frmUpdateNow.cmdUpdate.PerformClick()
+        Assert.Contains("Update successfully.", Messages)
+        Assert.Equal(0, Query("select Remarks2 from tblSeminalFluidMaster").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CloseAllClosesEveryOpenScreen()
+        NewDatabase()
+        Login()
+        Mdi.mnuSql.PerformClick()
+        Assert.NotEmpty(Mdi.MdiChildren)
+        Mdi.CloseAllToolStripMenuItem.PerformClick()
+        Assert.Empty(Mdi.MdiChildren)
+    End Sub
+
+    <Fact>
+    Public Sub ScrollingSaysWhetherItIsTicked()
+        NewDatabase()
+        Login()
+        Mdi.mnuScrolling.PerformClick()
+        Mdi.mnuScrolling.PerformClick()
+        Assert.Equal({"Ok", "Sure"}, Messages.ToArray())
+    End Sub
 End Class
