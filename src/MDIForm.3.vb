@@ -64,7 +64,7 @@ Partial Public Class MDIForm
                 myrow = mydataset.Tables("tblControl").Rows(0)
                 ' Minute is the backup interval in minutes. loadindividualLastBackup adds it to
                 ' the last backup time to get the next due time.
-                Minute = myrow.Item("BackupMinute")
+                ModFunction.Minute = myrow.Item("BackupMinute")
                 NegativeSales = myrow.Item("NegativeSales")
                 GoInLoss = myrow.Item("GoInLoss")
                 LastRateAutoAccept = myrow.Item("LastRateAutoAccept")
@@ -331,7 +331,7 @@ Partial Public Class MDIForm
                 LastBackup = myrow.Item("BackupDateTime")
                 mydataadapter.Dispose()
                 mydataset.Dispose()
-                LastBackup = DateAdd(DateInterval.Minute, Minute, LastBackup)
+                LastBackup = DateAdd(DateInterval.Minute, ModFunction.Minute, LastBackup)
             End If
         Catch ex As Exception
             MsgBox(Err.Description)

@@ -90,6 +90,10 @@ Partial Public Class MDIForm
     ''' </summary>
     Private flagInsert As Boolean = False
     Private Sl As Integer
+    ''' <summary>
+    ''' The minutes without a key that TimerTimeOver counts. The backup interval is ModFunction.Minute.
+    ''' </summary>
+    Private Minute As Integer
 
     Private m_ChildFormNumber As Integer = 0
 

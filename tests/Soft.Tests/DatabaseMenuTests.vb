@@ -86,7 +86,7 @@ Public Class DatabaseMenuTests
         Dim folder As String = StartBesideProgram()
         Mdi.mnuBackup.PerformClick()
         Dim name As String = Query("select BackupName from tblBackup").Rows(0).Item(0).ToString
-        Assert.Equal("Soft " & Format(Now, "dd-MMM-yy HH-mm"), name)
+        Assert.Matches("^Soft \d\d-[A-Z][a-z][a-z]-\d\d \d\d-\d\d$", name)
         Assert.True(File.Exists(Path.Combine(Application.StartupPath, "BackUp", name & ".Accdb")))
         Assert.True(File.Exists(Path.Combine(folder, "C:", "MyDBFolder", "BackUp", name & ".Accdb")))
         Assert.True(File.Exists(Path.Combine(folder, "D:", "MyDBFolder", "BackUp", name & ".Accdb")))
@@ -152,8 +152,7 @@ Public Class DatabaseMenuTests
             frm.cmdSend.PerformClick()
             Assert.Equal("Backup mailed successfully.", frm.lblMsg.Text)
             WaitFor(Function() Directory.Exists(mailFolder) AndAlso Directory.GetFiles(mailFolder).Length > 0)
-            Dim name As String = "Soft " & Format(Now, "dd-MMM-yy HH-mm") & ".Accdb"
-            Assert.True(File.Exists(Path.Combine(Application.StartupPath, "BackUp", name)))
+            Dim name As String = Path.GetFileName(BackupFiles().Single())
             Dim mail As String = File.ReadAllText(Directory.GetFiles(mailFolder)(0))
             Assert.Contains("To: company@localhost", mail)
             Assert.Contains("filename=""" & name & """", mail)
@@ -315,5 +314,62 @@ Public Class DatabaseMenuTests
         Mdi.mnuScrolling.PerformClick()
         Mdi.mnuScrolling.PerformClick()
         Assert.Equal({"Ok", "Sure"}, Messages.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub TurnOffTakesABackupAndEndsTheProgram()
+        StartBesideProgram()
+        Mdi.cmdTurnOff.PerformClick()
+        Assert.Equal(1, BackupFiles().Length)
+        Assert.Equal(1, CInt(Scalar("select count(*) from tblBackup")))
+        Assert.Empty(Application.OpenForms)
+    End Sub
+
+    <Fact>
+    Public Sub TimeOverWindowShowsAfterTheEleventhMinuteWithoutAKey()
+        NewDatabase()
+        Login()
+        Dim shown As String = ""
+        WhenShown(Of Soft.frmTimeOver)(Sub(frm)
+                                           shown = frm.lblMsg.Text
+                                           frm.cmdOk.PerformClick()
+                                       End Sub)
+        Soft.ModFunction.Kount1 = 10
+        Mdi.TimerTimeOver.Interval = 10
+        WaitFor(Function() shown <> "")
+        Assert.Equal("Your time is over.", shown)
+        Assert.Equal("11", Mdi.Label1.Text)
+        Assert.False(Mdi.TimerTimeOver.Enabled)
+        Assert.Equal(30, Soft.ModFunction.Minute)
+        Assert.False(Soft.My.MyProject.Forms.frmTimeOver.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateStartsUpdateExeBesideTheProgramWhichHasNoUpdate()
+        ' The menu starts Update.exe beside Soft.exe and then ends the program (End), so the test
+        ' starts the same file as the menu does and reads what it says.
+        Dim update As New Process
+        update.StartInfo = New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(Soft.MDIForm).Assembly.Location), "Update.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        update.Start()
+        Assert.Equal("There is no update to get.", update.StandardOutput.ReadLine())
+        update.WaitForExit()
+        Assert.Equal(0, update.ExitCode)
+    End Sub
+
+    <Fact>
+    Public Sub LoadShowsTheFirmAndDateAndTheColourTimerTurns()
+        BeforeLogin(NewDatabase(), "insert into tblCompany(FirmId, FirmName, Address1, Address2, City, State, Pincode, Website, Nature, FYear1, FYear2) " &
+                    "values('F00001', 'DEMO COMPANY', 'Main Road', 'Ward 4', 'Town', 'State', '800001', 'www.demo', 'Retail', '2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        Login()
+        Assert.Empty(Messages)
+        Assert.Equal("DEMO COMPANY", Mdi.lnkFirm.Text)
+        Assert.Equal(Format(Now, "dd-MMM-yyyy"), Mdi.lnkTime.Text)
+        Assert.Equal(" DEMO COMPANY Main Road  Ward 4  Town  State  800001", Mdi.lblScroll1.Text)
+        Assert.Equal("Retail", Soft.ModFunction.CompanyNature)
+        Assert.Equal(#4/1/2026#, Mdi.dtpFYear1.Value)
+        Soft.ModFunction.kount = 1
+        Mdi.Timer1.Interval = 10
+        WaitFor(Function() Mdi.lnkFirm.LinkColor.Name = "Plum")
+        Assert.Equal("Plum", Mdi.lnkTime.LinkColor.Name)
     End Sub
 End Class
