@@ -359,13 +359,13 @@ Public Class DatabaseMenuTests
     <Fact>
     Public Sub LoadShowsTheFirmAndDateAndTheColourTimerTurns()
         BeforeLogin(NewDatabase(), "insert into tblCompany(FirmId, FirmName, Address1, Address2, City, State, Pincode, Website, Nature, FYear1, FYear2) " &
-                    "values('F00001', 'DEMO COMPANY', 'Main Road', 'Ward 4', 'Town', 'State', '800001', 'www.demo', 'Retail', '2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+                    "values('F00001', 'DEMO COMPANY', 'Main Road', 'Ward 4', 'Town', 'State', '800001', 'www.demo', 'Wholesale', '2026-04-01 00:00:00', '2027-03-31 00:00:00')")
         Login()
         Assert.Empty(Messages)
         Assert.Equal("DEMO COMPANY", Mdi.lnkFirm.Text)
         Assert.Equal(Format(Now, "dd-MMM-yyyy"), Mdi.lnkTime.Text)
         Assert.Equal(" DEMO COMPANY Main Road  Ward 4  Town  State  800001", Mdi.lblScroll1.Text)
-        Assert.Equal("Retail", Soft.ModFunction.CompanyNature)
+        Assert.Equal("Wholesale", Soft.ModFunction.CompanyNature)
         Assert.Equal(#4/1/2026#, Mdi.dtpFYear1.Value)
         Soft.ModFunction.kount = 1
         Mdi.Timer1.Interval = 10
