@@ -3,8 +3,8 @@ Imports System.Data.OleDb
 ''' <summary>
 ''' The start: opens both connections, checks the user in tblUserMaster and opens MDIForm. Shown
 ''' again from MDIForm's "Log Off" and "Financial Year", where a good login closes the dialog.
-''' A financial year code, when given, names the year's database file "Soft1 <code>.Accdb", as
-''' Close Year makes it (five characters, a space and the code).
+''' A financial year code, when given, names the year's database file "Soft <code>.Accdb", as
+''' Close Year makes it.
 ''' </summary>
 Public Class frmLogin
 
@@ -15,7 +15,7 @@ Public Class frmLogin
             Exit Sub
         End If
         StartingConnection()
-        If txtYearCode.Text <> "" Then dbname = dbname & "1 " & txtYearCode.Text
+        If txtYearCode.Text <> "" Then dbname = dbname & " " & txtYearCode.Text
         StartingConnection1()
         Try
             Dim dbAdapter As New OleDbDataAdapter("select UserId, Password, Category from tblUserMaster where UserId = ? and Password = ?", conSoftStart)

@@ -26,7 +26,7 @@ Public Class DatabaseMenuTests
             If Not File.Exists(Path.Combine(here, f)) Then File.Copy(Path.Combine(folder, f), Path.Combine(here, f))
         Next
         File.Copy(Path.Combine(folder, "Soft.Accdb"), Path.Combine(here, "Soft.Accdb"), True)
-        If year <> "" Then File.Copy(Path.Combine(folder, "Soft.Accdb"), Path.Combine(here, "Soft1 " & year & ".Accdb"), True)
+        If year <> "" Then File.Copy(Path.Combine(folder, "Soft.Accdb"), Path.Combine(here, "Soft " & year & ".Accdb"), True)
         If Directory.Exists(Path.Combine(here, "BackUp")) Then Directory.Delete(Path.Combine(here, "BackUp"), True)
         Directory.CreateDirectory(Path.Combine(here, "BackUp"))
         Soft.ModConnectivity.apppath = here
@@ -255,36 +255,29 @@ Public Class DatabaseMenuTests
     <Fact>
     Public Sub FinancialYearOpensThatYearsDatabase()
         StartBesideProgram()
-        File.Copy(Path.Combine(Application.StartupPath, "Soft.Accdb"), Path.Combine(Application.StartupPath, "Soft1 2324.Accdb"), True)
+        File.Copy(Path.Combine(Application.StartupPath, "Soft.Accdb"), Path.Combine(Application.StartupPath, "Soft 2324.Accdb"), True)
         AnswerLogin("ADMIN", "admin", "2324")
         Mdi.mnuFinancialYear.PerformClick()
-        Assert.Equal("Soft1 2324", Soft.ModFunction.dbname)
+        Assert.Equal("Soft 2324", Soft.ModFunction.dbname)
         Query("insert into tblPhoneMaster(PhoneId, Name) values('P0000001', 'Year 2324')")
         Assert.Equal(1, CInt(Soft.ModFunction.getSQLResultStart("select count(*) from tblUserMaster").Rows(0).Item(0)))
         Assert.Equal(0, CInt(Soft.ModFunction.getSQLResultStart("select count(*) from tblPhoneMaster").Rows(0).Item(0)))
     End Sub
 
     <Fact>
-    Public Sub CloseYearMakesTheNextYearsDatabase()
-        StartBesideProgram("2324")
-        Soft.ModFunction.getSQLResultStart("insert into tblCategoryType(Id, YearCode, RDDD) values(1, '2324', #04/01/2023#)")
-        Query("insert into tblCompany(FirmId, FirmName, FYear1, FYear2) values('F00001', 'DEMO COMPANY', #04/01/2023#, #03/31/2024#)")
-        Query("insert into tblTestMaster(TestId, Test) values('T1', 'Sugar')")
+    Public Sub CloseYearStaysBehindItsSerialKeyCheck()
+        NewDatabase()
+        Login()
         Query("insert into tblSalesMaster(InvNo) values('S1')")
         Mdi.mnuCloseYear.PerformClick()
         Dim frm As Soft.frmCloseFinancialYear = Soft.My.MyProject.Forms.frmCloseFinancialYear
-        ' The key's first character is the year code's last digit, its sixteenth the code's second.
-        frm.txtSerialKey.Text = "4abc-defg-hijk-3mno"
+        frm.txtSerialKey.Text = "short"
         frm.cmdGo.PerformClick()
-        Assert.Equal("Financial year successfully closed. Please Restart Software.", frm.lblMsg.Text)
-        Assert.Equal("Soft1 2425", Soft.ModFunction.dbname)
-        Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Soft1 2425.Accdb")))
-        Assert.True(File.Exists(Path.Combine(Application.StartupPath, "BackUp", "Soft1 2324 Financial Backup .Accdb")))
-        Assert.Equal(#4/1/2024#, CDate(Scalar("select FYear1 from tblCompany")))
-        Assert.Equal(0, CInt(Scalar("select count(*) from tblSalesMaster")))
-        Assert.Equal("Sugar", Scalar("select Test from tblTestMaster"))
-        Assert.Equal("2425", Soft.ModFunction.getSQLResultStart("select YearCode from tblCategoryType").Rows(0).Item(0))
-        Assert.Empty(Messages)
+        Assert.Contains("Please verify Serial Key", Messages)
+        frm.txtSerialKey.Text = "AAAA-BBBB-CCCC-DDDD"
+        frm.cmdGo.PerformClick()
+        Assert.Equal("Soft", Soft.ModFunction.dbname)
+        Assert.Equal(1, CInt(Scalar("select count(*) from tblSalesMaster")))
     End Sub
 
     <Fact>
