@@ -3,7 +3,8 @@ Imports System.Data.OleDb
 ''' <summary>
 ''' The start: opens both connections, checks the user in tblUserMaster and opens MDIForm. Shown
 ''' again from MDIForm's "Log Off" and "Financial Year", where a good login closes the dialog.
-''' A financial year code, when given, names the year's database file "Soft <code>.Accdb".
+''' A financial year code, when given, names the year's database file "Soft <code>.Accdb", as
+''' Close Year makes it.
 ''' </summary>
 Public Class frmLogin
 
