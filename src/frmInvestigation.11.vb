@@ -39,13 +39,13 @@ Partial Public Class frmInvestigation
             txtRemarks1.Text = Remarks
         End If
 
-        ' Enter writes the text of txtRemarks to column R1 of the tblInvestigationMaster row
+        ' Enter writes the text of txtRemarks1 to column R1 of the tblInvestigationMaster row
         ' picked by txtId. Single quotes are doubled so the SQL literal stays closed, e.g.
         ' patient's becomes patient''s.
         If e.KeyCode = Keys.Enter Then
             ' Val reads leading digits only: Val("12a") is 12, and a blank or non-numeric id gives
             ' 0, so the update then targets Id=0.
-            strQuery = "update tblInvestigationMaster set R1='" & txtRemarks.Text.Replace("'", "''") & "' where  Id=" &
+            strQuery = "update tblInvestigationMaster set R1='" & txtRemarks1.Text.Replace("'", "''") & "' where  Id=" &
                 Val(txtId.Text) & ""
             getSQLResult(strQuery, False)
         End If
@@ -85,7 +85,7 @@ Partial Public Class frmInvestigation
         End If
 
         If e.KeyCode = Keys.Enter Then
-            strQuery = "update tblInvestigationMaster set R2='" & txtRemarks.Text.Replace("'", "''") & "' where  Id=" &
+            strQuery = "update tblInvestigationMaster set R2='" & txtRemarks2.Text.Replace("'", "''") & "' where  Id=" &
                 Val(txtId.Text) & ""
             getSQLResult(strQuery, False)
         End If
@@ -124,7 +124,7 @@ Partial Public Class frmInvestigation
         End If
 
         If e.KeyCode = Keys.Enter Then
-            strQuery = "update tblInvestigationMaster set R3='" & txtRemarks.Text.Replace("'", "''") & "' where  Id=" &
+            strQuery = "update tblInvestigationMaster set R3='" & txtRemarks3.Text.Replace("'", "''") & "' where  Id=" &
                 Val(txtId.Text) & ""
             getSQLResult(strQuery, False)
         End If

@@ -258,7 +258,7 @@ Partial Public Class frmInvestigation
         End If
     End Sub
 
-    Private Sub txtQuantity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtQuantity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtQuantity.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtColour.Focus()
         End If

@@ -261,9 +261,8 @@ Partial Public Class frmInvestigation
     Private Sub TransferToSoft1()
         Try
             StartingConnection1()
-            ' The day is read from the first two characters of the date's text form, which assumes
-            ' the day comes first. Val drops a trailing separator, so "5/" gives 5.
-            Days = Mid(DtpDate.Value, 1, 2)
+            ' The day of the month of the entry date, whatever the date's text form.
+            Days = DtpDate.Value.Day
             Days = Val(Days)
             Dim DateSmall As String
             DateSmall = Format(Now, "d-MMM-yyyy")
@@ -274,8 +273,9 @@ Partial Public Class frmInvestigation
             mytable = getSQLResultStart(strQuery, False)
             TransferNoOfInv = mytable.Rows(0).Item(0)
             ' Copying happens only while the quota in tblTransfer is greater than the number of
-            ' invoices already stored for this date. Lines are written before the master.
-            If NoOfInv > TransferNoOfInv Then
+            ' invoices already stored for this date, compared as numbers. Lines are written before
+            ' the master.
+            If Val(NoOfInv) > Val(TransferNoOfInv) Then
                 SaveTransfer()
                 SubmitTransfer()
             End If

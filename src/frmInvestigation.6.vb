@@ -215,32 +215,33 @@ Partial Public Class frmInvestigation
         End If
     End Sub
     ''' <summary>
-    ''' Each delete runs as its own statement. If one throws, the tables already cleared stay
-    ''' cleared and the later tables keep their rows for this InvNo.
+    ''' Deletes the investigation by its Id, as InvNo starts again each day. Each delete runs as its
+    ''' own statement. If one throws, the tables already cleared stay cleared and the later tables
+    ''' keep their rows for this Id.
     ''' </summary>
     Private Sub Delete()
         Try
-            strQuery = "delete from tblCBC where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "' "
+            strQuery = "delete from tblCBC where Id=" & Val(txtId.Text) & " "
             getSQLResult(strQuery, False)
-            strQuery = "delete from tblDrugMaster where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "' "
+            strQuery = "delete from tblDrugMaster where Id=" & Val(txtId.Text) & " "
             getSQLResult(strQuery, False)
-            strQuery = "delete from tblSeminalFluidMaster where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "' "
+            strQuery = "delete from tblSeminalFluidMaster where Id=" & Val(txtId.Text) & " "
             getSQLResult(strQuery, False)
-            strQuery = "delete from tblStoolMaster where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "' "
+            strQuery = "delete from tblStoolMaster where Id=" & Val(txtId.Text) & " "
             getSQLResult(strQuery, False)
-            strQuery = "delete from tblUrineMaster where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "' "
+            strQuery = "delete from tblUrineMaster where Id=" & Val(txtId.Text) & " "
             getSQLResult(strQuery, False)
-            strQuery = "delete from tblInvestigation where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "' "
+            strQuery = "delete from tblInvestigation where Id=" & Val(txtId.Text) & " "
             getSQLResult(strQuery, False)
-            strQuery1 = "delete from tblInvestigationMaster where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'"
+            strQuery1 = "delete from tblInvestigationMaster where Id=" & Val(txtId.Text) & ""
             getSQLResult(strQuery1, False)
-            strQuery1 = "delete from tblBodyFluid where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'"
+            strQuery1 = "delete from tblBodyFluid where Id=" & Val(txtId.Text) & ""
             getSQLResult(strQuery1, False)
-            strQuery1 = "delete from tblFNAC where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'"
+            strQuery1 = "delete from tblFNAC where Id=" & Val(txtId.Text) & ""
             getSQLResult(strQuery1, False)
-            strQuery1 = "delete from tblPAP where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'"
+            strQuery1 = "delete from tblPAP where Id=" & Val(txtId.Text) & ""
             getSQLResult(strQuery1, False)
-            strQuery1 = "delete from tbl24Hrs where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'"
+            strQuery1 = "delete from tbl24Hrs where Id=" & Val(txtId.Text) & ""
             getSQLResult(strQuery1, False)
             ' What gets reloaded is whatever Id is in txtId after MoveLast and fillgrid have run.
             ' An empty Id skips the reload, and non-numeric text makes CLng throw into the Catch.

@@ -15,7 +15,7 @@ Partial Public Class frmInvestigation
     ''' Chooses the report from the exact text of cboPrint. Any text that matches no branch, "ALL"
     ''' included, prints nothing in this chain. "ALL" is handled by the separate block below.
     ''' </summary>
-    Private Sub cmdPrint2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrint2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint2.Click
         If cboPrint.Text = "URINE" Then
             PrintUrine()
         ElseIf cboPrint.Text = "Culture" Then
@@ -106,10 +106,10 @@ Partial Public Class frmInvestigation
         End If
     End Sub
 
-    Private Sub cmdFullPaid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdFullPaid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFullPaid.Click
         FullPaid()
     End Sub
-    Private Sub txtAdvance_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtAdvance_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAdvance.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtLess.Focus()
         End If
@@ -326,52 +326,52 @@ Partial Public Class frmInvestigation
         End If
     End Sub
 
-    Private Sub txtExamAfter_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtExamAfter_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtExamAfter.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtQuantity.Focus()
         End If
     End Sub
-    Private Sub txtColour_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtColour_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtColour.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtConsistency2.Focus()
         End If
     End Sub
-    Private Sub txtConsistency2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtConsistency2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtConsistency2.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtOdour.Focus()
         End If
     End Sub
-    Private Sub txtOdour_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtOdour_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtOdour.KeyDown
         If e.KeyCode = Keys.Enter Then
             cboReaction3.Focus()
         End If
     End Sub
-    Private Sub txtTotalCount_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtTotalCount_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTotalCount.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtMotility.Focus()
         End If
     End Sub
-    Private Sub txtMotility_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtMotility_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMotility.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtAetive.Focus()
         End If
     End Sub
-    Private Sub txtAetive_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtAetive_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAetive.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtSluggish.Focus()
         End If
     End Sub
-    Private Sub txtSluggish_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSluggish_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSluggish.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtDead.Focus()
         End If
     End Sub
-    Private Sub txtDead_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtDead_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDead.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtWbc.Focus()
         End If
     End Sub
-    Private Sub txtWbc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtWbc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtWbc.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtOthersSF.Focus()
         End If
@@ -386,7 +386,7 @@ Partial Public Class frmInvestigation
             txtSpGravity.Focus()
         End If
     End Sub
-    Private Sub txtSpGravity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSpGravity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSpGravity.KeyDown
         If e.KeyCode = Keys.Enter Then
             cboSadiments.Focus()
         End If
@@ -415,27 +415,27 @@ Partial Public Class frmInvestigation
     ''' The microscopic exam box and the urobilinogen box both lead to txtErythocytes, so the urine
     ''' Enter chain reaches erythrocytes from either field.
     ''' </summary>
-    Private Sub txtMicroscopicExam_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtMicroscopicExam_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMicroscopicExam.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtErythocytes.Focus()
         End If
     End Sub
-    Private Sub txtErythocytes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtErythocytes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtErythocytes.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtPusCells.Focus()
         End If
     End Sub
-    Private Sub txtPusCells_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtPusCells_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPusCells.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtEpith.Focus()
         End If
     End Sub
-    Private Sub txtEpith_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtEpith_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtEpith.KeyDown
         If e.KeyCode = Keys.Enter Then
             cboCellular.Focus()
         End If
     End Sub
-    Private Sub txtOthers4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtOthers4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtOthers4.KeyDown
         If e.KeyCode = Keys.Enter Then
             cboCrystals.Focus()
         End If

@@ -46,6 +46,8 @@ Partial Public Class frmInvestigation
     Dim InvNo As String
     Dim Dated As String
     Dim Sl As String
+    Dim TransferSl As String
+    Dim Days As String
     Dim SlDrug As String
     Dim TestId As String
     Dim InWords As String
