@@ -178,7 +178,7 @@ Partial Public Class frmInvestigation
         Return AutoCodeSlDrug
     End Function
     Private Function AutoCodeId() As String
-        strQuery = "Select max(Id) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & "'  "
+        strQuery = "Select max(Id) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & " '  "
         Dim dt As New DataSet
         Dim cmd As New OleDb.OleDbCommand(strQuery, conSoft)
         Dim da As New OleDb.OleDbDataAdapter(cmd)
@@ -198,7 +198,7 @@ Partial Public Class frmInvestigation
     End Function
     Private Function AutoCodeInvNo() As String
         dtpDate2.Value = Today
-        strQuery = "Select max(InvNo) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & "' and dated2 = # " & dtpDate2.Value & " #  "
+        strQuery = "Select max(InvNo) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & " ' and dated2 = # " & dtpDate2.Value & " #  "
         Dim dt As New DataSet
         Dim cmd As New OleDb.OleDbCommand(strQuery, conSoft)
         Dim da As New OleDb.OleDbDataAdapter(cmd)
