@@ -553,7 +553,7 @@ Partial Public Class frmInvestigation
                 strQuery = "insert into tblCBC(Id,InvNo,Dated,Patient,Erythrocytes,Leucocytes,Platelets,Polymorphs," & _
                 "Lymphocytes,Eosinophils,Monocytes,Basophils,ImmatureCells,AbnormalCells,Haemoglobin,HCT,MCV,MCH,MCHC,RDWCV,RDWSD,MPV,PDW,PCT,Remarkss) " & _
                 "values(" & _
-                txtId.Text & ",?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+                txtId.Text & ",?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
                 ExecuteParameterized(strQuery, txtInvNo.Text, DtpDate.Text, txtPatient.Text, _
                 txtErythorcytes.Text, txtLeucocytes.Text, txtPlatelets.Text, _
                 txtPolymorphs.Text, txtLymphocytes.Text, txtEosinophils.Text, _

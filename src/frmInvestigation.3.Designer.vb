@@ -719,7 +719,7 @@ Partial Class frmInvestigation
         '
         Me.cmdPrint3.BackColor = System.Drawing.Color.Transparent
         Me.cmdPrint3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdPrint3.Location = New System.Drawing.Point(624, 271)
+        Me.cmdPrint3.Location = New System.Drawing.Point(635, 372)
         Me.cmdPrint3.Name = "cmdPrint3"
         Me.cmdPrint3.Size = New System.Drawing.Size(59, 23)
         Me.cmdPrint3.TabIndex = 1012

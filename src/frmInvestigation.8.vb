@@ -223,6 +223,8 @@ Partial Public Class frmInvestigation
                 Delete()
             Else
                 flagSubmit = False
+                CountItem()
+                Total()
                 Submit()
             End If
             Sl = ""
