@@ -18,7 +18,7 @@ Public Class InvestigationTests
             "INSERT INTO tblUserMaster (UserId, UserName, Password, Category) VALUES ('LAB', 'Laboratory', 'lab', 'User');" &
             "INSERT INTO tblUserRight (UserId) VALUES ('LAB');" &
             "INSERT INTO tblRemarks (ShortCut, Remarks) VALUES ('1', 'Fasting sample');" &
-            "INSERT INTO tblDrugList (""1"", ""2"") VALUES ('Amikacin', 'Ampicillin');" &
+            "UPDATE tblDrugList SET ""1"" = 'Amikacin', ""2"" = 'Ampicillin';" &
             "INSERT INTO tblTransfer (Id, Months, Days, NoOfInv) VALUES ('1', '', '" & Today.Day & "', 10);"
         Dim tests() As String = {"CBC", "Urine", "Stool", "Seminal Fluid", "Culture", "Body Fluid", "PAP", "FNAC", "24 Hrs", "Blood Sugar"}
         For i As Integer = 0 To tests.Length - 1
@@ -427,6 +427,7 @@ Public Class InvestigationTests
     <Fact>
     Public Sub PrintAllPrintsEveryReportTheInvestigationHas()
         Dim frm = Start()
+        Query("insert into tblSplReport (Id, Groupp) values ('1', 'Group 9')")
         frm.cmdNew.PerformClick()
         frm.txtPatient.Text = "ravi"
         ChooseTest(frm, "CBC", "Yes")
@@ -440,7 +441,9 @@ Public Class InvestigationTests
         frm.cboPrint.Text = "ALL"
         Dim text = Printed(Sub() frm.cmdPrint2.PerformClick())
         Assert.Contains("CryCBCNew", text)
-        Assert.Contains("CryInvestigationNew", text)
+        ' Blood Sugar's group has a special report of its own, so the general report leaves it out.
+        Assert.Contains("CrySpl1_2.rpt", text)
+        Assert.DoesNotContain("CryInvestigationNew", text)
         Assert.DoesNotContain("CryUrineNew", text)
     End Sub
 
