@@ -18,6 +18,7 @@ Partial Public Class frmInvestigation
             txtCharge.ReadOnly = True
             txtCharge.BackColor = Color.White
             If UserCategory = "Admin" Then
+                GroupBox4.Visible = True
             End If
             dtpSearchDate.Value = Today
             FlagcomboAccount = False
