@@ -1,12 +1,23 @@
-' Stands in for Crystal Reports' CrystalDecisions.Windows.Forms.CrystalReportViewer: RefreshReport
-' shows the report's name and every row of each table bound to it in a grid; PrintReport writes
+' Stands in for Crystal Reports' CrystalDecisions.Windows.Forms.CrystalReportViewer: setting
+' ReportSource, and RefreshReport, show the report's name and every row of each table bound to it in a grid; PrintReport writes
 ' the same to standard output (a printer is a device).
 Namespace Global.CrystalDecisions.Windows.Forms
 
     Public Class CrystalReportViewer
         Inherits System.Windows.Forms.UserControl
 
+        Private source As Object
+
+        ' As the real viewer does, setting the source shows the report.
         Public Property ReportSource() As Object
+            Get
+                Return source
+            End Get
+            Set(ByVal value As Object)
+                source = value
+                RefreshReport()
+            End Set
+        End Property
         Public Property ActiveViewIndex() As Integer
         Public Property DisplayBackgroundEdge() As Boolean
         Public Property DisplayGroupTree() As Boolean
