@@ -1,6 +1,6 @@
 ' Stands in for Crystal Reports' CrystalDecisions.Windows.Forms.CrystalReportViewer: setting
-' ReportSource, and RefreshReport, show the report's name and every row of each table bound to it in a grid; PrintReport writes
-' the same to standard output (a printer is a device).
+' ReportSource, and RefreshReport, show the report's name and every row of each table bound to
+' it in a grid; PrintReport writes the same to standard output (a printer is a device).
 Namespace Global.CrystalDecisions.Windows.Forms
 
     Public Class CrystalReportViewer

@@ -56,9 +56,25 @@ Public Module TestSupport
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
-        Soft.ModFunction.MdiShow = False
         If Soft.ModConnectivity.conSoft IsNot Nothing Then Soft.ModConnectivity.conSoft.Close()
         If Soft.ModConnectivity.conSoftStart IsNot Nothing Then Soft.ModConnectivity.conSoftStart.Close()
+        RestoreGlobals()
+    End Sub
+
+    Private ReadOnly StartValues As New Dictionary(Of Reflection.FieldInfo, Object)
+
+    ''' <summary>
+    ''' The program's modules keep their fields for the whole process; each test starts from the
+    ''' values they had before the first test, as a newly started program does.
+    ''' </summary>
+    Private Sub RestoreGlobals()
+        Dim fields = GetType(Soft.frmLogin).Assembly.GetTypes().
+            Where(Function(t) t.IsDefined(GetType(CompilerServices.StandardModuleAttribute), False)).
+            SelectMany(Function(t) t.GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)).
+            Where(Function(f) Not f.IsLiteral AndAlso Not f.IsInitOnly)
+        For Each f In fields
+            If StartValues.ContainsKey(f) Then f.SetValue(Nothing, StartValues(f)) Else StartValues(f) = f.GetValue(Nothing)
+        Next
     End Sub
 
     Private Function SchemaFile() As String
