@@ -1,7 +1,8 @@
 Imports System.Data.OleDb
 
 ''' <summary>
-''' The start: opens both connections, checks the user in tblUserMaster and opens MDIForm. Shown
+''' The start: opens both connections, checks the user in tblUserMaster (one in the Recycle Bin,
+''' DeleteMode Y, is refused) and opens MDIForm. Shown
 ''' again from MDIForm's "Log Off" and "Financial Year", where a good login closes the dialog.
 ''' A financial year code, when given, names the year's database file "Soft <code>.Accdb", as
 ''' Close Year makes it.
@@ -18,7 +19,7 @@ Public Class frmLogin
         If txtYearCode.Text <> "" Then dbname = dbname & " " & txtYearCode.Text
         StartingConnection1()
         Try
-            Dim dbAdapter As New OleDbDataAdapter("select UserId, Password, Category from tblUserMaster where UserId = ? and Password = ?", conSoftStart)
+            Dim dbAdapter As New OleDbDataAdapter("select UserId, Password, Category from tblUserMaster where UserId = ? and Password = ? and (DeleteMode <> 'Y' or DeleteMode is null)", conSoftStart)
             dbAdapter.SelectCommand.Parameters.AddWithValue("?", txtUserCode.Text)
             dbAdapter.SelectCommand.Parameters.AddWithValue("?", txtPassword.Text)
             Dim dt As New DataTable

@@ -93,7 +93,7 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
-    Public Sub UserMasterAddsChangesAndDeletesAUserWhoCanThenLogIn()
+    Public Sub UserMasterAddsChangesAndDeletesAUserWhoCanThenNoLongerLogIn()
         NewDatabase()
         Login()
         AddUser("RAVI", "pw")
@@ -111,7 +111,8 @@ Public Class ScreensTests
         Assert.Contains("Sorry! You have not right for open this product.", Messages)
 
         Restart("RAVI", "secret")
-        Assert.Equal("RAVI", Soft.ModFunction.UserId)
+        Assert.Contains("Wrong User Code or Password.", Messages)
+        Assert.NotEqual("RAVI", Soft.ModFunction.UserId)
     End Sub
 
     <Fact>
