@@ -14,9 +14,8 @@ Public Class frmBackupEmail
             Dim MailSetting() As String = IO.File.ReadAllLines(apppath & "\Mail.txt")
             Dim BackupFile As String = Application.StartupPath & "\BackUp\" & dbname & " " & Format(Now, "dd-MMM-yy HH-mm") & ".Accdb"
             FileCopy(Application.StartupPath & "\" & dbname & ".Accdb", BackupFile)
-            Using Mail As New System.Net.Mail.MailMessage(MailSetting(2), MailSetting(3), "Backup " & IO.Path.GetFileNameWithoutExtension(BackupFile), "The backup of the database is attached.")
-                Mail.Attachments.Add(New System.Net.Mail.Attachment(BackupFile))
-                Dim Smtp As New System.Net.Mail.SmtpClient(MailSetting(0), CInt(MailSetting(1)))
+            Using Mail As New System.Net.Mail.MailMessage(MailSetting(2), MailSetting(3), "Backup " & IO.Path.GetFileNameWithoutExtension(BackupFile), "The backup of the database is attached."), Attached As New System.Net.Mail.Attachment(BackupFile), Smtp As New System.Net.Mail.SmtpClient(MailSetting(0), CInt(MailSetting(1)))
+                Mail.Attachments.Add(Attached)
                 Smtp.Send(Mail)
             End Using
             lblMsg.Text = "Backup mailed successfully."

@@ -845,13 +845,13 @@ Partial Public Class frmCashBook2
 
     Private Sub frmCashBook2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If DetailsFromCashBook = "" Then DetailsFromCashBook = "Receipt"
+        ' Fills the account list for the type, as Enter on the type does, before the entry is shown.
+        Call cboDetailsFrom_KeyDown(Me, New KeyEventArgs(Keys.Enter))
         Me.cboDetailsFrom.Text = DetailsFromCashBook
         Call MoveLast()
         Call loadindividual("select * from tblCashBook where RNo=?", Me.txtNo.Text)
         Call cmdOut_Click(Me, e)
         Me.lblMsg.Text = ""
-        ' Fills the account list for the type, as Enter on the type does.
-        Call cboDetailsFrom_KeyDown(Me, New KeyEventArgs(Keys.Enter))
     End Sub
 
     ''' <summary>

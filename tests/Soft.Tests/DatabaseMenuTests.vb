@@ -162,6 +162,27 @@ Public Class DatabaseMenuTests
     End Sub
 
     <Fact>
+    Public Sub BackupEmailSentAgainAfterAFailedSendMailsTheBackup()
+        Dim folder As String = StartBesideProgram()
+        Dim mailFolder As String = Path.Combine(folder, "Mail")
+        File.WriteAllLines(Path.Combine(Application.StartupPath, "Mail.txt"), {"127.0.0.1", "2527", "lab@localhost", "company@localhost"})
+        Mdi.mnuBackupEmail.PerformClick()
+        Dim frm As Soft.frmBackupEmail = Soft.My.MyProject.Forms.frmBackupEmail
+        frm.cmdSend.PerformClick()
+        Assert.Equal(1, Messages.Count)
+        Dim server As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(Soft.MDIForm).Assembly.Location), "Mail.exe") & """ 2527 """ & mailFolder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            server.StandardOutput.ReadLine()
+            frm.cmdSend.PerformClick()
+            Assert.Equal("Backup mailed successfully.", frm.lblMsg.Text)
+            WaitFor(Function() Directory.Exists(mailFolder) AndAlso Directory.GetFiles(mailFolder).Length > 0)
+            Assert.Contains("filename=""Soft ", File.ReadAllText(Directory.GetFiles(mailFolder)(0)))
+        Finally
+            server.Kill()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DeleteAllDataEmptiesTheTicksTablesAfterThePassword()
         NewDatabase()
         Login()

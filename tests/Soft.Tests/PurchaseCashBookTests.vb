@@ -160,4 +160,21 @@ Public Class PurchaseCashBookTests
         Soft.My.MyProject.Forms.frmCashBook2.cmdPrintMR.PerformClick()
         Assert.Contains("Sorry! You have not right for use this function.", Messages)
     End Sub
+
+    <Fact>
+    Public Sub CashBookOpensWithTheLoadedEntrysOwnAccount()
+        Dim mdi = Start()
+        Query("insert into tblAccountMaster(AccountNo,AccountName,Groupp,CreditDays) values('A00002','Sharma Medical','Sundry Creditor',15)")
+        mdi.mnuMoneyReceipt.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmCashBook2
+        frm.cboDetailsFrom.Text = "Payment"
+        frm.CmdNew.PerformClick()
+        frm.cboAccountName.Text = "Sharma Medical"
+        frm.txtDrAmount.Text = "1000"
+        frm.CmdSubmit.PerformClick()
+        frm.CmdExit.PerformClick()
+        mdi.mnuMoneyReceipt.PerformClick()
+        Assert.Equal("A00002", Soft.My.MyProject.Forms.frmCashBook2.lblAcNo.Text)
+        Assert.Equal("Sharma Medical", Soft.My.MyProject.Forms.frmCashBook2.cboAccountName.Text)
+    End Sub
 End Class
