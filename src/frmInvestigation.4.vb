@@ -124,6 +124,7 @@ Partial Public Class frmInvestigation
         txtRemarks1.Text = ""
         txtRemarks2.Text = ""
         txtRemarks3.Text = ""
+        txtAdvance.Text = ""
         txtPaybleAmount.Text = ""
         txtLess.Text = ""
         txtAgeSex.Text = ""

@@ -391,6 +391,9 @@ Partial Public Class frmInvestigation
                 SetGridColWidth(mytable, gridDetails, width, "Ralridex")
                 ' The grid is only for display. Edits go through the form fields.
                 gridDetails.ReadOnly = True
+                ' An empty grid takes no focus, by a click or by Focus: Mono's DataGrid fails entering
+                ' it without rows and leaving it without a DataSource. It starts disabled, unbound.
+                gridDetails.Enabled = mytable.Rows.Count > 0
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -867,6 +867,7 @@ Partial Class frmInvestigation
         Me.gridDetails.CaptionFont = New System.Drawing.Font("Arial", 9.75!)
         Me.gridDetails.CaptionVisible = False
         Me.gridDetails.DataMember = ""
+        Me.gridDetails.Enabled = False
         Me.gridDetails.Font = New System.Drawing.Font("Arial", 9.75!)
         Me.gridDetails.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.gridDetails.Location = New System.Drawing.Point(5, 45)

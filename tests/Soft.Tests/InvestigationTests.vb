@@ -567,4 +567,41 @@ Public Class InvestigationTests
         frm.cmdExit.PerformClick()
         Assert.True(frm.IsDisposed)
     End Sub
+
+    <Fact>
+    Public Sub AClickOnTheEmptyGridAndThenThePatientBoxLeavesTheScreenOpen()
+        Dim frm = Start()
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ' A mouse click as the window system sends it: the button down, then up.
+        Dim click = Sub(ctl As Control)
+                        wndProc.Invoke(ctl, New Object() {Message.Create(ctl.Handle, &H201, New IntPtr(1), New IntPtr(30 << 16 Or 40))})
+                        wndProc.Invoke(ctl, New Object() {Message.Create(ctl.Handle, &H202, IntPtr.Zero, New IntPtr(30 << 16 Or 40))})
+                        Application.DoEvents()
+                    End Sub
+        ' At the start the grid has no DataSource; after New it has one without rows.
+        click(frm.gridDetails)
+        click(frm.txtPatient)
+        frm.cmdNew.PerformClick()
+        click(frm.gridDetails)
+        click(frm.txtPatient)
+        Assert.True(frm.txtPatient.Focused)
+        ' With rows the grid takes the click as before.
+        Book(frm, "ravi", "CBC")
+        click(frm.gridDetails)
+        Assert.True(frm.gridDetails.ContainsFocus)
+    End Sub
+
+    <Fact>
+    Public Sub NewLeavesNoAdvanceOfTheInvestigationBefore()
+        Dim frm = Start()
+        Book(frm, "first", "CBC")
+        frm.txtAdvance.Text = "100"
+        frm.txtAdvance.Focus()
+        Press(frm.txtAdvance, Keys.Enter)
+        frm.txtLess.Text = "50"
+        Press(frm.txtLess, Keys.Enter)
+        Book(frm, "second", "Urine", "Blood Sugar")
+        Assert.Equal(0D, Value("select Advance from tblInvestigationMaster where Id=2"))
+        Assert.Equal(300D, Value("select PaybleAmount from tblInvestigationMaster where Id=2"))
+    End Sub
 End Class
