@@ -206,6 +206,7 @@ Partial Public Class frmAccountMaster
 			strQuery = "select InvoiceNo as [Inv No],Dated,DueDate,DrAmount,CrAmount,Remarks,TransactionDate from tblDuesMaster where AccountNo = '" & SqlText(txtNo.Text) & "' and FullPaid ='N' order by DuesId"
 			mytable = getSQLResult(strQuery, False)
 
+			mytable.DefaultView.AllowNew = False
 			gridDues.DataSource = mytable
 			If mytable.Rows.Count > 0 Then
 				itemCollection(0) = 55

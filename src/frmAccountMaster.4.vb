@@ -401,7 +401,6 @@ Partial Public Class frmAccountMaster
         ' While the grid is open, Esc closes the grid instead of the form. cmdClose_Click sets
         ' CancelButton back to cmdExit.
         Me.CancelButton = cmdClose
-        gridView.Focus()
     End Sub
 
 #End Region

@@ -292,7 +292,6 @@ Public Class frmGeneralMaster
                 gridView.Select(rowcounter)
             End If
         End If
-        gridView.Focus()
     End Sub
 
     Private Sub gridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridView.Click

@@ -306,7 +306,6 @@ Public Class frmPhone
         lblMsg.Text = ""
         cboUpdate.Enabled = False
         fillgrid()
-        gridView.Focus()
     End Sub
 
     Private Sub gridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridView.Click

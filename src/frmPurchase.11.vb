@@ -504,7 +504,6 @@ Partial Public Class frmPurchase
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         flagGridClick = True
-        gridDetails.Focus()
     End Sub
 
     Private Sub cboUpdate_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboUpdate.GotFocus

@@ -927,7 +927,6 @@ Public Class frmRecycleBin
             MsgBox("Some misteques in Deleting.")
         End If
         lblMsg.Text = "Delete successfully."
-        Me.gridView.Focus()
         ' Reloads ID and TableName from whichever row is current after Fillgrid, so the next
         ' button press acts on a row that is still listed.
         gridView_Click(Me, e)

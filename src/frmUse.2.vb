@@ -502,7 +502,6 @@ Partial Public Class frmUse
         flagSave = False
         flagGridClick = True
         lblMsg.Text = ""
-        gridDetails.Focus()
     End Sub
     'The line picked in the grid is loaded for a change (cmdOk) or a delete (cmdCancel).
     Private Sub gridDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridDetails.Click, gridDetails.CurrentCellChanged
@@ -679,7 +678,6 @@ Partial Public Class frmUse
             Me.CancelButton = cmdVisible
             cmdVisible.Visible = True
             cmdVisible.BringToFront()
-            gridBatch.Focus()
         Else
             Dim dt As DataTable = SqlTable("select BatchNo,Exp,Mrp,PTD,BatchId from tblStockMaster where ProductId=? and BatchNo=?", ProductId, txtBatchNo.Text)
             If dt.Rows.Count > 0 Then

@@ -194,6 +194,21 @@ Public Class DatabaseMenuTests
     End Sub
 
     <Fact>
+    Public Sub RecycleBinDeletesTheLastEntryAndShowsTheEmptyList()
+        BeforeLogin(NewDatabase(), "insert into tblCashBook(RNo, AccountName, PaidAmount, DeleteMode, DateTime1) values('V00002', 'Ravi Traders', 500, 'Y', '2026-12-14 10:00:00')")
+        Login()
+        Mdi.mnuRecycleBin.PerformClick()
+        Dim frm As Soft.frmRecycleBin = Soft.My.MyProject.Forms.frmRecycleBin
+        frm.gridView.CurrentCell = New DataGridCell(0, 1)
+        ' A click on Delete gives the button the focus, then its Click.
+        frm.cmdDelete.Focus()
+        frm.cmdDelete.PerformClick()
+        Assert.Equal("Delete successfully.", frm.lblMsg.Text)
+        Assert.Equal(0, CInt(Scalar("select count(*) from tblCashBook")))
+        Assert.Equal(0, CType(frm.gridView.DataSource, DataTable).Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub UpdationRunsTheStatementTyped()
         NewDatabase()
         Login()

@@ -388,4 +388,32 @@ Public Class MastersReportsTests
         Assert.Equal(3, Shown("QryLedger").Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub AClickOnAccountMastersEmptyDuesGridDoesNothing()
+        NewDatabase()
+        Login()
+        Mdi.mnuAccountMaster.PerformClick()
+        Dim frm = Soft.My.MyProject.Forms.frmAccountMaster
+        ' A click gives the grid the focus, then its Click.
+        frm.gridDues.Focus()
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.gridDues, New Object() {EventArgs.Empty})
+        Assert.Equal("", frm.txtInvNo.Text)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub GridOnAnEmptyMasterShowsTheEmptyList()
+        NewDatabase()
+        Login()
+        Mdi.mnuGeneralMaster.PerformClick()
+        Soft.My.MyProject.Forms.frmGeneralMaster.cmdGrid.PerformClick()
+        Assert.True(Soft.My.MyProject.Forms.frmGeneralMaster.gridView.Visible)
+        Mdi.mnuPhone.PerformClick()
+        Soft.My.MyProject.Forms.frmPhone.cmdGrid.PerformClick()
+        Assert.True(Soft.My.MyProject.Forms.frmPhone.gridView.Visible)
+        Mdi.mnuAccountMaster.PerformClick()
+        Soft.My.MyProject.Forms.frmAccountMaster.cmdGrid.PerformClick()
+        Assert.True(Soft.My.MyProject.Forms.frmAccountMaster.gridView.Visible)
+    End Sub
+
 End Class
