@@ -54,6 +54,8 @@ Public Class FrmStock
         Try
             mytable = StockTable()
             gridStock.DataSource = mytable
+            ' Empty, the list takes no focus: Mono's DataGrid fails entering a grid without rows.
+            gridStock.Enabled = mytable.Rows.Count > 0
             SetGridColWidth(mytable, gridStock, New Integer() {80, 300, 100}, "Jordan")
             gridStock.ReadOnly = True
         Catch ex As Exception

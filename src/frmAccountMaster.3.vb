@@ -190,6 +190,8 @@ Partial Public Class frmAccountMaster
 			mytable = getSQLResult(strQuery, False)
 
 			gridView.DataSource = mytable
+			' Empty, the list takes no focus: Mono's DataGrid fails entering a grid without rows.
+			gridView.Enabled = mytable.Rows.Count > 0
 			itemCollection(0) = 120
 			itemCollection(1) = 200
 			itemCollection(2) = 200

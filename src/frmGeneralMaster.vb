@@ -132,6 +132,8 @@ Public Class frmGeneralMaster
             strQuery = "select Name,Groupp as [Group] from tblGeneralMaster order by GroupId,Name"
             mytable = getSQLResult(strQuery, False)
             gridView.DataSource = mytable
+            ' Empty, the list takes no focus: Mono's DataGrid fails entering a grid without rows.
+            gridView.Enabled = mytable.Rows.Count > 0
             If mytable.Rows.Count > 0 Then
                 ' One width for each selected column, Name then Group.
                 Dim Colwidth() As Integer = {100, 100}

@@ -154,6 +154,8 @@ Public Class frmPhone
             strQuery = "select PhoneId,Name,Address,Ph1,Ph2,Ph3,Ph4,Ph5,Ph6,Remarks1 from tblPhoneMaster order by Name"
             mytable = getSQLResult(strQuery, False)
             gridView.DataSource = mytable
+            ' Empty, the list takes no focus: Mono's DataGrid fails entering a grid without rows.
+            gridView.Enabled = mytable.Rows.Count > 0
             Dim ColWidth() As Integer
 
             If mytable.Rows.Count > 0 Then

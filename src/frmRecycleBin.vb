@@ -75,6 +75,8 @@ Public Class frmRecycleBin
             DTable = getSQLResult(strQuery1, False)
 
             gridView.DataSource = DTable
+            ' Empty, the list takes no focus: Mono's DataGrid fails entering a grid without rows.
+            gridView.Enabled = DTable.Rows.Count > 0
 
             ' One width per selected column: No 50, DeleteFrom 150, DateTime1 150, Id 80, Name
             ' 150.

@@ -678,6 +678,7 @@ Partial Public Class frmUse
             Me.CancelButton = cmdVisible
             cmdVisible.Visible = True
             cmdVisible.BringToFront()
+            gridBatch.Focus()
         Else
             Dim dt As DataTable = SqlTable("select BatchNo,Exp,Mrp,PTD,BatchId from tblStockMaster where ProductId=? and BatchNo=?", ProductId, txtBatchNo.Text)
             If dt.Rows.Count > 0 Then
@@ -687,7 +688,8 @@ Partial Public Class frmUse
         End If
     End Sub
     Private Sub gridBatch_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridBatch.CurrentCellChanged
-        If gridBatch.CurrentRowIndex >= 0 Then LoadBatch(CType(gridBatch.DataSource, DataTable).Rows(gridBatch.CurrentRowIndex))
+        Dim dt As DataTable = gridBatch.DataSource
+        If gridBatch.CurrentRowIndex >= 0 AndAlso gridBatch.CurrentRowIndex < dt.Rows.Count Then LoadBatch(dt.Rows(gridBatch.CurrentRowIndex))
     End Sub
     'A click on a batch, Enter or Visible takes the batch and closes the list.
     Private Sub cmdVisible_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVisible.Click, gridBatch.Click

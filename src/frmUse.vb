@@ -518,6 +518,8 @@ Partial Public Class frmUse
     Private Sub ShowRegister(ByVal grid As DataGrid, ByVal sql As String, ByVal ParamArray values() As Object)
         Try
             grid.DataSource = SqlTable(sql, values)
+            ' Empty, the list takes no focus: Mono's DataGrid fails entering a grid without rows.
+            grid.Enabled = CType(grid.DataSource, DataTable).Rows.Count > 0
             grid.ReadOnly = True
             grid.Visible = True
             grid.BringToFront()

@@ -416,4 +416,39 @@ Public Class MastersReportsTests
         Assert.True(Soft.My.MyProject.Forms.frmAccountMaster.gridView.Visible)
     End Sub
 
+    <Fact>
+    Public Sub AClickOnAnEmptyListDoesNothing()
+        NewDatabase()
+        Login()
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ' A mouse click on the list as the window system sends it, then the focus goes elsewhere.
+        Dim click = Sub(grid As DataGrid, other As Control)
+                        wndProc.Invoke(grid, New Object() {Message.Create(grid.Handle, &H201, New IntPtr(1), New IntPtr(30 << 16 Or 40))})
+                        wndProc.Invoke(grid, New Object() {Message.Create(grid.Handle, &H202, IntPtr.Zero, New IntPtr(30 << 16 Or 40))})
+                        Application.DoEvents()
+                        other.Focus()
+                        Application.DoEvents()
+                    End Sub
+        ' The Recycle Bin's list after its last entry is deleted.
+        Query("insert into tblCashBook(RNo, AccountName, PaidAmount, DeleteMode, DateTime1) values('V00002', 'Ravi Traders', 500, 'Y', '2026-12-14 10:00:00')")
+        Mdi.mnuRecycleBin.PerformClick()
+        Dim bin = Soft.My.MyProject.Forms.frmRecycleBin
+        bin.gridView.CurrentCell = New DataGridCell(0, 1)
+        bin.cmdDelete.Focus()
+        bin.cmdDelete.PerformClick()
+        click(bin.gridView, bin.CmdExit)
+        Mdi.mnuStock.PerformClick()
+        click(Soft.My.MyProject.Forms.FrmStock.gridStock, Soft.My.MyProject.Forms.FrmStock.cmdExit)
+        Mdi.mnuGeneralMaster.PerformClick()
+        Soft.My.MyProject.Forms.frmGeneralMaster.cmdGrid.PerformClick()
+        click(Soft.My.MyProject.Forms.frmGeneralMaster.gridView, Soft.My.MyProject.Forms.frmGeneralMaster.cmdClose)
+        Mdi.mnuPhone.PerformClick()
+        Soft.My.MyProject.Forms.frmPhone.cmdGrid.PerformClick()
+        click(Soft.My.MyProject.Forms.frmPhone.gridView, Soft.My.MyProject.Forms.frmPhone.cmdClose)
+        Mdi.mnuAccountMaster.PerformClick()
+        Soft.My.MyProject.Forms.frmAccountMaster.cmdGrid.PerformClick()
+        click(Soft.My.MyProject.Forms.frmAccountMaster.gridView, Soft.My.MyProject.Forms.frmAccountMaster.cmdClose)
+        Assert.Empty(Messages)
+    End Sub
+
 End Class

@@ -244,4 +244,29 @@ Public Class UseTests
         frm.cmdClose.PerformClick()
         Assert.False(frm.gridRegister.Visible)
     End Sub
+
+    <Fact>
+    Public Sub EscOnTheEmptyBatchListLeavesTheScreenOpenAndAListWithRowsHasTheFocus()
+        Dim frm = Start()
+        Query("INSERT INTO tblProductMaster (ProductId,ProductName,GroupId,CompanyId,Company,RackNo,Cases,Highlight,MinMarzine,PurchaseRate,InvVat,NetSalesVat,SalesVat) VALUES ('P00003','Bandage','','','Cipla','','','',0,5,0,0,0)")
+        frm.cmdNew.PerformClick()
+        ' Enter on the empty Batch box shows the product's batches.
+        Dim batches = Sub(product As String)
+                          Raise(frm.cboProductName, "OnGotFocus")
+                          frm.cboProductName.Text = product
+                          Raise(frm.cboProductName, "OnLostFocus")
+                          frm.txtBatchNo.Focus()
+                          Raise(frm.txtBatchNo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                          Application.DoEvents()
+                      End Sub
+        batches("Bandage")
+        ' Esc as the window system sends it to the box that has the focus.
+        Dim esc As Message = Message.Create(frm.txtBatchNo.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+        frm.txtBatchNo.PreProcessMessage(esc)
+        Assert.False(frm.gridBatch.Visible)
+        Assert.Equal("", frm.txtBatchNo.Text)
+        Assert.Equal("", frm.txtMrp.Text)
+        batches("Paracetamol")
+        Assert.True(frm.gridBatch.ContainsFocus)
+    End Sub
 End Class
