@@ -40,17 +40,21 @@ Module ModConnectivity
     End Function
     ''' <summary>
     ''' This must run after StartingConnection, which sets apppath and dbname. The dues and
-    ''' stock routines use conSoft.
+    ''' stock routines use conSoft. conSoft becomes the new connection only when it opens, and
+    ''' the result says whether it did.
     ''' </summary>
     Function StartingConnection1()
         Try
-            conSoft = New OleDb.OleDbConnection
-            conSoft.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;" & _
+            Dim NewConSoft As New OleDb.OleDbConnection
+            NewConSoft.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;" & _
               "Jet OLEDB:Database Password='DB_PASSWORD';" & _
                                 "Data Source=" & apppath & "\" & dbname & ".Accdb"
-            conSoft.Open()
+            NewConSoft.Open()
+            conSoft = NewConSoft
+            Return True
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
 
     End Function

@@ -5,7 +5,8 @@ Imports System.Data.OleDb
 ''' DeleteMode Y, is refused) and opens MDIForm. Shown
 ''' again from MDIForm's "Log Off" and "Financial Year", where a good login closes the dialog.
 ''' A financial year code, when given, names the year's database file "Soft <code>.Accdb", as
-''' Close Year makes it.
+''' Close Year makes it; when that file does not open, the login is refused and the program keeps
+''' its database.
 ''' </summary>
 Public Class frmLogin
 
@@ -15,9 +16,14 @@ Public Class frmLogin
             txtUserCode.Focus()
             Exit Sub
         End If
+        Dim OldDbName As String = dbname
         StartingConnection()
         If txtYearCode.Text <> "" Then dbname = dbname & " " & txtYearCode.Text
-        StartingConnection1()
+        If Not StartingConnection1() Then
+            dbname = OldDbName
+            txtYearCode.Focus()
+            Exit Sub
+        End If
         Try
             Dim dbAdapter As New OleDbDataAdapter("select UserId, Password, Category from tblUserMaster where UserId = ? and Password = ? and (DeleteMode <> 'Y' or DeleteMode is null)", conSoftStart)
             dbAdapter.SelectCommand.Parameters.AddWithValue("?", txtUserCode.Text)

@@ -265,6 +265,24 @@ Public Class DatabaseMenuTests
     End Sub
 
     <Fact>
+    Public Sub FinancialYearWithoutItsDatabaseKeepsTheOpenDatabase()
+        StartBesideProgram("2324")
+        Mdi.TimerBackup.Interval = 10
+        ' The refused login leaves the dialog open; the user then closes it.
+        WhenShown(Of Soft.frmLogin)(Sub(frm)
+                                        frm.txtUserCode.Text = "ADMIN"
+                                        frm.txtPassword.Text = "admin"
+                                        frm.txtYearCode.Text = "9999"
+                                        frm.cmdOk.PerformClick()
+                                        frm.Close()
+                                    End Sub)
+        Mdi.mnuFinancialYear.PerformClick()
+        Assert.Equal({"Unable to open the database file"}, Messages.ToArray())
+        Assert.Equal("Soft 2324", Soft.ModFunction.dbname)
+        Assert.Equal(1, CInt(Scalar("select count(*) from tblUserMaster")))
+    End Sub
+
+    <Fact>
     Public Sub CloseYearStaysBehindItsSerialKeyCheck()
         NewDatabase()
         Login()

@@ -18,4 +18,21 @@ Public Class LoginTests
         Assert.True(frm.Visible)
         Assert.False(Soft.ModFunction.MdiShow)
     End Sub
+
+    <Fact>
+    Public Sub YearWithoutItsDatabaseIsRefusedAndAnEmptyYearThenLogsIn()
+        NewDatabase()
+        Dim frm As New Soft.frmLogin
+        frm.Show()
+        frm.txtUserCode.Text = "ADMIN"
+        frm.txtPassword.Text = "admin"
+        frm.txtYearCode.Text = "9999"
+        frm.cmdOk.PerformClick()
+        Assert.Equal({"Unable to open the database file"}, Messages.ToArray())
+        Assert.False(Soft.ModFunction.MdiShow)
+        frm.txtYearCode.Text = ""
+        frm.cmdOk.PerformClick()
+        Assert.Equal("Soft", Soft.ModFunction.dbname)
+        Assert.True(Soft.My.MyProject.Forms.MDIForm.Visible)
+    End Sub
 End Class
