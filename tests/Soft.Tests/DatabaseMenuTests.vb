@@ -227,6 +227,10 @@ Public Class DatabaseMenuTests
         Assert.Equal("Delete successfully.", frm.lblMsg.Text)
         Assert.Equal(0, CInt(Scalar("select count(*) from tblCashBook")))
         Assert.Equal(0, CType(frm.gridView.DataSource, DataTable).Rows.Count)
+        ' A click on the empty list, then the focus on Exit, ends nothing.
+        MouseClick(frm.gridView)
+        frm.CmdExit.Focus()
+        Application.DoEvents()
     End Sub
 
     <Fact>

@@ -571,23 +571,16 @@ Public Class InvestigationTests
     <Fact>
     Public Sub AClickOnTheEmptyGridAndThenThePatientBoxLeavesTheScreenOpen()
         Dim frm = Start()
-        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        ' A mouse click as the window system sends it: the button down, then up.
-        Dim click = Sub(ctl As Control)
-                        wndProc.Invoke(ctl, New Object() {Message.Create(ctl.Handle, &H201, New IntPtr(1), New IntPtr(30 << 16 Or 40))})
-                        wndProc.Invoke(ctl, New Object() {Message.Create(ctl.Handle, &H202, IntPtr.Zero, New IntPtr(30 << 16 Or 40))})
-                        Application.DoEvents()
-                    End Sub
         ' At the start the grid has no DataSource; after New it has one without rows.
-        click(frm.gridDetails)
-        click(frm.txtPatient)
+        MouseClick(frm.gridDetails)
+        MouseClick(frm.txtPatient)
         frm.cmdNew.PerformClick()
-        click(frm.gridDetails)
-        click(frm.txtPatient)
+        MouseClick(frm.gridDetails)
+        MouseClick(frm.txtPatient)
         Assert.True(frm.txtPatient.Focused)
         ' With rows the grid takes the click as before.
         Book(frm, "ravi", "CBC")
-        click(frm.gridDetails)
+        MouseClick(frm.gridDetails)
         Assert.True(frm.gridDetails.ContainsFocus)
     End Sub
 

@@ -402,41 +402,15 @@ Public Class MastersReportsTests
     End Sub
 
     <Fact>
-    Public Sub GridOnAnEmptyMasterShowsTheEmptyList()
-        NewDatabase()
-        Login()
-        Mdi.mnuGeneralMaster.PerformClick()
-        Soft.My.MyProject.Forms.frmGeneralMaster.cmdGrid.PerformClick()
-        Assert.True(Soft.My.MyProject.Forms.frmGeneralMaster.gridView.Visible)
-        Mdi.mnuPhone.PerformClick()
-        Soft.My.MyProject.Forms.frmPhone.cmdGrid.PerformClick()
-        Assert.True(Soft.My.MyProject.Forms.frmPhone.gridView.Visible)
-        Mdi.mnuAccountMaster.PerformClick()
-        Soft.My.MyProject.Forms.frmAccountMaster.cmdGrid.PerformClick()
-        Assert.True(Soft.My.MyProject.Forms.frmAccountMaster.gridView.Visible)
-    End Sub
-
-    <Fact>
     Public Sub AClickOnAnEmptyListDoesNothing()
         NewDatabase()
         Login()
-        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        ' A mouse click on the list as the window system sends it, then the focus goes elsewhere.
+        ' A mouse click on the list, then the focus goes elsewhere.
         Dim click = Sub(grid As DataGrid, other As Control)
-                        wndProc.Invoke(grid, New Object() {Message.Create(grid.Handle, &H201, New IntPtr(1), New IntPtr(30 << 16 Or 40))})
-                        wndProc.Invoke(grid, New Object() {Message.Create(grid.Handle, &H202, IntPtr.Zero, New IntPtr(30 << 16 Or 40))})
-                        Application.DoEvents()
+                        MouseClick(grid)
                         other.Focus()
                         Application.DoEvents()
                     End Sub
-        ' The Recycle Bin's list after its last entry is deleted.
-        Query("insert into tblCashBook(RNo, AccountName, PaidAmount, DeleteMode, DateTime1) values('V00002', 'Ravi Traders', 500, 'Y', '2026-12-14 10:00:00')")
-        Mdi.mnuRecycleBin.PerformClick()
-        Dim bin = Soft.My.MyProject.Forms.frmRecycleBin
-        bin.gridView.CurrentCell = New DataGridCell(0, 1)
-        bin.cmdDelete.Focus()
-        bin.cmdDelete.PerformClick()
-        click(bin.gridView, bin.CmdExit)
         Mdi.mnuStock.PerformClick()
         click(Soft.My.MyProject.Forms.FrmStock.gridStock, Soft.My.MyProject.Forms.FrmStock.cmdExit)
         Mdi.mnuGeneralMaster.PerformClick()

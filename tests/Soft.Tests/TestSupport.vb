@@ -46,6 +46,14 @@ Public Module TestSupport
         Return frm
     End Function
 
+    ''' <summary>A mouse click on the control as the window system sends it: the left button down, then up.</summary>
+    Public Sub MouseClick(ByVal ctl As Control)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        wndProc.Invoke(ctl, New Object() {Message.Create(ctl.Handle, &H201, New IntPtr(1), New IntPtr(30 << 16 Or 40))})
+        wndProc.Invoke(ctl, New Object() {Message.Create(ctl.Handle, &H202, IntPtr.Zero, New IntPtr(30 << 16 Or 40))})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Rows of a query on the program's own connection.</summary>
     Public Function Query(ByVal sql As String) As DataTable
         Return Soft.ModFunction.getSQLResult(sql)
