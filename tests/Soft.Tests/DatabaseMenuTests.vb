@@ -8,12 +8,6 @@ Imports System.IO
 ''' </summary>
 Public Class DatabaseMenuTests
 
-    Private ReadOnly Property Mdi As Soft.MDIForm
-        Get
-            Return Soft.My.MyProject.Forms.MDIForm
-        End Get
-    End Property
-
     ''' <summary>
     ''' Backup, Repair, Restore and Close Year copy the database beside the program, so the fresh
     ''' database goes there; the drive folders (C:/MyDBFolder/BackUp under Mono) go to the fresh
@@ -32,28 +26,8 @@ Public Class DatabaseMenuTests
         Soft.ModConnectivity.apppath = here
         Soft.ModFunction.appath = here
         Environment.CurrentDirectory = folder
-        Dim frm As New Soft.frmLogin
-        frm.Show()
-        frm.txtUserCode.Text = "ADMIN"
-        frm.txtPassword.Text = "admin"
-        frm.txtYearCode.Text = year
-        frm.cmdOk.PerformClick()
-        Application.DoEvents()
+        Login("ADMIN", "admin", year)
         Return folder
-    End Function
-
-    ''' <summary>Writes to the fresh database before the login opens the program's connections on it.</summary>
-    Private Sub BeforeLogin(ByVal folder As String, ByVal sql As String)
-        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(folder, "Soft.Accdb"))
-            con.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Function Scalar(ByVal sql As String) As Object
-        Return Query(sql).Rows(0).Item(0)
     End Function
 
     ''' <summary>Waits, keeping the window's messages moving, until the condition holds or 10 seconds pass.</summary>
@@ -76,6 +50,16 @@ Public Class DatabaseMenuTests
                                End Sub
         timer.Start()
     End Sub
+
+    ''' <summary>A file beside Soft.exe.</summary>
+    Private Function Beside(ByVal file As String) As String
+        Return Path.Combine(Path.GetDirectoryName(GetType(Soft.MDIForm).Assembly.Location), file)
+    End Function
+
+    ''' <summary>The stand-in mail server on the port, writing each mail it takes into the folder.</summary>
+    Private Function MailServer(ByVal port As Integer, ByVal mailFolder As String) As Process
+        Return Process.Start(New ProcessStartInfo("mono", """" & Beside("Mail.exe") & """ " & port & " """ & mailFolder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+    End Function
 
     Private Function BackupFiles() As String()
         Return Directory.GetFiles(Path.Combine(Application.StartupPath, "BackUp"), "Soft *.Accdb")
@@ -144,7 +128,7 @@ Public Class DatabaseMenuTests
         Dim folder As String = StartBesideProgram()
         Dim mailFolder As String = Path.Combine(folder, "Mail")
         File.WriteAllLines(Path.Combine(Application.StartupPath, "Mail.txt"), {"127.0.0.1", "2526", "lab@localhost", "company@localhost"})
-        Dim server As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(Soft.MDIForm).Assembly.Location), "Mail.exe") & """ 2526 """ & mailFolder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim server As Process = MailServer(2526, mailFolder)
         Try
             server.StandardOutput.ReadLine()
             Mdi.mnuBackupEmail.PerformClick()
@@ -170,7 +154,7 @@ Public Class DatabaseMenuTests
         Dim frm As Soft.frmBackupEmail = Soft.My.MyProject.Forms.frmBackupEmail
         frm.cmdSend.PerformClick()
         Assert.Equal(1, Messages.Count)
-        Dim server As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(Soft.MDIForm).Assembly.Location), "Mail.exe") & """ 2527 """ & mailFolder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim server As Process = MailServer(2527, mailFolder)
         Try
             server.StandardOutput.ReadLine()
             frm.cmdSend.PerformClick()
@@ -400,7 +384,7 @@ Public Class DatabaseMenuTests
         ' The menu starts Update.exe beside Soft.exe and then ends the program (End), so the test
         ' starts the same file as the menu does and reads what it says.
         Dim update As New Process
-        update.StartInfo = New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(Soft.MDIForm).Assembly.Location), "Update.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        update.StartInfo = New ProcessStartInfo("mono", """" & Beside("Update.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         update.Start()
         Assert.Equal("There is no update to get.", update.StandardOutput.ReadLine())
         update.WaitForExit()

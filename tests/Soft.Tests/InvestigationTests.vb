@@ -25,21 +25,8 @@ Public Class InvestigationTests
             sql &= "INSERT INTO tblTestMaster (GroupId, Groupp, TestId, Test, Range, Charge, MMin, MMax) VALUES ('" & i & "', 'Group " & i & "', '" & i & "', '" &
                 tests(i) & "', '70-110', " & (100 + i * 10) & ", '70', '110');"
         Next
-        Using con As New SqliteConnection("Data Source=" & Path.Combine(folder, "Soft.Accdb"))
-            con.Open()
-            Using cmd As New SqliteCommand(sql, con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        BeforeLogin(folder, sql)
         Login(user, pass)
-        Application.DoEvents()
-        ' The company's year, as MDIForm's load reads it from tblCompany, and the screen opened again from the menu with it.
-        Dim mdi = Soft.My.MyProject.Forms.MDIForm
-        mdi.dtpFYear1.Value = Today.AddMonths(-6)
-        mdi.dtpFYear2.Value = Today.AddMonths(6)
-        Soft.My.MyProject.Forms.frmInvestigation.Close()
-        mdi.mnuReporting.PerformClick()
-        Application.DoEvents()
         Messages.Clear()
         Return Soft.My.MyProject.Forms.frmInvestigation
     End Function
@@ -67,45 +54,23 @@ Public Class InvestigationTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Raises the control's KeyDown, as a key press on it does.</summary>
-    Private Sub Press(ByVal ctl As Control, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, New Object() {New KeyEventArgs(key)})
-        Application.DoEvents()
+    ''' <summary>New, the patient and a CBC whose result panel is saved and closed, then Ok.</summary>
+    Private Sub BookCbc(ByVal frm As Soft.frmInvestigation, ByVal patient As String, Optional ByVal haemoglobin As String = Nothing)
+        frm.cmdNew.PerformClick()
+        frm.txtPatient.Text = patient
+        ChooseTest(frm, "CBC", "Yes")
+        If haemoglobin IsNot Nothing Then frm.txtHaemoglobin.Text = haemoglobin
+        frm.cmdSave.PerformClick()
+        frm.cmdClose2.PerformClick()
+        frm.cmdOk.PerformClick()
     End Sub
 
     ''' <summary>Clicks the row of the details grid, as a user does.</summary>
     Private Sub ClickRow(ByVal frm As Soft.frmInvestigation, ByVal row As Integer)
         frm.gridDetails.CurrentRowIndex = row
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.gridDetails, New Object() {EventArgs.Empty})
+        Raise(frm.gridDetails, "OnClick")
         Application.DoEvents()
     End Sub
-
-    ''' <summary>What a print job writes (the stand-in printer is standard output).</summary>
-    Private Function Printed(ByVal job As Action) As String
-        Dim out As New StringWriter
-        Dim was As TextWriter = Console.Out
-        Console.SetOut(out)
-        Try
-            job()
-            Application.DoEvents()
-        Finally
-            Console.SetOut(was)
-        End Try
-        Return out.ToString()
-    End Function
-
-    ''' <summary>The rows of one table that a shown report window shows.</summary>
-    Private Function Shown(ByVal table As String) As DataTable
-        For Each f As Soft.frmReport In Application.OpenForms.OfType(Of Soft.frmReport)().Reverse()
-            Dim grids = f.CRV1.Controls.Find(table, True)
-            If grids.Length > 0 Then Return CType(CType(grids(0), DataGridView).DataSource, DataTable)
-        Next
-        Return Nothing
-    End Function
-
-    Private Function Value(ByVal sql As String) As Object
-        Return Query(sql).Rows(0)(0)
-    End Function
 
     <Fact>
     Public Sub NewAndOkBookAPatientWithTwoTests()
@@ -140,8 +105,8 @@ Public Class InvestigationTests
         frm.cmdNew.PerformClick()
         frm.txtPatient.Text = "no test"
         frm.cmdOk.PerformClick()
-        Assert.Equal(0L, Value("select count(*) from tblInvestigationMaster"))
-        Assert.Equal(0L, Value("select count(*) from tblInvestigation"))
+        Assert.Equal(0L, Scalar("select count(*) from tblInvestigationMaster"))
+        Assert.Equal(0L, Scalar("select count(*) from tblInvestigation"))
     End Sub
 
     <Fact>
@@ -152,11 +117,11 @@ Public Class InvestigationTests
         ChooseTest(frm, "Blood Sugar")
         frm.txtInvestigation.Text = "150"
         Press(frm.txtInvestigation, Keys.Enter)
-        Assert.Equal(1L, Value("select count(*) from tblInvestigationMaster"))
-        Assert.Equal("2", Value("select Items from tblInvestigationMaster where Id=1"))
-        Assert.Equal("150 ", Value("select Investigation from tblInvestigation where Id=1 and Sl=2"))
+        Assert.Equal(1L, Scalar("select count(*) from tblInvestigationMaster"))
+        Assert.Equal("2", Scalar("select Items from tblInvestigationMaster where Id=1"))
+        Assert.Equal("150 ", Scalar("select Investigation from tblInvestigation where Id=1 and Sl=2"))
         ' Outside the range 70 to 110: the result is highlighted on the report.
-        Assert.Equal("Y", Value("select Highlight from tblInvestigation where Id=1 and Sl=2"))
+        Assert.Equal("Y", Scalar("select Highlight from tblInvestigation where Id=1 and Sl=2"))
     End Sub
 
     <Fact>
@@ -168,8 +133,8 @@ Public Class InvestigationTests
         Assert.Equal("Blood Sugar", frm.cboTest.Text)
         frm.txtInvestigation.Text = "95"
         frm.cmdOk.PerformClick()
-        Assert.Equal("95", Value("select Investigation from tblInvestigation where Id=1 and Sl=1"))
-        Assert.Equal("N", Value("select Highlight from tblInvestigation where Id=1 and Sl=1"))
+        Assert.Equal("95", Scalar("select Investigation from tblInvestigation where Id=1 and Sl=1"))
+        Assert.Equal("N", Scalar("select Highlight from tblInvestigation where Id=1 and Sl=1"))
     End Sub
 
     <Fact>
@@ -183,8 +148,8 @@ Public Class InvestigationTests
         frm.txtAdvance.Text = "40"
         ClickRow(frm, 0)
         frm.cmdOk.PerformClick()
-        Assert.Equal("Ravi Shankar", Value("select Patient from tblInvestigationMaster where Id=1"))
-        Assert.Equal(60D, Value("select PaybleAmount from tblInvestigationMaster where Id=1"))
+        Assert.Equal("Ravi Shankar", Scalar("select Patient from tblInvestigationMaster where Id=1"))
+        Assert.Equal(60D, Scalar("select PaybleAmount from tblInvestigationMaster where Id=1"))
     End Sub
 
     <Fact>
@@ -217,9 +182,9 @@ Public Class InvestigationTests
         ClickRow(frm, 1)
         Answers.Enqueue("Yes")
         frm.cmdCancel.PerformClick()
-        Assert.Equal(1L, Value("select count(*) from tblInvestigation where Id=1"))
-        Assert.Equal(100D, Value("select Total from tblInvestigationMaster where Id=1"))
-        Assert.Equal("1", Value("select Items from tblInvestigationMaster where Id=1"))
+        Assert.Equal(1L, Scalar("select count(*) from tblInvestigation where Id=1"))
+        Assert.Equal(100D, Scalar("select Total from tblInvestigationMaster where Id=1"))
+        Assert.Equal("1", Scalar("select Items from tblInvestigationMaster where Id=1"))
     End Sub
 
     <Fact>
@@ -232,7 +197,7 @@ Public Class InvestigationTests
         frm.cmdDelete.PerformClick()
         Assert.Contains("Do you want to delete the record ?", Messages)
         Assert.Equal({"First", "Yesterday"}, Query("select Patient from tblInvestigationMaster order by Id").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
-        Assert.Equal(1L, Value("select count(*) from tblInvestigation"))
+        Assert.Equal(1L, Scalar("select count(*) from tblInvestigation"))
         Assert.Equal("1", frm.txtId.Text)
     End Sub
 
@@ -252,9 +217,9 @@ Public Class InvestigationTests
         Assert.True(frm.PanelUrine.Visible)
         Press(frm.txtResult2, Keys.N)
         frm.cmdSave.PerformClick()
-        Assert.Equal("13.5", Value("select Haemoglobin from tblCBC where Id=1"))
-        Assert.Equal("Normal", Value("select Result from tblUrineMaster where Id=1"))
-        Assert.Equal("Straw", Value("select Colour from tblUrineMaster where Id=1"))
+        Assert.Equal("13.5", Scalar("select Haemoglobin from tblCBC where Id=1"))
+        Assert.Equal("Normal", Scalar("select Result from tblUrineMaster where Id=1"))
+        Assert.Equal("Straw", Scalar("select Colour from tblUrineMaster where Id=1"))
     End Sub
 
     <Theory>
@@ -273,8 +238,8 @@ Public Class InvestigationTests
         Assert.True(frm.cmdSave.Visible)
         frm.Controls.Find(box, True)(0).Text = "Seen"
         frm.cmdSave.PerformClick()
-        Assert.Equal("Seen", Value("select [" & column & "] from " & table & " where Id=1"))
-        Assert.Equal("Ravi Kumar", Value("select Patient from " & table & " where Id=1"))
+        Assert.Equal("Seen", Scalar("select [" & column & "] from " & table & " where Id=1"))
+        Assert.Equal("Ravi Kumar", Scalar("select Patient from " & table & " where Id=1"))
     End Sub
 
     <Fact>
@@ -306,8 +271,8 @@ Public Class InvestigationTests
         Book(frm, "ravi", "CBC")
         frm.cmdComplete.PerformClick()
         frm.cmdFullPaid.PerformClick()
-        Assert.Equal("Completed.", Value("select Status from tblInvestigationMaster where Id=1"))
-        Assert.Equal("Y", Value("select FullPaid from tblInvestigationMaster where Id=1"))
+        Assert.Equal("Completed.", Scalar("select Status from tblInvestigationMaster where Id=1"))
+        Assert.Equal("Y", Scalar("select FullPaid from tblInvestigationMaster where Id=1"))
         frm.cmdFullPaid.PerformClick()
         Assert.Contains("Full already paid.", Messages)
     End Sub
@@ -350,8 +315,8 @@ Public Class InvestigationTests
         Book(frm, "first", "CBC")
         Book(frm, "second", "CBC")
         frm.cmdTransfer.PerformClick()
-        Assert.Equal(2L, Value("select count(*) from tblInvestigationMaster where InvNo='A02'"))
-        Assert.Equal("Second", Value("select Patient from tblInvestigationMaster where InvNo='A02' and Id is null"))
+        Assert.Equal(2L, Scalar("select count(*) from tblInvestigationMaster where InvNo='A02'"))
+        Assert.Equal("Second", Scalar("select Patient from tblInvestigationMaster where InvNo='A02' and Id is null"))
     End Sub
 
     <Fact>
@@ -407,13 +372,7 @@ Public Class InvestigationTests
     Public Sub PrintWithCbcChosenShowsThatPatientsCbc()
         Dim frm = Start()
         Book(frm, "other", "CBC")
-        frm.cmdNew.PerformClick()
-        frm.txtPatient.Text = "Ravi"
-        ChooseTest(frm, "CBC", "Yes")
-        frm.txtHaemoglobin.Text = "13.5"
-        frm.cmdSave.PerformClick()
-        frm.cmdClose2.PerformClick()
-        frm.cmdOk.PerformClick()
+        BookCbc(frm, "Ravi", "13.5")
         frm.cboPrint.Text = "CBC"
         frm.cboPrev.Text = "Preview"
         Dim text = Printed(Sub() frm.cmdPrint2.PerformClick())
@@ -428,12 +387,7 @@ Public Class InvestigationTests
     Public Sub PrintAllPrintsEveryReportTheInvestigationHas()
         Dim frm = Start()
         Query("insert into tblSplReport (Id, Groupp) values ('1', 'Group 9')")
-        frm.cmdNew.PerformClick()
-        frm.txtPatient.Text = "ravi"
-        ChooseTest(frm, "CBC", "Yes")
-        frm.cmdSave.PerformClick()
-        frm.cmdClose2.PerformClick()
-        frm.cmdOk.PerformClick()
+        BookCbc(frm, "ravi")
         frm.cmdAdd.PerformClick()
         ChooseTest(frm, "Blood Sugar")
         frm.txtInvestigation.Text = "90"
@@ -455,7 +409,7 @@ Public Class InvestigationTests
         ChooseTest(frm, "Urine", "Yes")
         Press(frm.txtResult2, Keys.N)
         Dim text = Printed(Sub() frm.cmdPrint3.PerformClick())
-        Assert.Equal("Normal", Value("select Result from tblUrineMaster where Id=1"))
+        Assert.Equal("Normal", Scalar("select Result from tblUrineMaster where Id=1"))
         Assert.Contains("CryUrineNew", text)
         Assert.Contains("Normal", text)
     End Sub
@@ -468,14 +422,14 @@ Public Class InvestigationTests
         Book(frm, "second", "Blood Sugar")
         Dim text = Printed(Sub() frm.cmdPrintTodayReport.PerformClick())
         Assert.Equal(1, text.Split(New String() {"CryInvestigationNew"}, StringSplitOptions.None).Length - 1)
-        Assert.Equal("Y", Value("select Print from tblInvestigationMaster where Id=1"))
-        Assert.Equal("N", Value("select Print from tblInvestigationMaster where Id=2"))
+        Assert.Equal("Y", Scalar("select Print from tblInvestigationMaster where Id=1"))
+        Assert.Equal("N", Scalar("select Print from tblInvestigationMaster where Id=2"))
         frm.txtId.Text = "2"
         frm.cmdComplete.PerformClick()
         text = Printed(Sub() frm.cmdPrintCompletedReport.PerformClick())
         Assert.Contains("Second", text)
         Assert.DoesNotContain("First", text)
-        Assert.Equal("Y", Value("select Print from tblInvestigationMaster where Id=2"))
+        Assert.Equal("Y", Scalar("select Print from tblInvestigationMaster where Id=2"))
     End Sub
 
     <Fact>
@@ -493,19 +447,14 @@ Public Class InvestigationTests
     <Fact>
     Public Sub UpdateButtonRewritesThePatientEverywhere()
         Dim frm = Start()
-        frm.cmdNew.PerformClick()
-        frm.txtPatient.Text = "ravi"
-        ChooseTest(frm, "CBC", "Yes")
-        frm.cmdSave.PerformClick()
-        frm.cmdClose2.PerformClick()
-        frm.cmdOk.PerformClick()
+        BookCbc(frm, "ravi")
         frm.txtPatient.Text = "Ravi Shankar"
         frm.chkDr.Checked = True
         frm.cboDoctor.Text = "Mehta"
         frm.cmdRptUpdate.PerformClick()
-        Assert.Equal("Ravi Shankar", Value("select Patient from tblInvestigationMaster where Id=1"))
-        Assert.Equal("Dr.Mehta", Value("select Doctor from tblInvestigationMaster where Id=1"))
-        Assert.Equal("Ravi Shankar", Value("select Patient from tblCBC where Id=1"))
+        Assert.Equal("Ravi Shankar", Scalar("select Patient from tblInvestigationMaster where Id=1"))
+        Assert.Equal("Dr.Mehta", Scalar("select Doctor from tblInvestigationMaster where Id=1"))
+        Assert.Equal("Ravi Shankar", Scalar("select Patient from tblCBC where Id=1"))
     End Sub
 
     <Fact>
@@ -515,7 +464,7 @@ Public Class InvestigationTests
         frm.txtRemarks.Text = "Repeat after a week"
         frm.cboGroupRemarks.Text = "Group 1"
         frm.cmdUpdateRemarks.PerformClick()
-        Assert.Equal("Repeat after a week", Value("select TestId from tblInvestigation where Id=1 and Test='Urine'"))
+        Assert.Equal("Repeat after a week", Scalar("select TestId from tblInvestigation where Id=1 and Test='Urine'"))
         Assert.Equal("Remarks Update Success.", frm.lblMsg.Text)
     End Sub
 
@@ -526,7 +475,7 @@ Public Class InvestigationTests
         Press(frm.txtRemarks, Keys.NumPad1)
         Assert.Equal("Fasting sample", frm.txtRemarks.Text)
         Press(frm.txtRemarks, Keys.Enter)
-        Assert.Equal("Fasting sample", Value("select Remarks from tblInvestigationMaster where Id=1"))
+        Assert.Equal("Fasting sample", Scalar("select Remarks from tblInvestigationMaster where Id=1"))
     End Sub
 
     <Fact>
@@ -539,8 +488,8 @@ Public Class InvestigationTests
         Assert.True(frm.txtLess.Focused)
         frm.txtLess.Text = "20"
         Press(frm.txtLess, Keys.Enter)
-        Assert.Equal(50D, Value("select PaybleAmount from tblInvestigationMaster where Id=1"))
-        Assert.Equal(20D, Value("select Less from tblInvestigationMaster where Id=1"))
+        Assert.Equal(50D, Scalar("select PaybleAmount from tblInvestigationMaster where Id=1"))
+        Assert.Equal(20D, Scalar("select Less from tblInvestigationMaster where Id=1"))
     End Sub
 
     <Theory>
@@ -551,14 +500,9 @@ Public Class InvestigationTests
         frm.cmdNew.PerformClick()
         ChooseTest(frm, test, "Yes")
         Dim boxes = order.Split(","c).Select(Function(n) frm.Controls.Find(n, True)(0)).ToArray()
-        boxes(0).Focus()
-        Application.DoEvents()
-        For i As Integer = 1 To boxes.Length - 1
-            Press(boxes(i - 1), Keys.Enter)
-            Assert.True(boxes(i).Focused, "Enter in " & boxes(i - 1).Name & " moves to " & boxes(i).Name)
-        Next
+        EnterWalk(boxes)
         Press(boxes(boxes.Length - 1), Keys.Enter)
-        Assert.Equal(1L, Value("select count(*) from " & If(test = "Urine", "tblUrineMaster", "tblSeminalFluidMaster") & " where Id=1"))
+        Assert.Equal(1L, Scalar("select count(*) from " & If(test = "Urine", "tblUrineMaster", "tblSeminalFluidMaster") & " where Id=1"))
     End Sub
 
     <Fact>
@@ -594,7 +538,7 @@ Public Class InvestigationTests
         frm.txtLess.Text = "50"
         Press(frm.txtLess, Keys.Enter)
         Book(frm, "second", "Urine", "Blood Sugar")
-        Assert.Equal(0D, Value("select Advance from tblInvestigationMaster where Id=2"))
-        Assert.Equal(300D, Value("select PaybleAmount from tblInvestigationMaster where Id=2"))
+        Assert.Equal(0D, Scalar("select Advance from tblInvestigationMaster where Id=2"))
+        Assert.Equal(300D, Scalar("select PaybleAmount from tblInvestigationMaster where Id=2"))
     End Sub
 End Class

@@ -22,12 +22,7 @@ Public Class LoginTests
     <Fact>
     Public Sub YearWithoutItsDatabaseIsRefusedAndAnEmptyYearThenLogsIn()
         NewDatabase()
-        Dim frm As New Soft.frmLogin
-        frm.Show()
-        frm.txtUserCode.Text = "ADMIN"
-        frm.txtPassword.Text = "admin"
-        frm.txtYearCode.Text = "9999"
-        frm.cmdOk.PerformClick()
+        Dim frm = Login("ADMIN", "admin", "9999")
         Assert.Equal({"Unable to open the database file"}, Messages.ToArray())
         Assert.False(Soft.ModFunction.MdiShow)
         frm.txtYearCode.Text = ""

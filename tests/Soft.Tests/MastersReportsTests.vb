@@ -5,12 +5,6 @@
 ''' </summary>
 Public Class MastersReportsTests
 
-    Private ReadOnly Property Mdi As Soft.MDIForm
-        Get
-            Return Soft.My.MyProject.Forms.MDIForm
-        End Get
-    End Property
-
     ''' <summary>Picks an entry of a list the screen fills when the list gets the focus.</summary>
     Private Sub Pick(ByVal combo As ComboBox, ByVal text As String)
         combo.Focus()
@@ -19,39 +13,10 @@ Public Class MastersReportsTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>A key pressed in a box, as the screen's KeyDown handler gets it.</summary>
-    Private Sub Press(ByVal box As Control, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyEventArgs(key)})
-    End Sub
-
     ''' <summary>Takes a right from the administrator before he logs in (MDIForm reads the rights at its start).</summary>
     Private Sub Refuse(ByVal folder As String, ByVal right As String)
-        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(folder, "Soft.Accdb"))
-            con.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand("update tblUserRight set " & right & "='N' where UserId='ADMIN'", con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        BeforeLogin(folder, "update tblUserRight set " & right & "='N' where UserId='ADMIN'")
     End Sub
-
-    ''' <summary>The viewer frmReport shows last, with the rows bound under the table name.</summary>
-    Private Function Shown(ByVal table As String) As DataTable
-        Dim rpt = Application.OpenForms.OfType(Of Soft.frmReport)().Last()
-        Dim grid = rpt.CRV1.Controls.Find(table, True).OfType(Of DataGridView)().First()
-        Return CType(grid.DataSource, DataTable)
-    End Function
-
-    ''' <summary>What a click sends to the printer (the stand-in prints to standard output).</summary>
-    Private Function Printed(ByVal button As Button) As String
-        Dim out = Console.Out, sw As New IO.StringWriter
-        Console.SetOut(sw)
-        Try
-            button.PerformClick()
-        Finally
-            Console.SetOut(out)
-        End Try
-        Return sw.ToString()
-    End Function
 
     <Fact>
     Public Sub TestMasterAddsFindsChangesAndDeletesATest()
@@ -263,7 +228,7 @@ Public Class MastersReportsTests
         Assert.Equal("English", row("Languagee"))
         Assert.Equal("The Manager, State Bank", row("LetterTo"))
 
-        Dim text = Printed(frm.CmdPrintLetter)
+        Dim text = Printed(Sub() frm.CmdPrintLetter.PerformClick())
         Assert.Contains("CryLetterEng.rpt", text)
         Assert.Contains("Please open an account.", text)
         Assert.Equal("L00001", Shown("QryLetter").Rows(0)("LetterId"))
@@ -273,7 +238,7 @@ Public Class MastersReportsTests
         frm.txtLetterTo.Text = "Pradhan"
         frm.txtMatter.Text = "Namaste"
         frm.cmdSubmit.PerformClick()
-        Assert.Contains("CryLetterHindi.rpt", Printed(frm.CmdPrintLetter))
+        Assert.Contains("CryLetterHindi.rpt", Printed(Sub() frm.CmdPrintLetter.PerformClick()))
         Assert.Equal("L00002", Shown("QryLetter").Rows(0)("LetterId"))
 
         Answers.Enqueue("Yes")
@@ -360,7 +325,7 @@ Public Class MastersReportsTests
         Assert.Equal(1, rows.Rows.Count)
         Assert.Equal("Shyam Agency", rows.Rows(0)("AccountName"))
         Assert.Equal("40.00", frm.LnkBalance.Text)
-        Dim text = Printed(frm.cmdPrint)
+        Dim text = Printed(Sub() frm.cmdPrint.PerformClick())
         Assert.Contains("CryOutstandingParty.rpt", text)
         Assert.Equal("S1", Shown("QryOutstanding").Rows(0)("InvNo"))
     End Sub
@@ -383,7 +348,7 @@ Public Class MastersReportsTests
         Assert.Equal("B2", rows.Rows(1)("InvNo"))
         Assert.Equal("R1", rows.Rows(2)("InvNo"))
         Assert.Equal("60.00 Cr", frm.LnkBalance.Text)
-        Dim text = Printed(frm.cmdPrint)
+        Dim text = Printed(Sub() frm.cmdPrint.PerformClick())
         Assert.Contains("CryLedger2.rpt", text)
         Assert.Equal(3, Shown("QryLedger").Rows.Count)
     End Sub
@@ -396,7 +361,7 @@ Public Class MastersReportsTests
         Dim frm = Soft.My.MyProject.Forms.frmAccountMaster
         ' A click gives the grid the focus, then its Click.
         frm.gridDues.Focus()
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.gridDues, New Object() {EventArgs.Empty})
+        Raise(frm.gridDues, "OnClick")
         Assert.Equal("", frm.txtInvNo.Text)
         Assert.Empty(Messages)
     End Sub

@@ -22,12 +22,7 @@ Public Class OtherVersionsTests
                 frm.txtNoOfPGProjects, frm.txtNoOfDStudents, frm.txtIPublications, frm.txtMinorityIndicator, frm.txtFYTeacher,
                 frm.txtFYCSTeacher, frm.txtFYCS, frm.txtWorkWithAICTE, frm.txtAppliedToAICTE, frm.txtHRA, frm.txtOtherAllowances}}
         For Each walk As Control() In walks
-            walk(0).Focus()
-            For i As Integer = 1 To walk.Length - 1
-                Assert.True(walk(i - 1).Focused, walk(i - 1).Name & " has the focus")
-                PressEnter(walk(i - 1))
-                Assert.True(walk(i).Focused, "Enter in " & walk(i - 1).Name & " moves to " & walk(i).Name)
-            Next
+            EnterWalk(walk)
         Next
         Assert.True(frm.Panel2.Visible)
     End Sub
@@ -42,11 +37,5 @@ Public Class OtherVersionsTests
         Soft.ModFunction.PayAmount = amount
         Soft.ModFunction.NumToWordNew()
         Assert.Equal(words, Soft.ModFunction.Inwords)
-    End Sub
-
-    ''' <summary>Raises the control's KeyDown for Enter, as a key press on it does.</summary>
-    Private Sub PressEnter(ByVal ctl As Control)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, New Object() {New KeyEventArgs(Keys.Enter)})
-        Application.DoEvents()
     End Sub
 End Class

@@ -119,13 +119,9 @@ Public Class PurchaseCashBookTests
         frm.CmdSubmit.PerformClick()
         Assert.Equal(400D, CDec(Query("select CrAmount from tblCashBook where RNo='M00001'").Rows(0)(0)))
 
-        Dim printed As New StringWriter
-        Dim stdout = Console.Out
-        Console.SetOut(printed)
-        frm.cmdPrintMR.PerformClick()
-        Console.SetOut(stdout)
-        Assert.Contains("M00001", printed.ToString)
-        Assert.Contains("CryCashBook2", printed.ToString)
+        Dim text = Printed(Sub() frm.cmdPrintMR.PerformClick())
+        Assert.Contains("M00001", text)
+        Assert.Contains("CryCashBook2", text)
 
         frm.gridView.CurrentRowIndex = 1
         Answers.Enqueue("Yes")

@@ -4,12 +4,6 @@
 ''' </summary>
 Public Class ScreensTests
 
-    Private ReadOnly Property Mdi As Soft.MDIForm
-        Get
-            Return Soft.My.MyProject.Forms.MDIForm
-        End Get
-    End Property
-
     ''' <summary>Ends the session and starts the program again with another login, as after a restart.</summary>
     Private Sub Restart(ByVal user As String, ByVal pass As String)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()

@@ -18,12 +18,7 @@ Public Module TestSupport
         ResetProgram()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "soft-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        Using con As New SqliteConnection("Data Source=" & Path.Combine(folder, "Soft.Accdb"))
-            con.Open()
-            Using cmd As New SqliteCommand(File.ReadAllText(SchemaFile()), con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        BeforeLogin(folder, File.ReadAllText(SchemaFile()))
         File.WriteAllText(Path.Combine(folder, "DbPath.txt"), folder & vbLf)
         File.WriteAllText(Path.Combine(folder, "User.txt"), "Single" & vbLf)
         Soft.ModConnectivity.apppath = folder
@@ -35,12 +30,29 @@ Public Module TestSupport
         Return folder
     End Function
 
+    ''' <summary>Writes to the fresh database before the login opens the program's connections on it.</summary>
+    Public Sub BeforeLogin(ByVal folder As String, ByVal sql As String)
+        Using con As New SqliteConnection("Data Source=" & Path.Combine(folder, "Soft.Accdb"))
+            con.Open()
+            Using cmd As New SqliteCommand(sql, con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Public ReadOnly Property Mdi As Soft.MDIForm
+        Get
+            Return Soft.My.MyProject.Forms.MDIForm
+        End Get
+    End Property
+
     ''' <summary>Logs in through frmLogin as a user does; the seeded administrator by default.</summary>
-    Public Function Login(Optional ByVal user As String = "ADMIN", Optional ByVal pass As String = "admin") As Soft.frmLogin
+    Public Function Login(Optional ByVal user As String = "ADMIN", Optional ByVal pass As String = "admin", Optional ByVal year As String = "") As Soft.frmLogin
         Dim frm As New Soft.frmLogin
         frm.Show()
         frm.txtUserCode.Text = user
         frm.txtPassword.Text = pass
+        frm.txtYearCode.Text = year
         frm.cmdOk.PerformClick()
         Application.DoEvents()
         Return frm
@@ -53,6 +65,56 @@ Public Module TestSupport
         wndProc.Invoke(ctl, New Object() {Message.Create(ctl.Handle, &H202, IntPtr.Zero, New IntPtr(30 << 16 Or 40))})
         Application.DoEvents()
     End Sub
+
+    ''' <summary>The control's own event method (OnKeyDown, OnGotFocus, OnClick...), as the user's key or focus raises it.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Raises the control's KeyDown, as a key press on it does.</summary>
+    Public Sub Press(ByVal ctl As Control, ByVal key As Keys)
+        Raise(ctl, "OnKeyDown", New KeyEventArgs(key))
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Focuses the first box, then presses Enter in each, asserting the focus moves to the next.</summary>
+    Public Sub EnterWalk(ByVal boxes As IList(Of Control))
+        boxes(0).Focus()
+        Application.DoEvents()
+        For i As Integer = 1 To boxes.Count - 1
+            Assert.True(boxes(i - 1).Focused, boxes(i - 1).Name & " has the focus")
+            Press(boxes(i - 1), Keys.Enter)
+            Assert.True(boxes(i).Focused, "Enter in " & boxes(i - 1).Name & " moves to " & boxes(i).Name)
+        Next
+    End Sub
+
+    ''' <summary>What a print job writes (the stand-in printer is standard output).</summary>
+    Public Function Printed(ByVal job As Action) As String
+        Dim out As New StringWriter
+        Dim was As TextWriter = Console.Out
+        Console.SetOut(out)
+        Try
+            job()
+            Application.DoEvents()
+        Finally
+            Console.SetOut(was)
+        End Try
+        Return out.ToString()
+    End Function
+
+    ''' <summary>The rows of one table that a shown report window shows, the newest window first.</summary>
+    Public Function Shown(ByVal table As String) As DataTable
+        For Each f As Soft.frmReport In Application.OpenForms.OfType(Of Soft.frmReport)().Reverse()
+            Dim grids = f.CRV1.Controls.Find(table, True)
+            If grids.Length > 0 Then Return CType(CType(grids(0), DataGridView).DataSource, DataTable)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The first value of a query on the program's own connection.</summary>
+    Public Function Scalar(ByVal sql As String) As Object
+        Return Query(sql).Rows(0)(0)
+    End Function
 
     ''' <summary>Rows of a query on the program's own connection.</summary>
     Public Function Query(ByVal sql As String) As DataTable

@@ -9,34 +9,29 @@ Public Class UseTests
     Private Function Start() As Soft.frmUse
         Soft.ModFunction.DetailsFromSales = ""
         Dim folder As String = NewDatabase()
-        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & System.IO.Path.Combine(folder, "Soft.Accdb"))
-            con.Open()
-            Dim y1 As String = Today.AddMonths(-6).ToString("yyyy-MM-dd"), y2 As String = Today.AddMonths(6).ToString("yyyy-MM-dd")
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO tblCompany (FirmId,FirmCode,FirmName,Prefix,Proprietor,Partner,Address1,Address2,City,Distric,State,Pincode,Website,Nature,FYear1,FYear2,Address,City1) " &
+        Dim y1 As String = Today.AddMonths(-6).ToString("yyyy-MM-dd"), y2 As String = Today.AddMonths(6).ToString("yyyy-MM-dd")
+        BeforeLogin(folder, "INSERT INTO tblCompany (FirmId,FirmCode,FirmName,Prefix,Proprietor,Partner,Address1,Address2,City,Distric,State,Pincode,Website,Nature,FYear1,FYear2,Address,City1) " &
                 "VALUES ('F00001','1','DEMO COMPANY','D','','','12 Station Road','','Agra','Agra','UP','282001','','Retail','" & y1 & "','" & y2 & "','12 Station Road','Agra');" &
                 "INSERT INTO tblAccountMaster (AccountNo,AccountName,Type,Address1,BillingOn,StationId,SalesManId,SalesMan,CreditAllow,CashDisc,CreditDisc,CreditDays,CreditLimit,LockingDays,BillsForLocking,Transport,Marzine,LastRate) " &
                 "VALUES ('A00001','Ram Medical','Debtor','Civil Lines','PTD','','','','Y',0,0,30,10000,0,0,'',0,'N');" &
                 "INSERT INTO tblProductMaster (ProductId,ProductName,GroupId,CompanyId,Company,RackNo,Cases,Highlight,MinMarzine,PurchaseRate,InvVat,NetSalesVat,SalesVat) VALUES " &
                 "('P00001','Paracetamol','','','Cipla','','','',0,8,4,4,4),('P00002','Cough Syrup','','','Dabur','','','',0,40,0,0,0);" &
                 "INSERT INTO tblStockMaster (BatchId,ProductId,ProductName,BatchNo,Exp,OpeningQty,Mrp,PTD,PurchaseRate,FullSale) VALUES " &
-                "('B00001','P00001','Paracetamol','PC1','12/28',50,12,10,8,'N'),('B00002','P00002','Cough Syrup','CS1','06/28',20,60,50,40,'N');", con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+                "('B00001','P00001','Paracetamol','PC1','12/28',50,12,10,8,'N'),('B00002','P00002','Cough Syrup','CS1','06/28',20,60,50,40,'N');")
         Login()
         Soft.My.MyProject.Forms.MDIForm.mnuSalesInv.PerformClick()
         Return Soft.My.MyProject.Forms.frmUse
     End Function
 
-    ''' <summary>What a user does with focus and keys: the control's own event methods run.</summary>
-    Private Sub Raise(ByVal c As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
-        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {If(e, EventArgs.Empty)})
+    ''' <summary>Types into a list between its GotFocus and LostFocus, as a user does.</summary>
+    Private Sub Choose(ByVal box As ComboBox, ByVal text As String)
+        Raise(box, "OnGotFocus")
+        box.Text = text
+        Raise(box, "OnLostFocus")
     End Sub
 
     Private Sub Line(ByVal frm As Soft.frmUse, ByVal product As String, ByVal batch As String, ByVal qty As String, Optional ByVal rate As String = "")
-        Raise(frm.cboProductName, "OnGotFocus")
-        frm.cboProductName.Text = product
-        Raise(frm.cboProductName, "OnLostFocus")
+        Choose(frm.cboProductName, product)
         frm.txtBatchNo.Text = batch
         Raise(frm.txtBatchNo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Raise(frm.txtQty, "OnGotFocus")
@@ -49,9 +44,7 @@ Public Class UseTests
     Private Function NewInvoice() As Soft.frmUse
         Dim frm = Start()
         frm.cmdNew.PerformClick()
-        Raise(frm.cboAccountName, "OnGotFocus")
-        frm.cboAccountName.Text = "Ram Medical"
-        Raise(frm.cboAccountName, "OnLostFocus")
+        Choose(frm.cboAccountName, "Ram Medical")
         frm.cboMode.Text = "CREDIT"
         Line(frm, "Paracetamol", "PC1", "5")
         Line(frm, "Cough Syrup", "CS1", "2")
@@ -252,9 +245,7 @@ Public Class UseTests
         frm.cmdNew.PerformClick()
         ' Enter on the empty Batch box shows the product's batches.
         Dim batches = Sub(product As String)
-                          Raise(frm.cboProductName, "OnGotFocus")
-                          frm.cboProductName.Text = product
-                          Raise(frm.cboProductName, "OnLostFocus")
+                          Choose(frm.cboProductName, product)
                           frm.txtBatchNo.Focus()
                           Raise(frm.txtBatchNo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                           Application.DoEvents()
