@@ -44,6 +44,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
         End Function
 
         Public Sub RefreshReport()
+            If Controls.Count > 0 Then Controls(0).Dispose()
             Controls.Clear()
             Dim page As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoScroll = True}
             Controls.Add(page)
