@@ -848,8 +848,6 @@ Partial Public Class frmCashBook2
         ' Fills the account list for the type, as Enter on the type does, before the entry is shown.
         Call cboDetailsFrom_KeyDown(Me, New KeyEventArgs(Keys.Enter))
         Me.cboDetailsFrom.Text = DetailsFromCashBook
-        Call MoveLast()
-        Call loadindividual("select * from tblCashBook where RNo=?", Me.txtNo.Text)
         Call cmdOut_Click(Me, e)
         Me.lblMsg.Text = ""
     End Sub

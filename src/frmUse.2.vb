@@ -470,8 +470,6 @@ Partial Public Class frmUse
             DtpDate.MinDate = MDIForm.dtpFYear1.Value
             If DetailsFromSales = "" Then DetailsFromSales = "Invoice"
             cboDetailsFrom.Text = DetailsFromSales
-            MoveLast()
-            ShowInvoice()
             EntryMode(False)
             FlagcomboAccount = False
             FlagcomboProduct = False
