@@ -265,6 +265,18 @@ Module ModFunction
 
         End Try
     End Function
+    ''' <summary>
+    ''' Rows of a query whose "?" markers take the values in order.
+    ''' </summary>
+    Public Function GetParamResult(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim da As New OleDbDataAdapter(sql, conSoft)
+        For Each value As Object In values
+            da.SelectCommand.Parameters.AddWithValue("?", value)
+        Next
+        GetParamResult = New DataTable
+        da.Fill(GetParamResult)
+        da.Dispose()
+    End Function
     Public Function getSQLResultStart(ByVal cmdSqlText As String, Optional ByVal initFlag As Boolean = False) As DataTable
 
         Try

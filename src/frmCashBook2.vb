@@ -717,19 +717,6 @@ Partial Public Class frmCashBook2
     End Sub
 
     ''' <summary>
-    ''' Rows of a query whose "?" markers take the values in order.
-    ''' </summary>
-    Private Function GetParamResult(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim da As New OleDbDataAdapter(sql, conSoft)
-        For Each value As Object In values
-            da.SelectCommand.Parameters.AddWithValue("?", value)
-        Next
-        GetParamResult = New DataTable
-        da.Fill(GetParamResult)
-        da.Dispose()
-    End Function
-
-    ''' <summary>
     ''' Loads the highest record number of the chosen type that is not in the recycle bin; with none
     ''' the number is left empty.
     ''' </summary>
@@ -743,14 +730,9 @@ Partial Public Class frmCashBook2
     ''' </summary>
     Private Sub loadindividual(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
-            Dim dsCash As New DataSet
-            Dim daCash As New OleDbDataAdapter(strsql, conSoft)
-            For Each value As Object In values
-                daCash.SelectCommand.Parameters.AddWithValue("?", value)
-            Next
-            daCash.Fill(dsCash, "tblCashBook")
-            If dsCash.Tables("tblCashBook").Rows.Count > 0 Then
-                Dim RsCash As DataRow = dsCash.Tables("tblCashBook").Rows(0)
+            Dim tblCash As DataTable = GetParamResult(strsql, values)
+            If tblCash.Rows.Count > 0 Then
+                Dim RsCash As DataRow = tblCash.Rows(0)
                 Me.txtNo.Text = RsCash("RNo").ToString
                 Me.dtpDate.Value = CDate(RsCash("Date1"))
                 Me.lblAcNo.Text = RsCash("AccountNo").ToString
@@ -780,7 +762,6 @@ Partial Public Class frmCashBook2
                 Me.txtDisc.Text = ""
                 Me.txtRemarks.Text = ""
             End If
-            daCash.Dispose()
         Catch
             MsgBox(Err.Description)
         End Try

@@ -5,19 +5,6 @@ Partial Class frmPurchase
 
     End Sub
 
-    ''' <summary>
-    ''' Rows of a query whose "?" markers take the values in order.
-    ''' </summary>
-    Private Function GetParamResult(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim da As New OleDb.OleDbDataAdapter(sql, conSoft)
-        For Each value As Object In values
-            da.SelectCommand.Parameters.AddWithValue("?", value)
-        Next
-        GetParamResult = New DataTable
-        da.Fill(GetParamResult)
-        da.Dispose()
-    End Function
-
     Private Sub FillComboAccount()
         FillCombo(cboAccountName, conSoft, "select AccountName from tblAccountMaster where Groupp='Sundry Creditor' and DeleteMode='N' order by AccountName ", "AccountName", "")
     End Sub
