@@ -228,6 +228,7 @@ Partial Public Class frmPurchase
             dbSqlCommand.ExecuteNonQuery()
             ClearControlsSave()
             ClearControlsSubmit()
+            txtCurrBalance.Text = ""
             lblTransferMsg.Text = "Transfer successfully."
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -54,7 +54,7 @@ Partial Class frmPurchase
     End Sub
 
     ''' <summary>
-    ''' Empties the bill's heading and totals. txtPurNo and txtInvNo are left to the caller.
+    ''' Empties the bill's heading and totals. txtPurNo, txtInvNo and txtCurrBalance are left to the caller.
     ''' </summary>
     Private Sub ClearControlsSubmit()
         cboSeries.Text = ""
@@ -69,7 +69,6 @@ Partial Class frmPurchase
         txtAccountNo.Text = ""
         cboAccountName.Text = ""
         txtAddress1.Text = ""
-        txtCurrBalance.Text = ""
         txtItems.Text = ""
         txtRemarks.Text = ""
         txtTotal.Text = ""

@@ -92,45 +92,10 @@ Partial Public Class frmPurchase
                 objDs.Dispose()
             Else
                 ' With no row, txtInvNo, Prefix, both dates and BillingOn, CreditAllow,
-                ' CreditLimit and LockingDays keep their previous values. The other fields listed
-                ' here are blanked.
-                cboSeries.Text = ""
+                ' CreditLimit, LockingDays and txtCurrBalance keep their previous values. txtPurNo
+                ' and the fields ClearControlsSubmit empties are blanked.
                 txtPurNo.Text = ""
-                cboMode.Text = ""
-
-                txtLrNo.Text = ""
-                txtLrDate.Text = ""
-                txtTransport.Text = ""
-                txtCases.Text = ""
-
-                AreaId = ""
-                SalesManId = ""
-                cboSalesMan.Text = ""
-                txtAccountNo.Text = ""
-                cboAccountName.Text = ""
-                txtAddress1.Text = ""
-                txtItems.Text = ""
-                txtRemarks.Text = ""
-                txtTotal.Text = ""
-                txtCstOn.Text = ""
-                txtCstAmount.Text = ""
-                txtSurOn.Text = ""
-                txtSurAmount.Text = ""
-                txtExiceOn.Text = ""
-                txtExiceAmount.Text = ""
-                txtVatOn.Text = ""
-                txtVatAmount.Text = ""
-                txtDiscPercent.Text = ""
-                txtDiscOn.Text = ""
-                txtDiscAmount.Text = ""
-                txtSplDiscOn.Text = ""
-                txtSplDiscAmount.Text = ""
-                txtLessCN.Text = ""
-                txtLessCNAmount.Text = ""
-                txtAddFright.Text = ""
-                txtAddFrightAmount.Text = ""
-                ProfitAmount = ""
-                txtPaybleAmount.Text = ""
+                ClearControlsSubmit()
                 objDa.Dispose()
                 objDs.Dispose()
             End If

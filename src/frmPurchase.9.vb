@@ -223,6 +223,7 @@ Partial Public Class frmPurchase
             loadindividualSubmit("select * from tblPurchaseMaster  where PurNo='" & Replace(txtPurNo.Text, "'", "''") & "' ")
             MoveLast()
             ClearControlsSubmit()
+            txtCurrBalance.Text = ""
             cboAccountName.Text = ""
             fillgrid()
             ClearControlsSave()
@@ -357,6 +358,7 @@ Partial Public Class frmPurchase
 
         ClearControlsSave()
         ClearControlsSubmit()
+        txtCurrBalance.Text = ""
         fillgrid()
 
         ' Both flags True marks a new bill. cmdAdd sets only flagSave, for a new item on the
