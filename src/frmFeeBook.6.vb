@@ -171,8 +171,9 @@ Partial Public Class frmFeeBook
         Next
     End Sub
 
-    Private Sub SetPaid(ByVal name As String)
-        Using cmd As New OleDbCommand("Update tblFeeStatus set [Paid" & If(name, "").Replace("]", "") & "]='Y' where AdmNo=? ", conSoft)
+    Private Sub SetPaid(ByVal name As String, Optional ByVal Flag As String = "Y")
+        Using cmd As New OleDbCommand("Update tblFeeStatus set [Paid" & If(name, "").Replace("]", "") & "]=? where AdmNo=? ", conSoft)
+            cmd.Parameters.AddWithValue("@Flag", Flag)
             cmd.Parameters.AddWithValue("@AdmNo", txtAdmNo.Text)
             cmd.ExecuteNonQuery()
         End Using
@@ -404,10 +405,7 @@ Partial Public Class frmFeeBook
             If Item <> "" And Item <> "No" Then Items.Add(Item)
         Next
         For Each Item As String In Items
-            Using cmd As New OleDbCommand("Update tblFeeStatus set [Paid" & Item.Replace("]", "") & "]='N' where AdmNo=? ", conSoft)
-                cmd.Parameters.AddWithValue("@AdmNo", txtAdmNo.Text)
-                cmd.ExecuteNonQuery()
-            End Using
+            SetPaid(Item, "N")
         Next
     End Sub
 #End Region
