@@ -426,10 +426,10 @@ Partial Public Class frmFeeBook
     ''' </summary>
     Private Sub TotalPrevious()
         Dim Paid As Decimal = 0
-        mytable = getSQLResult("select Prev from tblFeeStatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'", False)
+        mytable = GetParamResult("select Prev from tblFeeStatus where AdmNo=?", txtAdmNo.Text)
         If mytable.Rows.Count = 0 Then Exit Sub
         PrevBal = Val(mytable.Rows(0).Item(0).ToString)
-        mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'", False)
+        mytable = GetParamResult("select Previous from tblFeeBook where AdmNo=?", txtAdmNo.Text)
         For M As Integer = 0 To mytable.Rows.Count - 1
             Paid = Paid + Val(mytable.Rows(M).Item("Previous").ToString)
         Next
