@@ -145,7 +145,7 @@ Module ModFunction
     Public SMSUsername, SMSPassword, SenderID As String
     Public LateFine, IssueStudent, IssueOther As String
     Public LateFineDays, LateFineDaysOther As Integer
-    Public AdmBus, AdmCat, AdmRebate, code, Days As String
+    Public AdmBus, AdmCat, AdmRebate, code As String
     Public Flagcombo As Boolean
 
     ''' <summary>

@@ -263,7 +263,6 @@ Partial Public Class frmInvestigation
             StartingConnection1()
             ' The day of the month of the entry date, whatever the date's text form.
             Days = DtpDate.Value.Day
-            Days = Val(Days)
             Dim DateSmall As String
             DateSmall = Format(Now, "d-MMM-yyyy")
             DateSmall = Mid(DateSmall, 3, 3)
