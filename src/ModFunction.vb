@@ -145,7 +145,7 @@ Module ModFunction
     Public SMSUsername, SMSPassword, SenderID As String
     Public LateFine, IssueStudent, IssueOther As String
     Public LateFineDays, LateFineDaysOther As Integer
-    Public AdmBus, AdmCat, AdmRebate, code, Days As String
+    Public AdmBus, AdmCat, AdmRebate, code As String
     Public Flagcombo As Boolean
 
     ''' <summary>
@@ -264,6 +264,18 @@ Module ModFunction
             MsgBox(ex.Message)
 
         End Try
+    End Function
+    ''' <summary>
+    ''' Rows of a query whose "?" markers take the values in order.
+    ''' </summary>
+    Public Function GetParamResult(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim da As New OleDbDataAdapter(sql, conSoft)
+        For Each value As Object In values
+            da.SelectCommand.Parameters.AddWithValue("?", value)
+        Next
+        GetParamResult = New DataTable
+        da.Fill(GetParamResult)
+        da.Dispose()
     End Function
     Public Function getSQLResultStart(ByVal cmdSqlText As String, Optional ByVal initFlag As Boolean = False) As DataTable
 

@@ -171,8 +171,9 @@ Partial Public Class frmFeeBook
         Next
     End Sub
 
-    Private Sub SetPaid(ByVal name As String)
-        Using cmd As New OleDbCommand("Update tblFeeStatus set [Paid" & If(name, "").Replace("]", "") & "]='Y' where AdmNo=? ", conSoft)
+    Private Sub SetPaid(ByVal name As String, Optional ByVal Flag As String = "Y")
+        Using cmd As New OleDbCommand("Update tblFeeStatus set [Paid" & If(name, "").Replace("]", "") & "]=? where AdmNo=? ", conSoft)
+            cmd.Parameters.AddWithValue("@Flag", Flag)
             cmd.Parameters.AddWithValue("@AdmNo", txtAdmNo.Text)
             cmd.ExecuteNonQuery()
         End Using
@@ -404,10 +405,7 @@ Partial Public Class frmFeeBook
             If Item <> "" And Item <> "No" Then Items.Add(Item)
         Next
         For Each Item As String In Items
-            Using cmd As New OleDbCommand("Update tblFeeStatus set [Paid" & Item.Replace("]", "") & "]='N' where AdmNo=? ", conSoft)
-                cmd.Parameters.AddWithValue("@AdmNo", txtAdmNo.Text)
-                cmd.ExecuteNonQuery()
-            End Using
+            SetPaid(Item, "N")
         Next
     End Sub
 #End Region
@@ -428,10 +426,10 @@ Partial Public Class frmFeeBook
     ''' </summary>
     Private Sub TotalPrevious()
         Dim Paid As Decimal = 0
-        mytable = getSQLResult("select Prev from tblFeeStatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'", False)
+        mytable = GetParamResult("select Prev from tblFeeStatus where AdmNo=?", txtAdmNo.Text)
         If mytable.Rows.Count = 0 Then Exit Sub
         PrevBal = Val(mytable.Rows(0).Item(0).ToString)
-        mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'", False)
+        mytable = GetParamResult("select Previous from tblFeeBook where AdmNo=?", txtAdmNo.Text)
         For M As Integer = 0 To mytable.Rows.Count - 1
             Paid = Paid + Val(mytable.Rows(M).Item("Previous").ToString)
         Next
