@@ -31,6 +31,8 @@ Public Class frmDailySaleProfit
         Try
             mytable = Register()
             gridRegister.DataSource = mytable
+            ' Empty, the list takes no focus: Mono's DataGrid fails entering a grid without rows.
+            gridRegister.Enabled = mytable.Rows.Count > 0
             SetGridColWidth(mytable, gridRegister, New Integer() {80, 90, 200, 100, 100, 100}, "Jordan")
             gridRegister.ReadOnly = True
             ' Each amount passes through Val, so an empty one counts as 0.

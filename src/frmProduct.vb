@@ -171,6 +171,8 @@ Public Class frmProduct
         Try
             mytable = getSQLResult("select ProductId,ProductName,Company,Packing,PurchaseRate,OpeningQty from tblProductMaster where DeleteMode='N' order by ProductName", False)
             gridView.DataSource = mytable
+            ' Empty, the list takes no focus: Mono's DataGrid fails entering a grid without rows.
+            gridView.Enabled = mytable.Rows.Count > 0
             If mytable.Rows.Count > 0 Then
                 SetGridColWidth(mytable, gridView, New Integer() {70, 200, 130, 70, 80, 80}, "Ralridex")
                 gridView.ReadOnly = True

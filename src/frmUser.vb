@@ -118,6 +118,8 @@ Public Class frmUser
         Try
             mytable = getSQLResultStart("select UserId,UserName,Category from tblUserMaster where DeleteMode='N' order by UserId", False)
             gridView.DataSource = mytable
+            ' Empty, the list takes no focus: Mono's DataGrid fails entering a grid without rows.
+            gridView.Enabled = mytable.Rows.Count > 0
             If mytable.Rows.Count > 0 Then
                 SetGridColWidth(mytable, gridView, New Integer() {100, 170, 100}, "Ralridex")
                 gridView.ReadOnly = True

@@ -387,6 +387,16 @@ Public Class MastersReportsTests
         Mdi.mnuAccountMaster.PerformClick()
         Soft.My.MyProject.Forms.frmAccountMaster.cmdGrid.PerformClick()
         click(Soft.My.MyProject.Forms.frmAccountMaster.gridView, Soft.My.MyProject.Forms.frmAccountMaster.cmdClose)
+        Mdi.mnuProductMaster.PerformClick()
+        Soft.My.MyProject.Forms.frmProduct.cmdGrid.PerformClick()
+        click(Soft.My.MyProject.Forms.frmProduct.gridView, Soft.My.MyProject.Forms.frmProduct.cmdClose)
+        Mdi.mnuSalesAndProfitRegister.PerformClick()
+        Soft.My.MyProject.Forms.frmDailySaleProfit.cmdClick.PerformClick()
+        click(Soft.My.MyProject.Forms.frmDailySaleProfit.gridRegister, Soft.My.MyProject.Forms.frmDailySaleProfit.cmdExit)
+        Query("update tblUserMaster set DeleteMode='Y'")
+        Mdi.mnuUserMaster.PerformClick()
+        Soft.My.MyProject.Forms.frmUser.cmdGrid.PerformClick()
+        click(Soft.My.MyProject.Forms.frmUser.gridView, Soft.My.MyProject.Forms.frmUser.cmdClose)
         Assert.Empty(Messages)
     End Sub
 
