@@ -76,7 +76,7 @@ Public Class FrmStock
             Dim objRpt As New CryStock
             Dim conReg As New frmReport
             Dim STD As New DataSet
-            STD.Tables.Add(StockTable())
+            STD.Tables.Add(CType(gridStock.DataSource, DataTable).Copy())
             Dim reportdaStudent1 As New OleDb.OleDbDataAdapter("SELECT * FROM tblCompany", conSoft)
             reportdaStudent1.Fill(STD, "QryCompany")
             reportdaStudent1.Dispose()
