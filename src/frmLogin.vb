@@ -17,13 +17,7 @@ Public Class frmLogin
             Exit Sub
         End If
         Dim OldDbName As String = dbname
-        StartingConnection()
-        If txtYearCode.Text <> "" Then dbname = dbname & " " & txtYearCode.Text
-        If Not StartingConnection1() Then
-            dbname = OldDbName
-            txtYearCode.Focus()
-            Exit Sub
-        End If
+        If conSoftStart Is Nothing Then StartingConnection()
         Try
             Dim dbAdapter As New OleDbDataAdapter("select UserId, Password, Category from tblUserMaster where UserId = ? and Password = ? and (DeleteMode <> 'Y' or DeleteMode is null)", conSoftStart)
             dbAdapter.SelectCommand.Parameters.AddWithValue("?", txtUserCode.Text)
@@ -33,6 +27,13 @@ Public Class frmLogin
             If dt.Rows.Count = 0 Then
                 MsgBox("Wrong User Code or Password.", MsgBoxStyle.Critical)
                 txtPassword.Focus()
+                Exit Sub
+            End If
+            dbname = "Soft"
+            If txtYearCode.Text <> "" Then dbname = dbname & " " & txtYearCode.Text
+            If Not StartingConnection1() Then
+                dbname = OldDbName
+                txtYearCode.Focus()
                 Exit Sub
             End If
             UserId = dt.Rows(0).Item("UserId").ToString
