@@ -11,6 +11,8 @@ Public Class frmDailySaleProfit
         lblNetAmt.Text = ""
         DtpDate1.Value = Today
         dtpDate2.Value = Today
+        ' Unbound until Show, the list takes no focus: Mono's DataGrid fails leaving a grid without a DataSource.
+        gridRegister.Enabled = False
     End Sub
 
     ''' <summary>

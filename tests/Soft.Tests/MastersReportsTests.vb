@@ -391,6 +391,7 @@ Public Class MastersReportsTests
         Soft.My.MyProject.Forms.frmProduct.cmdGrid.PerformClick()
         click(Soft.My.MyProject.Forms.frmProduct.gridView, Soft.My.MyProject.Forms.frmProduct.cmdClose)
         Mdi.mnuSalesAndProfitRegister.PerformClick()
+        click(Soft.My.MyProject.Forms.frmDailySaleProfit.gridRegister, Soft.My.MyProject.Forms.frmDailySaleProfit.cmdClick)
         Soft.My.MyProject.Forms.frmDailySaleProfit.cmdClick.PerformClick()
         click(Soft.My.MyProject.Forms.frmDailySaleProfit.gridRegister, Soft.My.MyProject.Forms.frmDailySaleProfit.cmdExit)
         Query("update tblUserMaster set DeleteMode='Y'")
