@@ -664,13 +664,17 @@ Partial Public Class frmAccountMaster
 
     ''' <summary>
     ''' Empty text stays empty. Otherwise "1500" becomes "1500.00" and "12.5" becomes "12.50". CDec
-    ''' converts using the current culture and throws when the text is not a number.
+    ''' converts using the current culture; text that is not a number shows the error and stays.
     ''' </summary>
     Private Sub txtCreditLimit_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCreditLimit.LostFocus
 
-        If txtCreditLimit.Text <> "" Then
-            txtCreditLimit.Text = Format(CDec(txtCreditLimit.Text), "0.00")
-        End If
+        Try
+            If txtCreditLimit.Text <> "" Then
+                txtCreditLimit.Text = Format(CDec(txtCreditLimit.Text), "0.00")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
@@ -680,9 +684,13 @@ Partial Public Class frmAccountMaster
     ''' </summary>
     Private Sub txtCrAmt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCrAmt.LostFocus
 
-        If txtCrAmt.Text <> "" Then
-            txtCrAmt.Text = Format(CDec(txtCrAmt.Text), "0.00")
-        End If
+        Try
+            If txtCrAmt.Text <> "" Then
+                txtCrAmt.Text = Format(CDec(txtCrAmt.Text), "0.00")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
@@ -691,9 +699,13 @@ Partial Public Class frmAccountMaster
     ''' </summary>
     Private Sub txtDrAmt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDrAmt.LostFocus
 
-        If txtDrAmt.Text <> "" Then
-            txtDrAmt.Text = Format(CDec(txtDrAmt.Text), "0.00")
-        End If
+        Try
+            If txtDrAmt.Text <> "" Then
+                txtDrAmt.Text = Format(CDec(txtDrAmt.Text), "0.00")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
