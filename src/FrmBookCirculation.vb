@@ -94,6 +94,16 @@ Public Class frmBookCirculation
         Return value.Replace("'", "''")
     End Function
     ''' <summary>
+    ''' Marks the book of a loan that is not yet received available again.
+    ''' </summary>
+    Private Sub ReleaseBook(ByVal issueNo As String)
+        If conSoft.State = ConnectionState.Closed Then conSoft.Open()
+        Using cmd As New OleDbCommand("Update tblBookMaster set Available='Y' where AccessionNo in (select AccessionNo from tblBookCirculation where IssueNo=? and Received='N') ", conSoft)
+            cmd.Parameters.AddWithValue("?", issueNo)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+    ''' <summary>
     ''' Saving needs a loaded book title and user name. Each is filled only by a successful lookup.
     ''' </summary>
     Private Sub Submit()
@@ -149,6 +159,7 @@ Public Class frmBookCirculation
             dbSqlCommand.Parameters.AddWithValue("?", Renewal)
             dbSqlCommand.Parameters.AddWithValue("?", cboCategory.Text)
             If flagInsert = False Then dbSqlCommand.Parameters.AddWithValue("?", txtIssueNo.Text)
+            If flagInsert = False Then ReleaseBook(txtIssueNo.Text)
             dbSqlCommand.ExecuteNonQuery()
 
 
@@ -225,6 +236,7 @@ Public Class frmBookCirculation
             If Answer = DialogResult.No Then
                 Exit Sub
             End If
+            ReleaseBook(txtIssueNo.Text)
             strQuery = "Delete * from tblBookCirculation where IssueNo='" & SqlText(txtIssueNo.Text) & "'  "
             getSQLResult(strQuery, False)
             ' After a delete the form shows the highest IssueNo that remains, or blank fields if
@@ -265,6 +277,7 @@ Public Class frmBookCirculation
                     txtLDays.Text = rw.Item("LDays").ToString
                     txtLFine.Text = rw.Item("LFine").ToString
                     cboCategory.Text = rw.Item("Category").ToString
+                    Renewal = rw.Item("Renewal").ToString
                     da.Dispose()
                     ds.Dispose()
                 End With
@@ -641,7 +654,7 @@ Public Class frmBookCirculation
 
     Private Sub txtLateFine_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLFine.LostFocus
         ' A fine such as "6" is shown as "6.00".
-        If txtLFine.Text <> "" Then txtLFine.Text = Format(CDec(txtLFine.Text), "0.00")
+        If txtLFine.Text <> "" AndAlso IsNumeric(txtLFine.Text) Then txtLFine.Text = Format(CDec(txtLFine.Text), "0.00")
     End Sub
 
     ''' <summary>
@@ -680,6 +693,11 @@ Public Class frmBookCirculation
             End If
         Else
             ' A bare number is padded to an issue code, so "7" becomes "I0000007".
+            If Not IsNumeric(txtSearchIssueNo.Text) Then
+                MsgBox("This Isuue No is not Valid.")
+                txtSearchIssueNo.Focus()
+                Exit Sub
+            End If
             txtSearchIssueNo.Text = "I" + Format(CInt(txtSearchIssueNo.Text), "0000000")
             If isidexist("select count(IssueNo) from tblBookCirculation where  IssueNo = '" + SqlText(txtSearchIssueNo.Text) + "' and Received ='Y' ") Then
                 MsgBox("Sorry! This book have already received.")
