@@ -24,6 +24,7 @@ Public Class FrmUserAllow
     Dim flagGridClick As Boolean = False
     Dim dbSqlCommand As OleDbCommand
     Dim nonNumberEntered As Boolean = False
+    Dim flagFillCombo As Boolean = False
 
 
     ''' <summary>
@@ -452,11 +453,18 @@ Public Class FrmUserAllow
     ''' without reopening the form.
     ''' </summary>
     Private Sub CboUserId_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboUserId.GotFocus
+        Dim currentId As String = CboUserId.Text
+        flagFillCombo = (currentId <> "")
         FillComboUserId()
+        If flagFillCombo Then
+            CboUserId.Text = currentId
+        End If
+        flagFillCombo = False
         CboUserId.DroppedDown = True
     End Sub
 
     Private Sub CboUserId_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboUserId.SelectedIndexChanged
+        If flagFillCombo Then Exit Sub
         SearchUserId()
     End Sub
 
