@@ -535,7 +535,7 @@ Partial Class MDIForm1
         'mnuNetSales
         '
         Me.mnuNetSales.Name = "mnuNetSales"
-        Me.mnuNetSales.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
+        Me.mnuNetSales.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
         Me.mnuNetSales.Size = New System.Drawing.Size(201, 22)
         Me.mnuNetSales.Text = "&Net Sales"
         '
