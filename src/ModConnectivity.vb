@@ -36,6 +36,9 @@ Module ModConnectivity
             conSoftStart.Open()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If objStreamReader IsNot Nothing Then objStreamReader.Close()
+            If objStreamReader2 IsNot Nothing Then objStreamReader2.Close()
         End Try
     End Function
     ''' <summary>
