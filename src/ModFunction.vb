@@ -328,9 +328,8 @@ Module ModFunction
                 tableStyle.MappingName = dt.TableName.ToString
                 If .TableStyles.Contains(TableName) = False Then
                     .TableStyles.Add(tableStyle)
-                    ' Widths go to the grid's first style. That is the new style only when the
-                    ' grid had no styles before.
-                    With dg.TableStyles(0).GridColumnStyles
+                    ' Widths go to the style just added.
+                    With tableStyle.GridColumnStyles
                         ' GridColWidth needs one entry for every column in dt. For a missing width
                         ' or column style, two message boxes appear for that column and the loop
                         ' continues.
