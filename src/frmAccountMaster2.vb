@@ -169,6 +169,7 @@ Public Class frmAccountMaster2
                 lblMsg.Text = "Update Successfully."
                 cmdUpdate.Focus()
             End If
+            flagInsert = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -307,6 +308,7 @@ Public Class frmAccountMaster2
         flagInsert = True
         txtName.Text = ""
         cboGroup.Text = ""
+        GroupId = ""
         lblMsg.Text = ""
         ' Focusing the combo reloads the group list and drops it open.
         cboGroup.Focus()
@@ -369,6 +371,9 @@ Public Class frmAccountMaster2
     End Sub
 
     Private Sub cboGroup_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboGroup.SelectedIndexChanged
+        If cboGroup.SelectedIndex >= 0 Then
+            SearchGroup()
+        End If
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdClose.Click
@@ -403,6 +408,7 @@ Public Class frmAccountMaster2
             cmdDelete.Enabled = True
             cmdGrid.Enabled = True
             cmdSubmit.Enabled = False
+            flagInsert = False
         End If
     End Sub
 
