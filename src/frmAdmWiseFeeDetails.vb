@@ -58,7 +58,7 @@ Public Class frmAdmWiseFeeDetails
         ' This sums Total over every fee row for this admission number. With no rows the link
         ' shows 0.00.
         For i = 0 To mytable.Rows.Count - 1
-            totalamount = totalamount + CInt(mytable.Rows(i).Item("Total").ToString)
+            totalamount = totalamount + CDec(mytable.Rows(i).Item("Total").ToString)
         Next
         LnkPaybleAmount.Text = totalamount
         ' This shows two decimals, so 1500 becomes "1500.00".
@@ -139,13 +139,18 @@ Public Class frmAdmWiseFeeDetails
                 End If
 
                 ' The first character decides whether the number already carries the "A" prefix.
-                var = Mid(txtAdmNo.Text, 1, 1)
+                var = UCase(Mid(txtAdmNo.Text, 1, 1))
                 If var = "A" Then
                     loadName("Select * from tblAdm where Id='" & txtAdmNo.Text.Replace("'", "''") & "'")
                 Else
-                    ' Input without the "A" prefix must be numeric, or CInt throws. It is padded
-                    ' to seven digits, so "42" becomes "A0000042".
-                    txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
+                    ' Input without the "A" prefix must be numeric, else it is reported as not
+                    ' registered. It is padded to seven digits, so "42" becomes "A0000042".
+                    Try
+                        txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
+                    Catch ex As Exception
+                        MsgBox("This Admission No is not registered.")
+                        Exit Sub
+                    End Try
                     ' The rebuilt text holds only "A" and digits, so it is not quote-escaped here.
                     loadName("Select * from tblAdm where Id='" & txtAdmNo.Text & "'")
                 End If
@@ -218,6 +223,11 @@ Public Class frmAdmWiseFeeDetails
                 ' null, counts as an open account.
                 If record = "N" Then
                     MsgBox("A/c of This Candidate has been closed.")
+                    txtName.Text = ""
+                    txtFather.Text = ""
+                    txtClass.Text = ""
+                    txtSection.Text = ""
+                    txtRoll.Text = ""
                     Exit Sub
                 End If
                 txtName.Text = drw.Item("Candidate").ToString
