@@ -209,6 +209,10 @@ Partial Public Class frmAdmissionMaster
         txtBSAdmNo.Text = ""
         txtSecurity.Text = "0.00"
         cboResult.Text = "Publish"
+        txtMotherOccup.Text = ""
+        txtCaste.Text = ""
+        cboCategory.Text = ""
+        cboStatus.Text = ""
 
 
         txtAdmNo.Focus()
@@ -438,9 +442,11 @@ Partial Public Class frmAdmissionMaster
     Private Sub dtpDob_KeyDown(ByVal sender As Object, _
                  ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpDob.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' DateDiff by year counts calendar-year boundaries, not completed years. A child born
-            ' in December and admitted the next January gets 1.
-            txtAge.Text = DateDiff(DateInterval.Year, dtpDob.Value, dtpDated.Value)
+            ' DateDiff by year counts calendar-year boundaries, not completed years, so one is
+            ' taken off when the birthday has not yet come by the admission date.
+            Dim years As Long = DateDiff(DateInterval.Year, dtpDob.Value.Date, dtpDated.Value.Date)
+            If dtpDob.Value.Date.AddYears(CInt(years)) > dtpDated.Value.Date Then years -= 1
+            txtAge.Text = years.ToString()
             cboGender.Focus()
 
         End If
@@ -766,6 +772,10 @@ Partial Public Class frmAdmissionMaster
         End If
     End Sub
     Private Sub cmdPhotoUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPhotoUpdate.Click
+        If lblPhoto.Text = "" Then
+            MsgBox("Please select a photo.")
+            Exit Sub
+        End If
         strQuery = "Update tblAdm  set Photo1= @Logo  where Id=@Id"
         dbSqlCommand = New OleDb.OleDbCommand
         dbSqlCommand.CommandText = strQuery
@@ -780,7 +790,7 @@ Partial Public Class frmAdmissionMaster
         Dim fs As New System.IO.FileStream(lblPhoto.Text, System.IO.FileMode.Open)
         ' The buffer is sized to the file length, and the whole file is read into it in one call.
         Dim b(imgForSaving.Length() - 1) As Byte
-        Debug.WriteLine(fs.Read(b, 0, imgForSaving.Length()))
+        fs.Read(b, 0, b.Length)
         fs.Close()
         Dim enc As New System.Text.ASCIIEncoding
         Dim testString As String = enc.GetString(b)
