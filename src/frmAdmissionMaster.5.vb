@@ -18,6 +18,10 @@ Partial Public Class frmAdmissionMaster
         Else
             ' Pads to seven digits and prefixes "A", e.g. "45" becomes "0000045" and then
             ' "A0000045", eight characters in all.
+            If Not IsNumeric(txtNo.Text) Then
+                MsgBox("Please verify Admission No.")
+                Exit Sub
+            End If
             txtNo.Text = Format(CInt(txtNo.Text), "0000000")
             txtNo.Text = "A" & txtNo.Text
             loadindividual("Select * from tblAdm where Id='" & txtNo.Text & "' ")
@@ -190,6 +194,10 @@ Partial Public Class frmAdmissionMaster
         If e.KeyCode = Keys.Enter Then
             var = Mid(UCase(txtAdmNo.Text), 1, 1)
             If var <> "A" Then
+                If Not IsNumeric(txtAdmNo.Text) Then
+                    MsgBox("Please verify Admission No.")
+                    Exit Sub
+                End If
                 txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
             End If
             ' Focus moves on only for an eight-character number that the count query does not
