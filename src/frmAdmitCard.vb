@@ -111,9 +111,9 @@ Public Class frmAdmitCard
                 Exit Sub
             End If
 
-            ' Only the first character is checked, and the match is case-sensitive, so "a123"
-            ' takes the numeric branch below.
-            var = Mid(txtAdmNo.Text, 1, 1)
+            ' Only the first character is checked, and the match ignores case, so "a123"
+            ' is looked up as it was typed.
+            var = UCase(Mid(txtAdmNo.Text, 1, 1))
             If var = "A" Then
                 ' Apostrophes are doubled so the typed number stays inside the SQL string literal.
                 If isidexist("select count(Id) from tblAdm where  Id = '" & Replace(txtAdmNo.Text, "'", "''") & "' ") = False Then
@@ -123,7 +123,15 @@ Public Class frmAdmitCard
             Else
                 ' Bare numbers are turned into stored ids: "42" becomes "A0000042". The text must
                 ' be numeric here, because CInt does not accept other text.
-                txtAdmNo.Text = "A" + Format(CInt(txtAdmNo.Text), "0000000")
+                Try
+                    txtAdmNo.Text = "A" + Format(CInt(txtAdmNo.Text), "0000000")
+                Catch ex As InvalidCastException
+                    MsgBox("This Admission No is not registered.")
+                    Exit Sub
+                Catch ex As OverflowException
+                    MsgBox("This Admission No is not registered.")
+                    Exit Sub
+                End Try
                 If isidexist("select count(Id) from tblAdm where  Id = '" & Replace(txtAdmNo.Text, "'", "''") & "' ") = False Then
                     MsgBox("This Admission No is not registered.")
                     Exit Sub
@@ -261,12 +269,29 @@ Public Class frmAdmitCard
             ' The viewer window is shown only for Preview, but PrintReport below runs in both
             ' modes.
             If cboPrint.Text = "Preview" Then
+                AddHandler reportForm.FormClosed, AddressOf ReportForm_FormClosed
                 reportForm.Show()
             End If
             reportForm.CRV1.PrintReport()
+            If cboPrint.Text <> "Preview" Then
+                reportForm.CRV1.ReportSource = Nothing
+                cry.Close()
+                cry.Dispose()
+                reportForm.Dispose()
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub ReportForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        Dim f As frmReport = CType(sender, frmReport)
+        Dim doc As ReportDocument = TryCast(f.CRV1.ReportSource, ReportDocument)
+        f.CRV1.ReportSource = Nothing
+        If doc IsNot Nothing Then
+            doc.Close()
+            doc.Dispose()
+        End If
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
