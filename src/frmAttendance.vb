@@ -31,7 +31,7 @@ Public Class frmAttendance
         lblMsg.Text = ""
     End Sub
     ''' <summary>
-    ''' 100 is returned directly because the general routine would end it with " HUNDRED AND ".
+    ''' 100 is returned directly as "ONE HUNDRED".
     ''' </summary>
     Public Sub NumToWoords()
         Dim bal As Long
@@ -404,14 +404,14 @@ Public Class frmAttendance
                 MsgBox("Please enter Admission No.")
                 Exit Sub
             End If
-            var = Mid(txtAdmNo.Text, 1, 1)
+            var = UCase(Mid(txtAdmNo.Text, 1, 1))
             If var = "A" Then
-                Call loadName("Select Id,Name,Roll from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
+                Call loadName("Select Id,Candidate,RollNo from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
             Else
                 ' A bare number is turned into the stored form, "A" plus seven digits, so 42
-                ' becomes "A0000042". CInt raises an error if the text is not numeric.
-                Me.txtAdmNo.Text = "A" & Format(CInt(Me.txtAdmNo.Text), "0000000")
-                Call loadName("Select Id,Name,Roll from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
+                ' becomes "A0000042". Val reads the leading digits, so text that is not numeric counts as 0.
+                Me.txtAdmNo.Text = "A" & Format(Val(Me.txtAdmNo.Text), "0000000")
+                Call loadName("Select Id,Candidate,RollNo from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
             End If
             If txtName.Text <> "" Then
                 txtDays.Focus()
@@ -690,7 +690,8 @@ Public Class frmAttendance
 
         TT = Int(TT / 100)
         If TT <> 0 Then
-            NUMBERTOWORD111 = NUMBERTOWORD111 & UNIT(TT - 1) & " HUNDRED AND "
+            NUMBERTOWORD111 = NUMBERTOWORD111 & UNIT(TT - 1) & " HUNDRED "
+            If Value Mod 100 <> 0 Then NUMBERTOWORD111 = NUMBERTOWORD111 & "AND "
         End If
 
         TT = Value Mod 100
