@@ -60,7 +60,9 @@ Public Class frmBookIssueUserWise
 
         ' Uppercasing runs before the Enter check, so a typed "a" or "e" prefix matches the tests
         ' below.
+        Dim caret As Integer = txtUserNo.SelectionStart
         txtUserNo.Text = UCase(txtUserNo.Text)
+        txtUserNo.SelectionStart = caret
         If e.KeyCode = System.Windows.Forms.Keys.Enter Then
             Dim AorE As String
             AorE = Mid(txtUserNo.Text, 1, 1)
@@ -71,7 +73,12 @@ Public Class frmBookIssueUserWise
                     loadUser("select * from tblAdm where Id='" & Replace(txtUserNo.Text, "'", "''") & "'")
                 Else
                     ' Pads the number to seven digits behind the prefix, so "45" becomes
-                    ' "A0000045". CInt throws here if the text is empty or not numeric.
+                    ' "A0000045".
+                    If Not IsNumeric(txtUserNo.Text) Then
+                        MsgBox("This User is not registered.")
+                        txtUserNo.Focus()
+                        Exit Sub
+                    End If
                     txtUserNo.Text = "A" & Format(CInt(txtUserNo.Text), "0000000")
                     loadUser("select * from tblAdm where Id='" & txtUserNo.Text & "'")
                 End If
@@ -79,6 +86,11 @@ Public Class frmBookIssueUserWise
                 If AorE = "E" Then
                     loadEmployeeUser("select * from tblEmployee where Id='" & Replace(txtUserNo.Text, "'", "''") & "'")
                 Else
+                    If Not IsNumeric(txtUserNo.Text) Then
+                        MsgBox("This User is not registered.")
+                        txtUserNo.Focus()
+                        Exit Sub
+                    End If
                     txtUserNo.Text = "E" & Format(CInt(txtUserNo.Text), "0000000")
                     loadEmployeeUser("select * from tblEmployee where Id='" & txtUserNo.Text & "'")
                 End If
