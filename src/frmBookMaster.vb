@@ -86,8 +86,8 @@ Public Class frmBookMaster
     ''' </summary>
     Private Sub Submit()
         Try
-            ' Branch stays locked while the save runs. It is enabled again only after
-            ' ExecuteNonQuery succeeds.
+            ' Branch stays locked while the save runs. It is enabled again when Submit
+            ' finishes, whether or not the save succeeded.
             cboBranch.Enabled = False
             Dim paramValues() As String = Nothing
             If txtQty.Text = "" Then
@@ -151,6 +151,8 @@ Public Class frmBookMaster
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            cboBranch.Enabled = True
         End Try
 
     End Sub
@@ -166,7 +168,7 @@ Public Class frmBookMaster
             Dim RowIndex As Integer = gridView.CurrentRowIndex
             rowcounter = RowIndex
             strQuery = "select * from tblBookMaster where AccessionNo =? "
-            Call loadindividual(strQuery, Convert.ToString(gridView.Item(RowIndex, 2)))
+            Call loadindividual(strQuery, Convert.ToString(gridView.Item(RowIndex, 1)))
             flagInsert = False
         End If
     End Sub
@@ -713,7 +715,7 @@ Public Class frmBookMaster
     Private Sub cboMedium_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboMedium.KeyDown
         If e.KeyCode = 13 Then
             ' Enter on the last field saves straight away, in the same way as pressing Submit.
-            Call CmdSubmit_Click(Me, e)
+            If cmdSubmit.Enabled Then Call CmdSubmit_Click(Me, e)
         ElseIf e.KeyCode = 37 Then
             Me.cboSubject.Focus()
         End If
