@@ -93,7 +93,7 @@ Public Class frmBookReservation
             If flagInsert = True Then
                 ' Blocks a second live reservation of the same book by the same user. Other users
                 ' may still reserve that book.
-                If ParamExists("select count(AccessionNo) from tblBookReservation where  UserNo = ? and Reserved='Y' and AccessionNo=?", txtUserNo.Text, txtAccessionNo.Text) Then
+                If flagRenewal = False AndAlso ParamExists("select count(AccessionNo) from tblBookReservation where  UserNo = ? and Reserved='Y' and AccessionNo=?", txtUserNo.Text, txtAccessionNo.Text) Then
                     MsgBox("This candidate have already reserved this book.")
                     txtAccessionNo.Focus()
                     Exit Sub
@@ -182,6 +182,7 @@ Public Class frmBookReservation
             If mresponse = Windows.Forms.DialogResult.No Then
                 Exit Sub
             End If
+            ParamExecute("Update tblBookMaster set Available='Y' where AccessionNo in (select AccessionNo from tblBookReservation where IssueNo=? and Received='N') ", txtIssueNo.Text)
             strQuery = "Delete * from tblBookReservation where IssueNo=?  "
             ParamExecute(strQuery, txtIssueNo.Text)
             MaxCode()
@@ -219,6 +220,7 @@ Public Class frmBookReservation
                 txtAuthor.Text = tblRow1("Author").ToString
                 txtAlmirahNo.Text = tblRow1("AlmirahNo").ToString
                 cboCategory.Text = tblRow1("Category").ToString
+                Renewal = tblRow1("Renewal").ToString
                 dataad.Dispose()
                 conWork.Dispose()
             Else
@@ -389,16 +391,16 @@ Public Class frmBookReservation
         txtAccessionNo.Text = UCase(txtAccessionNo.Text)
         If e.KeyCode = Keys.Enter Then
             Mvar = Mid(txtAccessionNo.Text, 1, 1)
-            If Mvar <> "B" Then
+            If Mvar <> "B" AndAlso txtAccessionNo.Text <> "" Then
                 ' Bare digits become "B" plus 6 digits, so "123" becomes "B000123". A successful
-                ' lookup submits at once.
+                ' lookup submits at once while a New or Update is pending.
                 txtAccessionNo.Text = "B" & Format(CInt(txtAccessionNo.Text), "000000")
             End If
             loadBook("select * from tblBookMaster where AccessionNo=? ", txtAccessionNo.Text)
             If txtTittle.Text = "" Then
                 MsgBox("This Book is not Available.")
                 txtAccessionNo.Focus()
-            Else
+            ElseIf cmdSubmit.Enabled Then
                 CmdSubmit_Click(Me, e)
             End If
         End If
@@ -416,6 +418,11 @@ Public Class frmBookReservation
         txtUserNo.Text = UCase(txtUserNo.Text)
         If e.KeyCode = Keys.Enter Then
             Mvar = Mid(txtUserNo.Text, 1, 1)
+            If txtUserNo.Text = "" Then
+                MsgBox("This User is not registered.")
+                txtUserNo.Focus()
+                Exit Sub
+            End If
             ' Students are looked up in tblAdm as "A" plus 7 digits, so "42" becomes "A0000042".
             ' Other categories use tblEmployee as "E" plus 7 digits.
             If cboCategory.Text = "Student" Then
@@ -524,7 +531,7 @@ Public Class frmBookReservation
         txtSearchIssueNo.Text = UCase(txtSearchIssueNo.Text)
         Dim Mvar As String
         Mvar = Mid(txtSearchIssueNo.Text, 1, 1)
-        If Mvar = "I" Then
+        If Mvar = "R" Then
             If ParamExists("select count(IssueNo) from tblBookReservation where  IssueNo = ? and Received ='Y' ", txtSearchIssueNo.Text) = True Then
                 MsgBox("Sorry! This book have already received.")
                 txtSearchIssueNo.Focus()
@@ -548,9 +555,9 @@ Public Class frmBookReservation
                 txtLFine.Text = "0.00"
             End If
         Else
-            ' Bare digits become "I" plus 7 digits, so "57" becomes "I0000057". Any non-numeric
-            ' text without the "I" prefix makes CInt raise.
-            txtSearchIssueNo.Text = "I" & Format(CInt(txtSearchIssueNo.Text), "0000000")
+            ' Bare digits become "R" plus 7 digits, so "57" becomes "R0000057". Any non-numeric
+            ' text without the "R" prefix makes CInt raise.
+            txtSearchIssueNo.Text = "R" & Format(CInt(txtSearchIssueNo.Text), "0000000")
             If ParamExists("select count(IssueNo) from tblBookReservation where  IssueNo = ? and Received ='Y' ", txtSearchIssueNo.Text) = True Then
                 MsgBox("Sorry! This book have already received.")
                 txtSearchIssueNo.Focus()
