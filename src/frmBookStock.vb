@@ -42,9 +42,9 @@ Public Class frmBookStock
                 ' The sum is carried in the label text and re-read with Val on each row.
                 lnkValue.Text = Val(lnkValue.Text) + Val(mytable.Rows(i)(0))
             Next
-            ' With no rows the text stays empty, CDec fails and the catch shows the message.
+            ' With no rows the text stays empty and Val reads it as zero, giving "0.00".
             ' Otherwise, for example, "200.5" becomes "200.50".
-            lnkValue.Text = Format(CDec(lnkValue.Text), "0.00")
+            lnkValue.Text = Format(CDec(Val(lnkValue.Text)), "0.00")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
