@@ -580,14 +580,15 @@ Partial Public Class frmCashBook2
 
             TempVal = Me.txtNo.Text
             If TempVal = "" Then
-                If DetailsFromSales = "Receipt" Then
+                If DetailsFromCashBook = "Receipt" Then
 
                     var = "M" & "00001"
 
-                ElseIf DetailsFromSales = "Payment" Then
+                ElseIf DetailsFromCashBook = "Payment" Then
 
                     var = "V" & "00001"
                 End If
+                Me.txtNo.Text = var
             Else
 
                 Dim TempVal1 As String
@@ -636,14 +637,15 @@ Partial Public Class frmCashBook2
         Else
             TempVal = Me.txtNo.Text
             If TempVal = "" Then
-                If DetailsFromSales = "Receipt" Then
+                If DetailsFromCashBook = "Receipt" Then
 
                     var = "M" & "00001"
 
-                ElseIf DetailsFromSales = "Payment" Then
+                ElseIf DetailsFromCashBook = "Payment" Then
 
                     var = "V" & "00001"
                 End If
+                Me.txtNo.Text = var
             Else
 
                 Dim TempVal1 As String
@@ -677,11 +679,21 @@ Partial Public Class frmCashBook2
             var = Mid(Me.txtSearch.Text, 1, 1)
             If Me.cboDetailsFrom.Text = "Receipt" Then
                 If var <> "M" Then
+                    If Not IsNumeric(Me.txtSearch.Text) Then
+                        MsgBox("Please enter Receipt. No ")
+                        Me.txtSearch.Focus()
+                        Exit Sub
+                    End If
                     Me.txtSearch.Text = Format(CInt(Me.txtSearch.Text), "00000")
                     Me.txtSearch.Text = "M" & Me.txtSearch.Text
                 End If
             ElseIf Me.cboDetailsFrom.Text = "Payment" Then
                 If var <> "V" Then
+                    If Not IsNumeric(Me.txtSearch.Text) Then
+                        MsgBox("Please enter Receipt. No ")
+                        Me.txtSearch.Focus()
+                        Exit Sub
+                    End If
                     Me.txtSearch.Text = Format(CInt(Me.txtSearch.Text), "00000")
                     Me.txtSearch.Text = "V" & Me.txtSearch.Text
                 End If
