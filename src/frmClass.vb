@@ -78,7 +78,7 @@ Public Class frmClass
                 txtClass.Focus()
                 Exit Sub
             End If
-            If isidexist("select count(Namee) from tblClass where  Namee = '" & Replace(txtClass.Text, "'", "''") & "' ") = True Then
+            If flagInsert = False Then
                 ReDim mystr(4)
                 mystr(0) = "Update tblClass Set Namee='"
                 mystr(1) = Replace(txtClass.Text, "'", "''")
@@ -307,7 +307,7 @@ Public Class frmClass
     End Sub
 
     Private Sub txtClass_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtClass.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso cmdSubmit.Enabled Then
             CmdSubmit_Click(Me, e)
         End If
     End Sub
