@@ -384,10 +384,10 @@ Public Class frmClassSub
             NoSub = "0"
         End If
 
-        mytable1 = getSQLResult("select Sum(FAW), Sum(SA1W),Sum(SA2)  from tblSubject where   Classss='" & SqlText(cboClass.Text) & "'  and Cal='Y' ", False)
+        mytable1 = getSQLResult("select Sum(FAW), Sum(SA1W),Sum(SA2W)  from tblSubject where   Classss='" & SqlText(cboClass.Text) & "'  and Cal='Y' ", False)
         ' TDFA uses the same factor of four over 100, so an FAW sum of 10 gives 0.4.
         TDFA = Val(mytable1.Rows(0).Item(0).ToString) * 4 / 100
-        TDSA = Val(Val(mytable1.Rows(0).Item(1).ToString) + Val(mytable1.Rows(0).Item(1).ToString)) / 100
+        TDSA = Val(Val(mytable1.Rows(0).Item(1).ToString) + Val(mytable1.Rows(0).Item(2).ToString)) / 100
 
         ' The totals are written as quoted text into the tblClass row whose Namee matches the
         ' selected class.
@@ -599,7 +599,7 @@ Public Class frmClassSub
         If e.KeyCode = Keys.Enter Then
             txtSA2.Focus()
         ElseIf e.KeyCode = Keys.Up Then
-            txtFAW.Focus()
+            txtSA.Focus()
         End If
     End Sub
 
