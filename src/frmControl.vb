@@ -29,12 +29,11 @@ Public Class frmControl
                     txtLastRateAutoAccept.Text = .Item("LastRateAutoAccept").ToString
                     txtBackupMinute.Text = .Item("BackupMinute").ToString
                     txtVaccantInv.Text = .Item("VaccantInv").ToString
-                    ' These four have no ToString, so a null column raises an error here. The
-                    ' boxes above are already filled when the message shows.
-                    txtSalesVat.Text = .Item("SalesVat")
-                    txtSalesVatFood.Text = .Item("SalesVatFood")
-                    txtPurVat.Text = .Item("PurVat")
-                    txtPurVatFood.Text = .Item("PurVatFood")
+                    ' These four use ToString as well, so a null column leaves an empty box.
+                    txtSalesVat.Text = .Item("SalesVat").ToString
+                    txtSalesVatFood.Text = .Item("SalesVatFood").ToString
+                    txtPurVat.Text = .Item("PurVat").ToString
+                    txtPurVatFood.Text = .Item("PurVatFood").ToString
 
                     objCommand.Dispose()
                     ds.Dispose()
@@ -90,9 +89,10 @@ Public Class frmControl
     Private Sub UpdateParameter()
         Try
             ' KeyCode ignores Shift, so lowercase y and n pass the key filters. Uppercasing here
-            ' stores the flags as Y or N. VaccantInv is not uppercased here; that only happens
-            ' when Enter is pressed in its box.
+            ' stores the flags as Y or N. VaccantInv is uppercased here too, as well as when
+            ' Enter is pressed in its box.
             txtNegativeSales.Text = UCase(txtNegativeSales.Text)
+            txtVaccantInv.Text = UCase(txtVaccantInv.Text)
             txtGoInLoss.Text = UCase(txtGoInLoss.Text)
             txtLastRateAutoAccept.Text = UCase(txtLastRateAutoAccept.Text)
             ' OleDb binds each ? by position and ignores the names, so the AddWithValue calls
@@ -193,7 +193,7 @@ Public Class frmControl
 
         Dim number As Boolean
         ' Here number is False for a digit key, which means the key is allowed.
-        If e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9 Then
+        If e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9 AndAlso Not e.Shift Then
             number = False
         Else
             number = True
