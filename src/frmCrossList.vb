@@ -112,12 +112,24 @@ Public Class frmCrossList
             myReportForm2.CRV1.RefreshReport()
             ' PrintReport runs in both modes; Preview also shows the viewer form.
             If cboPrint.Text <> "Print" Then
+                AddHandler myReportForm2.FormClosed, Sub(s As Object, ev As System.Windows.Forms.FormClosedEventArgs) ReleaseReports(Report1, Report2)
                 myReportForm2.Show()
             End If
             myReportForm2.CRV1.PrintReport()
+            If cboPrint.Text = "Print" Then
+                myReportForm2.Dispose()
+                ReleaseReports(Report1, Report2)
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub ReleaseReports(ByVal Report1 As CrystalDecisions.CrystalReports.Engine.ReportDocument, ByVal Report2 As CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Report1.Close()
+        Report1.Dispose()
+        Report2.Close()
+        Report2.Dispose()
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
