@@ -51,13 +51,13 @@ Public Class frmDailyProductSales
             For count = 0 To counter - 1
                 FName = mytable2.Rows(count).Item(0).ToString()
                 ' Only products with at least one sale on the chosen date get a row. The date is
-                ' taken from the picker text in dd-MMM-yy form.
-                If isidexist("select count(FName) from tblFoodSales where FName='" & Replace(FName, "'", "''") & "' and Dated= #" & DtpDate1.Text & "# ") = True Then
+                ' taken from the picker value in MM/dd/yyyy form.
+                If isidexist("select count(FName) from tblFoodSales where FName='" & Replace(FName, "'", "''") & "' and Dated= #" & DtpDate1.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# ") = True Then
                     ' Total sets TotQty and PaybleAmt, which the insert below reads, so it must
                     ' run first.
                     Call Total()
                     strQuery = "Insert into tblLedger(AccountName, CurrBalance,PaybleAmount) values('" & Replace(FName, "'", "''") & "','" & TotQty & "','" & PaybleAmt & "')"
-                    getSQLResult(strQuery, False)
+                    If TotQty IsNot Nothing Then getSQLResult(strQuery, False)
                 End If
             Next
         Catch ex As Exception
@@ -90,14 +90,14 @@ Public Class frmDailyProductSales
         Dim I, SumTotal As Decimal
 
         Try
-            strQuery = "select Qty from tblFoodSales where FName ='" & Replace(FName, "'", "''") & "' and Dated =  #" & DtpDate1.Text & "#  "
+            strQuery = "select Qty from tblFoodSales where FName ='" & Replace(FName, "'", "''") & "' and Dated =  #" & DtpDate1.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#  "
             mytable = getSQLResult(strQuery, False)
             SumTotal = 0
             For I = 0 To mytable.Rows.Count - 1
                 SumTotal = SumTotal + CDec(mytable.Rows(I)("Qty").ToString())
             Next
             TotQty = SumTotal
-            strQuery = "select Total from tblFoodSales where FName ='" & Replace(FName, "'", "''") & "' and Dated =  #" & DtpDate1.Text & "#  "
+            strQuery = "select Total from tblFoodSales where FName ='" & Replace(FName, "'", "''") & "' and Dated =  #" & DtpDate1.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#  "
             mytable = getSQLResult(strQuery, False)
             SumTotal = 0
             For I = 0 To mytable.Rows.Count - 1
@@ -106,6 +106,7 @@ Public Class frmDailyProductSales
             PaybleAmt = SumTotal
         Catch ex As Exception
             MsgBox(ex.Message)
+            TotQty = Nothing
         End Try
     End Sub
 
