@@ -96,7 +96,7 @@ Public Class frmDailySaleSummary
                 End If
 
                 mytable = getSQLResult("select Amount from " & M2 & _
-                    " where Dated = # " & dtp1.Value & " # ", False)
+                    " where Dated = # " & Format(dtp1.Value, "MM\/dd\/yyyy") & " # ", False)
 
                 D3 = 0
                 For J = 0 To mytable.Rows.Count - 1
@@ -105,7 +105,7 @@ Public Class frmDailySaleSummary
                 K = Format(D3, "0.00")
 
                 mytable = getSQLResult("select VatAmt from " & M2 & _
-                  " where Dated = # " & dtp1.Value & " # ", False)
+                  " where Dated = # " & Format(dtp1.Value, "MM\/dd\/yyyy") & " # ", False)
 
                 D4 = 0
                 For J = 0 To mytable.Rows.Count - 1
@@ -114,7 +114,7 @@ Public Class frmDailySaleSummary
                 M4 = Format(D4, "0.00")
 
                 mytable = getSQLResult("select Total from " & M2 & _
-                  " where Dated = # " & dtp1.Value & " # ", False)
+                  " where Dated = # " & Format(dtp1.Value, "MM\/dd\/yyyy") & " # ", False)
 
                 D5 = 0
                 For J = 0 To mytable.Rows.Count - 1
@@ -124,11 +124,11 @@ Public Class frmDailySaleSummary
                 M5 = Format(D5, "0.00")
 
                 mytable = getSQLResult("select min(InvNo) from " & M2 & _
-                " where Dated = # " & dtp1.Value & " # ", False)
+                " where Dated = # " & Format(dtp1.Value, "MM\/dd\/yyyy") & " # ", False)
                 M3 = mytable.Rows(0).Item(0).ToString
 
                 mytable = getSQLResult("select max(InvNo) from " & M2 & _
-                " where Dated = # " & dtp1.Value & " # ", False)
+                " where Dated = # " & Format(dtp1.Value, "MM\/dd\/yyyy") & " # ", False)
 
                 M3 = M3 & "-" & mytable.Rows(0).Item(0).ToString
 
@@ -143,7 +143,7 @@ Line17:
             Next I1
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
 
