@@ -45,9 +45,10 @@ Public Class frmDailySalesRegister
                         DDated = Format(CDate(DDated), "dd-MMM-yyyy")
                         ' InvNo must be assigned before this call, and the insert must come after
                         ' it.
-                        CurrentLedger()
-                        strQuery = "Insert into tblSRegister(InvNo, Dated, TableNo,Total,VatAmt,NetAmt) values(" & InvNo & ",'" & DDated & "','" & Tableno & "','" & Total & "','" & VatAmt & "','" & NetAmt & "')"
-                        getSQLResult(strQuery, False)
+                        If CurrentLedger() IsNot Nothing Then
+                            strQuery = "Insert into tblSRegister(InvNo, Dated, TableNo,Total,VatAmt,NetAmt) values(" & InvNo & ",'" & DDated & "','" & Tableno & "','" & Total & "','" & VatAmt & "','" & NetAmt & "')"
+                            getSQLResult(strQuery, False)
+                        End If
                     End If
                 End If
 
@@ -61,7 +62,7 @@ Public Class frmDailySalesRegister
 
 
     ''' <summary>
-    ''' Each row value goes through CInt before summing, so 12.5 and 7.5 give 12 + 8 = 20.
+    ''' Each row value goes through CDec before summing, so 12.5 and 7.25 give 19.75.
     ''' </summary>
     Private Function CurrentLedger()
         Try
@@ -72,7 +73,7 @@ Public Class frmDailySalesRegister
             Dim n As Decimal = 0
             Dim totalSum As Decimal = 0
             For n = 0 To mytable1.Rows.Count - 1
-                totalSum += CInt(mytable1.Rows(n)("Amount").ToString())
+                totalSum += CDec(mytable1.Rows(n)("Amount").ToString())
             Next
 
             Total = totalSum
@@ -85,7 +86,7 @@ Public Class frmDailySalesRegister
             Dim d As Decimal = 0
             Dim vatSum As Decimal = 0
             For d = 0 To mytable1.Rows.Count - 1
-                vatSum += CInt(mytable1.Rows(d)("VatAmt").ToString())
+                vatSum += CDec(mytable1.Rows(d)("VatAmt").ToString())
             Next
 
             VatAmt = vatSum
@@ -98,7 +99,7 @@ Public Class frmDailySalesRegister
             Dim t As Decimal = 0
             Dim netSum As Decimal = 0
             For t = 0 To mytable1.Rows.Count - 1
-                netSum += CInt(mytable1.Rows(t)("Total").ToString())
+                netSum += CDec(mytable1.Rows(t)("Total").ToString())
             Next
 
             NetAmt = netSum
@@ -135,33 +136,34 @@ Public Class frmDailySalesRegister
     End Sub
 
     ''' <summary>
-    ''' This local Total hides the field of the same name. Each sum is a whole Integer, so 150 shows
-    ''' as 150.00.
+    ''' This local Total hides the field of the same name. Each sum is a Decimal, so 150.5 shows
+    ''' as 150.50.
     ''' </summary>
     Private Sub TotalAmt()
         Try
             '--Total------------------------------------------------
-            Dim I, Total As Integer
-            ' These queries use the pickers' Value, not their formatted Text.
-            mytable = getSQLResult("select Total from tblSRegister2 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # ", False)
+            Dim I As Integer
+            Dim Total As Decimal
+            ' These queries use the pickers' formatted Text, as the grid query does.
+            mytable = getSQLResult("select Total from tblSRegister2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # ", False)
             Total = 0
             For I = 0 To mytable.Rows.Count - 1
-                Total = Total + CInt(mytable.Rows(I).Item("Total").ToString)
+                Total = Total + ToAmount(mytable.Rows(I).Item("Total").ToString)
             Next
             lblTotal.Text = Format(CDec(Total), "0.00")
             '------Vat---------------------------------------
-            mytable = getSQLResult("select VatAmt from tblSRegister2 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # ", False)
+            mytable = getSQLResult("select VatAmt from tblSRegister2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # ", False)
             Total = 0
             For I = 0 To mytable.Rows.Count - 1
-                Total = Total + CInt(mytable.Rows(I).Item("VatAmt").ToString)
+                Total = Total + ToAmount(mytable.Rows(I).Item("VatAmt").ToString)
             Next
             lblVatAmt.Text = Format(CDec(Total), "0.00")
             '--NetAmt------------------------------------------
 
-            mytable = getSQLResult("select NetAmt from tblSRegister2 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # ", False)
+            mytable = getSQLResult("select NetAmt from tblSRegister2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # ", False)
             Total = 0
             For I = 0 To mytable.Rows.Count - 1
-                Total = Total + CInt(mytable.Rows(I).Item("NetAmt").ToString)
+                Total = Total + ToAmount(mytable.Rows(I).Item("NetAmt").ToString)
             Next
             lblNetAmt.Text = Format(CDec(Total), "0.00")
 
@@ -171,6 +173,11 @@ Public Class frmDailySalesRegister
         End Try
 
     End Sub
+
+    Private Function ToAmount(ByVal value As String) As Decimal
+        If value = "" Then Return 0
+        Return CDec(value)
+    End Function
 
     ''' <summary>
     ''' Both pickers start at today, so the first Click shows only today's invoices.
