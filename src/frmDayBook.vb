@@ -39,6 +39,10 @@ Public Class frmDayBook
         Me.Close()
     End Sub
 
+    Private Function AccessDate(ByVal value As Date) As String
+        Return value.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
     Private Function SqlText(ByVal value As String) As String
         ' Doubling single quotes keeps a value inside the '...' literal of the SQL it is pasted
         ' into.
@@ -66,7 +70,7 @@ Public Class frmDayBook
 
             ' Both ends of the range are inclusive. The # delimiters mark the picker values as
             ' date literals.
-            strQuery = "Select EntryNo,Dated,AdmNo,Name,RollNo,Against,Total,Class1 from tblFeeBook where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # " & Where
+            strQuery = "Select EntryNo,Dated,AdmNo,Name,RollNo,Against,Total,Class1 from tblFeeBook where Dated >= # " & AccessDate(DtpDate1.Value) & " #  and Dated <= # " & AccessDate(dtpDate2.Value) & " # " & Where
             mytable2 = Nothing
             mytable2 = getSQLResult(strQuery, False)
             intRecordCount = mytable2.Rows.Count
@@ -84,7 +88,7 @@ Public Class frmDayBook
                 ' CrAmount holds Class1 here and NetPaybleAmount holds RollNo.
                 AccountName = AccountName + ", " + CrAmount + ", " + NetPaybleAmount
 
-                If AccountName <> "" Then
+                If mytable2.Rows(inti).Item(3).ToString() <> "" Then
                     ' The date is stored as text such as "05-Apr-2010".
                     Dated = Format(CDate(Dated), "dd-MMM-yyyy")
 
@@ -94,7 +98,7 @@ Public Class frmDayBook
                     getSQLResult(strQueryFromRegister, False)
                 End If
             Next
-            strQuery = "Select EntryNo,Dated,Id,Name,AMonth,Amount from tblPayment where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # "
+            strQuery = "Select EntryNo,Dated,Id,Name,AMonth,Amount from tblPayment where Dated >= # " & AccessDate(DtpDate1.Value) & " #  and Dated <= # " & AccessDate(dtpDate2.Value) & " # "
             mytable2 = Nothing
             mytable2 = getSQLResult(strQuery, False)
             inti = 0
@@ -117,7 +121,7 @@ Public Class frmDayBook
                 End If
             Next
 
-            strQuery = "Select Id,Dated,Head,Remarks,Amount from tblExpance where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # "
+            strQuery = "Select Id,Dated,Head,Remarks,Amount from tblExpance where Dated >= # " & AccessDate(DtpDate1.Value) & " #  and Dated <= # " & AccessDate(dtpDate2.Value) & " # "
             mytable2 = Nothing
             mytable2 = getSQLResult(strQuery, False)
             inti = 0
@@ -175,10 +179,10 @@ Public Class frmDayBook
             mytable = getSQLResult(strQuery, False)
             totalAmt = 0
             For intj = 0 To mytable.Rows.Count - 1
-                ' CInt rounds each amount to a whole number before adding, so 150.75 counts as
-                ' 151. An empty or non-numeric amount throws, and the catch below shows the
+                ' CDec keeps each amount's paise when adding, so 150.75 counts as
+                ' 150.75. An empty or non-numeric amount throws, and the catch below shows the
                 ' message.
-                totalAmt = totalAmt + CInt(mytable.Rows(Convert.ToInt32(intj))("DrAmount").ToString())
+                totalAmt = totalAmt + CDec(mytable.Rows(Convert.ToInt32(intj))("DrAmount").ToString())
             Next
             LnkPaybleAmount.Text = totalAmt
             LnkPaybleAmount.Text = Format(CDec(LnkPaybleAmount.Text), "0.00")
@@ -188,7 +192,7 @@ Public Class frmDayBook
             mytable = getSQLResult(strQuery1, False)
             totalAmt = 0
             For intj = 0 To mytable.Rows.Count - 1
-                totalAmt = totalAmt + CInt(mytable.Rows(Convert.ToInt32(intj))("CrAmount").ToString())
+                totalAmt = totalAmt + CDec(mytable.Rows(Convert.ToInt32(intj))("CrAmount").ToString())
             Next
             LnkPaidAmount.Text = totalAmt
             LnkPaidAmount.Text = Format(CDec(LnkPaidAmount.Text), "0.00")
