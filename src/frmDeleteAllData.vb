@@ -41,9 +41,9 @@ Public Class frmDeleteAllData
                     getSQLResult(strQuery, False)
                 End If
                 If ChkReporting.Checked = True Then ' reporting
-                    strQuery = "delete from tblInvestigationMaster"
-                    getSQLResult(strQuery, False)
                     strQuery = "delete from tblInvestigation"
+                    getSQLResult(strQuery, False)
+                    strQuery = "delete from tblInvestigationMaster"
                     getSQLResult(strQuery, False)
                     strQuery = "delete from tblDrugMaster"
                     getSQLResult(strQuery, False)
