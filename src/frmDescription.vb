@@ -103,11 +103,11 @@ Public Class frmDescription
 
             Dim var As Boolean
 
-            ' Matching on both Description and Sl decides the path. An existing pair rewrites the
-            ' row whose ID is in txtId; any other pair is inserted as a new row.
+            ' Edit mode, or an existing Description and Sl pair, rewrites the row whose ID is in
+            ' txtId; any other pair is inserted as a new row.
             var = isidexist("select count(Description) from tblDescription where  Description = '" & txtDescription.Text.Replace("'", "''") & "' and Sl='" & cboSL.Text.Replace("'", "''") & "' ")
 
-            If var = True Then
+            If var = True Or flagInsert = False Then
                 ' Doubling single quotes keeps the typed text inside the SQL string literal.
                 strQuery = "Update tblDescription Set Description='" & txtDescription.Text.Replace("'", "''") & "',Sl='" & cboSL.Text.Replace("'", "''") & "'  where ID=" & IdText(txtId.Text) & " "
                 getSQLResult(strQuery, False)
