@@ -158,6 +158,11 @@ Public Class frmDetails
         frm.CRV1.RefreshReport()
 
         frm.CRV1.PrintReport()
+        If cboPrint.Text <> "Preview" Then
+            frm.Dispose()
+            OrderRept.Close()
+            OrderRept.Dispose()
+        End If
 
     End Sub
 
