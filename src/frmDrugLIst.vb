@@ -82,7 +82,7 @@ Public Class frmDrugLIst
         Try
             ' Without a WHERE clause this writes the same 26 values into every row, so the table
             ' is meant to hold one row.
-            strQuery = "update tblDrugList set 1=? ,2=?,3=?,4=?,5=?,6=?,7=?,8=?,9=?,10=?,11=?,12=?,13=?,14=?,15=?,16=?,17=?,18=?,19=?,20=?,21=?,22=?,23=?,24=?,25=?,26=?"
+            strQuery = "update tblDrugList set [1]=? ,[2]=?,[3]=?,[4]=?,[5]=?,[6]=?,[7]=?,[8]=?,[9]=?,[10]=?,[11]=?,[12]=?,[13]=?,[14]=?,[15]=?,[16]=?,[17]=?,[18]=?,[19]=?,[20]=?,[21]=?,[22]=?,[23]=?,[24]=?,[25]=?,[26]=?"
             ' The shared connection is opened only when closed and left open afterwards.
             If conSoft.State = ConnectionState.Closed Then conSoft.Open()
             dbSqlCommand = New OleDbCommand
