@@ -59,22 +59,25 @@ Public Class frmEmpPayment
     End Function
     Private Sub SMS()
         Dim URL As String
-        Dim Client As New Net.WebClient
+        Using Client As New Net.WebClient
         If My.Computer.Network.IsAvailable = True Then
             If ContactNo.Length = 10 Then
                 Dim Msg As String = "Dear " & cboAcName.Text & ", you are received of Rs." & txtDr.Text & " from Greenfield Academy, Riverton"
                 URL = "http://203.0.113.10/blank/sms/user/urlsmstemp.php?username=" & Uri.EscapeDataString(SMSUsername) & "&pass=" & Uri.EscapeDataString(SMSPassword) & "&senderid=" & Uri.EscapeDataString(SenderID) & "&message=" & Uri.EscapeDataString(Msg) & "&dest_mobileno=" & Uri.EscapeDataString(ContactNo) & "&response=Y"
-                Dim responsesms__1 As System.IO.Stream = Client.OpenRead(URL)
-                Dim readsms__2 As New System.IO.StreamReader(responsesms__1)
+                Using responsesms__1 As System.IO.Stream = Client.OpenRead(URL)
+                Using readsms__2 As New System.IO.StreamReader(responsesms__1)
                 Dim data__3 As String = readsms__2.ReadToEnd()
 
                 responsesms__1.Close()
                 readsms__2.Close()
+                End Using
+                End Using
                 lblMsg.Text = "Message send successfully"
             End If
         Else
             MsgBox("Internet is not connected.")
         End If
+        End Using
 
     End Sub
     Private Function MaxCode() As String
@@ -403,7 +406,7 @@ Public Class frmEmpPayment
         If e.KeyCode < 48 OrElse e.KeyCode > 57 Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso e.KeyCode <> Keys.OemPeriod Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -426,7 +429,7 @@ Public Class frmEmpPayment
         If e.KeyCode < 48 OrElse e.KeyCode > 57 Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso e.KeyCode <> Keys.OemPeriod Then
                         nonNumberEntered = True
                     End If
                 End If
