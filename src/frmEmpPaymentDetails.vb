@@ -246,18 +246,18 @@ Public Class frmEmpPaymentDetails
             mytable = getSQLResult(strQuery1, False)
             Amount = 0
             For RecCount = 0 To mytable.Rows.Count - 1
-                Amount = Amount + CInt(mytable.Rows(RecCount)("Cr").ToString)
+                Amount = Amount + CDec(mytable.Rows(RecCount)("Cr").ToString)
             Next
             Cr = Amount
             strQuery = "select Dr from tblEmpPayment where AcNo ='" & Replace(AccountNo, "'", "''") & "' and Date1 >=  #" & DtpDate1.Text & "#   and Date1 <=#  " & dtpDate2.Text & " # "
             mytable = getSQLResult(strQuery, False)
             Amount = 0
             For RecCount = 0 To mytable.Rows.Count - 1
-                Amount = Amount + CInt(mytable.Rows(RecCount)("Dr").ToString)
+                Amount = Amount + CDec(mytable.Rows(RecCount)("Dr").ToString)
             Next
             Dr = Amount
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
     Private Sub cmdExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdExit.Click
