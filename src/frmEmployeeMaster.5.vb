@@ -25,7 +25,7 @@ Partial Public Class frmEmployeeMaster
             ' by keyboard.
             If txtDA.Text = "" Then
                 txtDA.Text = "0.00"
-            Else
+            ElseIf Decimal.TryParse(txtDA.Text, New Decimal) Then
                 ' The text must parse as a decimal, or CDec throws. For example, 1500 becomes
                 ' "1500.00" and 12.5 becomes "12.50".
                 txtDA.Text = Format(CDec(txtDA.Text), "0.00")
@@ -35,7 +35,7 @@ Partial Public Class frmEmployeeMaster
         ElseIf e.KeyCode = Keys.Up Then
             If txtDA.Text = "" Then
                 txtDA.Text = "0.00"
-            Else
+            ElseIf Decimal.TryParse(txtDA.Text, New Decimal) Then
                 txtDA.Text = Format(CDec(txtDA.Text), "0.00")
             End If
             txtBasicPay.Focus()
