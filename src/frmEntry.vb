@@ -558,6 +558,9 @@ Public Class frmEntry
             ' CDec throws on text that is not a number.
             If txtweight.Text = "" Then
                 txtweight.Text = "0.010"
+            ElseIf Not IsNumeric(txtweight.Text) Then
+                MsgBox("Please enter a valid weight")
+                Exit Sub
             Else
                 txtweight.Text = Format(CDec(txtweight.Text), "0.000")
             End If
@@ -865,7 +868,7 @@ Public Class frmEntry
             txtReturn.Focus()
 
         ElseIf e.KeyCode = Keys.N Then
-            txtType.Text = "Doc"
+            txtType.Text = "on-Doc"
         ElseIf e.KeyCode = Keys.D Then
             txtType.Text = "oc"
         End If
@@ -930,6 +933,10 @@ Public Class frmEntry
     Private Sub UpdateAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateAll.Click
         ' This sets the courier on every row of the manifest number in txtNo, not just the loaded
         ' row.
+        If MfgNameUpdate <> "Y" Then
+            MsgBox("Sorry! You have not right for open this product.", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         strQuery = "update " & EntryTable() & " set Courier='" & SqlText(cboCourierName.Text) & "' where No1='" & SqlText(txtNo.Text) & "' "
         getSQLResult(strQuery, False)
         lblMsg.Text = "Update successfully."
