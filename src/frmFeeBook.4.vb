@@ -12,10 +12,9 @@ Partial Public Class frmFeeBook
         ' RowNo is never assigned here and stays 0, so every branch reads the first row returned
         ' for this admission number.
         Dim RowNo As Integer
-        ' "MMM" gives the month abbreviation of the current culture. The branches compare against
-        ' English abbreviations, so under a culture with other names no branch runs and the total
-        ' comes out as 0.00.
-        Dim CurrMonth As String = Format(Today, "MMM")
+        ' "MMM" is formatted with the invariant culture, so it gives the English abbreviations
+        ' that the branches compare against whatever the current culture is.
+        Dim CurrMonth As String = Today.ToString("MMM", System.Globalization.CultureInfo.InvariantCulture)
         ' The branches below read this select by position: 4 is PaidPrev, 5 to 16 are April to
         ' March, 17 is PaidAnnual and 18 to 20 are the three exam instalments. Adding or
         ' reordering columns shifts every Item(n) read below. Quotes are doubled so an apostrophe
@@ -152,13 +151,12 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            ' CInt throws InvalidCastException on an empty or non-numeric Previous
-                            ' cell. It rounds a fractional value to a whole number, with halves
-                            ' going to the even value, so paid amounts lose their fractions before
-                            ' the subtraction.
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            ' Val reads an empty or non-numeric Previous cell as 0 and keeps a
+                            ' fractional value, so paid amounts keep their fractions in the
+                            ' subtraction.
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -201,9 +199,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -272,9 +270,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -343,9 +341,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -426,9 +424,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -521,9 +519,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -628,9 +626,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -753,9 +751,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -898,9 +896,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -1043,9 +1041,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -1198,9 +1196,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
@@ -1371,9 +1369,9 @@ Partial Public Class frmFeeBook
                         Dim PrevBal As String = mytable.Rows(0).Item(0).ToString
 
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id.Replace("'", "''") & "'", False)
-                        Dim Prev As Integer = 0
+                        Dim Prev As Double = 0
                         For M As Integer = 0 To mytable.Rows.Count - 1
-                            Prev = Prev + CInt(mytable.Rows(M).Item("Previous").ToString)
+                            Prev = Prev + Val(mytable.Rows(M).Item("Previous").ToString)
                         Next
 
                         Previous = Val(PrevBal) - Val(Prev)
