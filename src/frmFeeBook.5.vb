@@ -95,6 +95,7 @@ Partial Public Class frmFeeBook
             If ModFunction.isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & admNoSql & "'  and PaidMay='N' ") = True Then
                 MsgBox("Payment of May is not clear.")
                 cboM1.Focus()
+                flagExit = True
                 Exit Sub
             End If
             If ModFunction.isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & admNoSql & "'  and PaidJun='N' ") = True Then
