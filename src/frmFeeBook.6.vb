@@ -123,13 +123,13 @@ Partial Public Class frmFeeBook
                     End If
                 End If
                 If cboEx1.Text <> "" And cboEx1.Text <> "No" Then
-                    Against = Against & ", " & cboEx1.Text
+                    Against = If(Against = "", cboEx1.Text, Against & ", " & cboEx1.Text)
                 End If
                 If cboEx2.Text <> "" And cboEx2.Text <> "No" Then
-                    Against = Against & ", " & cboEx2.Text
+                    Against = If(Against = "", cboEx2.Text, Against & ", " & cboEx2.Text)
                 End If
                 If cboEx3.Text <> "" And cboEx3.Text <> "No" Then
-                    Against = Against & ", " & cboEx3.Text
+                    Against = If(Against = "", cboEx3.Text, Against & ", " & cboEx3.Text)
                 End If
 
                 If flagInsert = True Then
