@@ -34,16 +34,20 @@ Partial Public Class frmFeeBook
                 cboName.Focus()
                 Exit Sub
             Else
-                Select Case Mid(txtAdmNo.Text, 1, 1)
+                Select Case UCase(Mid(txtAdmNo.Text, 1, 1))
                     Case "A"
                         ' A number already starting with "A" is used as typed. Doubling each
                         ' apostrophe keeps the text inside the SQL string literal.
                         loadName("Select * from tblAdm where Id='" & Replace(txtAdmNo.Text, "'", "''") & "'")
                     Case Else
                         ' Any admission number not starting with "A" is read as a bare number and
-                        ' rebuilt into the stored form. For example, "42" becomes "A0000042". CInt
-                        ' raises an exception on text that is not numeric, and rounds a fractional
-                        ' value such as "42.6" to 43.
+                        ' rebuilt into the stored form. For example, "42" becomes "A0000042". Text
+                        ' that is not numeric is reported as not registered, and CInt rounds a
+                        ' fractional value such as "42.6" to 43.
+                        If Not IsNumeric(txtAdmNo.Text) Then
+                            MsgBox("This Admission No is not registered.")
+                            Exit Sub
+                        End If
                         txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
                         ' The rebuilt text holds only "A" and digits, so it goes into the query
                         ' without quote doubling.
@@ -338,8 +342,8 @@ Partial Public Class frmFeeBook
             End If
             txtBookStationary.Focus()
         ElseIf eventArgs.KeyCode = System.Windows.Forms.Keys.Up Then
-            ' Up from the sports box returns to txtSecurity rather than to txtElectric.
-            txtSecurity.Focus()
+            ' Up from the sports box returns to txtElectric, the field before it.
+            txtElectric.Focus()
         End If
     End Sub
 
