@@ -174,7 +174,7 @@ Partial Public Class frmFeeBook
     Private Sub TotalMonthlyFee()
         ''To check the equality of the both examinations
         If cboEx1.Text = cboEx2.Text Then
-            If cboEx1.Text <> "" Then
+            If cboEx1.Text <> "" And cboEx1.Text <> "No" Then
                 MsgBox("Please verify selected Examination . They are equal")
 
                 ' flagExit stays True until a later run passes every check (see the end of this
@@ -186,7 +186,7 @@ Partial Public Class frmFeeBook
                 Exit Sub
             End If
         ElseIf cboEx1.Text = cboEx3.Text Then
-            If cboEx1.Text <> "" Then
+            If cboEx1.Text <> "" And cboEx1.Text <> "No" Then
                 MsgBox("Please verify selected Examination. They are equal")
 
                 flagExit = True
@@ -195,7 +195,7 @@ Partial Public Class frmFeeBook
             End If
         ElseIf cboEx2.Text <> "" Or cboEx3.Text <> "" Then
             If cboEx2.Text = cboEx3.Text Then
-                If cboEx2.Text <> "" Then
+                If cboEx2.Text <> "" And cboEx2.Text <> "No" Then
                     MsgBox("Please verify selected Examination. They are equal")
 
                     flagExit = True
@@ -560,12 +560,12 @@ Partial Public Class frmFeeBook
         ' KeyDown runs before KeyPress for the same key. The flag set here decides whether
         ' txtPrevious_KeyPress discards the character.
         nonNumberEntered = False
-        ' Only the top-row digits, keypad digits, Backspace and the keypad decimal key are
-        ' allowed. The main-keyboard period key is outside these ranges, so it gets blocked.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        ' Only unshifted top-row digits, keypad digits, Backspace and a single keypad decimal
+        ' point are allowed. The main-keyboard period key is outside these ranges, so it gets blocked.
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal OrElse txtPrevious.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
