@@ -48,12 +48,14 @@ Partial Public Class frmFeeBook
         If txtAdmNo.Text <> "" Then
             ' Admission numbers start with "A". Anything else must be a whole number and is padded
             ' to seven digits, so "42" becomes "A0000042".
-            var = Mid(txtAdmNo.Text, 1, 1)
+            var = UCase(Mid(txtAdmNo.Text, 1, 1))
             If var = "A" Then
                 loadName("Select * from tblAdm where Id='" & Replace(txtAdmNo.Text, "'", "''") & "'")
-            Else
+            ElseIf IsNumeric(txtAdmNo.Text) Then
                 txtAdmNo.Text = "A" & VB.Format(CInt(txtAdmNo.Text), "0000000")
                 loadName("Select * from tblAdm where Id='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+            Else
+                Exit Sub
             End If
 
             ' An empty name after the lookup means no student matched, and focus stays here.
@@ -140,7 +142,7 @@ Partial Public Class frmFeeBook
             txtAdmNo.Text = mytable2.Rows(i).Item("AdmNo")
             ' Both lookups must run before SMS, because SMS reads the contact number, name and
             ' amounts from the form as these calls leave them.
-            loadindividual("select * from tblFeeBook where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+            loadindividual("select * from tblFeeBook where EntryNo='" & Replace(CStr(mytable2.Rows(i).Item("EntryNo")), "'", "''") & "'")
             loadName("select * from tblAdm where Id='" & Replace(txtAdmNo.Text, "'", "''") & "'")
             SMS()
         Next
@@ -148,7 +150,7 @@ Partial Public Class frmFeeBook
 
     End Sub
     Private Sub SMS()
-        Dim webClient As New System.Net.WebClient
+        Using webClient As New System.Net.WebClient
         Dim result As String
         Dim okk As String
 
@@ -160,13 +162,13 @@ Partial Public Class frmFeeBook
                 FeeDues()
 
                 Dim message As String = "Dear Parents, We received Fee Rs." & txtFunction.Text & " against " & Against & " of your child " & cboName.Text & " on " & dtpDated.Text & ". Current Balance is " & TotalAmt & " Thanks from Maple Grove Academy, Riverton"
-                okk = "http://203.0.113.43/blank/sms/user/urlsmstemp.php?username=" & SMSUsername & "&pass=" & SMSPassword & "&senderid=" & SenderID & "&message=" & message & "&dest_mobileno=" & ContactNo & "&response=Y"
+                okk = "http://203.0.113.43/blank/sms/user/urlsmstemp.php?username=" & SMSUsername & "&pass=" & SMSPassword & "&senderid=" & SenderID & "&message=" & Uri.EscapeDataString(message) & "&dest_mobileno=" & ContactNo & "&response=Y"
 
-                Dim strInput As IO.Stream = webClient.OpenRead(okk)
-                Dim objReader As New IO.StreamReader(strInput)
-                result = objReader.ReadToEnd()
-                strInput.Close()
-                objReader.Close()
+                Using strInput As IO.Stream = webClient.OpenRead(okk)
+                    Using objReader As New IO.StreamReader(strInput)
+                        result = objReader.ReadToEnd()
+                    End Using
+                End Using
 
                 ' The entry is marked sent only after the gateway request returns. A request that
                 ' throws leaves it unsent.
@@ -176,6 +178,7 @@ Partial Public Class frmFeeBook
         Else
             MsgBox("Internet is not connected.")
         End If
+        End Using
     End Sub
 
 End Class
