@@ -688,7 +688,7 @@ Partial Class frmFeeBook
         Me.dtpDated.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtpDated.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDated.Location = New System.Drawing.Point(72, 52)
-        Me.dtpDated.MaxDate = New Date(2025, 3, 31, 0, 0, 0, 0)
+        Me.dtpDated.MaxDate = System.Windows.Forms.DateTimePicker.MaximumDateTime
         Me.dtpDated.Name = "dtpDated"
         Me.dtpDated.Size = New System.Drawing.Size(113, 20)
         Me.dtpDated.TabIndex = 39
