@@ -86,6 +86,9 @@ Public Class frmFeeCalculation
             Dim DbDataAdapter As OleDbDataAdapter
             Dim daSet As New DataSet
             Dim dRow As DataRow
+            Annual = ""
+            Tution = ""
+            Exam = ""
             daSet.Clear()
             DbDataAdapter = New OleDbDataAdapter(strsql, conSoft)
             DbDataAdapter.Fill(daSet, "tblFeeStructure")
