@@ -296,7 +296,7 @@ Public Class frmFeeDetails
         Dim Sum As Decimal
         Dim i As Decimal
         For i = 0 To mytable.Rows.Count - 1
-            Sum += CInt(mytable.Rows(i).Item("PaybleAmount").ToString)
+            Sum += CDec(mytable.Rows(i).Item("PaybleAmount").ToString)
         Next
 
         LnkPaybleAmount.Text = Sum
