@@ -28,7 +28,7 @@ Partial Public Class frmFeeNotice
 
 
         mytable1 = getSQLResult(strQuery1, False)
-        Dim sumquery As Integer, mon As String = "", mon1 As String = "", Id As String = "", sno As Integer
+        Dim sumquery As Double, mon As String = "", mon1 As String = "", Id As String = "", sno As Integer
         Dim cls As String, Roll As String, dcn As String, tutn As Integer, tutnfee As String, sec As String
         Dim sum As Integer, amount As String = "0.00", i As Integer, j As Integer, z As Integer
         Dim apr As String, may As String, jun As String, jul As String, aug As String, sep As String, oct As String, nov As String, dec As String, jan As String, Feb As String, mar As String, ExType As String
@@ -166,10 +166,9 @@ Partial Public Class frmFeeNotice
                         ' With no tblFeeBook rows the loop does not run, and the whole Prev amount
                         ' is due.
                         For z = 0 To mytable.Rows.Count - 1
-                            ' Every Previous value must be numeric, because CInt throws on an
-                            ' empty value and that ends the run. A fractional value is rounded to
-                            ' a whole number before it is added. The running sum is an Integer.
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            ' Val reads an empty Previous value as 0 and keeps any fraction. The
+                            ' running sum is a Double.
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         ' The result is negative when the book entries exceed Prev, and it is
                         ' still added to the total as it stands.
@@ -221,7 +220,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -284,7 +283,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -355,7 +354,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -440,7 +439,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -535,7 +534,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -642,7 +641,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
 
@@ -767,7 +766,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -911,7 +910,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -1054,7 +1053,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -1209,7 +1208,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -1381,7 +1380,7 @@ Partial Public Class frmFeeNotice
                         mytable = getSQLResult("select Previous from tblFeeBook where AdmNo='" & Id & "'", False)
                         sumquery = 0
                         For z = 0 To mytable.Rows.Count - 1
-                            sumquery = sumquery + CInt(mytable.Rows(z).Item("Previous").ToString())
+                            sumquery = sumquery + Val(mytable.Rows(z).Item("Previous").ToString())
                         Next
                         prev11 = Val(prev1) - Val(sumquery)
                     End If
@@ -1437,12 +1436,18 @@ Partial Public Class frmFeeNotice
                 If Val(Total) <> 0 Then
                     ' When no month before the chosen one is unpaid, the range starts at the
                     ' chosen month, as in "Jul-Jul".
+                    If mon1 = "" And mon <> "" Then
+                        mon1 = cboMonth.Text
+                    End If
                     If mon = "" Then
                         mon = mon1
                     End If
 
                     ' eroll holds the month range that is written to the Months column.
                     eroll = mon & "-" & mon1
+                    If mon = "" Then
+                        eroll = ""
+                    End If
                     PayAmount = Total
                     ' The insert below stores Inwords. This call sits between setting PayAmount
                     ' and that insert, so keep the three in this order.
