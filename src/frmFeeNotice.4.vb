@@ -266,15 +266,21 @@ Partial Public Class frmFeeNotice
                   Uri.EscapeDataString(ContactNo) & "&response=Y"
 
 
-        Dim Str As Stream = WC.OpenRead(SMSAPI)
+        Try
+            Using Str As Stream = WC.OpenRead(SMSAPI)
 
-        Dim SR As New StreamReader(Str)
+                Using SR As New StreamReader(Str)
 
-        Dim StrReply As String = SR.ReadToEnd()
+                    Dim StrReply As String = SR.ReadToEnd()
 
-        Str.Close()
+                End Using
 
-        SR.Close()
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            WC.Dispose()
+        End Try
 
     End Sub
 #End Region
