@@ -611,13 +611,18 @@ Public Class frmFeeStructure
             End If
         End If
         ' Enter formats the box to two decimals and moves on. A box holding only "." makes CDec
-        ' throw, and there is no Try here.
+        ' throw, and the error is shown while focus stays in the box.
         If e.KeyCode = Keys.Enter Then
-            If txtAdmForm.Text <> "" Then
-                txtAdmForm.Text = Format(CDec(txtAdmForm.Text), "0.00")
-            Else
-                txtAdmForm.Text = "0.00"
-            End If
+            Try
+                If txtAdmForm.Text <> "" Then
+                    txtAdmForm.Text = Format(CDec(txtAdmForm.Text), "0.00")
+                Else
+                    txtAdmForm.Text = "0.00"
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             txtAdmFee.Focus()
         ElseIf e.KeyCode = Keys.Up Then
             cboClass.Focus()
@@ -968,7 +973,7 @@ Public Class frmFeeStructure
             Else
                 txtLateFine.Text = "0.00"
             End If
-            ' As with Computer Fee, Enter here calls the Submit handler directly, regardless of
+            ' Enter here calls the Submit handler directly, regardless of
             ' whether cmdSubmit is enabled.
             CmdSubmit_Click(Me, e)
         ElseIf e.KeyCode = Keys.Up Then
@@ -1089,9 +1094,11 @@ Public Class frmFeeStructure
             Else
                 txtComputerFee.Text = "0.00"
             End If
-            ' Enter in the last visible box calls the Submit handler directly. That bypasses
-            ' cmdSubmit.Enabled, so it saves even when New or Update was not pressed.
-            CmdSubmit_Click(Me, e)
+            ' Enter in the last visible box calls the Submit handler, but only while
+            ' cmdSubmit is enabled, so it saves only after New or Update was pressed.
+            If cmdSubmit.Enabled Then
+                CmdSubmit_Click(Me, e)
+            End If
         ElseIf e.KeyCode = Keys.Up Then
             txtExam.Focus()
         End If
@@ -1105,13 +1112,17 @@ Public Class frmFeeStructure
     ''' <summary>
     ''' Saves the four shared charges into the single row with EntryNo '1'. NotNull2 runs first so
     ''' every value is two-decimal number text before it is placed inside the quoted SQL. A box CDec
-    ''' cannot read throws here, because this handler has no Try.
+    ''' cannot read stops the save, and the error is shown.
     ''' </summary>
     Private Sub cmdUpdate2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdUpdate2.Click
-        NotNull2()
-        strQuery = "Update tblFeeStructure2 Set Electric='" & txtElectric.Text & "',Medical='" & txtMedical.Text & "',Sports='" & txtSports.Text & "',Library='" & txtLibraryNew.Text & "' where EntryNo='1' "
-        getSQLResult(strQuery, False)
-        lblMsg.Text = "Update Successfully."
+        Try
+            NotNull2()
+            strQuery = "Update tblFeeStructure2 Set Electric='" & txtElectric.Text & "',Medical='" & txtMedical.Text & "',Sports='" & txtSports.Text & "',Library='" & txtLibraryNew.Text & "' where EntryNo='1' "
+            getSQLResult(strQuery, False)
+            lblMsg.Text = "Update Successfully."
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Private Sub txtElectric_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtElectric.KeyDown
         nonNumberEntered = False
