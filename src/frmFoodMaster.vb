@@ -386,10 +386,11 @@ Public Class frmFoodMaster
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            If txtRateFull.Text <> "" Then
-                txtRateFull.Text = Format(CDec(txtRateFull.Text), "0.00")
-            Else
+            Dim rateFull As Decimal
+            If txtRateFull.Text = "" Then
                 txtRateFull.Text = "0.00"
+            ElseIf Decimal.TryParse(txtRateFull.Text, rateFull) Then
+                txtRateFull.Text = Format(rateFull, "0.00")
             End If
             txtRateHalf.Focus()
         ElseIf e.KeyCode = Keys.Up Then
@@ -435,8 +436,10 @@ Public Class frmFoodMaster
             Else
                 txtRateHalf.Text = "0.00"
             End If
-            ' Enter on the half rate submits the form directly.
-            CmdSubmit_Click(Me, e)
+            ' Enter on the half rate submits the form directly while Submit is enabled.
+            If cmdSubmit.Enabled Then
+                CmdSubmit_Click(Me, e)
+            End If
         ElseIf e.KeyCode = Keys.Up Then
             If txtRateHalf.Text <> "" Then
                 txtRateHalf.Text = Format(CDec(txtRateHalf.Text), "0.00")
