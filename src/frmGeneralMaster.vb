@@ -31,6 +31,7 @@ Public Class frmGeneralMaster
         Dim myadapter As New OleDb.OleDbDataAdapter(mycommand)
         myadapter.Fill(mytable)
         ' A DBNull max means the table is empty, so numbering starts at G00001.
+        If conSoft.State = ConnectionState.Closed Then conSoft.Open()
         Dim jonno = IIf(IsDBNull(mycommand.ExecuteScalar), "", mycommand.ExecuteScalar)
         If jonno = "" Then
             var = "G00001"
@@ -119,9 +120,9 @@ Public Class frmGeneralMaster
             ' Kept so the Grid button can reselect this row when the grid is shown again.
             rowcounter = a
 
-            ' Looks the record up by the Name in column 0 of the current row; when several entries
-            ' share a name, the one with the lowest GroupId is loaded.
-            strQuery = "select * from tblGeneralMaster where Name ='" & Replace(gridView.Item(a, 0) & "", "'", "''") & "' order by GroupId"
+            ' Looks the record up by the Name and Group in columns 0 and 1 of the current row; when
+            ' several entries share both, the one with the lowest GroupId is loaded.
+            strQuery = "select * from tblGeneralMaster where Name ='" & Replace(gridView.Item(a, 0) & "", "'", "''") & "' and Groupp ='" & Replace(gridView.Item(a, 1) & "", "'", "''") & "' order by GroupId"
             loadindividual(strQuery)
             flagInsert = False
         End If
@@ -318,7 +319,7 @@ Public Class frmGeneralMaster
     End Sub
 
     Private Sub cboGroup_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboGroup.KeyDown
-        If e.KeyCode = Keys.Enter Then CmdSubmit_Click(Me, e)
+        If e.KeyCode = Keys.Enter AndAlso cmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
     End Sub
 
     ''' <summary>
@@ -341,9 +342,13 @@ Public Class frmGeneralMaster
     End Sub
 
     Private Sub cmdOut2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOut2.Click
-        ' Leaves edit mode without restoring the fields or flagInsert; the text the user typed
-        ' stays on screen.
+        ' Leaves edit mode; a cancelled New reloads the first record as on load, otherwise the
+        ' text the user typed stays on screen.
         If cmdSubmit.Enabled = True Then
+            If flagInsert = True Then
+                loadindividual("select * from tblGeneralMaster ")
+                flagInsert = False
+            End If
             cmdNew.Enabled = True
             cmdUpdate.Enabled = True
             cmdDelete.Enabled = True
