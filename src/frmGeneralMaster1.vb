@@ -108,6 +108,9 @@ Public Class frmGeneralMaster1
     Private Sub Submit()
         Try
             If flagInsert = True Then
+                Dim TypedGroup As String = cboGroup.Text
+                SearchGroup()
+                cboGroup.Text = TypedGroup
                 strQuery = "insert into tblGeneralMaster(UserIdNew,Id,Name,GroupId,Groupp) values(?,?,?,?,?)"
 
             ElseIf flagInsert = False Then
@@ -131,8 +134,8 @@ Public Class frmGeneralMaster1
                 dbSqlCommand.Parameters.AddWithValue("@UserIdNew", If(UserId, ""))
                 dbSqlCommand.Parameters.AddWithValue("@Id", txtAccountNo.Text)
                 dbSqlCommand.Parameters.AddWithValue("@Name", txtName.Text)
-                ' GroupId is whatever the last loadindividual or loadGroup call set; it is not
-                ' read again from cboGroup here.
+                ' GroupId was looked up again from cboGroup above; a group that is not in
+                ' tblGroupMaster leaves it empty.
                 dbSqlCommand.Parameters.AddWithValue("@GroupId", If(GroupId, ""))
                 dbSqlCommand.Parameters.AddWithValue("@Groupp", cboGroup.Text)
             Else
@@ -406,7 +409,7 @@ Public Class frmGeneralMaster1
 
 #Region "Combo KeyDown"
     Private Sub cboGroup_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboGroup.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso Me.cmdSubmit.Enabled Then
 
             CmdSubmit_Click(Me, e)
 
