@@ -539,10 +539,10 @@ Public Class frmHealth
             End If
             var = Mid(txtAdmNo.Text, 1, 1)
             If var = "A" Then
-                loadName("Select Id,Name,Roll from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
+                loadName("Select * from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
             Else
                 txtAdmNo.Text = "A" + Format(CInt(txtAdmNo.Text), "0000000")
-                loadName("Select Id,Name,Roll from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
+                loadName("Select * from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
             End If
 
             If txtName.Text <> "" Then
