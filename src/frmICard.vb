@@ -71,9 +71,9 @@ Public Class frmICard
         Else
 
             If txtAdmNo.Text <> "" Then
-                ' Only the first character is checked, and only an upper-case "A" counts as
+                ' Only the first character is checked, and an "A" in either case counts as
                 ' already formatted.
-                var = Mid(txtAdmNo.Text, 1, 1)
+                var = UCase(Mid(txtAdmNo.Text, 1, 1))
                 If var = "A" Then
                     If isidexist("select count(Id) from tblAdm where  Id = '" & Replace(txtAdmNo.Text, "'", "''") & "' ") = False Then
                         MsgBox("This AdmNission o is not registered.") : Exit Sub
@@ -82,6 +82,9 @@ Public Class frmICard
                     ' Input not starting with "A" is read as a number and rewritten as "A" plus
                     ' seven digits, e.g. 42 becomes A0000042. The box keeps this form, so the
                     ' later queries search on it.
+                    If Not IsNumeric(txtAdmNo.Text) Then
+                        MsgBox("This Admission No is not registered.") : Exit Sub
+                    End If
                     txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
 
                     If isidexist("select count(Id) from tblAdm where  Id = '" & Replace(txtAdmNo.Text, "'", "''") & "' ") = False Then
@@ -163,8 +166,10 @@ Public Class frmICard
 
         If cboPrint.Text = "Preview" Then
             newform.Show()
+            newform.CRV1.PrintReport()
         Else
 
+            newform.CRV1.PrintReport()
             newform.Close()
             newform.Dispose()
             report.Close()
@@ -173,8 +178,6 @@ Public Class frmICard
             report2.Dispose()
 
         End If
-
-        newform.CRV1.PrintReport()
     End Sub
 
     Private Sub SingleId()
@@ -294,6 +297,11 @@ Public Class frmICard
 
             newform.CRV1.RefreshReport()
             newform.CRV1.PrintReport()
+
+            If cboPrint.Text <> "Preview" OrElse newform.CRV1.ReportSource IsNot reportn Then reportn.Close() : reportn.Dispose()
+            If cboPrint.Text <> "Preview" OrElse newform.CRV1.ReportSource IsNot report1 Then report1.Close() : report1.Dispose()
+            If cboPrint.Text <> "Preview" OrElse newform.CRV1.ReportSource IsNot report Then report.Close() : report.Dispose()
+            If cboPrint.Text <> "Preview" Then newform.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
