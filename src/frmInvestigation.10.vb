@@ -161,9 +161,9 @@ Partial Public Class frmInvestigation
             ' Protein, Volume and 24Hrs are stored as the text typed in, with no numeric check
             ' or calculation.
             If isidexist("select count(Id) from tbl24Hrs where  Id = " & SqlId(txtId.Text) & " ") = False Then
-                strQuery = "insert into tbl24Hrs(Id,InvNo,Dated,Patient,Protein,Volume,24Hrs) values(" & SqlId(txtId.Text) & ",'" & SqlText(txtInvNo.Text) & "','" & SqlText(DtpDate.Text) & "','" & SqlText(txtPatient.Text) & "','" & SqlText(txt24Protein.Text) & "','" & SqlText(txt24Volume.Text) & "','" & SqlText(txt24Hrs.Text) & "')"
+                strQuery = "insert into tbl24Hrs(Id,InvNo,Dated,Patient,Protein,Volume,[24Hrs]) values(" & SqlId(txtId.Text) & ",'" & SqlText(txtInvNo.Text) & "','" & SqlText(DtpDate.Text) & "','" & SqlText(txtPatient.Text) & "','" & SqlText(txt24Protein.Text) & "','" & SqlText(txt24Volume.Text) & "','" & SqlText(txt24Hrs.Text) & "')"
             Else
-                strQuery = "update tbl24Hrs set Patient='" & SqlText(txtPatient.Text) & "',Protein='" & SqlText(txt24Protein.Text) & "',Volume='" & SqlText(txt24Volume.Text) & "',24Hrs='" & SqlText(txt24Hrs.Text) & "' where Id= " & SqlId(txtId.Text) & " "
+                strQuery = "update tbl24Hrs set Patient='" & SqlText(txtPatient.Text) & "',Protein='" & SqlText(txt24Protein.Text) & "',Volume='" & SqlText(txt24Volume.Text) & "',[24Hrs]='" & SqlText(txt24Hrs.Text) & "' where Id= " & SqlId(txtId.Text) & " "
             End If
             Call getSQLResult(strQuery, False)
         Catch ex As Exception
