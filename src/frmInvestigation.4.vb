@@ -199,7 +199,7 @@ Partial Public Class frmInvestigation
     End Function
     Private Function AutoCodeInvNo() As String
         dtpDate2.Value = Today
-        strQuery = "Select max(InvNo) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & " ' and dated2 = # " & dtpDate2.Value & " #  "
+        strQuery = "Select max(InvNo) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & " ' and dated2 = # " & dtpDate2.Value.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture) & " #  "
         Dim dt As New DataSet
         Dim cmd As New OleDb.OleDbCommand(strQuery, conSoft)
         Dim da As New OleDb.OleDbDataAdapter(cmd)
@@ -207,6 +207,13 @@ Partial Public Class frmInvestigation
         Dim CurrentCode As String = IIf(IsDBNull(cmd.ExecuteScalar()), "", cmd.ExecuteScalar)
         If CurrentCode = "" Then
             AutoCodeInvNo = "A01"
+        Else
+            AutoCodeInvNo = dt.Tables(0).Rows(0).Item(0)
+            Dim l1 As String = Mid(AutoCodeInvNo, 1, 1)
+            Dim l2 As String = Mid(AutoCodeInvNo, 2, AutoCodeInvNo.Length)
+            AutoCodeInvNo = CDbl(l2) + 1
+            AutoCodeInvNo = Format(CDec(AutoCodeInvNo), "00")
+            AutoCodeInvNo = l1 & AutoCodeInvNo
             If CompanyName = "Poly Clinic" Then
                 If CurrentCode = "A30" Then
                     AutoCodeInvNo = "B01"
@@ -222,13 +229,6 @@ Partial Public Class frmInvestigation
                     AutoCodeInvNo = "B01"
                 End If
             End If
-        Else
-            AutoCodeInvNo = dt.Tables(0).Rows(0).Item(0)
-            Dim l1 As String = Mid(AutoCodeInvNo, 1, 1)
-            Dim l2 As String = Mid(AutoCodeInvNo, 2, AutoCodeInvNo.Length)
-            AutoCodeInvNo = CDbl(l2) + 1
-            AutoCodeInvNo = Format(CDec(AutoCodeInvNo), "00")
-            AutoCodeInvNo = l1 & AutoCodeInvNo
 
         End If
         AutoCodeInvNo = UCase(AutoCodeInvNo)
@@ -357,12 +357,12 @@ Partial Public Class frmInvestigation
             If flagSave Then
                 var2 = AutoCodeSl()
                 strQuery = "insert into tblInvestigation(UserIdNew,Id,InvNo,Dated,Sl,GroupId,Groupp,Test,Investigation,Range,Charge,Printable,Highlight) values(?," & txtId.Text & ",?,?,?,?,?,?,?,?,?,?,?)"
-                Values = New String() {UserId, txtInvNo.Text, CStr(DtpDate.Value), var2, GroupId, cboGroup.Text, cboTest.Text, txtInvestigation.Text, txtRange.Text, txtCharge.Text, Printable, Highlight}
                 If txtInvestigation.Text = "nNegative" Then
                     txtInvestigation.Text = "Negative"
                 ElseIf txtInvestigation.Text = "pPositive" Then
                     txtInvestigation.Text = "Positive"
                 End If
+                Values = New String() {UserId, txtInvNo.Text, CStr(DtpDate.Value), var2, GroupId, cboGroup.Text, cboTest.Text, txtInvestigation.Text, txtRange.Text, txtCharge.Text, Printable, Highlight}
             ElseIf Not flagSave Then
                 strQuery = "update tblInvestigation set UserIdUpdate=?,InvNo=?,GroupId=?,Groupp=?,Test=?,Investigation=?,Range=?,Charge=?,Printable=?,Highlight=? where  Id=" & txtId.Text & " and Sl=" & Sl & " "
                 Values = New String() {UserId, txtInvNo.Text, GroupId, cboGroup.Text, cboTest.Text, txtInvestigation.Text, txtRange.Text, txtCharge.Text, Printable, Highlight}
