@@ -157,10 +157,10 @@ Partial Public Class frmInvestigation
                 strQuery = "insert into tblInvestigation(UserIdNew,InvNo,Sl,GroupId,Groupp,TestId,Test,Investigation,Range,Charge) values(?,?,?,?,?,?,?,?,?,?)"
                 values = New Object() {UserId, txtInvNo.Text, TransferSl, GroupId, cboGroup.Text, TestId, cboTest.Text, txtInvestigation.Text, txtRange.Text, txtCharge.Text}
             ElseIf flagSave = False Then
-                ' The update matches on InvNo, so every line with that invoice number gets the
-                ' same values.
-                strQuery = "update tblInvestigation set UserIdUpdate=?,InvNo=?,Sl=?,GroupId=?,Groupp=?,TestId=?,Test=?,Investigation=?,Range=?,Charge=? where InvNo= ? "
-                values = New Object() {UserId, txtInvNo.Text, TransferSl, GroupId, cboGroup.Text, TestId, cboTest.Text, txtInvestigation.Text, txtRange.Text, txtCharge.Text, txtInvNo.Text}
+                ' The update matches on InvNo and the current TransferSl, so only that line of the
+                ' invoice gets these values.
+                strQuery = "update tblInvestigation set UserIdUpdate=?,InvNo=?,Sl=?,GroupId=?,Groupp=?,TestId=?,Test=?,Investigation=?,Range=?,Charge=? where InvNo= ? and Sl= ? "
+                values = New Object() {UserId, txtInvNo.Text, TransferSl, GroupId, cboGroup.Text, TestId, cboTest.Text, txtInvestigation.Text, txtRange.Text, txtCharge.Text, txtInvNo.Text, TransferSl}
             Else
                 MsgBox("Invalid Update")
             End If
@@ -191,7 +191,7 @@ Partial Public Class frmInvestigation
             ' anything is written.
             txtPaybleAmount.Text = Format(CDec(txtPaybleAmount.Text), "0.00")
 
-            txtPaybleAmount.Text = Val(txtTotal.Text) - Val(txtAdvance.Text)
+            txtPaybleAmount.Text = Format(Val(txtTotal.Text) - (Val(txtAdvance.Text) + Val(txtLess.Text)), "0.00")
 
             If flagSubmit = True Then
                 strQuery = "insert into tblInvestigationMaster(UserIdNew,DetailsFrom,InvNo,Dated,Patient,Address,Doctor,Items,Remarks,Total,Advance,PaybleAmount) values(?,?,?,?,?,?,?,?,?,?,?,?)"
@@ -268,7 +268,7 @@ Partial Public Class frmInvestigation
             DateSmall = Mid(DateSmall, 3, 3)
             ' Days is matched as text, because the value is quoted.
             loadTranfer("Select * from tblTransfer where Days = '" & Days & "'")
-            strQuery = "select count(*) from tblInvestigationMaster where Dated = # " & DtpDate.Value & " # "
+            strQuery = "select count(*) from tblInvestigationMaster where Dated >= #" & Format(DtpDate.Value.Date, "MM\/dd\/yyyy") & "# and Dated < #" & Format(DtpDate.Value.Date.AddDays(1), "MM\/dd\/yyyy") & "# "
             mytable = getSQLResultStart(strQuery, False)
             TransferNoOfInv = mytable.Rows(0).Item(0)
             ' Copying happens only while the quota in tblTransfer is greater than the number of
