@@ -50,9 +50,9 @@ Partial Public Class frmInvestigation
     End Sub
     Private Sub fillTodayRegister()
         Try
-            ' The # delimiters make the text a date literal for Access SQL. The text comes from
-            ' VB's default conversion of the picker's date to a string.
-            strQuery = "select InvNo as [No],Dated,Patient,Address,Total,Advance,PaybleAmount,FullPaid,print from tblInvestigationMaster where Dated = # " & DtpDate.Value & " #  order by InvNo "
+            ' The # delimiters make the text a date literal for Access SQL. The text is the
+            ' picker's date alone, written month first whatever the machine's date format.
+            strQuery = "select InvNo as [No],Dated,Patient,Address,Total,Advance,PaybleAmount,FullPaid,print from tblInvestigationMaster where Dated = # " & DtpDate.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " #  order by InvNo "
             mytable = getSQLResult(strQuery, False)
             gridRegister.DataSource = mytable
             Dim ColumnWidth(8) As Integer
@@ -126,6 +126,8 @@ Partial Public Class frmInvestigation
                 txtCharge.Text = ""
                 MMin = ""
                 MMax = ""
+                FMin = ""
+                FMax = ""
                 Extention = ""
             End If
         Catch
