@@ -86,6 +86,15 @@ Partial Public Class frmInvestigation
             ' Printing runs in both modes. Choosing Preview only adds showing the viewer window
             ' before the print is sent.
             frmReportObj.CRV1.PrintReport()
+            If cboPrev.Text <> "Preview" Then
+                frmReportObj.Dispose()
+                RptDocument.Close()
+                RptDocument.Dispose()
+                RptDocument2.Close()
+                RptDocument2.Dispose()
+                RptDocument3.Close()
+                RptDocument3.Dispose()
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message)
