@@ -292,19 +292,20 @@ Partial Public Class frmInvestigation
 
         Dim Sl_Max As String
         Dim cmd As OleDbCommand, da As OleDbDataAdapter, ds As DataSet
-        strQuery = "Select max(Id) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & "' "
+        strQuery = "Select min(Id) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & "' and Id > ? "
         ds = New DataSet()
         cmd = New OleDbCommand(strQuery, conSoft)
+        cmd.Parameters.AddWithValue("?", Val(txtId.Text))
         da = New OleDbDataAdapter(cmd)
         da.Fill(ds)
 
-        ' Returns "" when no rows exist for this DetailsFrom, because max over no rows is NULL.
+        ' Returns "" when no higher Id exists for this DetailsFrom, because min over no rows is NULL.
         Sl_Max = IIf(IsDBNull(cmd.ExecuteScalar()), "", cmd.ExecuteScalar())
-        Dim SlMax As Integer = Sl_Max
-        ' Stops at the highest Id for this DetailsFrom. Below that it steps by exactly one. For
-        ' example, with a max of 120, Id 118 moves to 119.
-        If Not SlMax = Val(txtId.Text) Then
-            txtId.Text = Val(txtId.Text) + 1
+        Dim SlMax As Integer = Val(Sl_Max)
+        ' Stops at the highest Id for this DetailsFrom. Below that it moves to the next existing
+        ' Id. For example, with Ids 118 and 120, Id 118 moves to 120.
+        If Not Sl_Max = "" Then
+            txtId.Text = SlMax
         End If
         da.Dispose()
         ds.Dispose()
@@ -329,8 +330,8 @@ Partial Public Class frmInvestigation
         Sl_Min = IIf(IsDBNull(cmd.ExecuteScalar()), "", cmd.ExecuteScalar())
 
         ' Stops at the lowest Id for this DetailsFrom. Above that it steps down by exactly one.
-        Dim SlMin As Integer = Sl_Min
-        If Not SlMin = Val(txtId.Text) Then
+        Dim SlMin As Integer = Val(Sl_Min)
+        If Not Sl_Min = "" AndAlso Not SlMin = Val(txtId.Text) Then
             txtId.Text = Val(txtId.Text) - 1
         End If
         da.Dispose()
