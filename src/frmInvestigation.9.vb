@@ -480,6 +480,7 @@ Partial Public Class frmInvestigation
                 cboOthers.Text = dr("Others3").ToString
             Else
                 txtResult.Text = ""
+                cboConsistency2.Text = ""
                 cboNaked.Text = ""
                 cboReaction2.Text = ""
                 cboEntamoeba.Text = ""
@@ -532,6 +533,7 @@ Partial Public Class frmInvestigation
                 txtOthersSF.Text = dr("Remarks1").ToString
             Else
                 txtExamAfter.Text = ""
+                txtQuantity.Text = ""
                 txtColour.Text = ""
                 txtConsistency2.Text = ""
                 txtOdour.Text = ""
