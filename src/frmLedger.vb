@@ -215,7 +215,7 @@ Public Class frmLedger
             mytable = getSQLResult(strQuery, False)
             Total = 0
             For TotalAmount = 0 To mytable.Rows.Count - 1
-                Total = Total + CInt(mytable.Rows(TotalAmount)("Dr").ToString)
+                Total = Total + CDec(mytable.Rows(TotalAmount)("Dr").ToString)
             Next
 
             LnkPaybleAmount.Text = Total
@@ -225,7 +225,7 @@ Public Class frmLedger
             mytable = getSQLResult(strQuery1, False)
             Total = 0
             For TotalAmount = 0 To mytable.Rows.Count - 1
-                Total = Total + CInt(mytable.Rows(TotalAmount)("Cr").ToString)
+                Total = Total + CDec(mytable.Rows(TotalAmount)("Cr").ToString)
             Next
 
             LnkPaidAmount.Text = Total
@@ -252,6 +252,8 @@ Public Class frmLedger
     ''' box.
     ''' </summary>
     Private Sub DrCrCalculation()
+        Cr = "0"
+        Dr = "0"
         Try
             Dim TotalAmount, Total As Decimal
             strQuery1 = "select Cr from tblTransaction where AcNo ='" & Replace(AccountNo, "'", "''") & "' and Date1 >=  #" & DtpDate1.Text & "#   and Date1 <=#  " & dtpDate2.Text & " # "
