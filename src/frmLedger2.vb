@@ -65,30 +65,29 @@ Public Class frmLedger2
             mytable = getSQLResult(strQuery, False)
             Dim DrAmount2 As Decimal = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                ' CInt rounds each amount to a whole number before summing. An empty amount
-                ' throws, the catch shows the message, and no opening row is written.
-                DrAmount2 += CInt(mytable.Rows(I)("DrAmount").ToString)
+                ' Each amount is summed with its fraction kept; an empty amount counts as zero.
+                DrAmount2 += CDec(Val(mytable.Rows(I)("DrAmount").ToString))
             Next
             NetPaybleAmount = DrAmount2
             strQuery = "select CrAmount from tblDuesMaster  where AccountNo='" & SqlText(Me.lblAcNo.Text) & "' and  Dated <= # " & dtpOpDate1.Text & "#"
             mytable = getSQLResult(strQuery, False)
             DrAmount2 = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                DrAmount2 += CInt(mytable.Rows(I)("CrAmount").ToString)
+                DrAmount2 += CDec(Val(mytable.Rows(I)("CrAmount").ToString))
             Next
             CrAmount = DrAmount2
             strQuery = "select DrAmount from tblCashBook  where AccountNo='" & SqlText(Me.lblAcNo.Text) & "' and  Date1 <= # " & dtpOpDate1.Text & "#"
             mytable = getSQLResult(strQuery, False)
             DrAmount2 = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                DrAmount2 += CInt(mytable.Rows(I)("DrAmount").ToString)
+                DrAmount2 += CDec(Val(mytable.Rows(I)("DrAmount").ToString))
             Next
             NetPaybleAmount = Val(NetPaybleAmount) + Val(DrAmount2)
             strQuery = "select CrAmount from tblCashBook  where AccountNo='" & SqlText(Me.lblAcNo.Text) & "' and  Date1 <= # " & dtpOpDate1.Text & "#"
             mytable = getSQLResult(strQuery, False)
             DrAmount2 = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                DrAmount2 += CInt(mytable.Rows(I)("CrAmount").ToString)
+                DrAmount2 += CDec(Val(mytable.Rows(I)("CrAmount").ToString))
             Next
             CrAmount = Val(CrAmount) + Val(DrAmount2)
             Dim Result As String = "0"
@@ -217,7 +216,7 @@ Public Class frmLedger2
             mytable = getSQLResult(strQuery, False)
             Dim DrAmount2 As Decimal = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                DrAmount2 += CInt(mytable.Rows(I)("DrAmount").ToString)
+                DrAmount2 += CDec(Val(mytable.Rows(I)("DrAmount").ToString))
             Next
             LnkPaybleAmount.Text = DrAmount2
             LnkPaybleAmount.Text = Format(CDec(LnkPaybleAmount.Text), "0.00")
@@ -225,7 +224,7 @@ Public Class frmLedger2
             mytable = getSQLResult(strQuery1, False)
             DrAmount2 = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                DrAmount2 += CInt(mytable.Rows(I)("CrAmount").ToString)
+                DrAmount2 += CDec(Val(mytable.Rows(I)("CrAmount").ToString))
             Next
             LnkPaidAmount.Text = DrAmount2
             LnkPaidAmount.Text = Format(CDec(LnkPaidAmount.Text), "0.00")
@@ -250,7 +249,7 @@ Public Class frmLedger2
             mytable = getSQLResult(strQuery, False)
             DrAmount2 = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                DrAmount2 += CInt(mytable.Rows(I)("DrAmount").ToString)
+                DrAmount2 += CDec(Val(mytable.Rows(I)("DrAmount").ToString))
             Next
             LnkPaybleAmount.Text = DrAmount2
             LnkPaybleAmount.Text = Format(CDec(LnkPaybleAmount.Text), "0.00")
@@ -259,7 +258,7 @@ Public Class frmLedger2
             mytable = getSQLResult(strQuery1, False)
             DrAmount2 = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                DrAmount2 += CInt(mytable.Rows(I)("CrAmount").ToString)
+                DrAmount2 += CDec(Val(mytable.Rows(I)("CrAmount").ToString))
             Next
             LnkPaidAmount.Text = DrAmount2
             LnkPaidAmount.Text = Format(CDec(LnkPaidAmount.Text), "0.00")
