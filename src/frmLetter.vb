@@ -296,7 +296,7 @@ Public Class frmLetter
     End Sub
     Private Sub rdoOrdeyByName_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoOrdeyByName.CheckedChanged
         Try
-            strQuery = "select LetterId,Letterdate ,LetterTo,Matter from tblLetter order By LetterTo"
+            strQuery = "select LetterId,Letterdate ,LetterTo,Matter from tblLetter where DeleteMode='N' order By LetterTo"
             mytable = getSQLResult(strQuery, False)
             gridView.DataSource = mytable
             If mytable.Rows.Count > 0 Then
@@ -378,9 +378,11 @@ Public Class frmLetter
             da4.Dispose()
             oDataSet.Dispose()
             If cboLanguage.Text = "Hindi" Then
+                cryRpt.Dispose()
                 cryRptHin.Database.Tables(0).SetDataSource(oDataSet)
                 frmRpt.CRV1.ReportSource = cryRptHin
             Else
+                cryRptHin.Dispose()
                 cryRpt.Database.Tables(0).SetDataSource(oDataSet)
                 frmRpt.CRV1.ReportSource = cryRpt
             End If
