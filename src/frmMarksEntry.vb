@@ -10,6 +10,7 @@ Public Class frmMarksEntry
     Dim FlagSubject As Boolean = False
     Dim GroupId As String
     Dim nonNumberEntered As Boolean = False
+    Dim MarksSaved As Boolean = False
     ''' <summary>
     ''' FA, SA and SA2 are the scales marks are typed on; FAW, SAW and SA2W are the weighted maxima
     ''' the marks are scaled to and checked against.
@@ -336,6 +337,7 @@ Public Class frmMarksEntry
                 strQuery = "insert into tblMarks6(Id,Name6,Class6,Sec6,Roll6) values(?,?,?,?,?)"
                 RunQuery(strQuery, txtAdmNo.Text, txtName.Text, cboClass.Text, cboSection.Text, RollNo)
             End If
+            MarksSaved = True
             cmdNew.Enabled = True
             cmdExit.Enabled = True
             cmdSubmit.Enabled = False
@@ -587,6 +589,7 @@ Public Class frmMarksEntry
         ' Upper-casing makes a typed "ab" match the "AB" absence marker tested below and in
         ' Submit.
         txtMarks.Text = UCase(txtMarks.Text)
+        Dim RawMarks As String = txtMarks.Text
         loadExamCode("Select * from tblExam where Exam =?", cboExamType.Text)
         LoadSubCode("Select * from tblSubject where Subject =? and Classss=? ", cboSubject.Text, cboClass.Text)
         Dim Prefix As String
@@ -618,18 +621,21 @@ Public Class frmMarksEntry
             If cboExamType.Text = "FA1" Or cboExamType.Text = "FA2" Or cboExamType.Text = "FA3" Or cboExamType.Text = "FA4" Then
                 If Val(txtMarks.Text) > Val(FAW) Then
                     MsgBox("Max marks of this subject is " & FAW)
+                    txtMarks.Text = RawMarks
                     txtMarks.Focus()
                     Exit Sub
                 End If
             ElseIf cboExamType.Text = "SA1" Then
                 If Val(txtMarks.Text) > Val(SAW) Then
                     MsgBox("Max marks of this subject is " & SAW)
+                    txtMarks.Text = RawMarks
                     txtMarks.Focus()
                     Exit Sub
                 End If
             Else
                 If Val(txtMarks.Text) > Val(SA2W) Then
                     MsgBox("Max marks of this subject is " & SA2W)
+                    txtMarks.Text = RawMarks
                     txtMarks.Focus()
                     Exit Sub
                 End If
@@ -642,7 +648,9 @@ Public Class frmMarksEntry
         If txtMarks.TextLength > 5 Then
             txtMarks.Text = Format(CDec(txtMarks.Text), "0.00")
         End If
+        MarksSaved = False
         Submit()
+        If Not MarksSaved Then txtMarks.Text = RawMarks
     End Sub
 
     Private Sub CmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
@@ -659,14 +667,14 @@ Public Class frmMarksEntry
                 MsgBox("Please enter Admission No.")
                 Exit Sub
             End If
-            var = Mid(txtAdmNo.Text, 1, 1)
+            var = UCase(Mid(txtAdmNo.Text, 1, 1))
             If var = "A" Then
-                loadName("Select Id,Name,Roll from tblAdm where Id=?", txtAdmNo.Text)
+                loadName("Select * from tblAdm where Id=?", txtAdmNo.Text)
             Else
                 ' A bare number is expanded to an admission number, so 45 becomes "A0000045". Text
                 ' that is not a number makes CInt throw.
                 txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
-                loadName("Select Id,Name,Roll from tblAdm where Id=?", txtAdmNo.Text)
+                loadName("Select * from tblAdm where Id=?", txtAdmNo.Text)
             End If
             ' loadName clears the name when no row matches, so an empty name means the number was
             ' not found.
