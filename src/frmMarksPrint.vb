@@ -3,6 +3,7 @@ Imports System.Data.Odbc
 Imports System.Data.OleDb
 Imports Microsoft.Office.Interop
 Imports Word = Microsoft.Office.Interop.Word
+Imports CrystalDecisions.CrystalReports.Engine
 Public Class frmMarksPrint
     Dim rowcounter As Integer
 
@@ -67,7 +68,11 @@ Public Class frmMarksPrint
                 End If
             Else
                 ' A number without the leading "A" is rebuilt as a full id, so "123" becomes
-                ' "A0000123". Non-numeric text makes CInt throw here.
+                ' "A0000123". Non-numeric text is reported as not registered.
+                If Not IsNumeric(txtAdmNo.Text) Then
+                    MsgBox("This Admission No is not registered.")
+                    Exit Sub
+                End If
                 txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
                 If Not isidexist("select count(Id) from tblAdm where  Id = '" & SqlText(txtAdmNo.Text) & "' ") Then
                     MsgBox("This Admission No is not registered.")
@@ -86,7 +91,11 @@ Public Class frmMarksPrint
         End If
 
         mytable = getSQLResult("select Id from tblExam where Exam='" & SqlText(cboTerminal.Text) & "'", False)
-        ' If the chosen exam name has no row in tblExam, Rows(0) throws and nothing prints.
+        ' If the chosen exam name has no row in tblExam, nothing prints.
+        If mytable.Rows.Count = 0 Then
+            MsgBox("Please select Terminal")
+            Exit Sub
+        End If
         Terminal = mytable.Rows(0)("Id").ToString
         ' This updates every tblCompany row. PrintLotus reads tblCompany into QryCompany, so this
         ' must run before the print loop for the reports to get this term and session.
@@ -212,18 +221,34 @@ Public Class frmMarksPrint
             MyReport.CRV1.RefreshReport()
             ' Any value other than "Print" opens the preview window.
             If cboPrint.Text <> "Print" Then
+                AddHandler MyReport.FormClosed, AddressOf ReportForm_FormClosed
+                ReleaseReports(MyReport.CRV1.ReportSource, cryRpt, cryRpt1, cryRpt2)
                 MyReport.Show()
-
+                MyReport.CRV1.PrintReport()
             Else
+                MyReport.CRV1.PrintReport()
                 MyReport.Close()
                 MyReport.Dispose()
+                ReleaseReports(Nothing, cryRpt, cryRpt1, cryRpt2)
             End If
-            MyReport.CRV1.PrintReport()
         Catch ex As Exception
             ' Errors are caught per student, so one failing sheet shows a message and the class
             ' loop goes on with the next student.
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub ReleaseReports(ByVal keep As Object, ByVal ParamArray docs() As ReportDocument)
+        For Each doc As ReportDocument In docs
+            If doc IsNot Nothing AndAlso doc IsNot keep Then
+                doc.Close()
+                doc.Dispose()
+            End If
+        Next
+    End Sub
+
+    Private Sub ReportForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        ReleaseReports(Nothing, TryCast(CType(sender, frmReport).CRV1.ReportSource, ReportDocument))
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
