@@ -450,6 +450,7 @@ Public Class frmMarksReady1
             GradePer = Val((Val(TotT1) * 100)) / Val(TF1)
             FindGrade()
             GT = Grade
+            If cboType.Text <> "Term - II" Then TotalGradePoint = Val(TotalGradePoint) + Val(GradePoint)
             ' This runs on every subject pass with the running totals. Only after the last subject
             ' do TotFA1, TotFA2 and TotSA1 hold the full sums.
             strQuery = "update tblMarks5 set " & _
@@ -469,6 +470,7 @@ Public Class frmMarksReady1
             ' Second-term work happens only when the exam name text is exactly "Term - II". Any
             ' other exam writes term-1 figures only.
             If cboType.Text = "Term - II" Then
+                TotFA3 = "" : TotFA4 = "" : TotSA2 = ""
                 strQuery = "select M" & subNo & "FA3 from tblMarks2 " & _
                            " where Id='" & Id.Replace("'", "''") & "'"
                 mytable = getSQLResult(strQuery, False)
@@ -485,7 +487,7 @@ Public Class frmMarksReady1
                 TotSA2 = mytable.Rows(0)("M" & subNo & "SA2").ToString
                 Tota = Val(Tota) + Val(TotSA2)
                 TotT2 = Val(TotFA3) + Val(TotFA4) + Val(TotSA2)
-                GradePer = Val((Val(TotT2) * 100)) / Val(TF1)
+                GradePer = Val((Val(TotT2) * 100)) / (Val(f1) * 2 + Val(f3))
                 FindGrade()
                 GT = Grade
                 MF = Val(TotFA1) + Val(TotFA2) + Val(TotFA3) + Val(TotFA4)
@@ -540,6 +542,10 @@ Public Class frmMarksReady1
         ' The overall percentage is the sum of both terms' marks against the class TotalMarks. For
         ' example, 450 out of 500 gives 90, which is A2.
         GradePer = Val((Val(GOT) * 100)) / Val(TF)
+        If cboType.Text = "Term - II" Then
+            getSQLResult("update tblMarks5 set PerO='" & Format(CDec(Val(GradePer)), "0.00") & "' " & _
+                         "where Id='" & Id.Replace("'", "''") & "'  ", False)
+        End If
         FindGrade()
         ' The average grade point is taken over all subjects and replaces the GradePoint set just
         ' above. For example, a total of 42 over 5 subjects gives "8.4".
