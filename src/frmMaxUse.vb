@@ -65,9 +65,9 @@ Public Class frmMaxUse
                         Mytable2 = getSQLResult(strQuery1, False)
                         Dim Total As Integer = 0
                         For i As Integer = 0 To Mytable2.Rows.Count - 1
-                            ' An empty or non-numeric Renewal makes CDec throw, which ends the
-                            ' whole run.
-                            Total = Total + CDec(Mytable2.Rows(i).Item("Renewal").ToString())
+                            ' An empty or null Renewal is skipped; a non-numeric one makes CDec
+                            ' throw, which ends the whole run.
+                            If Mytable2.Rows(i).Item("Renewal").ToString() <> "" Then Total = Total + CDec(Mytable2.Rows(i).Item("Renewal").ToString())
                         Next
                         strTotal = Total
                         ' Members with no renewals are left out.
