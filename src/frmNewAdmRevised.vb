@@ -46,11 +46,17 @@ Public Class frmNewAdmRevised
             ' number and padded to seven digits after an "A", so "42" becomes "A0000042". The
             ' rewritten text stays in the box and is reused for the fee status lookup.
             strAdm = Mid(txtAdmNo.Text, 1, 1)
-            If strAdm = "A" Then
+            If UCase(strAdm) = "A" Then
+                txtAdmNo.Text = UCase(txtAdmNo.Text)
                 ' Doubling single quotes keeps the typed text inside the quoted SQL literal.
                 Call loadName("Select * from tblAdm where Id='" & Replace(txtAdmNo.Text, "'", "''") & "'")
             Else
-                txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
+                Try
+                    txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
+                Catch ex As Exception
+                    MsgBox("This Admission No is not registered.")
+                    Exit Sub
+                End Try
                 Call loadName("Select * from tblAdm where Id='" & Replace(txtAdmNo.Text, "'", "''") & "'")
             End If
             ' A blank name is the only sign that no pupil was found, because loadName clears the
@@ -85,7 +91,11 @@ Public Class frmNewAdmRevised
                 ' before the pupil fields are filled.
                 If continuee = "N" Then
                     MsgBox("A/c of This Candidate has been closed.")
-
+                    txtName.Text = ""
+                    txtFather.Text = ""
+                    txtClass.Text = ""
+                    txtSection.Text = ""
+                    txtRoll.Text = ""
                     Exit Sub
                 End If
                 ' Fee status must load before LoadChecked, because LoadChecked reads the Paid
