@@ -369,6 +369,7 @@ Public Class frmPhone
     ''' </summary>
     Private Sub cboUpdate_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboUpdate.SelectedIndexChanged
         loadindividual("Select * from tblPhoneMaster where Name='" & SqlText(Me.cboUpdate.Text) & "' ")
+        flagInsert = False
     End Sub
     Private Sub txtAddress_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAddress.KeyDown
         If e.KeyCode = Keys.Enter Then
@@ -418,7 +419,7 @@ Public Class frmPhone
             txtRemarks.Text = StrConv(txtRemarks.Text, vbProperCase)
             ' The KeyEventArgs is passed only to satisfy the handler signature. Submit takes no
             ' arguments.
-            CmdSubmit_Click(Me, e)
+            If cmdSubmit.Enabled = True Then CmdSubmit_Click(Me, e)
         End If
     End Sub
 End Class
