@@ -85,10 +85,11 @@ Public Class frmPrevBalance
     Private Sub txtAdmNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAdmNo.KeyDown
         If e.KeyCode = Keys.Enter Then
             If txtAdmNo.Text = "" Then MsgBox("Please enter Admission No.") : Exit Sub
-            var = Mid(txtAdmNo.Text, 1, 1)
+            var = UCase(Mid(txtAdmNo.Text, 1, 1))
             If var = "A" Then
                 Call loadName("Select * from tblFeeStatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
             Else
+                If Not IsNumeric(txtAdmNo.Text) Then MsgBox("Please enter a valid Admission No.") : Exit Sub
                 txtAdmNo.Text = "A" + Format(CInt(txtAdmNo.Text), "0000000")
                 Call loadName("Select * from tblFeeStatus where AdmNo='" & txtAdmNo.Text & "'")
             End If
@@ -120,6 +121,7 @@ Public Class frmPrevBalance
 
         End Select
         If e.KeyCode = Keys.Enter Then
+            If txtAmount.Text <> "" And Not IsNumeric(txtAmount.Text) Then MsgBox("Please enter a valid amount.") : Exit Sub
             If txtAmount.Text <> "" Then txtAmount.Text = Format(CDec(txtAmount.Text), "0.00") Else txtAmount.Text = "0.00"
             txtRemarks.Focus()
         ElseIf e.KeyCode = Keys.Up Then
