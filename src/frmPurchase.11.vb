@@ -140,28 +140,27 @@ Partial Public Class frmPurchase
     End Sub
 
     ''' <summary>
-    ''' Returns the total of PaidAmount in tblCashBook for rows whose AgainstPurNo matches PurNo.
+    ''' Returns the total of PaidAmount in tblCashBook for rows whose AgainstPurNo matches InvoiceNo.
     ''' Each amount is rounded to a whole number by CInt before it is added, so 250.50 and 100.25
-    ''' give 250 + 100 = 350. If anything throws, the message is shown and the function returns 0,
-    ''' the Integer default.
+    ''' give 250 + 100 = 350. If anything throws, the exception is passed on to the caller.
     ''' </summary>
     Private Function CurrentLedger(ByVal InvoiceNo As String) As Integer
         Try
             Dim i As Decimal
 
-            strQuery1 = "select PaidAmount from tblCashBook where AgainstPurNo ='" & Replace(PurNo, "'", "''") & "'"
-            mytable = getSQLResult(strQuery1, False)
+            strQuery1 = "select PaidAmount from tblCashBook where AgainstPurNo ='" & Replace(InvoiceNo, "'", "''") & "'"
+            Dim dtPaid As DataTable = getSQLResult(strQuery1, False)
             Dim Paid As Decimal
             Paid = Decimal.Zero
-            For i = 0D To mytable.Rows.Count - 1
-                Paid = Paid + CInt(mytable.Rows(CInt(i)).Item("PaidAmount").ToString())
+            For i = 0D To dtPaid.Rows.Count - 1
+                Paid = Paid + CInt(dtPaid.Rows(CInt(i)).Item("PaidAmount").ToString())
             Next
             Dim TotalAmount As Decimal = Paid
 
             Return CInt(TotalAmount)
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
 
         End Try
     End Function
