@@ -17,6 +17,7 @@ Partial Public Class frmPurchase
                 GroupTransfer.Visible = False
                 MsgBox("Please search InvNo for Transfer.")
                 txtSearch.Focus()
+                Exit Sub
             End If
             TransferToPurchaseDetails()
             TransferToPurchaseMaster()
@@ -308,7 +309,7 @@ Partial Public Class frmPurchase
             End If
             If txtSScheme1.Text <> "" Then
                 txtSScheme1.Text = Format(CDec(txtSScheme1.Text), "0")
-                txtSScheme2.Text = Format(CDec(txtSScheme2.Text), "0")
+                If txtSScheme2.Text <> "" Then txtSScheme2.Text = Format(CDec(txtSScheme2.Text), "0")
             End If
             txtSPTS.Focus()
         End If
