@@ -221,6 +221,7 @@ Partial Public Class frmPurchase
                 SplDiscValue = drow("SplDiscValue").ToString
                 txtBatchToPrint.Text = drow("BatchToPrint").ToString
                 FlatRate = drow("FlatRate").ToString
+                txtFlatRate.Text = FlatRate
                 Profit = drow("Profit").ToString
                 dbSqlDataAdapter.Dispose()
                 dbSqlDataSet.Dispose()
