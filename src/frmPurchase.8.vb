@@ -299,6 +299,7 @@ Partial Public Class frmPurchase
             Else
                 txtMrp.Text = ""
                 txtRate.Text = ""
+                txtMarzine.Text = ""
                 Marzine = ""
                 txtPTD.Text = ""
                 txtSPTD.Text = ""
@@ -392,6 +393,7 @@ Partial Public Class frmPurchase
                 txtMrp.Text = ""
                 txtRate.Text = ""
                 PurRate = ""
+                NetRate = ""
                 Marzine = ""
                 txtPTD.Text = ""
                 txtSPTD.Text = ""
