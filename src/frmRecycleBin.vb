@@ -63,6 +63,10 @@ Public Class frmRecycleBin
             MsgBox("Some misteques in Restoring.")
         End If
         lblMsg.Text = "Restore Complete"
+        ID = ""
+        TableName = ""
+        Me.gridView.Focus()
+        gridView_Click(Me, e)
     End Sub
 
     Private Sub Fillgrid()
@@ -850,6 +854,8 @@ Public Class frmRecycleBin
         getSQLResult("Delete from tblRecycleBin", False)
         RecycleAccount()
         RecycleCashBook()
+        RecycleCreditNote()
+        RecycleDebitNote()
         RecycleGeneral()
         RecycleLetter()
         RecycleProduct()
