@@ -37,11 +37,12 @@ Public Class frmRemarks
 
     ''' <summary>
     ''' Builds the next serial as "R" plus one more than the number after the first character of
-    ''' max(SlNo). Example: max "R12" gives "R13"; an empty table gives "R1".
+    ''' the highest SlNo, taken by length and then by text. Example: "R12" gives "R13"; an empty
+    ''' table gives "R1".
     ''' </summary>
     Private Function AutoCode() As String
 
-        strQuery = "Select max(SlNo) from tblRemarks "
+        strQuery = "Select top 1 SlNo from tblRemarks order by Len(SlNo) desc, SlNo desc "
         Dim da As OleDb.OleDbDataAdapter
         Dim cmd As OleDb.OleDbCommand
         Dim Ds As DataSet
@@ -76,7 +77,7 @@ Public Class frmRemarks
     ''' </summary>
     Private Function AutoCodeCode() As String
 
-        strQuery = "Select max(SlNo) from tblRemarks "
+        strQuery = "Select top 1 SlNo from tblRemarks order by Len(SlNo) desc, SlNo desc "
         Dim da As OleDb.OleDbDataAdapter
         Dim cmd As OleDb.OleDbCommand
         Dim Ds As DataSet
@@ -160,6 +161,7 @@ Public Class frmRemarks
                 lblMsg.Text = "Update Successfully."
                 cmdUpdate.Focus()
             End If
+            flagInsert = False
 
         Catch ex As Exception
             MsgBox(ex.Message)
