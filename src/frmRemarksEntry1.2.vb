@@ -22,7 +22,7 @@ Partial Public Class frmRemarksEntry1
         ' Val returns a Double, and storing it in a Long rounds away any fraction before the words
         ' are built.
         N = Val(PayAmount)
-        ' Without this, 100 would end in "HUNDRED AND", because the zero remainder adds no words.
+        ' 100 is returned directly as ONE HUNDRED.
         If N = 100 Then
             Inwords = "ONE HUNDRED"
             Exit Sub
@@ -92,7 +92,9 @@ Partial Public Class frmRemarksEntry1
         End If
         ' The count of thousands is spelled with the same rule as the last two digits: a direct
         ' word up to 20, otherwise tens plus units.
-        If B < 21 Then
+        If B >= 100 Then
+            NUMBERTOWORD111 = NUMBERTOWORD111(CLng(B))
+        ElseIf B < 21 Then
             NUMBERTOWORD111 = RD(B - 1)
         Else
             C = Int(B / 10)
@@ -107,7 +109,8 @@ Partial Public Class frmRemarksEntry1
 1956:
         B = Int(B / 100)
         If B Then
-            NUMBERTOWORD111 = NUMBERTOWORD111 & RD(B - 1) & " HUNDRED AND "
+            NUMBERTOWORD111 = NUMBERTOWORD111 & RD(B - 1) & " HUNDRED "
+            If A Mod 100 <> 0 Then NUMBERTOWORD111 = NUMBERTOWORD111 & "AND "
         End If
         B = A Mod 100
         ' A remainder of 0 falls to the tens branch, where RH(0) is empty, so nothing is added.
