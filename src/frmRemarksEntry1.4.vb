@@ -262,28 +262,6 @@ Partial Public Class frmRemarksEntry1
             cboR16.Visible = False
             cboRD16.Visible = False
         End If
-        lblR16.Visible = True
-        lblRH16.Visible = True
-        cboR16.Visible = True
-        cboRD16.Visible = True
-
-        cboRD1.Visible = True
-        cboRD1.Visible = True
-        cboRD2.Visible = True
-        cboRD3.Visible = True
-        cboRD4.Visible = True
-        cboRD5.Visible = True
-        cboRD6.Visible = True
-        cboRD7.Visible = True
-        cboRD8.Visible = True
-        cboRD9.Visible = True
-        cboRD10.Visible = True
-        cboRD11.Visible = True
-        cboRD12.Visible = True
-        cboRD13.Visible = True
-        cboRD14.Visible = True
-        cboRD15.Visible = True
-        cboRD16.Visible = True
     End Sub
 
     ''' <summary>
@@ -414,7 +392,11 @@ Partial Public Class frmRemarksEntry1
             Else
                 ' A number typed without the leading "A" is padded to seven digits and prefixed,
                 ' e.g. "42" becomes "A0000042", so it matches stored Ids of that form. Text that
-                ' is not a number makes CInt throw here, outside any Try.
+                ' is not a number is reported as not registered.
+                If Not IsNumeric(txtAdmNo.Text) Then
+                    MsgBox("This Admission No is not registered.")
+                    Exit Sub
+                End If
                 txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
                 loadName("Select Id,Candidate,RollNo from tblAdm where Id='" & txtAdmNo.Text & "'")
             End If
