@@ -148,7 +148,11 @@ Partial Public Class frmRemarksEntry1
     Private Sub cboR14_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboR14.KeyDown
         If e.KeyCode = 13 Then
             If cboR15.Visible = False Then
-                CmdSubmit_Click(Me, e)
+                If cboRD11.Visible = True Then
+                    cboRD11.Focus()
+                Else
+                    CmdSubmit_Click(Me, e)
+                End If
             Else
                 cboR15.Focus()
             End If
