@@ -21,12 +21,14 @@ Partial Public Class frmResultPublish
         ftpRequest.UseBinary = True
 
         Dim fileBytes As Byte() = System.IO.File.ReadAllBytes(originalFile)
-        Dim requestStream As System.IO.Stream = ftpRequest.GetRequestStream()
-        requestStream.Write(fileBytes, 0, fileBytes.Length)
-        requestStream.Close()
+        Using requestStream As System.IO.Stream = ftpRequest.GetRequestStream()
+            requestStream.Write(fileBytes, 0, fileBytes.Length)
+            requestStream.Close()
+        End Using
 
-        Dim ftpResponse As Net.FtpWebResponse = ftpRequest.GetResponse()
-        ftpResponse.Close()
+        Using ftpResponse As Net.FtpWebResponse = ftpRequest.GetResponse()
+            ftpResponse.Close()
+        End Using
         MsgBox("Result Publish successfully.")
     End Sub
 End Class
