@@ -112,12 +112,13 @@ Public Class frmSLC
             If txtAdmNo.Text = "" Then
                 MsgBox("Please enter Admission No")
                 txtAdmNo.Focus()
+                Exit Sub
             End If
 
             If txtName.Text = "" Then
                 MsgBox("Please enter Student Name.-")
                 txtName.Focus()
-
+                Exit Sub
             End If
 
 
@@ -168,17 +169,18 @@ Public Class frmSLC
                       UserId, txtSLNo.Text, dtpDated.Text, txtAdmNo.Text, txtName.Text, txtFather.Text, cboFOccu.Text, txtMother.Text, txtCVillage.Text, cboCCity.Text, txtCDistric.Text, txtCState.Text, txtCPin.Text, txtPVillage.Text, txtPCity.Text, txtPDistric.Text, txtPState.Text, txtPPin.Text, cboClass.Text, cboDiv.Text, cboPromoted.Text, cboMedium.Text, dtpAdmDate.Text, cboGender.Text, dtpDOB.Text, txtCharacter.Text, txtReason.Text)
 
             ElseIf flagInsert = False Then
-                ' This matches the row by SlNo, which is the last value passed. Name is not in the
-                ' SET list, so an amended name is not written.
-                strQuery = "update tblCLC set UserIdUpdate=?,Dated=?,AdmNo=?,Father=?,FOccupation=?,Mother=?,CVillage=?,CCity=?,CDistric=?,CState=?,CPin=?,PVillage=?,PCity=?,PDistric=?,PState=?,PPin=?,Class=?,Div=?,PromotedClass=?,Medium=?,Admdate=?,Gender=?,DOB=?,Character1=?,LReason=? where SlNo=?"
+                ' This matches the row by SlNo, which is the last value passed. Name is in the
+                ' SET list, so an amended name is written.
+                strQuery = "update tblCLC set UserIdUpdate=?,Dated=?,AdmNo=?,Name=?,Father=?,FOccupation=?,Mother=?,CVillage=?,CCity=?,CDistric=?,CState=?,CPin=?,PVillage=?,PCity=?,PDistric=?,PState=?,PPin=?,Class=?,Div=?,PromotedClass=?,Medium=?,Admdate=?,Gender=?,DOB=?,Character1=?,LReason=? where SlNo=?"
                 dbSqlCommand = NewCommand(strQuery, _
-                      UserId, dtpDated.Text, txtAdmNo.Text, txtFather.Text, cboFOccu.Text, txtMother.Text, txtCVillage.Text, cboCCity.Text, txtCDistric.Text, txtCState.Text, txtCPin.Text, txtPVillage.Text, txtPCity.Text, txtPDistric.Text, txtPState.Text, txtPPin.Text, cboClass.Text, cboDiv.Text, cboPromoted.Text, cboMedium.Text, dtpAdmDate.Text, cboGender.Text, dtpDOB.Text, txtCharacter.Text, txtReason.Text, txtSLNo.Text)
+                      UserId, dtpDated.Text, txtAdmNo.Text, txtName.Text, txtFather.Text, cboFOccu.Text, txtMother.Text, txtCVillage.Text, cboCCity.Text, txtCDistric.Text, txtCState.Text, txtCPin.Text, txtPVillage.Text, txtPCity.Text, txtPDistric.Text, txtPState.Text, txtPPin.Text, cboClass.Text, cboDiv.Text, cboPromoted.Text, cboMedium.Text, dtpAdmDate.Text, cboGender.Text, dtpDOB.Text, txtCharacter.Text, txtReason.Text, txtSLNo.Text)
             Else
                 MsgBox("Invalid Update")
             End If
             dbSqlCommand.ExecuteNonQuery()
 
             strQuery = "update tblAdm set Continuee='N' where Id=?"
+            NewCommand(strQuery, txtAdmNo.Text).ExecuteNonQuery()
             strQuery = "update tblFeeStatus set Continuee='N' where AdmNo=?"
             ' Runs after both insert and amend. It marks the pupil's fee status rows as not
             ' continuing, matched on admission number.
@@ -245,12 +247,13 @@ Public Class frmSLC
 
             ' This removes the row itself, matched on the serial now on screen.
             NewCommand("Delete * from tblCLC where SlNo=?", txtSLNo.Text).ExecuteNonQuery()
-            ' After the delete, the form moves to the highest remaining serial.
-            MaxCode()
-            loadindividual("SELECT * FROM tblCLC  where SlNo=?", txtSLNo.Text)
 
             strQuery = "update tblAdm set Continuee='Y' where Id=?"
             NewCommand(strQuery, txtAdmNo.Text).ExecuteNonQuery()
+
+            ' After the delete, the form moves to the highest remaining serial.
+            MaxCode()
+            loadindividual("SELECT * FROM tblCLC  where SlNo=?", txtSLNo.Text)
 
 
             lblMsg.Text = "Delete successfully."
@@ -565,6 +568,10 @@ Public Class frmSLC
                 loadAdm("select * from tblAdm where Id=?", txtAdmNo.Text)
             Else
                 ' Anything else must be numeric for CInt. For example, "42" becomes "A0000042".
+                If Not IsNumeric(txtAdmNo.Text) Then
+                    MsgBox("Please enter Admission No.")
+                    Exit Sub
+                End If
                 txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
                 loadAdm("select * from tblAdm where Id=?", txtAdmNo.Text)
             End If
