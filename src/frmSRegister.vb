@@ -3,6 +3,8 @@ Public Class frmSRegister
     Private reportdaStudent As OleDb.OleDbDataAdapter
     Dim Total, VatAmt, NetAmt, Table, InvNo, Shift As String
     Dim rowcounter As Integer
+    Dim shiftFailed As Boolean
+    Dim inGridClick As Boolean
     Private Sub cmdClick_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClick.Click
         ' This empties the whole register, not just the chosen range, so every Shift mark is lost
         ' on each Click and must be set again.
@@ -58,9 +60,10 @@ Public Class frmSRegister
         Dim Dated As String
         Dim Tableno As String
         Try
+            shiftFailed = False
 
-            ' Every run copies all marked rows, whatever the date range, and nothing here checks
-            ' tblSRegister2 for rows already copied.
+            ' Every run reads all marked rows, whatever the date range, and a row whose InvNo is
+            ' already in tblSRegister2 is not copied again.
             mytable = getSQLResult("Select InvNo, Dated, TableNo,Total,VatAmt,NetAmt from tblSRegister  where Shift='Y' order by InvNo ", False)
             j = mytable.Rows.Count
             For i = 0 To j - 1
@@ -71,11 +74,14 @@ Public Class frmSRegister
                 VatAmt = mytable.Rows(i)(4).ToString
                 NetAmt = mytable.Rows(i)(5).ToString
 
-                strQuery = "Insert into tblSRegister2(InvNo, Dated, TableNo,Total,VatAmt,NetAmt) values(?,?,?,?,?,?)"
-                ExecuteParameterized(strQuery, InvNo, Dated, Tableno, Total, VatAmt, NetAmt)
+                If isidexist("select count(InvNo) from tblSRegister2 where InvNo = " & InvNo & " ") = False Then
+                    strQuery = "Insert into tblSRegister2(InvNo, Dated, TableNo,Total,VatAmt,NetAmt) values(?,?,?,?,?,?)"
+                    ExecuteParameterized(strQuery, InvNo, Dated, Tableno, Total, VatAmt, NetAmt)
+                End If
             Next
 
         Catch ex As Exception
+            shiftFailed = True
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -115,7 +121,9 @@ Public Class frmSRegister
             getSQLResult("Update tblSRegister set Shift='" & Shift & "' where InvNo =" & gridRegister.Item(n, 1) & " ", False)
             flagInsert = False
         End If
+        inGridClick = True
         Fillgrid()
+        inGridClick = False
         ShiftedAmt()
     End Sub
     Private Function CurrentLedger()
@@ -280,6 +288,7 @@ Public Class frmSRegister
     End Sub
 
     Private Sub gridRegister_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridRegister.CurrentCellChanged
+        If inGridClick OrElse Control.MouseButtons <> System.Windows.Forms.MouseButtons.None Then Exit Sub
         GridClick()
     End Sub
 
@@ -291,7 +300,7 @@ Public Class frmSRegister
 
         Else
             fillShift()
-            MsgBox("Shift Successfully.")
+            If Not shiftFailed Then MsgBox("Shift Successfully.")
         End If
 
     End Sub
