@@ -317,9 +317,9 @@ Public Class frmSection
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            ' The handler is called directly, so Enter runs Submit even while the Submit button is
-            ' disabled.
-            CmdSubmit_Click(Me, e)
+            ' The handler is called directly, so Enter runs Submit only while the Submit button is
+            ' enabled.
+            If cmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
         Else
             If e.KeyCode = Keys.Up Then
                 cboClass.Focus()
