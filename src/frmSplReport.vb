@@ -65,9 +65,9 @@ Public Class frmSplReport
                     Exit Sub
 
                 End If
-                ' The name is checked against every row of tblGeneralMaster, whatever its GroupId,
-                ' while the list only offers GroupId '1'.
-                check = isidexist("select count(Name) from tblGeneralMaster where  Name = '" & Replace(cboGroup.Text, "'", "''") & "' ")
+                ' The name is checked against the GroupId '1' rows of tblGeneralMaster, the same
+                ' set the list offers.
+                check = isidexist("select count(Name) from tblGeneralMaster where GroupId = '1' and Name = '" & Replace(cboGroup.Text, "'", "''") & "' ")
                 If check = False Then
                     MsgBox("This Name is not found.")
                     cboGroup.Focus()
@@ -91,7 +91,11 @@ Public Class frmSplReport
             dbSqlCommand.Connection = conSoft
             dbSqlCommand.CommandText = strQuery
             dbSqlCommand.CommandType = CommandType.Text
-            dbSqlCommand.ExecuteNonQuery()
+            Dim affected As Integer = dbSqlCommand.ExecuteNonQuery()
+            If affected = 0 Then
+                MsgBox("This Special Report is not found.")
+                Exit Sub
+            End If
             ' The buttons leave edit mode only after the write succeeds. On an exception they stay
             ' as they were, so the user can retry or press Out.
             cmdNew.Enabled = True
@@ -130,6 +134,7 @@ Public Class frmSplReport
             row = gridView.CurrentRowIndex
             ' This is remembered so that the Grid button can reselect the same row.
             rowcounter = row
+            Id = gridView.Item(row, 0) & ""
             ' Appending "" turns an empty cell into a string before Replace.
             strQuery = "select * from tblSplReport where Groupp ='" & Replace(gridView.Item(row, 0) & "", "'", "''") & "'"
 
@@ -332,7 +337,7 @@ Public Class frmSplReport
         fillgrid()
         If mytable.Rows.Count > 0 Then
 
-            If Id = "" Then
+            If Id = "" OrElse rowcounter >= mytable.Rows.Count Then
             Else
                 gridView.Select(rowcounter)
             End If
