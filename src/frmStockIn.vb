@@ -411,13 +411,13 @@ Public Class frmStockIn
     Private Sub txtQty_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtQty.KeyDown
         nonNumberEntered = False
         ' Detemine whether the keystroke is number from the top of the keyboard.   
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             '  Determine whether the keystroke is number from the keypad. 
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 ' Detemine whether the keystroke is a backspace. 
                 If e.KeyCode <> Keys.Back Then
                     'check decimal
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         'hide the character typed because it is not number 
                         nonNumberEntered = True
                     End If
