@@ -113,7 +113,7 @@ Public Class frmSubject
             Else
                 txtCalculate.Text = UCase(txtCalculate.Text)
             End If
-            If isidexist("select count(Sub) from tblSubCode where  Sub = '" & SqlText(txtSubject.Text) & "' ") = True Then
+            If flagInsert = False Then
                 strQuery = "Update tblSubCode Set Sub='" & SqlText(txtSubject.Text) & "',Prefix='" & SqlText(txtPrefix.Text) & "',FA='" & SqlText(txtFA.Text) & "',FAW='" & SqlText(txtFAW.Text) & "',SA1='" & SqlText(txtSA.Text) & "',SA1W='" & SqlText(txtSAW.Text) & "',SA2='" & SqlText(txtSA2.Text) & "',SA2W='" & SqlText(txtSA2W.Text) & "', Cal='" & SqlText(txtCalculate.Text) & "'   where Code=" & Val(txtId.Text) & " "
                 getSQLResult(strQuery, False)
                 UpdateSubjectTable()
@@ -167,9 +167,9 @@ Public Class frmSubject
                 noofsubject = "0"
             End If
 
-            mytable = getSQLResult("select Sum(FAW), Sum(SA1W),Sum(SA2)  from tblSubject where   Classss='" & SqlText(ClassSS) & "'  and Cal='Y' ", False)
+            mytable = getSQLResult("select Sum(FAW), Sum(SA1W),Sum(SA2W)  from tblSubject where   Classss='" & SqlText(ClassSS) & "'  and Cal='Y' ", False)
             Tofa = Val(mytable.Rows(0).Item(0).ToString) * 4 / 100
-            TotSA = Val(Val(mytable.Rows(0).Item(1).ToString) + Val(mytable.Rows(0).Item(1).ToString)) / 100
+            TotSA = Val(Val(mytable.Rows(0).Item(1).ToString) + Val(mytable.Rows(0).Item(2).ToString)) / 100
             getSQLResult("Update tblClass set TotalMarks='" & TotalF & "',TotDiv='" & Faaverage & "',NoofSub='" & noofsubject & "',TotDivFA='" & Tofa & "',TotDivSA='" & TotSA & "' where Namee='" & SqlText(ClassSS) & "'", False)
         Next
 
@@ -444,7 +444,7 @@ Public Class frmSubject
         If e.KeyCode = Keys.Enter Then
             txtSA2.Focus()
         ElseIf e.KeyCode = Keys.Up Then
-            txtFAW.Focus()
+            txtSA.Focus()
         End If
     End Sub
     Private Sub txtSAW_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSAW.KeyPress
@@ -485,7 +485,7 @@ Public Class frmSubject
         End If
 
         If e.KeyCode = Keys.Enter Then
-            CmdSubmit_Click(Me, e)
+            If Me.cmdSubmit.Enabled = True Then CmdSubmit_Click(Me, e)
         ElseIf e.KeyCode = Keys.Up Then
             txtSA2.Focus()
         End If
