@@ -115,6 +115,11 @@ Public Class frmTeacherSign
             ' amount as two-decimal text, e.g. "1500" into "1500.00". Non-numeric text makes CDec
             ' throw, the Catch below reports it, and nothing is saved.
             Call NotNull()
+            If Trim(cboClass.Text) = "" Then
+                MsgBox("Plese select Class.")
+                cboClass.Focus()
+                Exit Sub
+            End If
             ' NotNull has already reformatted these boxes, so entries such as "0" or "0.0" arrive
             ' here as "0.00" and are rejected together with blank ones.
             If txtAnnual.Text = "0.00" Or txtAnnual.Text = "" Then
@@ -337,6 +342,15 @@ Public Class frmTeacherSign
         End Try
     End Sub
 
+    Private Function FormatAmount(ByVal value As String) As String
+        Try
+            Return Format(CDec(value), "0.00")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Return value
+        End Try
+    End Function
+
     Private Sub ClearText()
         Try
             ' cboClass is left as it is, so the class choice survives a clear.
@@ -455,7 +469,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtAdmForm.Text <> "" Then
-                txtAdmForm.Text = Format(CDec(txtAdmForm.Text), "0.00")
+                txtAdmForm.Text = FormatAmount(txtAdmForm.Text)
             Else
                 txtAdmForm.Text = "0.00"
             End If
@@ -478,7 +492,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtAdmFee.Text <> "" Then
-                txtAdmFee.Text = Format(CDec(txtAdmFee.Text), "0.00")
+                txtAdmFee.Text = FormatAmount(txtAdmFee.Text)
             Else
                 txtAdmFee.Text = "0.00"
             End If
@@ -504,7 +518,7 @@ Public Class frmTeacherSign
         ' Exam, then submit; Up steps back.
         If e.KeyCode = Keys.Enter Then
             If txtAnnual.Text <> "" Then
-                txtAnnual.Text = Format(CDec(txtAnnual.Text), "0.00")
+                txtAnnual.Text = FormatAmount(txtAnnual.Text)
             Else
                 txtAnnual.Text = "0.00"
             End If
@@ -527,7 +541,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtTution.Text <> "" Then
-                txtTution.Text = Format(CDec(txtTution.Text), "0.00")
+                txtTution.Text = FormatAmount(txtTution.Text)
             Else
                 txtTution.Text = "0.00"
             End If
@@ -550,7 +564,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtPupil.Text <> "" Then
-                txtPupil.Text = Format(CDec(txtPupil.Text), "0.00")
+                txtPupil.Text = FormatAmount(txtPupil.Text)
             Else
                 txtPupil.Text = "0.00"
             End If
@@ -573,7 +587,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtPoorBoys.Text <> "" Then
-                txtPoorBoys.Text = Format(CDec(txtPoorBoys.Text), "0.00")
+                txtPoorBoys.Text = FormatAmount(txtPoorBoys.Text)
             Else
                 txtPoorBoys.Text = "0.00"
             End If
@@ -596,7 +610,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtBookStationary.Text <> "" Then
-                txtBookStationary.Text = Format(CDec(txtBookStationary.Text), "0.00")
+                txtBookStationary.Text = FormatAmount(txtBookStationary.Text)
             Else
                 txtBookStationary.Text = "0.00"
             End If
@@ -619,7 +633,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtBus.Text <> "" Then
-                txtBus.Text = Format(CDec(txtBus.Text), "0.00")
+                txtBus.Text = FormatAmount(txtBus.Text)
             Else
                 txtBus.Text = "0.00"
             End If
@@ -642,7 +656,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtDonation.Text <> "" Then
-                txtDonation.Text = Format(CDec(txtDonation.Text), "0.00")
+                txtDonation.Text = FormatAmount(txtDonation.Text)
             Else
                 txtDonation.Text = "0.00"
             End If
@@ -665,7 +679,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtHealth.Text <> "" Then
-                txtHealth.Text = Format(CDec(txtHealth.Text), "0.00")
+                txtHealth.Text = FormatAmount(txtHealth.Text)
             Else
                 txtHealth.Text = "0.00"
             End If
@@ -688,13 +702,13 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtExam.Text <> "" Then
-                txtExam.Text = Format(CDec(txtExam.Text), "0.00")
+                txtExam.Text = FormatAmount(txtExam.Text)
             Else
                 txtExam.Text = "0.00"
             End If
-            ' Calls the handler directly, so Enter on this box submits whether or not cmdSubmit is
-            ' enabled or visible.
-            Call CmdSubmit_Click(Me, e)
+            ' Calls the handler directly, but only while cmdSubmit is enabled, so Enter on this box
+            ' submits only in an edit mode.
+            If cmdSubmit.Enabled Then Call CmdSubmit_Click(Me, e)
         ElseIf e.KeyCode = Keys.Up Then
             txtTution.Focus()
         End If
@@ -713,7 +727,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtFunction.Text <> "" Then
-                txtFunction.Text = Format(CDec(txtFunction.Text), "0.00")
+                txtFunction.Text = FormatAmount(txtFunction.Text)
             Else
                 txtFunction.Text = "0.00"
             End If
@@ -736,7 +750,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtLibrary.Text <> "" Then
-                txtLibrary.Text = Format(CDec(txtLibrary.Text), "0.00")
+                txtLibrary.Text = FormatAmount(txtLibrary.Text)
             Else
                 txtLibrary.Text = "0.00"
             End If
@@ -759,7 +773,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtMisc.Text <> "" Then
-                txtMisc.Text = Format(CDec(txtMisc.Text), "0.00")
+                txtMisc.Text = FormatAmount(txtMisc.Text)
             Else
                 txtMisc.Text = "0.00"
             End If
@@ -782,7 +796,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtComputer.Text <> "" Then
-                txtComputer.Text = Format(CDec(txtComputer.Text), "0.00")
+                txtComputer.Text = FormatAmount(txtComputer.Text)
             Else
                 txtComputer.Text = "0.00"
             End If
@@ -805,7 +819,7 @@ Public Class frmTeacherSign
         End If
         If e.KeyCode = Keys.Enter Then
             If txtLateFine.Text <> "" Then
-                txtLateFine.Text = Format(CDec(txtLateFine.Text), "0.00")
+                txtLateFine.Text = FormatAmount(txtLateFine.Text)
             Else
                 txtLateFine.Text = "0.00"
             End If
