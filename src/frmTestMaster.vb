@@ -140,6 +140,11 @@ Public Class frmTestMaster
 
                 strQuery = "insert into tblTestMaster(UserIdNew,GroupId,Groupp,SubGroupId,SubGroup,TestId,TestCode,Test,Range,Charge,MMin,MMax,FMin,FMax,Extention) values( '" & SqlText(UserId) & "','" & SqlText(GroupId) & "','" & SqlText(cboGroup.Text) & "','" & SqlText(SubGroupId) & "','" & SqlText(cboSubGroup.Text) & "','" & SqlText(Me.txtId.Text) & "','" & SqlText(Me.txtCode.Text) & "','" & SqlText(Me.txtTest.Text) & "','" & SqlText(Me.txtRange.Text) & "','" & SqlText(Me.txtCharge.Text) & "','" & SqlText(txtMMin.Text) & "','" & SqlText(txtMMax.Text) & "','" & SqlText(txtFMin.Text) & "','" & SqlText(txtFMax.Text) & "','" & SqlText(txtExtention.Text) & "')"
             ElseIf flagInsert = False Then
+                If isidexist("select count(Test) from tblTestMaster where  Test= '" & SqlText(Me.txtTest.Text) & "' and TestId <> '" & SqlText(Me.txtId.Text) & "' ") = True Then
+                    MsgBox("Name is already exists.")
+                    txtTest.Focus()
+                    Exit Sub
+                End If
                 ' The row is matched on the TestId in txtId, and TestId is written back with that
                 ' same value.
                 strQuery = "update tblTestMaster set UserIdUpdate='" & SqlText(UserId) & "',GroupId='" & SqlText(GroupId) & "',Groupp='" & SqlText(cboGroup.Text) & "',SubGroupId='" & SqlText(SubGroupId) & "',SubGroup='" & SqlText(cboSubGroup.Text) & "',TestId='" & SqlText(Me.txtId.Text) & "',TestCode='" & SqlText(Me.txtCode.Text) & "',Test='" & SqlText(Me.txtTest.Text) & "',Range='" & SqlText(Me.txtRange.Text) & "',Charge='" & SqlText(Me.txtCharge.Text) & "',MMin='" & SqlText(Me.txtMMin.Text) & "',MMax='" & SqlText(Me.txtMMax.Text) & "',FMin='" & SqlText(Me.txtFMin.Text) & "',FMax='" & SqlText(Me.txtFMax.Text) & "',Extention='" & SqlText(Me.txtExtention.Text) & "' where TestId='" & SqlText(Me.txtId.Text) & "'  "
@@ -268,6 +273,7 @@ Public Class frmTestMaster
                 txtMMax.Text = ""
                 txtFMin.Text = ""
                 txtFMax.Text = ""
+                txtExtention.Text = ""
                 txtExtention.Focus()
 
 
@@ -397,9 +403,10 @@ Public Class frmTestMaster
         txtCode.Text = AutoCodeCode()
         flagInsert = True
         txtTest.Text = ""
-        ' GroupId is cleared while the group text is kept. Picking a group in the list fills it
-        ' again through loadGroup.
+        ' GroupId is cleared while the group text is kept, then looked up again from that text
+        ' through loadGroup. Picking a group in the list also fills it.
         GroupId = ""
+        SearchGroup()
         txtRange.Text = ""
         txtCharge.Text = ""
         txtMMin.Text = ""
@@ -640,9 +647,9 @@ Public Class frmTestMaster
     End Sub
     Private Sub txtExtention_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtExtention.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' This runs Submit even when the Submit button is disabled, using whatever flagInsert
+            ' This runs Submit only while the Submit button is enabled, using whatever flagInsert
             ' was last set to.
-            CmdSubmit_Click(Me, e)
+            If cmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
         ElseIf e.KeyCode = Keys.Left Then
             txtFMax.Focus()
         End If
