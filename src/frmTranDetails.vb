@@ -83,8 +83,8 @@ Public Class frmTranDetails
                 AccountNo = mytable3.Rows(intRow).Item(0).ToString
                 AccountName = mytable3.Rows(intRow).Item(1).ToString
                 ' This must run before Result is worked out. It reads AccountNo and leaves its
-                ' totals in the Dr and Cr fields. If it fails, the message is shown and Dr or Cr
-                ' keeps the previous account's value.
+                ' totals in the Dr and Cr fields. If it fails, the message is shown and a total
+                ' not yet worked out stays at zero.
                 DrCrCalculation()
                 Dim Result As String
                 Result = Val(Dr) - Val(Cr)
@@ -232,7 +232,7 @@ Public Class frmTranDetails
             Dim TotalDrAmount As Decimal
             Dim count As Decimal = mytable.Rows.Count - 1
             For i = 0 To count Step 1
-                TotalDrAmount = TotalDrAmount + CInt(mytable.Rows(i)("Dr").ToString)
+                TotalDrAmount = TotalDrAmount + Val(mytable.Rows(i)("Dr").ToString)
             Next
             LnkPaybleAmount.Text = TotalDrAmount
             LnkPaybleAmount.Text = Format(CType(LnkPaybleAmount.Text, Decimal), "0.00")
@@ -241,7 +241,7 @@ Public Class frmTranDetails
             mytable = getSQLResult(strQuery1, False)
             Dim TotalCrAmount As Decimal
             For x = 0 To mytable.Rows.Count - 1 Step 1
-                TotalCrAmount = TotalCrAmount + CInt(mytable.Rows(x)("Cr").ToString)
+                TotalCrAmount = TotalCrAmount + Val(mytable.Rows(x)("Cr").ToString)
             Next
             LnkPaidAmount.Text = TotalCrAmount
             LnkPaidAmount.Text = Format(CType(LnkPaidAmount.Text, Decimal), "0.00")
@@ -271,15 +271,17 @@ Public Class frmTranDetails
     ''' </summary>
     Private Sub DrCrCalculation()
         Try
+            Dr = "0"
+            Cr = "0"
             Dim i As Decimal
             Dim x As Decimal
             strQuery1 = "select Cr from tblTransaction where AcNo ='" & AccountNo & "' and Date1 >=  #" & DtpDate1.Text & "#   and Date1 <=#  " & dtpDate2.Text & " # "
             mytable = getSQLResult(strQuery1, False)
             Dim TotalCrAmount As Decimal
             For x = 0 To mytable.Rows.Count - 1 Step 1
-                ' CInt rounds each amount to a whole number before adding. An empty or non-numeric
-                ' cell throws, and the catch shows the message.
-                TotalCrAmount = TotalCrAmount + CInt(mytable.Rows(x)("Cr").ToString())
+                ' Val keeps each amount's fractional part. An empty or non-numeric
+                ' cell counts as zero.
+                TotalCrAmount = TotalCrAmount + Val(mytable.Rows(x)("Cr").ToString())
             Next
             Cr = TotalCrAmount
 
@@ -289,7 +291,7 @@ Public Class frmTranDetails
             Dim count As Decimal = mytable.Rows.Count - 1
 
             For i = 0 To count Step 1
-                TotalDrAmount = TotalDrAmount + CInt(mytable.Rows(i)("Dr").ToString)
+                TotalDrAmount = TotalDrAmount + Val(mytable.Rows(i)("Dr").ToString)
             Next
             Dr = TotalDrAmount
 
