@@ -1,12 +1,14 @@
 Public Class frmUpdateNow
 
     Private Sub cmdUpdate_Click(sender As Object, e As EventArgs) Handles cmdUpdate.Click
-        ' Errors are skipped, so the message below appears even when the ALTER fails or Remarks2
-        ' already exists.
-        On Error Resume Next
-
-        getSQLResultSelf("ALTER TABLE TBLSEMINALFLUIDMASTER ADD Remarks2 VARCHAR(255)", False)
-        MsgBox("Update successfully.")
+        ' The success message appears only when the ALTER completes; otherwise the error is shown,
+        ' for example when Remarks2 already exists.
+        Try
+            getSQLResultSelf("ALTER TABLE TBLSEMINALFLUIDMASTER ADD Remarks2 VARCHAR(255)", False)
+            MsgBox("Update successfully.")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
@@ -16,7 +18,6 @@ Public Class frmUpdateNow
     End Sub
 
     Public Function getSQLResultSelf(ByVal cmdSqlText As String, Optional ByVal initFlag As Boolean = False) As DataTable
-        On Error Resume Next
 
         If conSoft.State = ConnectionState.Closed Then
             conSoft.Open()
