@@ -72,7 +72,7 @@ Namespace Global.System.Data.OleDb
                 tk.Add(m.Groups(2).Value)
                 If dates.ContainsKey(name(m.Groups(2).Value)) Then dc.UnionWith(dates(name(m.Groups(2).Value)))
             Next
-            Dim mode = 0, depth = 0, idx = 0, cols As New List(Of String)
+            Dim mode = 0, depth = 0, idx = 0, cols As New List(Of String), limit = ""
             For i = 0 To tk.Count - 1
                 Dim t = tk(i), p = If(i > 0, tk(i - 1).ToLower(), ""), nx = If(i + 1 < tk.Count, tk(i + 1), "")
                 Dim isDate = i > 1 AndAlso "<>=".Contains(p(0)) AndAlso dc.Contains(name(tk(i - 2))) OrElse
@@ -90,6 +90,9 @@ Namespace Global.System.Data.OleDb
                     cols.Add(name(t))
                 End If
                 If t = "*" AndAlso p = "delete" Then Continue For
+                If t.ToLower() = "top" AndAlso p = "select" AndAlso IsNumeric(nx) Then Continue For
+                If p = "top" AndAlso i > 1 AndAlso tk(i - 2).ToLower() = "select" AndAlso IsNumeric(t) Then limit = " limit " & t : Continue For
+                If t.ToLower() = "len" AndAlso nx = "(" Then t = "length"
                 If Text.RegularExpressions.Regex.IsMatch(t, "^\d+[A-Za-z_]\w*$") OrElse IsNumeric(t) AndAlso (mode = 1 OrElse nx = "=" AndAlso (p = "set" OrElse p = ",")) Then
                     t = "[" & t & "]"
                 ElseIf t.StartsWith("#") Then
@@ -105,7 +108,7 @@ Namespace Global.System.Data.OleDb
                 End If
                 sql.Add(ws(i) & t)
             Next
-            c.CommandText = String.Concat(sql)
+            c.CommandText = String.Concat(sql) & limit
             Return c
         End Function
 
