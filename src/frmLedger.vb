@@ -176,7 +176,7 @@ Public Class frmLedger
             mytable = getSQLResult(strQuery, False)
             Total = 0
             For TotalAmount = 0 To mytable.Rows.Count - 1
-                Total = Total + CInt(mytable.Rows(TotalAmount)("DrAmount").ToString)
+                Total = Total + CDec(mytable.Rows(TotalAmount)("DrAmount").ToString)
             Next
 
             LnkPaybleAmount.Text = Total
@@ -185,7 +185,7 @@ Public Class frmLedger
             mytable = getSQLResult(strQuery1, False)
             Total = 0
             For TotalAmount = 0 To mytable.Rows.Count - 1
-                Total = Total + CInt(mytable.Rows(TotalAmount)("CrAmount").ToString)
+                Total = Total + CDec(mytable.Rows(TotalAmount)("CrAmount").ToString)
             Next
 
             LnkPaidAmount.Text = Total
@@ -247,9 +247,8 @@ Public Class frmLedger
         End Try
     End Sub
     ''' <summary>
-    ''' Leaves the totals in the shared Cr and Dr fields as text. Each amount goes through CInt, so
-    ''' it is rounded to a whole number. An empty or non-numeric cell throws and ends in the message
-    ''' box.
+    ''' Leaves the totals in the shared Cr and Dr fields as text. Each amount goes through CDec, so
+    ''' its fraction is kept. An empty or non-numeric cell throws and ends in the message box.
     ''' </summary>
     Private Sub DrCrCalculation()
         Cr = "0"
@@ -260,14 +259,14 @@ Public Class frmLedger
             mytable = getSQLResult(strQuery1, False)
             Total = 0
             For TotalAmount = 0 To mytable.Rows.Count - 1
-                Total = Total + CInt(mytable.Rows(TotalAmount)("Cr").ToString)
+                Total = Total + CDec(mytable.Rows(TotalAmount)("Cr").ToString)
             Next
             Cr = Total
             strQuery = "select Dr from tblTransaction where AcNo ='" & Replace(AccountNo, "'", "''") & "' and Date1 >=  #" & DtpDate1.Text & "#   and Date1 <=#  " & dtpDate2.Text & " # "
             mytable = getSQLResult(strQuery, False)
             Total = 0
             For TotalAmount = 0 To mytable.Rows.Count - 1
-                Total = Total + CInt(mytable.Rows(TotalAmount)("Dr").ToString)
+                Total = Total + CDec(mytable.Rows(TotalAmount)("Dr").ToString)
             Next
 
             Dr = Total

@@ -186,7 +186,7 @@ Public Class frmTranDetails
             Dim TotalDrAmount As Decimal
             Dim count As Decimal = mytable.Rows.Count - 1
             For i = 0 To count Step 1
-                TotalDrAmount = TotalDrAmount + CInt(mytable.Rows(i)("DrAmount").ToString)
+                TotalDrAmount = TotalDrAmount + Val(mytable.Rows(i)("DrAmount").ToString)
             Next
             LnkPaybleAmount.Text = TotalDrAmount
             LnkPaybleAmount.Text = Format(CType(LnkPaybleAmount.Text, Decimal), "0.00")
@@ -195,7 +195,7 @@ Public Class frmTranDetails
             mytable = getSQLResult(strQuery1, False)
             Dim TotalCrAmount As Decimal
             For x = 0 To mytable.Rows.Count - 1 Step 1
-                TotalCrAmount = TotalCrAmount + CInt(mytable.Rows(x)("CrAmount").ToString)
+                TotalCrAmount = TotalCrAmount + Val(mytable.Rows(x)("CrAmount").ToString)
             Next
             LnkPaidAmount.Text = TotalCrAmount
             LnkPaidAmount.Text = Format(CType(LnkPaidAmount.Text, Decimal), "0.00")
