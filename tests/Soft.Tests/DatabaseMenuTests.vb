@@ -324,12 +324,18 @@ Public Class DatabaseMenuTests
 
     <Fact>
     Public Sub UpdateNowAddsTheNewColumn()
-        NewDatabase()
+        ' A database from before Remarks2, which the update is for.
+        BeforeLogin(NewDatabase(), "ALTER TABLE tblSeminalFluidMaster DROP COLUMN Remarks2")
         Login()
         Mdi.mnuUpdateNow.PerformClick()
         Soft.My.MyProject.Forms.frmUpdateNow.cmdUpdate.PerformClick()
         Assert.Contains("Update successfully.", Messages)
         Assert.Equal(0, Query("select Remarks2 from tblSeminalFluidMaster").Rows.Count)
+        ' Once the column is there, the update fails and says so.
+        Messages.Clear()
+        Soft.My.MyProject.Forms.frmUpdateNow.cmdUpdate.PerformClick()
+        Assert.Equal(1, Messages.Count)
+        Assert.DoesNotContain("Update successfully.", Messages)
     End Sub
 
     <Fact>
