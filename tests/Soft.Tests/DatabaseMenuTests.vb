@@ -238,7 +238,9 @@ Public Class DatabaseMenuTests
         Assert.Equal("30", frm.txtBackupMinute.Text)
         frm.txtBackupMinute.Text = "20"
         frm.txtNegativeSales.Text = "y"
+        frm.txtVaccantInv.Text = "y"
         frm.CmdSave.PerformClick()
+        Assert.Equal("Y", Scalar("select VaccantInv from tblControl"))
         Assert.Equal("Update successfully.", frm.lblMsg.Text)
         Assert.Equal(20, CInt(Scalar("select BackupMinute from tblControl")))
         Assert.Equal("Y", Soft.ModFunction.NegativeSales)

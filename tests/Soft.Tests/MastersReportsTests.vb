@@ -133,6 +133,11 @@ Public Class MastersReportsTests
         Assert.Equal("Account", due("DetailsFrom"))
         Assert.Equal("B-101", due("InvoiceNo"))
         Assert.Equal(500D, CDec(due("CrAmount")))
+        ' An amount that is no number shows the error when its box is left.
+        Dim shown As Integer = Messages.Count
+        frm.txtCrAmt.Text = "5..0"
+        Raise(frm.txtCrAmt, "OnLostFocus")
+        Assert.Equal(shown + 1, Messages.Count)
 
         Pick(frm.cboUpdate, "Ram Traders")
         frm.cmdUpdate.PerformClick()
@@ -351,6 +356,10 @@ Public Class MastersReportsTests
         Dim text = Printed(Sub() frm.cmdPrint.PerformClick())
         Assert.Contains("CryLedger2.rpt", text)
         Assert.Equal(3, Shown("QryLedger").Rows.Count)
+        ' Amounts with paise are added as they are.
+        Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount) values ('R2', '2026-12-02', 'A00001', 'Ram Traders', 'Payment', 'Cash', 10.5, 0)")
+        frm.cmdGo.PerformClick()
+        Assert.Equal("49.50 Cr", frm.LnkBalance.Text)
     End Sub
 
     <Fact>

@@ -48,6 +48,10 @@ Public Class ScreensTests
         frm.CboUserId.Text = "RAVI"
         frm.cmdAllNo.PerformClick()
         frm.txtStock.Text = "y"
+        ' Going back to the user list keeps the edits not yet saved.
+        Raise(frm.CboUserId, "OnGotFocus")
+        Assert.Equal("RAVI", frm.CboUserId.Text)
+        Assert.Equal("y", frm.txtStock.Text)
         frm.CmdSave.PerformClick()
         Assert.Equal("Y", Query("select Stock from tblUserRight where UserId='RAVI'").Rows(0)(0))
 
