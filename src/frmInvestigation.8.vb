@@ -321,18 +321,20 @@ Partial Public Class frmInvestigation
 
         Dim Sl_Min As String
         Dim cmd As OleDbCommand, da As OleDbDataAdapter, ds As DataSet
-        strQuery = "Select min(Id) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & "' "
+        strQuery = "Select max(Id) from tblInvestigationMaster where DetailsFrom= '" & DetailsFrom & "' and Id < ? "
         ds = New DataSet()
         cmd = New OleDbCommand(strQuery, conSoft)
+        cmd.Parameters.AddWithValue("?", Val(txtId.Text))
         da = New OleDbDataAdapter(cmd)
         da.Fill(ds)
 
         Sl_Min = IIf(IsDBNull(cmd.ExecuteScalar()), "", cmd.ExecuteScalar())
 
-        ' Stops at the lowest Id for this DetailsFrom. Above that it steps down by exactly one.
+        ' Stops at the lowest Id for this DetailsFrom. Above that it moves to the previous existing
+        ' Id.
         Dim SlMin As Integer = Val(Sl_Min)
-        If Not Sl_Min = "" AndAlso Not SlMin = Val(txtId.Text) Then
-            txtId.Text = Val(txtId.Text) - 1
+        If Not Sl_Min = "" Then
+            txtId.Text = SlMin
         End If
         da.Dispose()
         ds.Dispose()
