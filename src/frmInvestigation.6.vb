@@ -368,6 +368,7 @@ Partial Public Class frmInvestigation
                 rptViewer.Show()
             End If
             rptViewer.CRV1.PrintReport()
+            ReleasePrinted(rptViewer, rptDoc, rptDoc_2)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -449,6 +450,7 @@ Partial Public Class frmInvestigation
                 rptViewer.Show()
             End If
             rptViewer.CRV1.PrintReport()
+            ReleasePrinted(rptViewer, rptDoc, rptDoc2, rptDoc5, rptDoc_7, rptDoc_2, rptDoc_s2, rptDoc_s5, rptDoc_s7)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -14,6 +14,18 @@ Partial Public Class frmInvestigation
     Inherits System.Windows.Forms.Form
 
 #End Region
+    ''' <summary>
+    ''' After a print without preview, closes and disposes the report viewer and its documents, so
+    ''' that printing all day does not pile up report jobs. A preview keeps them for its window.
+    ''' </summary>
+    Private Sub ReleasePrinted(ByVal viewer As frmReport, ByVal ParamArray docs() As ReportDocument)
+        If cboPrev.Text = "Preview" Then Exit Sub
+        viewer.Dispose()
+        For Each doc As ReportDocument In docs
+            doc.Close()
+            doc.Dispose()
+        Next
+    End Sub
     'Printing
     Private Sub PrintSeminalFluid()
         Try
@@ -86,15 +98,7 @@ Partial Public Class frmInvestigation
             ' Printing runs in both modes. Choosing Preview only adds showing the viewer window
             ' before the print is sent.
             frmReportObj.CRV1.PrintReport()
-            If cboPrev.Text <> "Preview" Then
-                frmReportObj.Dispose()
-                RptDocument.Close()
-                RptDocument.Dispose()
-                RptDocument2.Close()
-                RptDocument2.Dispose()
-                RptDocument3.Close()
-                RptDocument3.Dispose()
-            End If
+            ReleasePrinted(frmReportObj, RptDocument, RptDocument2, RptDocument3)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -154,6 +158,7 @@ Partial Public Class frmInvestigation
             End If
 
             frmReportObj.CRV1.PrintReport()
+            ReleasePrinted(frmReportObj, RptDocument, RptDocument1)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -207,6 +212,7 @@ Partial Public Class frmInvestigation
             End If
 
             frmReportObj.CRV1.PrintReport()
+            ReleasePrinted(frmReportObj, RptDocument, RptDocument1)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -276,6 +282,7 @@ Partial Public Class frmInvestigation
             End If
 
             frmReportObj.CRV1.PrintReport()
+            ReleasePrinted(frmReportObj, RptDocument, RptDocument2, RptDocument1, RptDocument3)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -329,6 +336,7 @@ Partial Public Class frmInvestigation
             End If
 
             frmReportObj.CRV1.PrintReport()
+            ReleasePrinted(frmReportObj, RptDocument, RptDocument1)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -382,6 +390,7 @@ Partial Public Class frmInvestigation
             End If
 
             frmReportObj.CRV1.PrintReport()
+            ReleasePrinted(frmReportObj, RptDocument, RptDocument1)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -435,6 +444,7 @@ Partial Public Class frmInvestigation
             End If
 
             frmReportObj.CRV1.PrintReport()
+            ReleasePrinted(frmReportObj, RptDocument, RptDocument1)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -488,6 +498,7 @@ Partial Public Class frmInvestigation
             End If
 
             frmReportObj.CRV1.PrintReport()
+            ReleasePrinted(frmReportObj, RptDocument, RptDocument1)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -541,6 +552,7 @@ Partial Public Class frmInvestigation
             End If
 
             frmReportObj.CRV1.PrintReport()
+            ReleasePrinted(frmReportObj, RptDocument, RptDocument1)
 
         Catch ex As Exception
             MsgBox(ex.Message)
