@@ -97,6 +97,11 @@ Public Class InvestigationTests
         Assert.Equal("A02", frm.txtInvNo.Text)
         Assert.Equal("", frm.txtPatient.Text)
         Assert.Equal("Under Process", frm.lblStatus.Text)
+        ' After A99 the day's numbers go on with B01.
+        Query("update tblInvestigationMaster set InvNo='A99' where Id=1")
+        frm.cmdOut.PerformClick()
+        frm.cmdNew.PerformClick()
+        Assert.Equal("B01", frm.txtInvNo.Text)
     End Sub
 
     <Fact>
@@ -291,6 +296,14 @@ Public Class InvestigationTests
         Assert.Equal("Third", frm.txtPatient.Text)
         frm.cmdPrev.PerformClick()
         Assert.Equal("Second", frm.txtPatient.Text)
+        ' Once the second is deleted, Next and Previous pass over its number.
+        Answers.Enqueue("Yes")
+        frm.cmdDelete.PerformClick()
+        frm.cmdFirst.PerformClick()
+        frm.cmdNext.PerformClick()
+        Assert.Equal("Third", frm.txtPatient.Text)
+        frm.cmdPrev.PerformClick()
+        Assert.Equal("First", frm.txtPatient.Text)
     End Sub
 
     <Fact>

@@ -92,6 +92,18 @@ Public Class MastersReportsTests
         Answers.Enqueue("Yes")
         frm.cmdDelete.PerformClick()
         Assert.Equal(0, Query("select * from tblRemarks").Rows.Count)
+
+        ' With ten remarks the next serial is R11, and Enter again after the save adds no row.
+        For i As Integer = 1 To 10
+            Query("insert into tblRemarks (SlNo, ShortCut, Remarks) values ('R" & i & "', '" & i & "', 'Remark " & i & "')")
+        Next
+        frm.cmdNew.PerformClick()
+        Assert.Equal("R11", frm.txtSlNo.Text)
+        frm.txtRemarks.Text = "Repeat after a week."
+        Press(frm.txtFive, Keys.Enter)
+        Press(frm.txtFive, Keys.Enter)
+        Assert.Equal(11, Query("select * from tblRemarks").Rows.Count)
+        Assert.Equal("Repeat after a week.", Query("select Remarks from tblRemarks where SlNo='R11'").Rows(0)(0))
     End Sub
 
     <Fact>
