@@ -370,16 +370,16 @@ Public Class frmFoodMaster
     Dim nonNumberEntered As Boolean = False
 
     Private Sub txtRate_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRateFull.KeyDown
-        ' The flag is reset on every key. KeyPress then discards any character flagged here. Only
-        ' keypad Decimal is let through as a point, so the main-keyboard period is blocked.
+        ' The flag is reset on every key. KeyPress then discards any character flagged here. The
+        ' point of either keyboard is let through, shifted keys are not.
         nonNumberEntered = False
         ' Determine whether the keystroke is a number from the top of the keyboard.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             'Determine whether the keystroke is a number from the keypad.
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 ' Determine whether the keystroke is a backspace.
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -419,12 +419,12 @@ Public Class frmFoodMaster
     Private Sub txtRateHalf_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRateHalf.KeyDown
         nonNumberEntered = False
         ' Determine whether the keystroke is a number from the top of the keyboard.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             'Determine whether the keystroke is a number from the keypad.
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 ' Determine whether the keystroke is a backspace.
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If

@@ -281,15 +281,15 @@ Partial Public Class frmPurchase
     ''' <summary>
     ''' KeyDown decides whether the keystroke is refused, and the KeyPress handler of the same box
     ''' then discards the character. This works because KeyDown fires before KeyPress for the same
-    ''' key, and the shared flag is reset on every KeyDown. Allowed keys are digits from either
-    ''' keyboard, Backspace and the keypad decimal point.
+    ''' key, and the shared flag is reset on every KeyDown. Allowed keys are unshifted digits from
+    ''' either keyboard, Backspace and the decimal point of either keyboard.
     ''' </summary>
     Private Sub txtSPRD_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSPTD.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -317,10 +317,10 @@ Partial Public Class frmPurchase
 
     Private Sub txtSPTS_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSPTS.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -339,10 +339,10 @@ Partial Public Class frmPurchase
 
     Private Sub txtSPTR_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSPTR.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -361,10 +361,10 @@ Partial Public Class frmPurchase
 
     Private Sub txtSDisc_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSDisc.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -380,7 +380,7 @@ Partial Public Class frmPurchase
 
     Private Sub txtSScheme1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSScheme1.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -397,7 +397,7 @@ Partial Public Class frmPurchase
 
     Private Sub txtSScheme2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSScheme2.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -414,10 +414,10 @@ Partial Public Class frmPurchase
 
     Private Sub txtSCst_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSCst.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -433,10 +433,10 @@ Partial Public Class frmPurchase
 
     Private Sub txtSExice_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSExice.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -453,10 +453,10 @@ Partial Public Class frmPurchase
 
     Private Sub txtSSurcharge_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSSurcharge.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
