@@ -431,10 +431,11 @@ Public Class frmFoodMaster
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            If txtRateHalf.Text <> "" Then
-                txtRateHalf.Text = Format(CDec(txtRateHalf.Text), "0.00")
-            Else
+            Dim rateHalf As Decimal
+            If txtRateHalf.Text = "" Then
                 txtRateHalf.Text = "0.00"
+            ElseIf Decimal.TryParse(txtRateHalf.Text, rateHalf) Then
+                txtRateHalf.Text = Format(rateHalf, "0.00")
             End If
             ' Enter on the half rate submits the form directly while Submit is enabled.
             If cmdSubmit.Enabled Then
