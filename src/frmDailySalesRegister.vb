@@ -29,8 +29,8 @@ Public Class frmDailySalesRegister
             Dim DDated As String
             Dim Tableno As String
             mytable = Nothing
-            ' The pickers' text, in dd-MMM-yy form, goes between # delimiters as date literals.
-            strQuery = "Select InvNo,Dated,TableNo from tblFoodSales  where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # order by InvNo "
+            ' The pickers' values, in MM/dd/yyyy form, go between # delimiters as date literals.
+            strQuery = "Select InvNo,Dated,TableNo from tblFoodSales  where Dated >=  #" & DtpDate1.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#   and Dated <=#  " & dtpDate2.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # order by InvNo "
             mytable = getSQLResult(strQuery, False)
             Rowcount = mytable.Rows.Count
             For I = 0 To Rowcount - 1
@@ -121,7 +121,7 @@ Public Class frmDailySalesRegister
             ' Widths follow the select order: InvNo and Dated 80, TableNo 60, the three amounts
             ' 100 each.
             Dim ColWidth() As Integer = New Integer() {80, 80, 60, 100, 100, 100}
-            strQuery = "select InvNo,Dated, TableNo,Total,VatAmt,NetAmt from tblSRegister2 where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # order by InvNo "
+            strQuery = "select InvNo,Dated, TableNo,Total,VatAmt,NetAmt from tblSRegister2 where Dated >=  #" & DtpDate1.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#   and Dated <=#  " & dtpDate2.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # order by InvNo "
             mytable = getSQLResult(strQuery, False)
             gridRegister.DataSource = mytable
             SetGridColWidth(mytable, gridRegister, ColWidth, "Jordan")
@@ -144,15 +144,15 @@ Public Class frmDailySalesRegister
             '--Total------------------------------------------------
             Dim I As Integer
             Dim Total As Decimal
-            ' These queries use the pickers' formatted Text, as the grid query does.
-            mytable = getSQLResult("select Total from tblSRegister2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # ", False)
+            ' These queries use the pickers' values in MM/dd/yyyy form, as the grid query does.
+            mytable = getSQLResult("select Total from tblSRegister2 where Dated >= # " & DtpDate1.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " #  and Dated <= # " & dtpDate2.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # ", False)
             Total = 0
             For I = 0 To mytable.Rows.Count - 1
                 Total = Total + ToAmount(mytable.Rows(I).Item("Total").ToString)
             Next
             lblTotal.Text = Format(CDec(Total), "0.00")
             '------Vat---------------------------------------
-            mytable = getSQLResult("select VatAmt from tblSRegister2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # ", False)
+            mytable = getSQLResult("select VatAmt from tblSRegister2 where Dated >= # " & DtpDate1.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " #  and Dated <= # " & dtpDate2.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # ", False)
             Total = 0
             For I = 0 To mytable.Rows.Count - 1
                 Total = Total + ToAmount(mytable.Rows(I).Item("VatAmt").ToString)
@@ -160,7 +160,7 @@ Public Class frmDailySalesRegister
             lblVatAmt.Text = Format(CDec(Total), "0.00")
             '--NetAmt------------------------------------------
 
-            mytable = getSQLResult("select NetAmt from tblSRegister2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # ", False)
+            mytable = getSQLResult("select NetAmt from tblSRegister2 where Dated >= # " & DtpDate1.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " #  and Dated <= # " & dtpDate2.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # ", False)
             Total = 0
             For I = 0 To mytable.Rows.Count - 1
                 Total = Total + ToAmount(mytable.Rows(I).Item("NetAmt").ToString)
@@ -205,7 +205,7 @@ Public Class frmDailySalesRegister
             Dim conReg As New frmReport
             ' The two tables are joined with no condition, so each register row is paired with
             ' every company row.
-            strQuery1 = "SELECT * fROM tblCompany, tblSRegister2  where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # order by InvNo "
+            strQuery1 = "SELECT * fROM tblCompany, tblSRegister2  where Dated >=  #" & DtpDate1.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#   and Dated <=#  " & dtpDate2.Value.ToString("MM\/dd\/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # order by InvNo "
             strQuery2 = "SELECT * FROM tblCompany"
             Dim STD As New DataSet
 
