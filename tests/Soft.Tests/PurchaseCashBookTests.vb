@@ -74,6 +74,12 @@ Public Class PurchaseCashBookTests
         Assert.Equal("0", frm.txtCurrQty.Text)
         Choose(frm.cboAccountName, "Good Supply Co", frm.cboMode)
         Assert.Equal("0.00", frm.txtCurrBalance.Text)
+
+        ' Enter in the sales rate with only the first scheme filled rounds that scheme.
+        frm.txtSScheme1.Text = "2.4"
+        frm.txtSScheme2.Text = ""
+        Press(frm.txtSPTD, Keys.Enter)
+        Assert.Equal("2", frm.txtSScheme1.Text)
     End Sub
 
     <Fact>
@@ -90,6 +96,12 @@ Public Class PurchaseCashBookTests
         frm.cmdOk.PerformClick()
         Assert.Contains("Please enter Qty.", Messages)
         Assert.Equal(0, Query("select * from tblPurchaseDetails").Rows.Count)
+
+        ' A transfer with neither an account nor a slip number is refused.
+        frm.cmdTransfer.PerformClick()
+        frm.cmdSure.PerformClick()
+        Assert.Contains("Please search InvNo for Transfer.", Messages)
+        Assert.Equal("", frm.lblTransferMsg.Text)
     End Sub
 
     <Fact>
