@@ -196,6 +196,19 @@ Public Class DatabaseMenuTests
         Assert.Equal("Restore Complete", frm.lblMsg.Text)
         Assert.Equal("N", Scalar("select DeleteMode from tblGeneralMaster"))
         Assert.Equal(0, CInt(Scalar("select count(*) from tblRecycleBin")))
+
+        ' A deleted credit note is listed too, and Restore pressed twice restores both entries.
+        Query("update tblGeneralMaster set DeleteMode='Y'")
+        Query("insert into tblCreditNoteMaster(InvNo, AccountName, DeleteMode, DateTime1) values('C00001', 'Ravi Traders', 'Y', '2026-12-14 11:00:00')")
+        frm.CmdExit.PerformClick()
+        Mdi.mnuRecycleBin.PerformClick()
+        frm = Soft.My.MyProject.Forms.frmRecycleBin
+        frm.gridView.CurrentCell = New DataGridCell(0, 1)
+        frm.cmdRestore.PerformClick()
+        frm.cmdRestore.PerformClick()
+        Assert.Equal("N", Scalar("select DeleteMode from tblCreditNoteMaster"))
+        Assert.Equal("N", Scalar("select DeleteMode from tblGeneralMaster"))
+        Assert.Equal(0, CInt(Scalar("select count(*) from tblRecycleBin")))
     End Sub
 
     <Fact>
