@@ -67,6 +67,11 @@ Public Class frmGeneralMaster
             End If
 
             If flagInsert = True Then
+                ' GroupId is looked up from the group text, which is kept as typed; a group that
+                ' is not in tblGroupMaster leaves it empty.
+                Dim TypedGroup As String = cboGroup.Text
+                SearchGroup()
+                cboGroup.Text = TypedGroup
                 Dim FlagOfOrder As Boolean
                 FlagOfOrder = False
                 FlagOfOrder = isidexist("select count(Id) from tblGeneralMaster where  Id = '" & Id & "' ")
@@ -323,8 +328,8 @@ Public Class frmGeneralMaster
     End Sub
 
     ''' <summary>
-    ''' GroupId only follows the group text when a list item is chosen; typing a group name leaves
-    ''' the previous GroupId in place.
+    ''' GroupId follows the group text when a list item is chosen; a typed group name is looked up
+    ''' when a new entry is saved.
     ''' </summary>
     Private Sub cboGroup_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboGroup.SelectedIndexChanged
         SearchGroup()
