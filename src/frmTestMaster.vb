@@ -540,8 +540,12 @@ Public Class frmTestMaster
 
     End Sub
     Private Sub cmdOut2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOut2.Click
-        ' Out ends the edit without saving and without clearing the fields. flagInsert keeps its
-        ' value until Update or a grid click resets it.
+        ' Out ends the edit without saving. A cancelled New shows the first record again, as on
+        ' load; otherwise the fields keep what was typed.
+        If cmdSubmit.Enabled = True AndAlso flagInsert = True Then
+            Call load("select * from tblTestMaster ")
+            flagInsert = False
+        End If
         cmdNew.Enabled = True
         cmdUpdate.Enabled = True
         cmdDelete.Enabled = True
