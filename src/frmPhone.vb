@@ -342,10 +342,15 @@ Public Class frmPhone
     End Sub
 
     ''' <summary>
-    ''' Leaves edit mode without saving. The fields keep whatever was typed.
+    ''' Leaves edit mode without saving. A cancelled New shows the first record again, as on load;
+    ''' otherwise the fields keep whatever was typed.
     ''' </summary>
     Private Sub cmdOut2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOut2.Click
         If cmdSubmit.Enabled = True Then
+            If flagInsert = True Then
+                loadindividual("select * from tblPhoneMaster ")
+                flagInsert = False
+            End If
 
             cmdNew.Enabled = True
             cmdUpdate.Enabled = True
