@@ -205,9 +205,14 @@ Public Class frmLetter
         txtLetterTo.Focus()
     End Sub
     ''' <summary>
-    ''' Only restores the button states. The text boxes keep whatever ReadOnly state they had.
+    ''' Restores the button states; a cancelled New shows the first letter again, as on load. The
+    ''' text boxes keep whatever ReadOnly state they had.
     ''' </summary>
     Private Sub cmdOut2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOut2.Click
+        If cmdSubmit.Enabled = True AndAlso flagInsert = True Then
+            loadindividual("Select * from tblLetter")
+            flagInsert = False
+        End If
         cmdNew.Enabled = True
         cmdUpdate.Enabled = True
         cmdDelete.Enabled = True
