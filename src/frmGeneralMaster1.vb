@@ -451,12 +451,16 @@ Public Class frmGeneralMaster1
 
 #Region "Out Button"
     ''' <summary>
-    ''' Returns to browse mode only when an edit is pending; field values and flagInsert are left as
-    ''' they are.
+    ''' Returns to browse mode only when an edit is pending; a cancelled New shows the first record
+    ''' again, as on load, otherwise the field values are left as they are.
     ''' </summary>
     Private Sub cmdOut2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOut2.Click
 
         If Me.cmdSubmit.Enabled = True Then
+            If flagInsert = True Then
+                loadindividual("select * from tblGeneralMaster ")
+                flagInsert = False
+            End If
             Me.cmdNew.Enabled = True
             Me.cmdUpdate.Enabled = True
             Me.cmdDelete.Enabled = True
