@@ -80,6 +80,7 @@ Public Class frmGeneralMaster1
         da.Fill(ds)
         ' ExecuteScalar needs conSoft to be open already; da.Fill opens and closes a closed
         ' connection by itself, but ExecuteScalar does not.
+        If conSoft.State = ConnectionState.Closed Then conSoft.Open()
         var_code = IIf(IsDBNull(cmd.ExecuteScalar), "", cmd.ExecuteScalar)
         If var_code = "" Then
             var = "G00001"

@@ -103,6 +103,7 @@ Public Class frmLetter
         Dim objcommand As New OleDbCommand(strQuery, conSoft)
         Dim da As New OleDbDataAdapter(objcommand)
         da.Fill(mydataset)
+        If conSoft.State = ConnectionState.Closed Then conSoft.Open()
         ' A DBNull result means the table has no rows, and it is mapped to "" so the first id is
         ' used.
         Dim strid As String = IIf(IsDBNull(objcommand.ExecuteScalar), "", objcommand.ExecuteScalar)

@@ -31,6 +31,7 @@ Public Class frmPhone
         Dim ocmd As New OleDb.OleDbCommand(strQuery, conSoft)
         Dim oad As New OleDb.OleDbDataAdapter(ocmd)
         oad.Fill(ds)
+        If conSoft.State = ConnectionState.Closed Then conSoft.Open()
         Dim maxCode As String = IIf(IsDBNull(ocmd.ExecuteScalar()), "", ocmd.ExecuteScalar)
 
         If maxCode = "" Then

@@ -50,6 +50,7 @@ Public Class frmTestMaster
         ' IIf evaluates all three arguments, so ExecuteScalar runs the max query three times.
         ' Unlike Fill, which opens and closes the connection itself, ExecuteScalar needs conSoft
         ' to be open already. An empty table returns DBNull, which picks the "T00001" start.
+        If conSoft.State = ConnectionState.Closed Then conSoft.Open()
         dStestString = IIf(IsDBNull(dbSqlCommandd.ExecuteScalar()) Or _
                                        IsNothing(dbSqlCommandd.ExecuteScalar()), "", dbSqlCommandd.ExecuteScalar())
 
