@@ -31,6 +31,7 @@ Public Class MastersReportsTests
         frm.txtRange.Text = "12-16 g/dl"
         frm.txtCharge.Text = "80"
         Pick(frm.cboSubGroup, "Blood Count")
+        Pick(frm.cboGroup, "Haematology")
         frm.cmdSubmit.PerformClick()
         Dim row = Query("select SubGroupId, SubGroup from tblTestMaster where Test='Haemoglobin'").Rows(0)
         Assert.Equal("G00002", row("SubGroupId"))
@@ -40,6 +41,7 @@ Public Class MastersReportsTests
         frm.cmdSubmit.PerformClick()
         Assert.Equal("T00001", Query("select TestId from tblTestMaster where Test='Haemoglobin'").Rows(0)(0))
         Assert.Equal("T00002", Query("select TestId from tblTestMaster where Test='Bilirubin'").Rows(0)(0))
+        Assert.Equal("G00001", Query("select GroupId from tblTestMaster where Test='Bilirubin'").Rows(0)(0))
 
         Pick(frm.cboUpdate, "Haemoglobin")
         Assert.Equal("T00001", frm.txtId.Text)
@@ -48,6 +50,12 @@ Public Class MastersReportsTests
         frm.cmdSubmit.PerformClick()
         Assert.Equal("Update Successfully.", frm.lblMsg.Text)
         Assert.Equal(95D, CDec(Query("select Charge from tblTestMaster where TestId='T00001'").Rows(0)(0)))
+        frm.cmdUpdate.PerformClick()
+        frm.txtTest.Text = "Bilirubin"
+        frm.cmdSubmit.PerformClick()
+        Assert.Contains("Name is already exists.", Messages)
+        Assert.Equal(1, Query("select * from tblTestMaster where Test='Bilirubin'").Rows.Count)
+        frm.cmdOut2.PerformClick()
 
         Answers.Enqueue("Yes")
         frm.cmdDelete.PerformClick()
@@ -181,9 +189,10 @@ Public Class MastersReportsTests
         frm.txtName.Text = "haematology"
         frm.cboGroup.Text = "Group"
         frm.cmdSubmit.PerformClick()
-        Dim row = Query("select Id, Name, Groupp from tblGeneralMaster").Rows(0)
+        Dim row = Query("select Id, Name, Groupp, GroupId from tblGeneralMaster").Rows(0)
         Assert.Equal("G00001", row("Id"))
         Assert.Equal("Haematology", row("Name"))
+        Assert.Equal("1", row("GroupId"))
 
         Pick(frm.cboUpdate, "Haematology")
         frm.cmdUpdate.PerformClick()
@@ -191,6 +200,8 @@ Public Class MastersReportsTests
         frm.cmdSubmit.PerformClick()
         Assert.Equal("Biochemistry", Query("select Name from tblGeneralMaster where Id='G00001'").Rows(0)(0))
 
+        frm.cmdNew.PerformClick()
+        frm.cmdOut2.PerformClick()
         Answers.Enqueue("Yes")
         frm.cmdDelete.PerformClick()
         Assert.Equal(0, Query("select * from tblGeneralMaster").Rows.Count)
@@ -223,6 +234,13 @@ Public Class MastersReportsTests
         frm.txtPh2.Text = "9837000000"
         frm.cmdSubmit.PerformClick()
         Assert.Equal("9837000000", Query("select Ph2 from tblPhoneMaster where PhoneId='P0000001'").Rows(0)(0))
+
+        frm.cmdNew.PerformClick()
+        Pick(frm.cboUpdate, "DR. SHARMA")
+        frm.txtPh3.Text = "9837111111"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal(1, Query("select * from tblPhoneMaster").Rows.Count)
+        Assert.Equal("9837111111", Query("select Ph3 from tblPhoneMaster where PhoneId='P0000001'").Rows(0)(0))
 
         Answers.Enqueue("Yes")
         frm.cmdDelete.PerformClick()
@@ -261,6 +279,9 @@ Public Class MastersReportsTests
         Answers.Enqueue("Yes")
         frm.cmdDelete.PerformClick()
         Assert.Equal("Y", Query("select DeleteMode from tblLetter where LetterId='L00002'").Rows(0)(0))
+        frm.cmdGrid.PerformClick()
+        frm.rdoOrdeyByName.Checked = True
+        Assert.Equal(1, CType(frm.gridView.DataSource, DataTable).Rows.Count)
     End Sub
 
     <Fact>
@@ -280,6 +301,10 @@ Public Class MastersReportsTests
         frm.cboGroup.Text = "Serology"
         frm.cmdSubmit.PerformClick()
         Assert.Contains("This Name is not found.", Messages)
+        Query("insert into tblGeneralMaster (Id, Name, GroupId, Groupp) values ('G00002', 'Dr. Rao', '2', 'Doctor')")
+        frm.cboGroup.Text = "Dr. Rao"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal(0, Query("select * from tblSplReport where Groupp='Dr. Rao'").Rows.Count)
         frm.cmdOut2.PerformClick()
         frm.cmdExit.PerformClick()
 
