@@ -111,13 +111,13 @@ Partial Public Class frmFeeBook
         ' Otherwise a refusal from one keystroke would carry into the next.
         nonNumberEntered = False
         ' KeyDown makes the decision and KeyPress for the same keystroke acts on it, because only
-        ' KeyPress can cancel the character. Top-row digits, keypad digits, Backspace and the
-        ' keypad decimal point are allowed. The main-keyboard period is not allowed. Enter also
-        ' falls outside the allowed set, so its KeyPress is swallowed as well.
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        ' KeyPress can cancel the character. Unshifted top-row digits, keypad digits, Backspace
+        ' and a single keypad decimal point are allowed. The main-keyboard period is not allowed.
+        ' Enter also falls outside the allowed set, so its KeyPress is swallowed as well.
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtTotal.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -181,10 +181,10 @@ Partial Public Class frmFeeBook
 	
     Private Sub txtAdmForm_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtAdmForm.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtAdmForm.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -226,10 +226,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtAdmFee_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtAdmFee.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtAdmFee.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -250,10 +250,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtAnnual_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtAnnual.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtAnnual.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -273,10 +273,10 @@ Partial Public Class frmFeeBook
 	
     Private Sub txtTution_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtTution.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtTution.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -299,10 +299,10 @@ Partial Public Class frmFeeBook
     ''' </summary>
     Private Sub txtPupil_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtElectric.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtElectric.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -325,10 +325,10 @@ Partial Public Class frmFeeBook
     ''' </summary>
     Private Sub txtPoorBoys_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtSports.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtSports.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -349,10 +349,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtBookStationary_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtBookStationary.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtBookStationary.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -372,10 +372,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtBus_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtBus.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtBus.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -400,10 +400,10 @@ Partial Public Class frmFeeBook
     ''' </summary>
     Private Sub txtDonation_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtSecurity.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtSecurity.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -426,10 +426,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtHealth_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtHealth.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtHealth.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -450,10 +450,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtExam_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtExam.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtExam.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -473,10 +473,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtFunction_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtFunction.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtFunction.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -497,10 +497,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtLibrary_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtLibrary.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtLibrary.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -521,10 +521,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtMisc_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtMisc.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtMisc.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -545,10 +545,10 @@ Partial Public Class frmFeeBook
 
     Private Sub txtComputer_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtComputer.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtComputer.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -570,10 +570,10 @@ Partial Public Class frmFeeBook
 	
     Private Sub txtLateFine_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtLateFine.KeyDown
         nonNumberEntered = False
-        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) Then
+        If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtLateFine.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
