@@ -664,11 +664,16 @@ Public Class frmFeeStructure
         End If
 
         If e.KeyCode = Keys.Enter Then
-            If txtAnnual.Text <> "" Then
-                txtAnnual.Text = Format(CDec(txtAnnual.Text), "0.00")
-            Else
-                txtAnnual.Text = "0.00"
-            End If
+            Try
+                If txtAnnual.Text <> "" Then
+                    txtAnnual.Text = Format(CDec(txtAnnual.Text), "0.00")
+                Else
+                    txtAnnual.Text = "0.00"
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             txtTution.Focus()
         ElseIf e.KeyCode = Keys.Up Then
             cboClass.Focus()
@@ -686,11 +691,16 @@ Public Class frmFeeStructure
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            If txtTution.Text <> "" Then
-                txtTution.Text = Format(CDec(txtTution.Text), "0.00")
-            Else
-                txtTution.Text = "0.00"
-            End If
+            Try
+                If txtTution.Text <> "" Then
+                    txtTution.Text = Format(CDec(txtTution.Text), "0.00")
+                Else
+                    txtTution.Text = "0.00"
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             txtExam.Focus()
         ElseIf e.KeyCode = Keys.Up Then
             txtAnnual.Focus()
@@ -851,11 +861,16 @@ Public Class frmFeeStructure
         End If
 
         If e.KeyCode = Keys.Enter Then
-            If txtExam.Text <> "" Then
-                txtExam.Text = Format(CDec(txtExam.Text), "0.00")
-            Else
-                txtExam.Text = "0.00"
-            End If
+            Try
+                If txtExam.Text <> "" Then
+                    txtExam.Text = Format(CDec(txtExam.Text), "0.00")
+                Else
+                    txtExam.Text = "0.00"
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             ' The visible order is Class, Annual, Tution, Exam, Computer Fee, and Enter in
             ' Computer Fee saves.
             txtComputerFee.Focus()
@@ -1089,11 +1104,16 @@ Public Class frmFeeStructure
         End If
 
         If e.KeyCode = Keys.Enter Then
-            If txtComputerFee.Text <> "" Then
-                txtComputerFee.Text = Format(CDec(txtComputerFee.Text), "0.00")
-            Else
-                txtComputerFee.Text = "0.00"
-            End If
+            Try
+                If txtComputerFee.Text <> "" Then
+                    txtComputerFee.Text = Format(CDec(txtComputerFee.Text), "0.00")
+                Else
+                    txtComputerFee.Text = "0.00"
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             ' Enter in the last visible box calls the Submit handler, but only while
             ' cmdSubmit is enabled, so it saves only after New or Update was pressed.
             If cmdSubmit.Enabled Then
@@ -1137,11 +1157,16 @@ Public Class frmFeeStructure
         End If
 
         If e.KeyCode = Keys.Enter Then
-            If txtElectric.Text <> "" Then
-                txtElectric.Text = Format(CDec(txtElectric.Text), "0.00")
-            Else
-                txtElectric.Text = "0.00"
-            End If
+            Try
+                If txtElectric.Text <> "" Then
+                    txtElectric.Text = Format(CDec(txtElectric.Text), "0.00")
+                Else
+                    txtElectric.Text = "0.00"
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             ' Electric is the first shared box, so Up has no target here.
             txtMedical.Focus()
         End If
@@ -1164,11 +1189,16 @@ Public Class frmFeeStructure
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            If txtMedical.Text <> "" Then
-                txtMedical.Text = Format(CDec(txtMedical.Text), "0.00")
-            Else
-                txtMedical.Text = "0.00"
-            End If
+            Try
+                If txtMedical.Text <> "" Then
+                    txtMedical.Text = Format(CDec(txtMedical.Text), "0.00")
+                Else
+                    txtMedical.Text = "0.00"
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             txtSports.Focus()
         ElseIf e.KeyCode = Keys.Up Then
             txtElectric.Focus()
@@ -1192,11 +1222,16 @@ Public Class frmFeeStructure
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            If txtSports.Text <> "" Then
-                txtSports.Text = Format(CDec(txtSports.Text), "0.00")
-            Else
-                txtSports.Text = "0.00"
-            End If
+            Try
+                If txtSports.Text <> "" Then
+                    txtSports.Text = Format(CDec(txtSports.Text), "0.00")
+                Else
+                    txtSports.Text = "0.00"
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             txtLibraryNew.Focus()
         ElseIf e.KeyCode = Keys.Up Then
             txtMedical.Focus()
@@ -1220,11 +1255,16 @@ Public Class frmFeeStructure
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            If txtLibraryNew.Text <> "" Then
-                txtLibraryNew.Text = Format(CDec(txtLibraryNew.Text), "0.00")
-            Else
-                txtLibraryNew.Text = "0.00"
-            End If
+            Try
+                If txtLibraryNew.Text <> "" Then
+                    txtLibraryNew.Text = Format(CDec(txtLibraryNew.Text), "0.00")
+                Else
+                    txtLibraryNew.Text = "0.00"
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             ' Enter in the last shared box saves the shared charges straight away.
             cmdUpdate2_Click(Me, e)
         ElseIf e.KeyCode = Keys.Up Then
