@@ -170,17 +170,17 @@ Partial Public Class frmFeeNotice
         TotalAmt()
     End Sub
     Private Sub TotalAmt()
-        ' Every Total must convert with CInt: empty or non-numeric text throws, and decimals are
-        ' rounded to whole numbers.
+        ' Every Total must convert with CDec: empty or non-numeric text throws, and decimals are
+        ' kept.
         strQuery = "select Total from tblDemandSlip"
         mytable = getSQLResult(strQuery, False)
         Dim I As Integer
-        Dim Tot As Integer = 0
+        Dim Tot As Decimal = 0
         Dim Rows As Integer = mytable.Rows.Count - 1
-        ' With no rows the loop is skipped and the label shows "0.00"; Totals of 1500 and 2250
-        ' show "3750.00". The sum is an Integer, so it overflows above 2,147,483,647.
+        ' With no rows the loop is skipped and the label shows "0.00"; Totals of 1500 and 2250.50
+        ' show "3750.50".
         For I = 0 To Rows
-            Tot += CInt(mytable.Rows(I).Item("Total").ToString)
+            Tot += CDec(mytable.Rows(I).Item("Total").ToString)
         Next
         lnkTotal.Text = Format(CDec(Tot), "0.00")
         lnkTotal.Visible = True
