@@ -110,7 +110,8 @@ Public Class frmHealth
             NUMB = NN Mod 1000
         End If
         NUMB = Int(NUMB / 100)
-        If Not NUMB = 0 Then RTRN += DIG(NUMB - 1) + " HUNDRED AND "
+        If Not NUMB = 0 Then RTRN += DIG(NUMB - 1) + " HUNDRED "
+        If Not NUMB = 0 And NN Mod 100 <> 0 Then RTRN += "AND "
         NUMB = NN Mod 100
         If NUMB < 21 And NUMB <> 0 Then
             RTRN = Trim(RTRN) + DIG(NUMB - 1)

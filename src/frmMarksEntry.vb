@@ -27,8 +27,8 @@ Public Class frmMarksEntry
         cboExamType.Focus()
     End Sub
     ''' <summary>
-    ''' 100 is spelled directly because the general routine would end it with a trailing "HUNDRED
-    ''' AND". Assigning to Long rounds any fraction in PayAmount.
+    ''' 100 is spelled directly as "ONE HUNDRED". Assigning to Long rounds any fraction in
+    ''' PayAmount.
     ''' </summary>
     Public Sub NumToWoords()
         Dim Number As Long
@@ -100,7 +100,8 @@ Public Class frmMarksEntry
             Num1 = Num Mod 1000  'TO EXTRACT THE HUNDREDS PART OF THE NUMBER FOR PROCESSING
         End If
         Num1 = Int(Num1 / 100) ' FINDING HUNDREDS ANS PROCESSING
-        If Not Num1 = 0 Then TOTALNUM = TOTALNUM & Ones(Num1 - 1) & " HUNDRED AND "  'ADDING HUNDRED AT THE END OF NUMBER
+        If Not Num1 = 0 Then TOTALNUM = TOTALNUM & Ones(Num1 - 1) & " HUNDRED "  'ADDING HUNDRED AT THE END OF NUMBER
+        If Not Num1 = 0 And Num Mod 100 <> 0 Then TOTALNUM = TOTALNUM & "AND "
         Num1 = Num Mod 100 ' FINDING VALUES LESS THAN A HUNDRED
         ' Values 1 to 20 use Ones. 0 and 21 to 99 go through the tens branch, where 0 adds the
         ' empty Tens(0).
