@@ -538,10 +538,14 @@ Public Class frmHealth
                 MsgBox("Please enter Admission No.")
                 Exit Sub
             End If
-            var = Mid(txtAdmNo.Text, 1, 1)
+            var = UCase(Mid(txtAdmNo.Text, 1, 1))
             If var = "A" Then
                 loadName("Select * from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
             Else
+                If Not IsNumeric(txtAdmNo.Text) Then
+                    MsgBox("This Admission No is not registered.")
+                    Exit Sub
+                End If
                 txtAdmNo.Text = "A" + Format(CInt(txtAdmNo.Text), "0000000")
                 loadName("Select * from tblAdm where Id='" & SqlText(txtAdmNo.Text) & "'")
             End If

@@ -673,7 +673,11 @@ Public Class frmMarksEntry
                 loadName("Select * from tblAdm where Id=?", txtAdmNo.Text)
             Else
                 ' A bare number is expanded to an admission number, so 45 becomes "A0000045". Text
-                ' that is not a number makes CInt throw.
+                ' that is not a number is reported as not registered.
+                If Not IsNumeric(txtAdmNo.Text) Then
+                    MsgBox("This Admission No is not registered.")
+                    Exit Sub
+                End If
                 txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
                 loadName("Select * from tblAdm where Id=?", txtAdmNo.Text)
             End If
