@@ -716,7 +716,7 @@ Public Class frmMarksReady1
         Dim fs As New FileStream(filePath, FileMode.Open)
         ' The buffer is sized to the file length, so the upper bound is Length − 1.
         ReDim rawimage(fi.Length - 1)
-        Debug.WriteLine(fs.Read(rawimage, 0, fi.Length))
+        fs.Read(rawimage, 0, fi.Length)
         fs.Close()
         Dim stringbyte As New System.Text.ASCIIEncoding
         contents = stringbyte.GetString(rawimage)
