@@ -219,6 +219,7 @@ Partial Public Class frmAdmissionMaster
     End Sub
 
     Private Sub CmdSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSubmit.Click
+        If cmdSubmit.Enabled = False Then Exit Sub
         If txtCandidate.Text = "" Then
             MsgBox("Please enter Name")
             txtCandidate.Focus()

@@ -644,8 +644,8 @@ Public Class frmClassSub
 
         If e.KeyCode = Keys.Enter Then
             ' Enter on the last field runs the full submit and the class total update, the same as
-            ' clicking Submit.
-            Call CmdSubmit_Click(Me, e)
+            ' clicking Submit, while Submit is enabled.
+            If cmdSubmit.Enabled Then Call CmdSubmit_Click(Me, e)
         ElseIf e.KeyCode = Keys.Up Then
             txtSA2.Focus()
         End If
