@@ -498,8 +498,9 @@ Public Class frmBookCirculation
                 txtAccessionNo.Focus()
                 Exit Sub
             End If
-            ' Pressing Enter on a valid accession number saves the loan straight away.
-            CmdSubmit_Click(Me, e)
+            ' Pressing Enter on a valid accession number saves the loan straight away while a New
+            ' or Update is pending.
+            If cmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
         End If
     End Sub
 
