@@ -119,6 +119,7 @@ Public Class frmBookReservation
             For index As Integer = 0 To values.Count - 1
                 dbSqlCommand.Parameters.AddWithValue("@p" & index, If(values(index), ""))
             Next
+            If flagInsert = False Then ParamExecute("Update tblBookMaster set Available='Y' where AccessionNo in (select AccessionNo from tblBookReservation where IssueNo=? and Received='N') ", txtIssueNo.Text)
             dbSqlCommand.ExecuteNonQuery()
 
             ' Saving always marks the book unavailable, on both insert and update. cmdReceived
