@@ -522,8 +522,7 @@ Public Class frmBookReservation
     End Sub
 
     Private Sub txtLateFine_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLFine.LostFocus
-        If txtLFine.Text <> "" Then
-            ' Non-numeric text makes CDec raise.
+        If txtLFine.Text <> "" AndAlso IsNumeric(txtLFine.Text) Then
             txtLFine.Text = Format(CDec(txtLFine.Text), "0.00")
         End If
     End Sub
