@@ -555,8 +555,12 @@ Public Class frmBookReservation
                 txtLFine.Text = "0.00"
             End If
         Else
-            ' Bare digits become "R" plus 7 digits, so "57" becomes "R0000057". Any non-numeric
-            ' text without the "R" prefix makes CInt raise.
+            ' Bare digits become "R" plus 7 digits, so "57" becomes "R0000057".
+            If Not IsNumeric(txtSearchIssueNo.Text) Then
+                MsgBox("This Isuue No is not Valid.")
+                txtSearchIssueNo.Focus()
+                Exit Sub
+            End If
             txtSearchIssueNo.Text = "R" & Format(CInt(txtSearchIssueNo.Text), "0000000")
             If ParamExists("select count(IssueNo) from tblBookReservation where  IssueNo = ? and Received ='Y' ", txtSearchIssueNo.Text) = True Then
                 MsgBox("Sorry! This book have already received.")
