@@ -670,13 +670,13 @@ Public Class frmBookMaster
         End If
     End Sub
     Private Sub txtCost_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCost.KeyDown
-        ' Same rule as Qty, except the keypad Decimal key is also let through. The main-keyboard
-        ' period is still blocked.
+        ' Same rule as Qty, except the keypad Decimal key and the main-keyboard period are also
+        ' let through.
         nonNumberEntered = False
         If e.KeyCode < System.Windows.Forms.Keys.D0 OrElse e.KeyCode > System.Windows.Forms.Keys.D9 Then
             If e.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse e.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If e.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If e.KeyCode <> System.Windows.Forms.Keys.Decimal Then
+                    If e.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso e.KeyCode <> System.Windows.Forms.Keys.OemPeriod Then
                         nonNumberEntered = True
                     End If
                 End If
