@@ -49,9 +49,9 @@ Partial Public Class frmEmployeeMaster
         If Not (e.KeyCode >= 48 AndAlso e.KeyCode <= 57) Then
             If Not (e.KeyCode >= 96 AndAlso e.KeyCode <= 105) Then
                 If e.KeyCode <> Keys.Back Then
-                    ' Unlike DA, this field accepts the keypad decimal point, so fractional
-                    ' amounts can be typed. The main-keyboard period is still rejected.
-                    If e.KeyCode <> Keys.Decimal Then
+                    ' Unlike DA, this field accepts the keypad decimal point and the main-keyboard
+                    ' period, so fractional amounts can be typed.
+                    If e.KeyCode <> Keys.Decimal AndAlso e.KeyCode <> Keys.OemPeriod Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -69,7 +69,7 @@ Partial Public Class frmEmployeeMaster
         If Not (e.KeyCode >= 48 AndAlso e.KeyCode <= 57) Then
             If Not (e.KeyCode >= 96 AndAlso e.KeyCode <= 105) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso e.KeyCode <> Keys.OemPeriod Then
                         nonNumberEntered = True
                     End If
                 End If
