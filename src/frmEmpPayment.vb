@@ -413,10 +413,12 @@ Public Class frmEmpPayment
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            If txtCr.Text <> "" Then
+            If IsNumeric(txtCr.Text) Then
                 txtCr.Text = Format(CDec(txtCr.Text), "0.00")
-            Else
+            ElseIf txtCr.Text = "" Then
                 txtCr.Text = "0.00"
+            Else
+                Exit Sub
             End If
             CmdSubmit_Click(Me, e)
         End If
@@ -436,9 +438,9 @@ Public Class frmEmpPayment
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            If txtDr.Text <> "" Then
+            If IsNumeric(txtDr.Text) Then
                 txtDr.Text = Format(CDec(txtDr.Text), "0.00")
-            Else
+            ElseIf txtDr.Text = "" Then
                 txtDr.Text = "0.00"
             End If
             txtCr.Focus()
