@@ -158,9 +158,9 @@ Public Class frmEmpPaymentDetails
             mytable = getSQLResult(strQuery, False)
             Amount = 0
             For RecCount = 0 To mytable.Rows.Count - 1
-                ' Each amount goes through CInt, so it is added as a whole number. An empty or
-                ' non-numeric value raises an error, and the totals stop at the message box.
-                Amount = Amount + CInt(mytable.Rows(RecCount)("DrAmount").ToString)
+                ' An empty or non-numeric value raises an error, and the totals stop at the
+                ' message box.
+                Amount = Amount + CDec(mytable.Rows(RecCount)("DrAmount").ToString)
             Next
             LnkPaybleAmount.Text = Amount
             LnkPaybleAmount.Text = Format(CDec(LnkPaybleAmount.Text), "0.00")
@@ -169,7 +169,7 @@ Public Class frmEmpPaymentDetails
             mytable = getSQLResult(strQuery1, False)
             Amount = 0
             For RecCount = 0 To mytable.Rows.Count - 1
-                Amount = Amount + CInt(mytable.Rows(RecCount)("CrAmount").ToString)
+                Amount = Amount + CDec(mytable.Rows(RecCount)("CrAmount").ToString)
             Next
             LnkPaidAmount.Text = Amount
             LnkPaidAmount.Text = Format(CDec(LnkPaidAmount.Text), "0.00")
@@ -205,7 +205,7 @@ Public Class frmEmpPaymentDetails
             mytable = getSQLResult(strQuery, False)
             Amount = 0
             For RecCount = 0 To mytable.Rows.Count - 1
-                Amount = Amount + CInt(mytable.Rows(RecCount)("Dr").ToString)
+                Amount = Amount + CDec(mytable.Rows(RecCount)("Dr").ToString)
             Next
             LnkPaybleAmount.Text = Amount
             LnkPaybleAmount.Text = Format(CDec(LnkPaybleAmount.Text), "0.00")
@@ -215,7 +215,7 @@ Public Class frmEmpPaymentDetails
             mytable = getSQLResult(strQuery1, False)
             Amount = 0
             For RecCount = 0 To mytable.Rows.Count - 1
-                Amount = Amount + CInt(mytable.Rows(RecCount)("Cr").ToString)
+                Amount = Amount + CDec(mytable.Rows(RecCount)("Cr").ToString)
             Next
             LnkPaidAmount.Text = Amount
             LnkPaidAmount.Text = Format(CDec(LnkPaidAmount.Text), "0.00")
