@@ -93,14 +93,13 @@ Partial Public Class frmAccountMaster
         nonNumberEntered = False
 
 
-        ' Keys.Decimal is the point on the numeric keypad only. The period on the main keyboard
-        ' arrives as a different key code and is flagged, so a decimal point can only be typed
-        ' from the keypad. Enter and Up are flagged as well. That only swallows their character;
-        ' the focus moves below still run.
+        ' Keys.Decimal is the point on the numeric keypad; the period on the main keyboard
+        ' arrives as Keys.OemPeriod, so both are let through. Enter and Up are flagged. That only
+        ' swallows their character; the focus moves below still run.
         If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -300,7 +299,7 @@ Partial Public Class frmAccountMaster
         If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -336,7 +335,7 @@ Partial Public Class frmAccountMaster
         If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -815,11 +814,11 @@ Partial Public Class frmAccountMaster
         nonNumberEntered = False
 
 
-        ' Digits, Backspace and the keypad point are accepted here, as for the amounts.
+        ' Digits, Backspace and the point are accepted here, as for the amounts.
         If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If

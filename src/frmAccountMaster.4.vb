@@ -749,12 +749,11 @@ Partial Public Class frmAccountMaster
 
     Private Sub txtCashDisc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCashDisc.KeyDown
         nonNumberEntered = False
-        ' nonNumberEntered is set for every key except top-row digits, keypad digits, Backspace
-        ' and the keypad decimal key. The main-row full stop, Enter and the arrow keys also set
-        ' it.
+        ' nonNumberEntered is set for every key except top-row digits, keypad digits, Backspace,
+        ' the keypad decimal key and the main-row full stop. Enter and the arrow keys also set it.
         If ((e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9)) Then
             If e.KeyCode <> Keys.Back Then
-                If e.KeyCode <> Keys.Decimal Then
+                If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                     nonNumberEntered = True
                 End If
             End If
@@ -776,7 +775,7 @@ Partial Public Class frmAccountMaster
         nonNumberEntered = False
         If ((e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9)) Then
             If e.KeyCode <> Keys.Back Then
-                If e.KeyCode <> Keys.Decimal Then
+                If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                     nonNumberEntered = True
                 End If
             End If

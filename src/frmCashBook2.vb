@@ -386,8 +386,10 @@ Partial Public Class frmCashBook2
             ' 48 to 57 are the top-row digit keys and 96 to 105 the keypad digits.
             Case 48 To 57, 96 To 105
             Case Keys.Back
-            ' Only the keypad decimal key is allowed; the main-row period is suppressed.
+            ' The keypad decimal key and the main-row period are allowed.
             Case Keys.Decimal
+            Case Keys.OemPeriod
+                nonNumberEntered = e.Shift
             Case Else
                 nonNumberEntered = True
         End Select
@@ -483,6 +485,8 @@ Partial Public Class frmCashBook2
             Case 48 To 57, 96 To 105
             Case Keys.Back
             Case Keys.Decimal
+            Case Keys.OemPeriod
+                nonNumberEntered = e.Shift
             Case Else
                 nonNumberEntered = True
         End Select

@@ -7,11 +7,11 @@ Partial Public Class frmPurchase
 
         nonNumberEntered = False
         ' KeyPress carries no KeyCode, so the decision is made here and read in txtQty_KeyPress
-        ' for the same key. Only top-row digits, numpad digits, Backspace and the numpad decimal
-        ' key get through. The main-keyboard period is blocked.
+        ' for the same key. Only top-row digits, numpad digits, Backspace, the numpad decimal
+        ' key and the main-keyboard period get through.
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
             If e.KeyCode <> Keys.Back Then
-                If e.KeyCode <> Keys.Decimal Then
+                If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                     nonNumberEntered = True
                 End If
             End If
@@ -95,7 +95,7 @@ Partial Public Class frmPurchase
         nonNumberEntered = False
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
             If e.KeyCode <> Keys.Back Then
-                If e.KeyCode <> Keys.Decimal Then
+                If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                     nonNumberEntered = True
                 End If
             End If

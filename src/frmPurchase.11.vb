@@ -293,12 +293,12 @@ Partial Public Class frmPurchase
 
     Private Sub txtRate_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' Key codes 48 to 57 are the top-row digits and 96 to 105 are the keypad digits. Any other
-        ' key except Backspace and the keypad decimal point sets nonNumberEntered to True. Nothing
+        ' key except Backspace and the decimal point sets nonNumberEntered to True. Nothing
         ' here sets it back to False.
         If e.KeyCode < 48 OrElse e.KeyCode > 57 Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
 
                     End If

@@ -614,9 +614,8 @@ Partial Public Class frmPurchase
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    ' Keys.Decimal is the keypad point. The main-row period is treated as
-                    ' non-numeric here.
-                    If e.KeyCode <> Keys.Decimal Then
+                    ' Keys.Decimal is the keypad point, Keys.OemPeriod the main-row period.
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If

@@ -710,9 +710,9 @@ Partial Public Class frmUse
         GroupLastSale.BringToFront()
         If LastRateAutoAccept = "Y" Then txtRate.Text = txtLSRate.Text
     End Sub
-    'Numbers only (digits, Backspace, the keypad point); Enter goes on, and from the quantity saves.
+    'Numbers only (digits, Backspace, the point); Enter goes on, and from the quantity saves.
     Private Sub Number_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMrp.KeyDown, txtRate.KeyDown, txtQty.KeyDown, txtFree.KeyDown, txtRpl.KeyDown, txtScheme1.KeyDown
-        nonNumberEntered = (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back AndAlso e.KeyCode <> Keys.Decimal
+        nonNumberEntered = (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back AndAlso e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift)
         If e.KeyCode <> Keys.Enter Then Exit Sub
         If sender Is txtMrp Then
             txtRate.Focus()

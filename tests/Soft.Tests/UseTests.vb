@@ -176,6 +176,11 @@ Public Class UseTests
         Line(frm, "Paracetamol", "PC1", "5", "7")
         Assert.Contains("This sale goes in loss.", Messages)
         Assert.Equal(0, Query("select count(*) from tblSalesDetails").Rows(0)(0))
+        ' A point typed on the main keyboard is kept in the rate, as the keypad's is.
+        Press(frm.txtRate, Keys.OemPeriod)
+        Dim point As New KeyPressEventArgs("."c)
+        Raise(frm.txtRate, "OnKeyPress", point)
+        Assert.False(point.Handled)
     End Sub
 
     <Fact>
