@@ -722,12 +722,12 @@ Partial Public Class frmAdmissionMaster
     Private Sub txtRebate_KeyDown(ByVal sender As Object, _
           ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRebate.KeyDown
         nonNumberEntered = False
-        ' Allowed keys are digits from the main row and the keypad, Backspace, and the keypad
-        ' decimal key. The period on the main keyboard is blocked.
+        ' Allowed keys are digits from the main row and the keypad, Backspace, the keypad
+        ' decimal key and the period on the main keyboard.
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If

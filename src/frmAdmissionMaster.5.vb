@@ -145,15 +145,15 @@ Partial Public Class frmAdmissionMaster
     End Sub
     ''' <summary>
     ''' KeyDown runs before KeyPress for the same key, so this flag decides whether
-    ''' txtSecurity_KeyPress drops the character. Only top-row digits, keypad digits, Backspace and
-    ''' the keypad Decimal key pass. The main-keyboard period is blocked.
+    ''' txtSecurity_KeyPress drops the character. Only top-row digits, keypad digits, Backspace,
+    ''' the keypad Decimal key and the main-keyboard period pass.
     ''' </summary>
     Private Sub txtSecurity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSecurity.KeyDown
         nonNumberEntered = False
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If

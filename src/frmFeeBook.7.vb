@@ -112,12 +112,12 @@ Partial Public Class frmFeeBook
         nonNumberEntered = False
         ' KeyDown makes the decision and KeyPress for the same keystroke acts on it, because only
         ' KeyPress can cancel the character. Unshifted top-row digits, keypad digits, Backspace
-        ' and a single keypad decimal point are allowed. The main-keyboard period is not allowed.
+        ' and a single decimal point, from the keypad or the main keyboard, are allowed.
         ' Enter also falls outside the allowed set, so its KeyPress is swallowed as well.
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtTotal.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtTotal.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -184,7 +184,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtAdmForm.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtAdmForm.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -229,7 +229,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtAdmFee.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtAdmFee.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -253,7 +253,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtAnnual.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtAnnual.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -276,7 +276,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtTution.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtTution.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -302,7 +302,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtElectric.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtElectric.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -328,7 +328,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtSports.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtSports.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -352,7 +352,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtBookStationary.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtBookStationary.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -375,7 +375,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtBus.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtBus.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -403,7 +403,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtSecurity.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtSecurity.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -429,7 +429,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtHealth.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtHealth.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -453,7 +453,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtExam.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtExam.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -476,7 +476,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtFunction.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtFunction.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -500,7 +500,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtLibrary.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtLibrary.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -524,7 +524,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtMisc.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtMisc.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -548,7 +548,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtComputer.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtComputer.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -573,7 +573,7 @@ Partial Public Class frmFeeBook
         If eventArgs.KeyCode < Asc("0"c) OrElse eventArgs.KeyCode > Asc("9"c) OrElse eventArgs.Shift Then
             If eventArgs.KeyCode < System.Windows.Forms.Keys.NumPad0 OrElse eventArgs.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 If eventArgs.KeyCode <> System.Windows.Forms.Keys.Back Then
-                    If eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal OrElse txtLateFine.Text.Contains(".") Then
+                    If (eventArgs.KeyCode <> System.Windows.Forms.Keys.Decimal AndAlso (eventArgs.KeyCode <> System.Windows.Forms.Keys.OemPeriod OrElse eventArgs.Shift)) OrElse txtLateFine.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If

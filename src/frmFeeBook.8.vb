@@ -560,12 +560,12 @@ Partial Public Class frmFeeBook
         ' KeyDown runs before KeyPress for the same key. The flag set here decides whether
         ' txtPrevious_KeyPress discards the character.
         nonNumberEntered = False
-        ' Only unshifted top-row digits, keypad digits, Backspace and a single keypad decimal
-        ' point are allowed. The main-keyboard period key is outside these ranges, so it gets blocked.
+        ' Only unshifted top-row digits, keypad digits, Backspace and a single decimal point, from
+        ' the keypad or the main keyboard, are allowed.
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal OrElse txtPrevious.Text.Contains(".") Then
+                    If (e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift)) OrElse txtPrevious.Text.Contains(".") Then
                         nonNumberEntered = True
                     End If
                 End If

@@ -595,16 +595,15 @@ Public Class frmFeeStructure
     ''' <summary>
     ''' Numeric filter shared by every amount box: KeyDown decides and KeyPress for the same
     ''' keystroke swallows the character. Allowed keys are top-row and keypad digits, Backspace and
-    ''' the keypad decimal point. The main-keyboard period is not in the list, so a decimal point
-    ''' can only come from the keypad. Enter is also flagged, so its character is swallowed after
-    ''' the formatting below runs.
+    ''' a decimal point from the keypad or the main keyboard. Enter is also flagged, so its
+    ''' character is swallowed after the formatting below runs.
     ''' </summary>
     Private Sub txtAdmForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAdmForm.KeyDown
         nonNumberEntered = False
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -633,7 +632,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -656,7 +655,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -684,7 +683,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -711,7 +710,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -734,7 +733,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -757,7 +756,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -780,7 +779,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -804,7 +803,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -828,7 +827,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -853,7 +852,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -883,7 +882,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -906,7 +905,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -929,7 +928,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -952,7 +951,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -975,7 +974,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -1096,7 +1095,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -1149,7 +1148,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -1182,7 +1181,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -1215,7 +1214,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -1248,7 +1247,7 @@ Public Class frmFeeStructure
         If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If

@@ -694,9 +694,8 @@ Public Class frmMarksEntry
     End Sub
 
     ''' <summary>
-    ''' Only digits, numpad digits, Backspace, A and the numpad decimal point pass; the
-    ''' main-keyboard full stop is blocked. KeyPress drops the flagged keys unless the subject is
-    ''' MUSIC.
+    ''' Only digits, numpad digits, Backspace, A and the decimal point (numpad or main keyboard)
+    ''' pass. KeyPress drops the flagged keys unless the subject is MUSIC.
     ''' </summary>
     Private Sub txtMarks_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMarks.KeyDown
         nonNumberEntered = False
@@ -704,7 +703,7 @@ Public Class frmMarksEntry
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.A Then
-                        If e.KeyCode <> Keys.Decimal Then
+                        If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                             nonNumberEntered = True
                         End If
                     End If

@@ -114,6 +114,8 @@ Public Class frmPrevBalance
 
                 'Determine whether the keystroke is a decimal point.
             Case Keys.Decimal
+            Case Keys.OemPeriod
+                nonNumberEntered = e.Shift
 
                 'A key other than 0-9, Backspace or the decimal point was pressed.
             Case Else

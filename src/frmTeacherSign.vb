@@ -454,14 +454,14 @@ Public Class frmTeacherSign
     Private Sub txtAdmForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAdmForm.KeyDown
         nonNumberEntered = False
         ' KeyDown runs before KeyPress for the same key, so this flag decides whether the
-        ' character that follows is dropped. Top-row digits, keypad digits, Backspace and the
-        ' keypad decimal key pass. Every other key sets the flag, including the main-keyboard
-        ' period and Enter. One flag serves every amount box, which works because each KeyPress
+        ' character that follows is dropped. Top-row digits, keypad digits, Backspace, the
+        ' keypad decimal key and the main-keyboard period pass. Every other key sets the flag,
+        ' including Enter. One flag serves every amount box, which works because each KeyPress
         ' follows its own KeyDown.
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -484,7 +484,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -507,7 +507,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -533,7 +533,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -556,7 +556,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -579,7 +579,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -602,7 +602,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -625,7 +625,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -648,7 +648,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -671,7 +671,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -694,7 +694,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -719,7 +719,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -742,7 +742,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -765,7 +765,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -788,7 +788,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -811,7 +811,7 @@ Public Class frmTeacherSign
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -833,7 +833,7 @@ Public Class frmTeacherSign
 
     Private Sub txtAdmFee_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAdmFee.KeyPress
         ' Drops the character when the preceding KeyDown flagged a non-number key, so only digits,
-        ' the keypad decimal and Backspace reach the text.
+        ' the decimal point and Backspace reach the text.
         If nonNumberEntered = True Then
             e.Handled = True
         End If
