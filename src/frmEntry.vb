@@ -541,12 +541,12 @@ Public Class frmEntry
     End Sub
     Private Sub txtweight_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtweight.KeyDown
         nonNumberEntered = False
-        ' KeyDown decides and KeyPress suppresses. Only digits, keypad digits, Backspace and the
-        ' keypad decimal key pass. The period on the main keyboard is blocked too.
+        ' KeyDown decides and KeyPress suppresses. Only digits, keypad digits, Backspace, the
+        ' keypad decimal key and the period on the main keyboard pass.
         If Not (e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9) Then
             If Not (e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
@@ -584,7 +584,7 @@ Public Class frmEntry
         If Not (e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9) Then
             If Not (e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
-                    If e.KeyCode <> Keys.Decimal Then
+                    If e.KeyCode <> Keys.Decimal AndAlso (e.KeyCode <> Keys.OemPeriod OrElse e.Shift) Then
                         nonNumberEntered = True
                     End If
                 End If
