@@ -221,9 +221,9 @@ Partial Public Class frmAccountMaster
 
         If e.KeyCode = Keys.Enter Then
 
-            ' Enter on the last account field submits directly. The KeyEventArgs is passed where
-            ' the click handler expects EventArgs.
-            cmdSubmit_Click(Me, e)
+            ' Enter on the last account field submits while cmdSubmit is enabled. The KeyEventArgs
+            ' is passed where the click handler expects EventArgs.
+            If cmdSubmit.Enabled Then cmdSubmit_Click(Me, e)
 
         End If
 

@@ -848,10 +848,9 @@ Partial Public Class frmAccountMaster
     Private Sub txtAddress1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAddress1.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtAddress1.Text = StrConv(txtAddress1.Text, VbStrConv.ProperCase)
-            ' Enter here submits the whole account by calling the submit handler directly, so it
-            ' runs whether or not cmdSubmit is enabled. Name and Credit Allow both send Enter to
-            ' this box, so a second Enter saves.
-            CmdSubmit_Click(Me, e)
+            ' Enter here submits the whole account while cmdSubmit is enabled, that is after New or
+            ' Update. Name and Credit Allow both send Enter to this box, so a second Enter saves.
+            If cmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
         End If
 
         If e.KeyCode = Keys.Up Then

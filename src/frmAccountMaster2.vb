@@ -389,8 +389,8 @@ Public Class frmAccountMaster2
         If e.KeyCode = Keys.Enter Then
             ' Proper case before saving, e.g. "cash in hand" becomes "Cash In Hand".
             txtName.Text = StrConv(txtName.Text, VbStrConv.ProperCase, 3)
-            ' Calling the handler directly does not check cmdSubmit.Enabled.
-            CmdSubmit_Click(Me, e)
+            ' Saves only while cmdSubmit is enabled, that is after New or Update.
+            If cmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
         End If
         If e.KeyCode = Keys.Up Then
             txtName.Text = StrConv(txtName.Text, VbStrConv.ProperCase, 3)

@@ -164,6 +164,10 @@ Public Class MastersReportsTests
         frm.txtAddress1.Text = "Station Road, Agra"
         frm.cmdSubmit.PerformClick()
         Assert.Equal("Station Road, Agra", Query("select Address1 from tblAccountMaster where AccountNo='A00001'").Rows(0)(0))
+        ' Enter on the browsed account, with Submit disabled, saves nothing.
+        frm.txtAddress1.Text = "Mathura"
+        Press(frm.txtAddress1, Keys.Enter)
+        Assert.Equal("Station Road, Agra", Query("select Address1 from tblAccountMaster where AccountNo='A00001'").Rows(0)(0))
 
         Answers.Enqueue("Yes")
         frm.cmdDelete.PerformClick()
