@@ -398,12 +398,12 @@ Partial Public Class frmCashBook2
     End Sub
 
     ''' <summary>
-    ''' Enter in remarks submits the entry directly.
+    ''' Enter in remarks submits the entry while Submit is enabled, that is after New or Update.
     ''' </summary>
     Private Sub txtRemarks_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRemarks.KeyDown
         If e.KeyCode = Keys.Enter Then
             Me.txtRemarks.Text = StrConv(Me.txtRemarks.Text, VbStrConv.ProperCase, 3)
-            CmdSubmit_Click(Me, e)
+            If Me.CmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
         End If
         If e.KeyCode = Keys.Up Then Me.txtDisc.Focus()
     End Sub

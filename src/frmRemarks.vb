@@ -462,8 +462,8 @@ Public Class frmRemarks
 
     Private Sub txtFive_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFive.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' Calls the handler directly, so the save runs even when cmdSubmit is disabled.
-            Me.CmdSubmit_Click(Me, e)
+            ' Saves only while cmdSubmit is enabled, that is after New or Update.
+            If Me.cmdSubmit.Enabled Then Me.CmdSubmit_Click(Me, e)
         End If
         If e.KeyCode = Keys.Up Then
             Me.txtFour.Focus()
