@@ -347,9 +347,7 @@ Public Class frmDescription
         End If
     End Sub
     Private Sub txtDescription_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDescription.KeyDown
-        If e.KeyCode = Keys.Tab Then
-            ' Calls the handler directly, so the Enabled state of cmdSubmit does not gate this
-            ' path.
+        If e.KeyCode = Keys.Tab AndAlso cmdSubmit.Enabled Then
             CmdSubmit_Click(Me, e)
         End If
     End Sub

@@ -420,7 +420,7 @@ Public Class frmEmpPayment
             Else
                 Exit Sub
             End If
-            CmdSubmit_Click(Me, e)
+            If cmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
         End If
         If e.KeyCode = Keys.Up Then
             txtDr.Focus()

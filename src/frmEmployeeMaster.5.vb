@@ -76,10 +76,10 @@ Partial Public Class frmEmployeeMaster
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            ' Enter in the last pay field hides Panel2 and submits the record at once. The
-            ' KeyEventArgs is passed as the click's event arguments.
+            ' Enter in the last pay field hides Panel2 and, while Submit is enabled, submits the
+            ' record at once. The KeyEventArgs is passed as the click's event arguments.
             Panel2.Visible = False
-            CmdSubmit_Click(Me, e)
+            If cmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
         ElseIf e.KeyCode = Keys.Up Then
             txtHRA.Focus()
         End If

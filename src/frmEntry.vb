@@ -474,7 +474,7 @@ Public Class frmEntry
             ' destination submits the entry.
             If cboFrom.Text = "Bill" Then
                 cboName.Focus()
-            Else
+            ElseIf cmdSubmit.Enabled Then
                 CmdSubmit_Click(Me, e)
             End If
         ElseIf e.KeyCode = Keys.Left Then
@@ -598,7 +598,7 @@ Public Class frmEntry
                 ' Enter formats the rate to two decimals and then submits at once.
                 txtRate.Text = Format(CDec(txtRate.Text), "0.00")
             End If
-            CmdSubmit_Click(Me, e)
+            If cmdSubmit.Enabled Then CmdSubmit_Click(Me, e)
 
         ElseIf e.KeyCode = Keys.Up Then
             txtweight.Focus()

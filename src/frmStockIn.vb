@@ -380,7 +380,7 @@ Public Class frmStockIn
     End Sub
 
     Private Sub txtRemarks_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRemarks.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso cmdSubmit.Enabled Then
             CmdSubmit_Click(Me, e)
         ElseIf e.KeyCode = Keys.Up Then
             txtQty.Focus()
