@@ -17,7 +17,7 @@ Public Class frmOutstanding
     Dim reportdaStudent As System.Data.OleDb.OleDbDataAdapter
     Dim dbSqlCommand As OleDb.OleDbCommand
     Dim AccountNo, AccountName, InvNo, Dated, DueDate, PaybleAmount, AreaSl As String
-    Dim CurrBalance As Integer
+    Dim CurrBalance As Decimal
 
     Public Sub New()
         MyBase.New()
@@ -191,10 +191,9 @@ Public Class frmOutstanding
             mytable = GetParamResult(strQuery, txtAccountNo.Text)
             aa = New Decimal
             For i = 0 To mytable.Rows.Count - 1
-                ' CInt rounds each amount to a whole number, while the cash and bank sums below
-                ' use CDec and keep the decimals. A null amount becomes an empty string, which
-                ' CInt and CDec reject, and the Catch then ends the run for the whole account.
-                aa = aa + CInt(mytable.Rows(i)("DrAmount").ToString())
+                ' A null amount becomes an empty string, which CDec rejects, and the Catch then
+                ' ends the run for the whole account.
+                aa = aa + CDec(mytable.Rows(i)("DrAmount").ToString())
             Next
             myd = aa
             'Now first we get in account deposit amount
@@ -209,7 +208,7 @@ Public Class frmOutstanding
             mytable = GetParamResult(strQuery, txtAccountNo.Text)
             aa = New Decimal
             For i = 0 To mytable.Rows.Count - 1
-                aa = aa + CInt(mytable.Rows(i)("Disc").ToString())
+                aa = aa + CDec(mytable.Rows(i)("Disc").ToString())
             Next
             myb = Val(myb) + Val(aa)
             strQuery = "select Amount from tblBank where AccountNo =? "
@@ -317,8 +316,6 @@ Public Class frmOutstanding
             If AccountName <> "" Then
                 Dated = Format(CDate(Dated), "dd-MMM-yyyy")
                 PaidAmount = CurrentLedger()
-                ' CurrBalance is an Integer, so the difference is rounded. For example, 500
-                ' payable and 299.50 paid gives 200.5, which is stored as 200.
                 CurrBalance = Val(PaybleAmount) - Val(PaidAmount)
                 If DueDate = "" Then DueDate = Dated
                 strInsert = "Insert into tblLedger(AccountNo,AccountName, InvNo, Dated,DueDate, PaybleAmount,CrAmount, CurrBalance) values(?,?,?,?,?,?,?,?)"
@@ -557,14 +554,14 @@ Public Class frmOutstanding
             mytable1 = GetParamResult(strQuery1, InvNo, txtAccountNo.Text)
             myc = New Decimal
             For i = 0 To mytable1.Rows.Count - 1
-                myc = myc + CInt(mytable1.Rows(i)("CrAmount").ToString())
+                myc = myc + CDec(mytable1.Rows(i)("CrAmount").ToString())
             Next
             mya = myc
             strQuery1 = "select Amount from tblAdjust where InvNo =? and AccountNo=? "
             mytable1 = GetParamResult(strQuery1, InvNo, txtAccountNo.Text)
             myc = New Decimal
             For i = 0 To mytable1.Rows.Count - 1
-                myc = myc + CInt(mytable1.Rows(i)("Amount").ToString())
+                myc = myc + CDec(mytable1.Rows(i)("Amount").ToString())
             Next
             myb = myc
             ' For example, 200 cash plus 100 adjusted gives 300.
@@ -586,7 +583,7 @@ Public Class frmOutstanding
             mytable1 = GetParamResult(strQuery1, InvNo, AccountNo)
             mya = New Decimal
             For i = 0 To mytable1.Rows.Count - 1
-                mya = mya + CInt(mytable1.Rows(i)("DrAmount").ToString())
+                mya = mya + CDec(mytable1.Rows(i)("DrAmount").ToString())
             Next
             TotalPaid = mya
             Return TotalPaid
@@ -700,14 +697,14 @@ Public Class frmOutstanding
             mytable = GetParamResult(strQuery, txtAccountNo.Text)
             aa = New Decimal
             For i = 0 To mytable.Rows.Count - 1
-                aa = aa + CInt(mytable.Rows(i)("CrAmount").ToString())
+                aa = aa + CDec(mytable.Rows(i)("CrAmount").ToString())
             Next
             myd = aa
             strQuery = "select DrAmount from tblCashBook where AccountNo =? "
             mytable = GetParamResult(strQuery, txtAccountNo.Text)
             aa = New Decimal
             For i = 0 To mytable.Rows.Count - 1
-                aa = aa + CInt(mytable.Rows(i)("DrAmount").ToString())
+                aa = aa + CDec(mytable.Rows(i)("DrAmount").ToString())
             Next
             myb = aa
             If Val(myb) = Val(myd) Then
@@ -761,8 +758,7 @@ Public Class frmOutstanding
             mytable = getSQLResult(strQuery, False)
             myc = New Decimal
             For i = 0 To mytable.Rows.Count - 1
-                ' CInt rounds each row before summing, so a row of 10.50 adds 10.
-                myc = myc + CInt(mytable.Rows(i)("PaybleAmount").ToString())
+                myc = myc + CDec(mytable.Rows(i)("PaybleAmount").ToString())
             Next
             LnkPaybleAmount.Text = myc
             LnkPaybleAmount.Text = Format(CDec(LnkPaybleAmount.Text), "0.00")
@@ -773,7 +769,7 @@ Public Class frmOutstanding
                 mytable = getSQLResult(strQuery1, False)
                 myc = New Decimal
                 For i = 0 To mytable.Rows.Count - 1
-                    myc = myc + CInt(mytable.Rows(i)("CrAmount").ToString())
+                    myc = myc + CDec(mytable.Rows(i)("CrAmount").ToString())
                 Next
                 LnkPaidAmount.Text = myc
                 LnkPaidAmount.Text = Format(CDec(LnkPaidAmount.Text), "0.00")
@@ -782,7 +778,7 @@ Public Class frmOutstanding
                 mytable = getSQLResult(strQuery1, False)
                 myc = New Decimal
                 For i = 0 To mytable.Rows.Count - 1
-                    myc = myc + CInt(mytable.Rows(i)("DrAmount").ToString())
+                    myc = myc + CDec(mytable.Rows(i)("DrAmount").ToString())
                 Next
                 LnkPaidAmount.Text = myc
                 LnkPaidAmount.Text = Format(CDec(LnkPaidAmount.Text), "0.00")
@@ -791,7 +787,7 @@ Public Class frmOutstanding
             mytable = getSQLResult(strQuery2, False)
             myc = New Decimal
             For i = 0 To mytable.Rows.Count - 1
-                myc = myc + CInt(mytable.Rows(i)("CurrBalance").ToString())
+                myc = myc + CDec(mytable.Rows(i)("CurrBalance").ToString())
             Next
             LnkBalance.Text = myc
             LnkBalance.Text = Format(CDec(LnkBalance.Text), "0.00")

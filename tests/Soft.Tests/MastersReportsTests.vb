@@ -374,6 +374,10 @@ Public Class MastersReportsTests
         Dim text = Printed(Sub() frm.cmdPrint.PerformClick())
         Assert.Contains("CryOutstandingParty.rpt", text)
         Assert.Equal("S1", Shown("QryOutstanding").Rows(0)("InvNo"))
+        ' A payment with paise leaves the balance with its paise.
+        Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount) values ('R2', '2026-12-02', 'A00002', 'Shyam Agency', 'Payment', 'Cash', 10.5, 0)")
+        frm.cmdBalance.PerformClick()
+        Assert.Equal("29.50", frm.LnkBalance.Text)
     End Sub
 
     <Fact>
