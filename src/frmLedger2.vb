@@ -312,7 +312,7 @@ Public Class frmLedger2
             mytable = getSQLResult(strQuery, False)
             Dim DrAmount2 As Decimal = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                DrAmount2 += CInt(mytable.Rows(I)("DrAmount").ToString)
+                DrAmount2 += CDec(Val(mytable.Rows(I)("DrAmount").ToString))
             Next
             LnkPaybleAmount.Text = DrAmount2
             LnkPaybleAmount.Text = Format(CDec(LnkPaybleAmount.Text), "0.00")
@@ -321,7 +321,7 @@ Public Class frmLedger2
             mytable = getSQLResult(strQuery1, False)
             DrAmount2 = 0
             For I As Decimal = 0 To mytable.Rows.Count - 1
-                DrAmount2 += CInt(mytable.Rows(I)("CrAmount").ToString)
+                DrAmount2 += CDec(Val(mytable.Rows(I)("CrAmount").ToString))
             Next
             LnkPaidAmount.Text = DrAmount2
             LnkPaidAmount.Text = Format(CDec(LnkPaidAmount.Text), "0.00")
