@@ -95,9 +95,9 @@ Partial Public Class frmPurchase
 
     ''' <summary>
     ''' Sums the payable, paid and balance columns of tblLedger for the account into the three link
-    ''' labels. CInt rounds each value to a whole number, so 1200.40 and 300.60 give 1200 + 301 =
-    ''' 1501, shown as "1501.00". With no rows each total shows "0.00". A blank or non-numeric cell
-    ''' makes CInt throw, and the Catch then leaves the later labels unchanged.
+    ''' labels. CDec keeps the fractions, so 1200.40 and 300.60 give 1501.00. With no rows each
+    ''' total shows "0.00". A blank or non-numeric cell makes CDec throw, and the Catch then leaves
+    ''' the later labels unchanged.
     ''' </summary>
     Private Sub TotalCurrBalance()
         Try
@@ -108,7 +108,7 @@ Partial Public Class frmPurchase
             Dim SaleAmount As Decimal
             SaleAmount = 0
             For i = 0D To mytable.Rows.Count - 1
-                SaleAmount = SaleAmount + CInt(mytable.Rows(CInt(i)).Item("PaybleAmount").ToString())
+                SaleAmount = SaleAmount + CDec(mytable.Rows(CInt(i)).Item("PaybleAmount").ToString())
             Next
             LnkPaybleAmount.Text = SaleAmount
             LnkPaybleAmount.Text = Format(CDec(LnkPaybleAmount.Text), "0.00")
@@ -118,7 +118,7 @@ Partial Public Class frmPurchase
             Dim Paid As Decimal
             Paid = 0
             For i = 0 To mytable.Rows.Count - 1
-                Paid = Paid + CInt(mytable.Rows(CInt(i)).Item("DrAmount").ToString())
+                Paid = Paid + CDec(mytable.Rows(CInt(i)).Item("DrAmount").ToString())
             Next
             LnkPaidAmount.Text = Paid
             LnkPaidAmount.Text = Format(CDec(LnkPaidAmount.Text), "0.00")
@@ -129,7 +129,7 @@ Partial Public Class frmPurchase
             Balance = 0D
 
             For i = 0D To mytable.Rows.Count - 1
-                Balance = Balance + CInt(mytable.Rows(CInt(i)).Item("CurrBalance").ToString())
+                Balance = Balance + CDec(mytable.Rows(CInt(i)).Item("CurrBalance").ToString())
             Next
             LnkBalance.Text = Balance
             LnkBalance.Text = Format(CDec(LnkBalance.Text), "0.00")
