@@ -210,11 +210,11 @@ Public Class frmCloseFinancialYear
             If paidPrev = "N" Then
                 strQuery = "select Previous from tblFeeBook where AdmNo='" & AdmNo & "'"
                 mytable3 = getSQLResult(strQuery, False)
-                Dim Previous As Integer 'fee amount
+                Dim Previous As Decimal 'fee amount
                 Previous = 0
                 Dim it As Integer
                 For it = 0 To mytable3.Rows.Count - 1
-                    Previous = Previous + CInt(mytable3.Rows(it)("Previous").ToString)
+                    Previous = Previous + CDec(mytable3.Rows(it)("Previous").ToString)
                 Next
                 paidSeminal = Previous
                 If mytable3.Rows.Count > 0 Then
