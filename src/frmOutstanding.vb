@@ -542,9 +542,8 @@ Public Class frmOutstanding
     End Sub
     ''' <summary>
     ''' Paid amount for one sales invoice: cash receipts against it plus adjustment entries. It
-    ''' reads the InvNo field and txtAccountNo, so callers set both first. On an error it shows the
-    ''' message and returns Nothing, which a Decimal caller takes as 0, so the invoice then counts
-    ''' as unpaid.
+    ''' reads the InvNo field and txtAccountNo, so callers set both first. An error is passed on to
+    ''' the caller.
     ''' </summary>
     Private Function CurrentLedger()
         Dim mya, myb As String
@@ -568,12 +567,12 @@ Public Class frmOutstanding
             TotalPaid = Val(mya) + Val(myb)
             Return TotalPaid
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Function
     ''' <summary>
     ''' Purchase counterpart of CurrentLedger. It reads the InvNo and AccountNo fields rather than
-    ''' the text box, and likewise yields 0 after an error.
+    ''' the text box, and likewise passes an error on.
     ''' </summary>
     Private Function CurrentLedgerPurchase()
         Dim myb As String
@@ -588,7 +587,7 @@ Public Class frmOutstanding
             TotalPaid = mya
             Return TotalPaid
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Function
     Private Function CurrentLedgerZZZ(ByVal InvoiceNo As String) As Integer
