@@ -29,7 +29,7 @@ Partial Public Class frmPurchase
             TotalPaid = k
             CurrentLedger = TotalPaid
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Function
     Private Sub DeleteMode()
