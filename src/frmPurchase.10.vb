@@ -253,7 +253,8 @@ Partial Public Class frmPurchase
         TEMPSTR2 = Int(TEMPSTR2 / 100)
 
         If TEMPSTR2 <> 0 Then
-            STRFINAL = STRFINAL + STRONES(TEMPSTR2 - 1) + " HUNDRED AND "
+            STRFINAL = STRFINAL + STRONES(TEMPSTR2 - 1) + " HUNDRED "
+            If TEMPSTR1 Mod 100 <> 0 Then STRFINAL = STRFINAL + "AND "
         End If
 
         ' The last two digits are taken again from the full number, not from the hundreds
