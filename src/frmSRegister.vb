@@ -185,7 +185,7 @@ Public Class frmSRegister
         Try
 
             Dim i As Integer
-            mytable = getSQLResult("select Total from tblSRegister where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # ", False)
+            mytable = getSQLResult("select Total from tblSRegister where Dated >= # " & DtpDate1.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " #  and Dated <= # " & dtpDate2.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # ", False)
 
             Dim sum As Decimal = 0
             For i = 0 To mytable.Rows.Count - 1 Step 1
@@ -194,14 +194,14 @@ Public Class frmSRegister
             lblTotal.Text = Format(sum, "0.00")
 
 
-            mytable = getSQLResult("select VatAmt from tblSRegister where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # ", False)
+            mytable = getSQLResult("select VatAmt from tblSRegister where Dated >= # " & DtpDate1.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " #  and Dated <= # " & dtpDate2.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # ", False)
             sum = 0
             For i = 0 To mytable.Rows.Count - 1 Step 1
                 sum = sum + CDec(mytable.Rows(i)("VatAmt").ToString)
             Next
             lblVatAmt.Text = Format(sum, "0.00")
 
-            mytable = getSQLResult("select NetAmt from tblSRegister where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # ", False)
+            mytable = getSQLResult("select NetAmt from tblSRegister where Dated >= # " & DtpDate1.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " #  and Dated <= # " & dtpDate2.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # ", False)
             sum = 0
             For i = 0 To mytable.Rows.Count - 1 Step 1
                 sum = sum + CDec(mytable.Rows(i)("NetAmt").ToString)
@@ -217,7 +217,7 @@ Public Class frmSRegister
         Try
             Dim i As Integer
             ' Only marked rows are counted here, while TotalAmt counts every row in the range.
-            mytable = getSQLResult("select NetAmt from tblSRegister where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # and Shift='Y' ", False)
+            mytable = getSQLResult("select NetAmt from tblSRegister where Dated >= # " & DtpDate1.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " #  and Dated <= # " & dtpDate2.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " # and Shift='Y' ", False)
             Dim sum As Decimal = 0
             For i = 0 To mytable.Rows.Count - 1 Step 1
                 sum = sum + CDec(mytable.Rows(i)("NetAmt").ToString)
