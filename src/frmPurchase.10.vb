@@ -431,7 +431,7 @@ Partial Public Class frmPurchase
     Private Sub fillTodayRegister()
         Try
 
-            strQuery = "select PurNo,Dated,DueDate ,InvMode,AccountName ,ProfitAmount, PaybleAmount from tblPurchaseMaster where Dated = # " & DtpDate.Value & " #  order by PurNo "
+            strQuery = "select PurNo,Dated,DueDate ,InvMode,AccountName ,ProfitAmount, PaybleAmount from tblPurchaseMaster where Dated = # " & DtpDate.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " #  order by PurNo "
             mytable = getSQLResult(strQuery, False)
             gridRegister.DataSource = mytable
             If mytable.Rows.Count > 0 Then
