@@ -1,4 +1,0 @@
-Partial Public Class frmInvestigation
-    Inherits System.Windows.Forms.Form
-
-End Class

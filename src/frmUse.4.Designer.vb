@@ -1,4 +1,0 @@
-Partial Class frmUse
-    Inherits System.Windows.Forms.Form
-
-End Class
