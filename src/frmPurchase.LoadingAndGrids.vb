@@ -428,21 +428,21 @@ Partial Public Class frmPurchase
             Dim objDr As DataRow
             If objDs.Tables(tblName).Rows.Count > 0 Then
                 objDr = objDs.Tables(tblName).Rows(0)
-                ProductId = objDr("ProductId").ToString.ToString
-                GroupId = objDr("GroupId").ToString.ToString
-                CompanyId = objDr("CompanyId").ToString.ToString
+                ProductId = objDr("ProductId").ToString
+                GroupId = objDr("GroupId").ToString
+                CompanyId = objDr("CompanyId").ToString
                 ' The VAT column depends on the purchase type. Invoice uses PurchaseInvVat, Net
                 ' Purchase uses NetPurchaseVat, and every other value, Challan included, falls
                 ' back to PurchaseVat.
                 If DetailsFromPurchase = "Invoice" Then
-                    cboVat.Text = objDr("PurchaseInvVat").ToString.ToString
+                    cboVat.Text = objDr("PurchaseInvVat").ToString
                 ElseIf DetailsFromPurchase = "Net Purchase" Then
-                    cboVat.Text = objDr("NetPurchaseVat").ToString.ToString
+                    cboVat.Text = objDr("NetPurchaseVat").ToString
                 Else
-                    cboVat.Text = objDr("PurchaseVat").ToString.ToString
+                    cboVat.Text = objDr("PurchaseVat").ToString
                 End If
 
-                txtPacking.Text = objDr("Packing").ToString.ToString
+                txtPacking.Text = objDr("Packing").ToString
 
 
                 objDa.Dispose()

@@ -77,22 +77,22 @@ Partial Public Class frmUse
             da11.Fill(ds1, "tblProductMaster") 'this will import the table from database
             If ds1.Tables("tblProductMaster").Rows.Count > 0 Then
                 dr1 = ds1.Tables("tblProductMaster").Rows(0)
-                ProductId = dr1("ProductId").ToString.ToString
-                GroupId = dr1("GroupId").ToString.ToString
-                CompanyId = dr1("CompanyId").ToString.ToString
-                lblCompany.Text = dr1("Company").ToString.ToString
-                RackNo = dr1("RackNo").ToString.ToString
-                Cases = dr1("Cases").ToString.ToString
-                Highlight = dr1("Highlight").ToString.ToString
-                MinMarzine = dr1("MinMarzine").ToString.ToString
+                ProductId = dr1("ProductId").ToString
+                GroupId = dr1("GroupId").ToString
+                CompanyId = dr1("CompanyId").ToString
+                lblCompany.Text = dr1("Company").ToString
+                RackNo = dr1("RackNo").ToString
+                Cases = dr1("Cases").ToString
+                Highlight = dr1("Highlight").ToString
+                MinMarzine = dr1("MinMarzine").ToString
                 If MinMarzine <> "" Then MinMarzine = Format(CDec(MinMarzine), "0.00")
                 If DetailsFromSales = "Invoice" Then
-                    cboVat.Text = dr1("InvVat").ToString.ToString
+                    cboVat.Text = dr1("InvVat").ToString
                 Else
                     If DetailsFromSales = "Net Sales" Then
-                        cboVat.Text = dr1("NetSalesVat").ToString.ToString
+                        cboVat.Text = dr1("NetSalesVat").ToString
                     Else
-                        cboVat.Text = dr1("SalesVat").ToString.ToString
+                        cboVat.Text = dr1("SalesVat").ToString
                     End If
                 End If
                 da11.Dispose()
@@ -258,19 +258,19 @@ Partial Public Class frmUse
                 dr1 = ds1.Tables("tblAccountMaster").Rows(0)
                 txtAccountNo.Text = dr1("AccountNo").ToString
                 cboAccountName.Text = dr1("AccountName").ToString
-                txtAddress1.Text = dr1("Address1").ToString.ToString
-                BillingOn = dr1("BillingOn").ToString().ToString
-                AreaId = dr1("StationId").ToString.ToString
-                SalesManId = dr1("SalesManId").ToString.ToString
-                cboSalesMan.Text = dr1("SalesMan").ToString.ToString
-                CreditAllow = dr1("CreditAllow").ToString.ToString
-                CashDisc = dr1("CashDisc").ToString.ToString
-                CreditDisc = dr1("CreditDisc").ToString.ToString
-                CreditLimit = dr1("CreditLimit").ToString.ToString
-                CreditDays = dr1("CreditDays").ToString.ToString
-                LockingDays = dr1("Lockingdays").ToString.ToString
-                BillsForLocking = dr1("BillsForLocking").ToString.ToString
-                txtTransport.Text = dr1("Transport").ToString.ToString
+                txtAddress1.Text = dr1("Address1").ToString
+                BillingOn = dr1("BillingOn").ToString()
+                AreaId = dr1("StationId").ToString
+                SalesManId = dr1("SalesManId").ToString
+                cboSalesMan.Text = dr1("SalesMan").ToString
+                CreditAllow = dr1("CreditAllow").ToString
+                CashDisc = dr1("CashDisc").ToString
+                CreditDisc = dr1("CreditDisc").ToString
+                CreditLimit = dr1("CreditLimit").ToString
+                CreditDays = dr1("CreditDays").ToString
+                LockingDays = dr1("Lockingdays").ToString
+                BillsForLocking = dr1("BillsForLocking").ToString
+                txtTransport.Text = dr1("Transport").ToString
                 da11.Dispose()
                 ds1.Dispose()
 
