@@ -1,5 +1,5 @@
 ''' <summary>
-''' The masters and registers MDIForm's menus open (issue 12, items 1 and 2): Test Master, Remarks,
+''' The masters and registers MDIForm's menus open: Test Master, Remarks,
 ''' Drugs List, Account Master, General Master, Phone Master, Letter Pad, Spl Report, Pending Report,
 ''' Outstanding and Ledger, each started from its menu as a user does.
 ''' </summary>

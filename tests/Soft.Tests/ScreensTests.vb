@@ -1,5 +1,5 @@
 ''' <summary>
-''' The screens MDIForm's menus open (issue 7, items 1-6): User Rights, Company Information, User
+''' The screens MDIForm's menus open: User Rights, Company Information, User
 ''' Master, Product Master, Stock and the Sales Register, each started from its menu as a user does.
 ''' </summary>
 Public Class ScreensTests

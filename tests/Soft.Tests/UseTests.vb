@@ -1,5 +1,5 @@
 ''' <summary>
-''' The "Use" screen (issue 8), opened from MDIForm's menu: an invoice of what is used from stock,
+''' The "Use" screen, opened from MDIForm's menu: an invoice of what is used from stock,
 ''' its lines in tblSalesDetails, its total in tblSalesMaster, its dues where it is on credit, and
 ''' the stock of each batch (opening quantity less what is used) moving with every step.
 ''' </summary>
