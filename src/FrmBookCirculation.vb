@@ -25,7 +25,7 @@ Public Class frmBookCirculation
     Dim Renewal As String = "1"
     Dim reportdaStudent As OleDb.OleDbDataAdapter
 
-    Private Sub frmBookIssue_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBookCirculation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill Form with data and generate code
         MaxCode()
         loadindividual("select * from tblBookCirculation where IssueNo='" + SqlText(txtIssueNo.Text) + "' ")

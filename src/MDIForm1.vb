@@ -77,20 +77,20 @@ Public Class MDIForm1
     ''' Clicks, key presses, menu starts and mouse movement all reset kount, which Timer1 uses to
     ''' pick the colour and the date or time text.
     ''' </summary>
-    Private Sub MDIForm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub MDIForm1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         ModFunction.kount = 0
     End Sub
 
-    Private Sub MDIForm_InputLanguageChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.InputLanguageChangedEventArgs) Handles Me.InputLanguageChanged
+    Private Sub MDIForm1_InputLanguageChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.InputLanguageChangedEventArgs) Handles Me.InputLanguageChanged
         ModFunction.kount = 0
     End Sub
 
-    Private Sub MDIForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MDIForm1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ModFunction.kount = 0
         ModFunction.Minute = 0
     End Sub
 
-    Private Sub MDIForm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub MDIForm1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ModFunction.Minute = 0
         ModFunction.Kount1 = 0
 
@@ -101,7 +101,7 @@ Public Class MDIForm1
     ''' BackupMinute is then loaded into ModFunction.Minute, which TimerBackup, enabled in
     ''' InitializeComponent, reads on its first tick 10 seconds later.
     ''' </summary>
-    Private Sub MDIForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MDIForm1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         StartingConnection()
         ModFunction.MdiShow = True
         FirmNameLode()
@@ -654,15 +654,15 @@ Public Class MDIForm1
 
     End Sub
 
-    Private Sub MDIForm_MenuStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MenuStart
+    Private Sub MDIForm1_MenuStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MenuStart
         ModFunction.kount = 0
     End Sub
 
-    Private Sub MDIForm_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+    Private Sub MDIForm1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
         ModFunction.kount = 0
     End Sub
 
-    Private Sub MDIForm_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub MDIForm1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         ModFunction.kount = 0
     End Sub
 #End Region

@@ -20,7 +20,7 @@ Public Class frmAccountMaster2
     ''' </summary>
     Dim GroupId As String
 
-    Private Sub frmGeneralMaster_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmAccountMaster2_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' MaxCode puts the highest existing Id into txtAccountNo so the next line shows that
         ' account; on an empty table both leave the fields blank.
         MaxCode()

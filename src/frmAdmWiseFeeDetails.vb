@@ -24,7 +24,7 @@ Public Class frmAdmWiseFeeDetails
     Dim Head
 
 
-    Private Sub frmFeeDetails_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmAdmWiseFeeDetails_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' The text is cleared so no old amount shows. The link stays hidden until TotalPayable
         ' makes it visible.
         LnkPaybleAmount.Text = ""

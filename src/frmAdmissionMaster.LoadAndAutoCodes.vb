@@ -5,7 +5,7 @@ Partial Public Class frmAdmissionMaster
 #Region "INITIALIZATION OF FORM CONTROLS"
 
 
-    Private Sub frmGeneralMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAdmissionMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Only "N" hides the field. Any other setting leaves it shown.
         If AdmCat = "N" Then

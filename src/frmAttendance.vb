@@ -20,7 +20,7 @@ Public Class frmAttendance
     Dim FM As String
     Dim Grade As String
 
-    Private Sub frmRemarksEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAttendance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call FillCombo(cboMonth, conSoft, "select Exam from tblExam where Show='Y'  order by Id", "Exam", "")
         Call FillCombo(cboMonthW, conSoft, "select Exam from tblExam where Show='Y'  order by Id", "Exam", "")
         Call FillCombo(cboClass, conSoft, "select Namee from tblClass  order by Idd", "Namee", "")

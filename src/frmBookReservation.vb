@@ -22,7 +22,7 @@ Public Class frmBookReservation
     ''' </summary>
     Dim Renewal As String = "1"
 
-    Private Sub frmBookIssue_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBookReservation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MaxCode()
         loadindividual("select * from tblBookReservation where IssueNo=? ", txtIssueNo.Text)
         cmdSubmit.Enabled = False

@@ -63,7 +63,7 @@ Public Class frmBookStock
         End Try
     End Sub
 
-    Private Sub frmCirculationReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBookStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Items.Text = ""
         lnkValue.Text = ""
         rdoPending.Checked = True

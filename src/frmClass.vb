@@ -13,7 +13,7 @@ Public Class frmClass
     Dim TotDiv As String
     Private nonNumberEntered As Boolean = False
 
-    Private Sub frmFeeStructure_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmClass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         MaxCode()
         If Not txtId.Text = "" Then

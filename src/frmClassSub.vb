@@ -35,7 +35,7 @@ Public Class frmClassSub
     ''' table txtId stays "" and nothing loads. Submit stays disabled until New or Update is
     ''' clicked.
     ''' </summary>
-    Private Sub frmFeeStructure_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmClassSub_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillCombo(cboClass, conSoft, "select Namee from tblClass  order by Idd", "Namee", "")
         FillCombo(cboSubject, conSoft, "select Sub from tblSubCode  order by SL", "Sub", "")
         MaxCode()

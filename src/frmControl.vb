@@ -6,7 +6,7 @@ Public Class frmControl
     Dim dbSqlCommand As OleDb.OleDbCommand
     Dim flagInsert As Boolean = False
     Dim nonNumberEntered As Boolean = False
-    Private Sub FrmParameter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         loadindividualParameter("Select * from tblControl")
         lblMsg.Text = ""
         txtNegativeSales.Focus()

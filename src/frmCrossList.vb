@@ -137,7 +137,7 @@ Public Class frmCrossList
         Me.Dispose()
     End Sub
 
-    Private Sub frmMarksPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCrossList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The group is preset to "Class" while the group list stays hidden.
         cboGroup.Text = "Class"
         ' Only exams marked Show='Y' are offered, in Id order.

@@ -152,7 +152,7 @@ Public Class frmDailyProductSales
         End Try
     End Sub
 
-    Private Sub frmLedger_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDailyProductSales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Today must lie between the pickers' MinDate and MaxDate, or setting Value throws.
         DtpDate1.Value = Today
         dtpDate2.Value = Today

@@ -181,7 +181,7 @@ Line17:
         End Try
     End Sub
 
-    Private Sub frmDailySaleProfit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDailySaleSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblVat.Text = ""
         lblAmount.Text = ""
 

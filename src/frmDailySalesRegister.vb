@@ -182,7 +182,7 @@ Public Class frmDailySalesRegister
     ''' <summary>
     ''' Both pickers start at today, so the first Click shows only today's invoices.
     ''' </summary>
-    Private Sub frmDailySaleProfit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDailySalesRegister_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblTotal.Text = ""
         lblVatAmt.Text = ""
         lblNetAmt.Text = ""

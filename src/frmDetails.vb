@@ -21,7 +21,7 @@ Public Class frmDetails
     Dim nonNumberEntered As Boolean = False
     Dim reportdaStudent As OleDb.OleDbDataAdapter
     Dim Extention As String = ".Doc"
-    Private Sub frmAdmitCard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' "ALL" matches none of the group names tested in Details, so the form starts on the
         ' unfiltered list of every student.
         cboGroup.Text = "ALL"

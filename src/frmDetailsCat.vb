@@ -21,7 +21,7 @@ Public Class frmDetailsCat
 
     Dim Extention As String = ".Doc"
 
-    Private Sub frmAdmitCard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDetailsCat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' This text is neither list item, and only the exact text "CategoryWise" selects one
         ' category, so the form opens on the full list.

@@ -20,7 +20,7 @@ Public Class frmEmpPayment
     Dim Amt As String
 
 #Region "form Events"
-    Private Sub frmTransaction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEmpPayment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MaxCode()
         If txtCashId.Text <> "" Then
             loadindividual("select * from tblEmpPayment where CashId=" & txtCashId.Text & "")

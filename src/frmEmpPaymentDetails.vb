@@ -360,7 +360,7 @@ Public Class frmEmpPaymentDetails
         End Try
     End Sub
 
-    Private Sub frmLedger_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEmpPaymentDetails_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Today must fall between the pickers' MinDate and MaxDate, or setting Value throws. Both
         ' start on today, so a first Go covers only today's entries.
         DtpDate1.Value = Today

@@ -22,7 +22,7 @@ Partial Public Class frmEmployeeMaster
         Return txtEntryNo.Text
     End Function
 
-    Private Sub frmGeneralMaster_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEmployeeMaster_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MaxId()
         ' Single quotes are doubled so the Id stays inside the SQL string literal.
         Call loadindividual("select * from tblEmployee where Id='" & Replace(txtEntryNo.Text, "'", "''") & "'")

@@ -5,7 +5,7 @@ Partial Public Class frmFeeNotice
     ''' The three pickers all start at Today, so the default range covers a single day. The link
     ''' label starts empty until a payable amount is shown.
     ''' </summary>
-    Private Sub frmFeeDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFeeNotice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fills the class list from tblClass, ordered by Idd.
         FillCombo(Me.cboClass, conSoft, "select Namee from tblClass  order by Idd", "Namee", "")
         Me.LnkPaybleAmount.Text = ""

@@ -15,7 +15,7 @@ Public Class frmGeneralMaster1
     ''' Shows whichever row the unfiltered query returns first, which may be one with
     ''' DeleteMode='Y'.
     ''' </summary>
-    Private Sub frmGeneralMaster_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGeneralMaster1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         loadindividual("select * from tblGeneralMaster ")
         Me.cmdSubmit.Enabled = False
         flagInsert = False

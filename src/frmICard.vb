@@ -21,7 +21,7 @@ Public Class frmICard
     Dim Id, Class1, Terminal, GroupId As String
     Dim nonNumberEntered As Boolean = False
 
-    Private Sub frmAdmitCard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmICard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' cboGroup is hidden, so this default sends Print through ClassWise with the identity card
         ' report.
         cboGroup.Text = "I Card"

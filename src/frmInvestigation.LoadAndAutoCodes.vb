@@ -1,7 +1,7 @@
 Partial Public Class frmInvestigation
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmSales_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInvestigation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             FillCombo(cboGroup, conSoft, "select Name from tblGeneralMaster where Groupp='Group' order by Name", "Name", "")
             FillComboTest()

@@ -408,7 +408,7 @@ Public Class frmLedger2
 
         End Try
     End Sub
-    Private Sub frmLedger_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLedger2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The group radio buttons are hidden, so this default decides that the account list shows
         ' Sundry Creditor accounts.
         Me.rdoCreditor.Checked = True

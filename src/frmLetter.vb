@@ -160,7 +160,7 @@ Public Class frmLetter
         Me.Close()
         Me.Dispose()
     End Sub
-    Private Sub frmCompany_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLetter_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         loadindividual("Select * from tblLetter")
         ' Runs after loadindividual so the matter font matches the language of the loaded letter.
         cboLanguage_LostFocus(Me, e)

@@ -38,7 +38,7 @@ Public Class frmMarksReady1
     Dim M1, M2, M3, M4, M5, M6, M7, M8, M9, M10, M11, M12 As String
     Dim M13, M14, M15, M16, M17, M18, M19, M20, M21, M22 As String
     Dim M23, M24, M25, M26, M27, M28, M29, M30, M31, M32 As String
-    Private Sub frmMarksReady_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMarksReady1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblMsg.Text = ""
         ' Both pickers start at today, so WorkingDays covers a single day until the user changes
         ' them.

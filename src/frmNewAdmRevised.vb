@@ -405,7 +405,7 @@ Public Class frmNewAdmRevised
 
     End Sub
 
-    Private Sub frmDeleteAllData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNewAdmRevised_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Clears the designer placeholder text, so the message area is empty until a save.
         lblMsg.Text = ""
         txtAdmNo.Focus()

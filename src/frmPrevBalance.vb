@@ -17,7 +17,7 @@ Public Class frmPrevBalance
     Dim nonNumberEntered As Boolean = False
     Dim reportdaStudent As OleDb.OleDbDataAdapter
 
-    Private Sub frmPrevBal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrevBalance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         flagInsert = False
         lblMsg.Text = ""
         txtAdmNo.Focus()

@@ -143,7 +143,7 @@ Public Class frmProductSales
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub frmLedger_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmProductSales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Both ends default to today, so Go first shows today's sales.
         DtpDate1.Value = Today
         dtpDate2.Value = Today

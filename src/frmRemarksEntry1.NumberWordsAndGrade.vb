@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class frmRemarksEntry1
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmRemarksEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRemarksEntry1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'code for loading records
         FillCombo(cboClass, conSoft, "select Namee from tblClass  order by Idd", "Namee", "")
         FillCombo(cboExamType, conSoft, "select Exam from tblExam where Show='Y'  order by Id", "Exam", "")

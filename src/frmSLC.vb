@@ -17,7 +17,7 @@ Public Class frmSLC
     ''' Opens on the highest serial so the latest certificate is on screen. Submit stays off until
     ''' New or Update sets the mode.
     ''' </summary>
-    Private Sub frmBookName_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSLC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MaxCode()
         loadindividual("SELECT * FROM tblCLC  where SLNo=?", txtSLNo.Text)
         cmdSubmit.Enabled = False

@@ -231,7 +231,7 @@ Public Class frmSRegister
 
     End Sub
 
-    Private Sub frmDailySaleProfit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSRegister_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         lblTotal.Text = ""
         lblVatAmt.Text = ""

@@ -14,7 +14,7 @@ Public Class frmSection
     Dim TotDiv As String
     Dim nonNumberEntered As Boolean = False
 
-    Private Sub frmFeeStructure_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSection_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillCombo(cboClass, conSoft, "select Namee from tblClass  order by Idd", "Namee", "")
         MaxCode()
         If (txtId.Text <> "") Then

@@ -25,7 +25,7 @@ Public Class frmServiceCharge
     Dim AreaSl As String
     Dim CurrBalance As Integer
     Dim HeadId, Head As Object
-    Private Sub frmFeeDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmServiceCharge_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         LnkPaybleAmount.Text = ""

@@ -8,7 +8,7 @@ Public Class frmSplReport
     Dim Id As String
     Dim GroupId As String
 
-    Private Sub SplReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSplReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         fillgrid()
         loadindividual("select * from tblSplReport order by Groupp")
         FillCombo(cboGroup, conSoft, "select Name from tblGeneralMaster where GroupId = '1' order by Name ", "Name", "")

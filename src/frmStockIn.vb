@@ -20,7 +20,7 @@ Public Class frmStockIn
     Dim flagfill As Boolean = False
 
 #Region "Form Load Records"
-    Private Sub frmFoodMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStockIn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MaxCode()
         If txtId.Text <> "" Then
             loadindividual("select * from tblStockIn where Id=" & txtId.Text & "")

@@ -11,7 +11,7 @@ Public Class frmSubject
     Dim Id, GroupId, TotDiv As String
     Dim nonNumberEntered As Boolean = False
     Dim mytable1 As DataTable
-    Private Sub frmFeeStructure_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSubject_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MaxCode()
         If Me.txtId.Text <> "" Then
             loadindividual("SELECT * FROM tblSubCode  where Code=" & txtId.Text & "")

@@ -14,7 +14,7 @@ Public Class frmTestMaster
 
     Dim nonNumberEntered As Boolean = False
     Dim OrderByy As String
-    Private Sub frmProduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTestMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The query has no order, so the form shows whichever row it returns first.
             Call load("select * from tblTestMaster ")

@@ -415,7 +415,7 @@ Public Class frmTranDetails
     ''' Both pickers start at today and the Expance group is checked, so the first Go covers expense
     ''' accounts for the current day.
     ''' </summary>
-    Private Sub frmLedger_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTranDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DtpDate1.Value = Today
         dtpDate2.Value = Today
         rdoExpance.Checked = True

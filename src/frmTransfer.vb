@@ -112,7 +112,7 @@ Public Class frmTransfer
         Me.Dispose()
     End Sub
 
-    Private Sub frmCompany_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTransfer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loads the first returned row, so Update and Delete have an Id before any grid click.
         load("Select * from tblTransfer")
         fillGrid()
