@@ -220,6 +220,8 @@ Partial Public Class frmInvestigation
 
     Private Sub cmdPrintTodayReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintTodayReport.Click
         Dim k As Integer
+        ' The print routines read the Id from txtId, so the open record's Id is kept and put back.
+        Dim OpenId As String = txtId.Text
         strQuery = "Select Id from tblInvestigationMaster where Dated=#" & DtpDate.Text & "# and Print='N' and " & _
         "Status = 'Completed.' "
         mytable = Nothing
@@ -245,6 +247,7 @@ Partial Public Class frmInvestigation
             End If
 
         Next
+        txtId.Text = OpenId
     End Sub
 
     Private Sub txtDelivaryDateTime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDelivaryDateTime.TextChanged
@@ -273,6 +276,7 @@ Partial Public Class frmInvestigation
 
     Private Sub cmdPrintCompletedReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintCompletedReport.Click
         Dim k As Integer
+        Dim OpenId As String = txtId.Text
         strQuery = "Select Id from tblInvestigationMaster where  Print='N' and " & _
         "Status = 'Completed.' order by Id "
         mytable2 = Nothing
@@ -300,6 +304,7 @@ Partial Public Class frmInvestigation
                 SplReportName()
             End If
         Next
+        txtId.Text = OpenId
     End Sub
 
     Private Sub cmdRptUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRptUpdate.Click

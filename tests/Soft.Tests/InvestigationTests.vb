@@ -437,12 +437,15 @@ Public Class InvestigationTests
         Assert.Equal(1, text.Split(New String() {"CryInvestigationNew"}, StringSplitOptions.None).Length - 1)
         Assert.Equal("Y", Scalar("select Print from tblInvestigationMaster where Id=1"))
         Assert.Equal("N", Scalar("select Print from tblInvestigationMaster where Id=2"))
-        frm.txtId.Text = "2"
+        ' The open record stays the one the screen shows.
+        Assert.Equal("2", frm.txtId.Text)
         frm.cmdComplete.PerformClick()
+        frm.cmdFirst.PerformClick()
         text = Printed(Sub() frm.cmdPrintCompletedReport.PerformClick())
         Assert.Contains("Second", text)
         Assert.DoesNotContain("First", text)
         Assert.Equal("Y", Scalar("select Print from tblInvestigationMaster where Id=2"))
+        Assert.Equal("1", frm.txtId.Text)
     End Sub
 
     <Fact>
@@ -489,6 +492,10 @@ Public Class InvestigationTests
         Assert.Equal("Fasting sample", frm.txtRemarks.Text)
         Press(frm.txtRemarks, Keys.Enter)
         Assert.Equal("Fasting sample", Scalar("select Remarks from tblInvestigationMaster where Id=1"))
+        ' The second remarks box writes its own text to R2.
+        frm.txtRemarks2.Text = "Second line"
+        Press(frm.txtRemarks2, Keys.Enter)
+        Assert.Equal("Second line", Scalar("select R2 from tblInvestigationMaster where Id=1"))
     End Sub
 
     <Fact>
