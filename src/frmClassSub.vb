@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Form that keeps tblSubject, one row per subject per class with formative and summative marks and
 ''' weightages. Defaults are copied from tblSubCode, and the class totals in tblClass are worked out
-''' again after each submit.
+''' again after each submit and delete.
 ''' </summary>
 Public Class frmClassSub
 
@@ -221,6 +221,7 @@ Public Class frmClassSub
             End If
             ' "Delete *" is Access SQL syntax, run through OleDb.
             getSQLResult("Delete * from tblSubject where SL=" & SqlNumber(txtId.Text) & "  ", False)
+            ClassTotals()
             MaxCode()
             If Not txtId.Text = "" Then
                 Call loadindividual("SELECT * FROM tblSubject  where SL=" & SqlNumber(txtId.Text) & "")
@@ -354,6 +355,13 @@ Public Class frmClassSub
     ''' </summary>
     Private Sub CmdSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSubmit.Click
         Call Submit()
+        Call ClassTotals()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the totals of the class in cboClass to its tblClass row, after a submit or a delete.
+    ''' </summary>
+    Private Sub ClassTotals()
         Dim TotalFAW As String = ""
         Dim TotalSA1W As String = ""
         Dim TotalSA2W As String = ""

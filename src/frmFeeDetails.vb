@@ -53,13 +53,12 @@ Public Class frmFeeDetails
         Dim i As Decimal
         Dim Sum As Decimal = 0
         For i = 0 To mytable1.Rows.Count - 1
-            ' Each row must hold a numeric value in this column. An empty cell gives "" here, CDec
-            ' then throws, and nothing in this method catches it.
-            Sum += CDec(mytable1.Rows(i).Item("AdmForm").ToString)
+            ' Val reads an empty cell ("" here) as 0, as the fee book's own total does.
+            Sum += Val(mytable1.Rows(i).Item("AdmForm").ToString)
         Next
 
         ' The decimal sum becomes text before it is inserted. For example, rows of 500 and 250.50
-        ' give "750.50".
+        ' give "750.5".
         PaybleAmount = Sum
         Head = "Admission Form / Prospectus"
         strQuery = "Insert into tblLedger(AccountName, PaybleAmount) values('" & Head & "','" & PaybleAmount & "')"
@@ -70,7 +69,7 @@ Public Class frmFeeDetails
         Dim j As Decimal
         Sum = 0
         For j = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(j).Item("AdmFee").ToString)
+            Sum += Val(mytable1.Rows(j).Item("AdmFee").ToString)
         Next
 
         PaybleAmount = Sum
@@ -84,7 +83,7 @@ Public Class frmFeeDetails
         Dim k As Decimal
         Sum = 0
         For k = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(k).Item("Annual").ToString)
+            Sum += Val(mytable1.Rows(k).Item("Annual").ToString)
         Next
 
         PaybleAmount = Sum
@@ -98,7 +97,7 @@ Public Class frmFeeDetails
         Dim l As Decimal
         Sum = 0
         For l = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(l).Item("Tution").ToString)
+            Sum += Val(mytable1.Rows(l).Item("Tution").ToString)
         Next
         PaybleAmount = Sum
         Head = "Tution Fee"
@@ -110,7 +109,7 @@ Public Class frmFeeDetails
         Dim m As Decimal
         Sum = 0
         For m = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(m).Item("Pupil").ToString)
+            Sum += Val(mytable1.Rows(m).Item("Pupil").ToString)
         Next
         PaybleAmount = Sum
         ' The ledger row is named by Head, not by the column read. Pupil is shown as
@@ -124,7 +123,7 @@ Public Class frmFeeDetails
         Dim n As Decimal
         Sum = 0
         For n = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(n).Item("PoorBoys").ToString)
+            Sum += Val(mytable1.Rows(n).Item("PoorBoys").ToString)
         Next
         PaybleAmount = Sum
         Head = "Sports"
@@ -137,7 +136,7 @@ Public Class frmFeeDetails
         Dim o As Decimal
         Sum = 0
         For o = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(o).Item("BookStationary").ToString)
+            Sum += Val(mytable1.Rows(o).Item("BookStationary").ToString)
         Next
         PaybleAmount = Sum
         Head = "Book Stationary"
@@ -150,7 +149,7 @@ Public Class frmFeeDetails
         Dim p As Decimal
         Sum = 0
         For p = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(p).Item("Bus").ToString)
+            Sum += Val(mytable1.Rows(p).Item("Bus").ToString)
         Next
         PaybleAmount = Sum
         Head = "Bus Fee"
@@ -163,7 +162,7 @@ Public Class frmFeeDetails
         Dim q As Decimal
         Sum = 0
         For q = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(q).Item("Donation").ToString)
+            Sum += Val(mytable1.Rows(q).Item("Donation").ToString)
         Next
         PaybleAmount = Sum
         Head = "Security Money"
@@ -176,7 +175,7 @@ Public Class frmFeeDetails
         Dim r As Decimal
         Sum = 0
         For r = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(r).Item("Health").ToString)
+            Sum += Val(mytable1.Rows(r).Item("Health").ToString)
         Next
         PaybleAmount = Sum
         Head = "Health Fund"
@@ -189,7 +188,7 @@ Public Class frmFeeDetails
         Dim s As Decimal
         Sum = 0
         For s = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(s).Item("Exam").ToString)
+            Sum += Val(mytable1.Rows(s).Item("Exam").ToString)
         Next
         PaybleAmount = Sum
         Head = "Examination Fee"
@@ -202,7 +201,7 @@ Public Class frmFeeDetails
         Dim t As Decimal
         Sum = 0
         For t = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(t).Item("Function").ToString)
+            Sum += Val(mytable1.Rows(t).Item("Function").ToString)
         Next
         PaybleAmount = Sum
         Head = "Function"
@@ -215,7 +214,7 @@ Public Class frmFeeDetails
         Dim u As Decimal
         Sum = 0
         For u = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(u).Item("Library").ToString)
+            Sum += Val(mytable1.Rows(u).Item("Library").ToString)
         Next
         PaybleAmount = Sum
         Head = "Library"
@@ -228,7 +227,7 @@ Public Class frmFeeDetails
         Dim v As Decimal
         Sum = 0
         For v = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(v).Item("Misc").ToString)
+            Sum += Val(mytable1.Rows(v).Item("Misc").ToString)
         Next
         PaybleAmount = Sum
         Head = "Miscellaneous"
@@ -241,7 +240,7 @@ Public Class frmFeeDetails
         Dim w As Decimal
         Sum = 0
         For w = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(w).Item("Computer").ToString)
+            Sum += Val(mytable1.Rows(w).Item("Computer").ToString)
         Next
         PaybleAmount = Sum
         Head = "Computer Charge"
@@ -254,7 +253,7 @@ Public Class frmFeeDetails
         Dim x As Decimal
         Sum = 0
         For x = 0 To mytable1.Rows.Count - 1
-            Sum += CDec(mytable1.Rows(x).Item("LateFine").ToString)
+            Sum += Val(mytable1.Rows(x).Item("LateFine").ToString)
         Next
         PaybleAmount = Sum
         ' Head text is also the sort key in the grid and the report, so renaming a head moves its

@@ -288,10 +288,8 @@ Public Class frmHealth
             loadName("Select *from tblAdm where Class='" & SqlText(cboClass.Text) & "'  and Section1='" & SqlText(cboSection.Text) & "' and RollNo = " & RollNo & "")
             AutoCode()
             flagInsert = True
-            ' loadName has just filled the height from tblAdm. Clearing it here means the stored
-            ' height is shown blank and is written back blank unless typed again. Health, weight,
-            ' blood group and ailment keep the loaded values.
-            txtHeight.Text = ""
+            ' loadName has just filled health, height, weight, blood group and ailment from tblAdm,
+            ' and they stay as loaded.
             lblMsg.Text = ""
             txtHealth.Focus()
 
@@ -301,7 +299,6 @@ Public Class frmHealth
                 loadName("Select *from tblAdm where Class='" & SqlText(cboClass.Text) & "'  and Section1='" & SqlText(cboSection.Text) & "' and RollNo = " & RollNo & "")
                 AutoCode()
                 flagInsert = True
-                txtHeight.Text = ""
                 lblMsg.Text = ""
                 txtHealth.Focus()
 
@@ -311,7 +308,6 @@ Public Class frmHealth
                     loadName("Select *from tblAdm where Class='" & SqlText(cboClass.Text) & "'  and Section1='" & SqlText(cboSection.Text) & "' and RollNo = " & RollNo & "")
                     AutoCode()
                     flagInsert = True
-                    txtHeight.Text = ""
                     lblMsg.Text = ""
                     txtHealth.Focus()
 
@@ -321,7 +317,6 @@ Public Class frmHealth
                         loadName("Select *from tblAdm where Class='" & SqlText(cboClass.Text) & "'  and Section1='" & SqlText(cboSection.Text) & "' and RollNo = " & RollNo & "")
                         AutoCode()
                         flagInsert = True
-                        txtHeight.Text = ""
                         lblMsg.Text = ""
                         txtHealth.Focus()
 
@@ -331,7 +326,6 @@ Public Class frmHealth
                             loadName("Select *from tblAdm where Class='" & SqlText(cboClass.Text) & "'  and Section1='" & SqlText(cboSection.Text) & "' and RollNo = " & RollNo & "")
                             AutoCode()
                             flagInsert = True
-                            txtHeight.Text = ""
                             lblMsg.Text = ""
                             txtHealth.Focus()
                         Else

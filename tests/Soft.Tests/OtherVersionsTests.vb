@@ -38,4 +38,64 @@ Public Class OtherVersionsTests
         Soft.ModFunction.NumToWordNew()
         Assert.Equal(words, Soft.ModFunction.Inwords)
     End Sub
+
+    <Fact>
+    Public Sub FeeDetailsBalanceCountsBlankFeeAsZero()
+        NewDatabase()
+        Login()
+        ' The school version's fee book: the laboratory's schema has none. A fee left blank is stored empty.
+        Query("CREATE TABLE tblFeeBook (Dated DATETIME, AdmForm TEXT, AdmFee TEXT, Annual TEXT, Tution TEXT, Pupil TEXT, PoorBoys TEXT, BookStationary TEXT, Bus TEXT, Donation TEXT, Health TEXT, Exam TEXT, [Function] TEXT, Library TEXT, Misc TEXT, Computer TEXT, LateFine TEXT)")
+        ' Dated in the text the stand-in stores dates as: the open connection knows no date column of a new table.
+        Query("INSERT INTO tblFeeBook (Dated, AdmForm, AdmFee) VALUES ('" & Format(Today, "yyyy-MM-dd HH:mm:ss") & "', '', '500')")
+        Dim frm As New Soft.frmFeeDetails
+        frm.Show()
+        Application.DoEvents()
+        frm.cmdBalance.PerformClick()
+        Assert.Equal(16L, CLng(Scalar("select count(*) from tblLedger")))
+        Assert.Equal(500D, CDec(Scalar("select PaybleAmount from tblLedger where AccountName='Admission Fee'")))
+        Assert.Equal("500.00", frm.LnkPaybleAmount.Text)
+    End Sub
+
+    <Fact>
+    Public Sub HealthFastTrackKeepsNextPupilsStoredHeight()
+        NewDatabase()
+        Login()
+        ' The school version's pupils and entry numbers: the laboratory's schema has neither.
+        Query("CREATE TABLE tblAdm (Id TEXT, Candidate TEXT, Class TEXT, Section1 TEXT, RollNo INTEGER, Health TEXT, Height TEXT, Weight TEXT, BloodGroup TEXT, SpecificAilment TEXT)")
+        Query("CREATE TABLE tblMarks1 (EntryNo TEXT)")
+        Query("INSERT INTO tblAdm VALUES ('A0000001', 'Asha', 'V', 'A', 1, 'Good', '120', '25', 'B+', ''), ('A0000002', 'Ravi', 'V', 'A', 2, 'Good', '130', '28', 'O+', '')")
+        Dim frm As New Soft.frmHealth
+        frm.Show()
+        Application.DoEvents()
+        frm.cmdNew.PerformClick()
+        frm.cboClass.Text = "V"
+        frm.cboSection.Text = "A"
+        frm.txtRollNo.Text = "1"
+        Press(frm.txtRollNo, Keys.Enter)
+        ' Saving roll 1 loads roll 2, which is saved as shown.
+        Press(frm.txtSpecificAilment, Keys.Enter)
+        Assert.Equal("A0000002", frm.txtAdmNo.Text)
+        Press(frm.txtSpecificAilment, Keys.Enter)
+        Assert.Equal("130", Scalar("select Height from tblAdm where Id='A0000002'").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub ClassSubDeleteRecomputesClassTotals()
+        NewDatabase()
+        Login()
+        ' The school version's subjects of a class and its classes: the laboratory's schema has neither.
+        Query("CREATE TABLE tblSubject (SL INTEGER, SSL INTEGER, SCode TEXT, Subject TEXT, Prefix TEXT, FA TEXT, FAW TEXT, SA1 TEXT, SA1W TEXT, SA2 TEXT, SA2W TEXT, Classss TEXT, Cal TEXT)")
+        Query("CREATE TABLE tblClass (Idd INTEGER, Namee TEXT, TotalMarks TEXT, TotDiv TEXT, NoofSub TEXT, TotDivFA TEXT, TotDivSA TEXT)")
+        Query("INSERT INTO tblSubject VALUES (1, 1, 'S1', 'English', 'E', '10', '10', '30', '30', '30', '30', 'V', 'Y'), (2, 2, 'S2', 'Maths', 'M', '10', '10', '30', '30', '30', '30', 'V', 'Y')")
+        Query("INSERT INTO tblClass VALUES (1, 'V', '200', '2', '2', '0.8', '1.2')")
+        Dim frm As New Soft.frmClassSub
+        frm.Show()
+        Application.DoEvents()
+        ' The form shows the last subject, Maths; deleting it leaves English alone in the class.
+        Answers.Enqueue("Yes")
+        frm.cmdDelete.PerformClick()
+        Dim totals As DataRow = Query("select TotalMarks, NoofSub from tblClass where Namee='V'").Rows(0)
+        Assert.Equal("100", totals(0).ToString)
+        Assert.Equal("1", totals(1).ToString)
+    End Sub
 End Class
