@@ -162,12 +162,21 @@ Public Class MastersReportsTests
         Pick(frm.cboUpdate, "Ram Traders")
         frm.cmdUpdate.PerformClick()
         frm.txtAddress1.Text = "Station Road, Agra"
+        frm.txtContact1.Text = "9837000000"
         frm.cmdSubmit.PerformClick()
         Assert.Equal("Station Road, Agra", Query("select Address1 from tblAccountMaster where AccountNo='A00001'").Rows(0)(0))
+        Assert.Equal("9837000000", Query("select ContactNo1 from tblAccountMaster where AccountNo='A00001'").Rows(0)(0))
         ' Enter on the browsed account, with Submit disabled, saves nothing.
         frm.txtAddress1.Text = "Mathura"
         Press(frm.txtAddress1, Keys.Enter)
         Assert.Equal("Station Road, Agra", Query("select Address1 from tblAccountMaster where AccountNo='A00001'").Rows(0)(0))
+        ' A click on the account's row in the list loads the account again.
+        frm.cmdGrid.PerformClick()
+        frm.gridView.Focus()
+        Raise(frm.gridView, "OnClick")
+        Assert.Equal("A00001", frm.txtNo.Text)
+        Assert.Equal("Station Road, Agra", frm.txtAddress1.Text)
+        frm.cmdClose.PerformClick()
 
         Answers.Enqueue("Yes")
         frm.cmdDelete.PerformClick()
