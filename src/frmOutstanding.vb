@@ -841,6 +841,7 @@ Public Class frmOutstanding
             If mydataset.Tables("tblAccountMaster").Rows.Count > 0 Then
                 dr = mydataset.Tables("tblAccountMaster").Rows(0)
                 txtAccountNo.Text = dr.Item("AccountNo").ToString
+                AccountName = dr.Item("AccountName").ToString
                 AcGroupId = dr.Item("GroupId").ToString
                 dbDataAdapter.Dispose()
                 mydataset.Dispose()

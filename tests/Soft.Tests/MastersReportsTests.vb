@@ -387,6 +387,15 @@ Public Class MastersReportsTests
         Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount) values ('R2', '2026-12-02', 'A00002', 'Shyam Agency', 'Payment', 'Cash', 10.5, 0)")
         frm.cmdBalance.PerformClick()
         Assert.Equal("29.50", frm.LnkBalance.Text)
+        ' The sales choice (hidden on the screen) lists a debtor's open bills under his name.
+        Query("insert into tblAccountMaster (AccountNo, AccountName, Groupp) values ('A00003', 'Asha Clinic', 'Sundry Debtor')")
+        Query("insert into tblDuesMaster (DuesId, AccountNo, AccountName, InvoiceNo, Dated, DrAmount, CrAmount) values ('D00004', 'A00003', 'Asha Clinic', 'I1', '2026-11-03', 70, 0)")
+        frm.rdoSales.Checked = True
+        Pick(frm.cboAccountName, "Asha Clinic")
+        frm.cmdBalance.PerformClick()
+        rows = CType(frm.GridLegder.DataSource, DataTable)
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal("Asha Clinic", rows.Rows(0)("AccountName"))
     End Sub
 
     <Fact>
