@@ -79,7 +79,7 @@ Partial Public Class frmDailySaleSummary
         Me.DtpDate1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DtpDate1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DtpDate1.Location = New System.Drawing.Point(313, 11)
-        Me.DtpDate1.MaxDate = New Date(2021, 3, 31, 0, 0, 0, 0)
+        Me.DtpDate1.MaxDate = System.Windows.Forms.DateTimePicker.MaximumDateTime
         Me.DtpDate1.MinDate = New Date(2009, 4, 1, 0, 0, 0, 0)
         Me.DtpDate1.Name = "DtpDate1"
         Me.DtpDate1.Size = New System.Drawing.Size(100, 20)
@@ -103,7 +103,7 @@ Partial Public Class frmDailySaleSummary
         Me.dtpDate2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtpDate2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDate2.Location = New System.Drawing.Point(419, 10)
-        Me.dtpDate2.MaxDate = New Date(2021, 3, 31, 0, 0, 0, 0)
+        Me.dtpDate2.MaxDate = System.Windows.Forms.DateTimePicker.MaximumDateTime
         Me.dtpDate2.MinDate = New Date(2009, 4, 1, 0, 0, 0, 0)
         Me.dtpDate2.Name = "dtpDate2"
         Me.dtpDate2.Size = New System.Drawing.Size(105, 20)
@@ -179,7 +179,7 @@ Partial Public Class frmDailySaleSummary
         Me.dtp1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtp1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtp1.Location = New System.Drawing.Point(1200, 142)
-        Me.dtp1.MaxDate = New Date(2021, 3, 31, 0, 0, 0, 0)
+        Me.dtp1.MaxDate = System.Windows.Forms.DateTimePicker.MaximumDateTime
         Me.dtp1.MinDate = New Date(2009, 4, 1, 0, 0, 0, 0)
         Me.dtp1.Name = "dtp1"
         Me.dtp1.Size = New System.Drawing.Size(100, 20)

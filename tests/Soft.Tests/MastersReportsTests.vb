@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The masters and registers MDIForm's menus open: Test Master, Remarks,
 ''' Drugs List, Account Master, General Master, Phone Master, Letter Pad, Spl Report, Pending Report,
-''' Outstanding and Ledger, each started from its menu as a user does.
+''' Outstanding and Ledger, each started from its menu as a user does; and the report screens of
+''' other versions (Details, daily sales) that nothing opens, opened directly.
 ''' </summary>
 Public Class MastersReportsTests
 
@@ -423,6 +424,37 @@ Public Class MastersReportsTests
         Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount) values ('R2', '2026-12-02', 'A00001', 'Ram Traders', 'Payment', 'Cash', 10.5, 0)")
         frm.cmdGo.PerformClick()
         Assert.Equal("49.50 Cr", frm.LnkBalance.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DetailsPreviewShowsTheListWithoutPrintingIt()
+        NewDatabase()
+        Login()
+        ' The school version's tables: the laboratory's schema has none.
+        Query("CREATE TABLE tblClass (Idd TEXT, Namee TEXT)")
+        Query("CREATE TABLE tblAdm (Class TEXT, Section1 TEXT, RollNo TEXT)")
+        Query("insert into tblAdm values ('I', 'A', '1')")
+        Dim frm As New Soft.frmDetails
+        frm.Show()
+        frm.cboPrint.Text = "Preview"
+        Assert.DoesNotContain("CryAdmCat.rpt", Printed(Sub() frm.cmdPrint.PerformClick()))
+        Assert.Equal(1, Shown("QryAdm").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DailySalesScreensOpenOnToday()
+        NewDatabase()
+        Login()
+        ' The restaurant version's sales table: the laboratory's schema has none.
+        Query("CREATE TABLE tblFoodSales (InvNo TEXT, Dated DATETIME, Amount CURRENCY, VatAmt CURRENCY, Total CURRENCY)")
+        Dim products As New Soft.frmDailyProductSales
+        products.Show()
+        Assert.Equal(Today, products.DtpDate1.Value.Date)
+        Dim summary As New Soft.frmDailySaleSummary
+        summary.Show()
+        Assert.Equal(Today, summary.dtpDate2.Value.Date)
+        summary.cmdClick.PerformClick()
+        Assert.Empty(Messages)
     End Sub
 
     <Fact>
