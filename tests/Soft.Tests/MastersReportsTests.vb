@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The masters and registers MDIForm's menus open: Test Master, Remarks,
 ''' Drugs List, Account Master, General Master, Phone Master, Letter Pad, Spl Report, Pending Report,
-''' Outstanding and Ledger, each started from its menu as a user does.
+''' Outstanding and Ledger, each started from its menu as a user does; and the report screens of
+''' other versions (Details, daily sales) that nothing opens, opened directly.
 ''' </summary>
 Public Class MastersReportsTests
 
@@ -162,12 +163,21 @@ Public Class MastersReportsTests
         Pick(frm.cboUpdate, "Ram Traders")
         frm.cmdUpdate.PerformClick()
         frm.txtAddress1.Text = "Station Road, Agra"
+        frm.txtContact1.Text = "9837000000"
         frm.cmdSubmit.PerformClick()
         Assert.Equal("Station Road, Agra", Query("select Address1 from tblAccountMaster where AccountNo='A00001'").Rows(0)(0))
+        Assert.Equal("9837000000", Query("select ContactNo1 from tblAccountMaster where AccountNo='A00001'").Rows(0)(0))
         ' Enter on the browsed account, with Submit disabled, saves nothing.
         frm.txtAddress1.Text = "Mathura"
         Press(frm.txtAddress1, Keys.Enter)
         Assert.Equal("Station Road, Agra", Query("select Address1 from tblAccountMaster where AccountNo='A00001'").Rows(0)(0))
+        ' A click on the account's row in the list loads the account again.
+        frm.cmdGrid.PerformClick()
+        frm.gridView.Focus()
+        Raise(frm.gridView, "OnClick")
+        Assert.Equal("A00001", frm.txtNo.Text)
+        Assert.Equal("Station Road, Agra", frm.txtAddress1.Text)
+        frm.cmdClose.PerformClick()
 
         Answers.Enqueue("Yes")
         frm.cmdDelete.PerformClick()
@@ -378,6 +388,15 @@ Public Class MastersReportsTests
         Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount) values ('R2', '2026-12-02', 'A00002', 'Shyam Agency', 'Payment', 'Cash', 10.5, 0)")
         frm.cmdBalance.PerformClick()
         Assert.Equal("29.50", frm.LnkBalance.Text)
+        ' The sales choice (hidden on the screen) lists a debtor's open bills under his name.
+        Query("insert into tblAccountMaster (AccountNo, AccountName, Groupp) values ('A00003', 'Asha Clinic', 'Sundry Debtor')")
+        Query("insert into tblDuesMaster (DuesId, AccountNo, AccountName, InvoiceNo, Dated, DrAmount, CrAmount) values ('D00004', 'A00003', 'Asha Clinic', 'I1', '2026-11-03', 70, 0)")
+        frm.rdoSales.Checked = True
+        Pick(frm.cboAccountName, "Asha Clinic")
+        frm.cmdBalance.PerformClick()
+        rows = CType(frm.GridLegder.DataSource, DataTable)
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal("Asha Clinic", rows.Rows(0)("AccountName"))
     End Sub
 
     <Fact>
@@ -405,6 +424,37 @@ Public Class MastersReportsTests
         Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount) values ('R2', '2026-12-02', 'A00001', 'Ram Traders', 'Payment', 'Cash', 10.5, 0)")
         frm.cmdGo.PerformClick()
         Assert.Equal("49.50 Cr", frm.LnkBalance.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DetailsPreviewShowsTheListWithoutPrintingIt()
+        NewDatabase()
+        Login()
+        ' The school version's tables: the laboratory's schema has none.
+        Query("CREATE TABLE tblClass (Idd TEXT, Namee TEXT)")
+        Query("CREATE TABLE tblAdm (Class TEXT, Section1 TEXT, RollNo TEXT)")
+        Query("insert into tblAdm values ('I', 'A', '1')")
+        Dim frm As New Soft.frmDetails
+        frm.Show()
+        frm.cboPrint.Text = "Preview"
+        Assert.DoesNotContain("CryAdmCat.rpt", Printed(Sub() frm.cmdPrint.PerformClick()))
+        Assert.Equal(1, Shown("QryAdm").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DailySalesScreensOpenOnToday()
+        NewDatabase()
+        Login()
+        ' The restaurant version's sales table: the laboratory's schema has none.
+        Query("CREATE TABLE tblFoodSales (InvNo TEXT, Dated DATETIME, Amount CURRENCY, VatAmt CURRENCY, Total CURRENCY)")
+        Dim products As New Soft.frmDailyProductSales
+        products.Show()
+        Assert.Equal(Today, products.DtpDate1.Value.Date)
+        Dim summary As New Soft.frmDailySaleSummary
+        summary.Show()
+        Assert.Equal(Today, summary.dtpDate2.Value.Date)
+        summary.cmdClick.PerformClick()
+        Assert.Empty(Messages)
     End Sub
 
     <Fact>
