@@ -348,8 +348,9 @@ Partial Public Class MDIForm
             mydataadapter.Fill(mydataset, "tblBackup")
             If mydataset.Tables("tblBackup").Rows.Count > 0 Then
                 myrow = mydataset.Tables("tblBackup").Rows(0)
-                ' LstBackup is taken from the first row returned, with no ORDER BY. It names the
-                ' files that BackupDelete removes.
+                ' LstBackup is taken from the first row returned; BackupDelete asks for the rows
+                ' in Sl order, so it is the oldest backup. It names the files that BackupDelete
+                ' removes.
                 LstBackup = myrow.Item("BackupName").ToString
                 mydataadapter.Dispose()
                 mydataset.Dispose()
@@ -372,7 +373,7 @@ Partial Public Class MDIForm
             myDataAdapter.Fill(myset)
             Dim minSl As String = IIf(IsDBNull(mycommand.ExecuteScalar), "", mycommand.ExecuteScalar)
 
-            loadBackupName("Select * from tblBackup")
+            loadBackupName("Select * from tblBackup order by Sl")
 
             Dim U, V, W, X, Y, Z As Object
 
