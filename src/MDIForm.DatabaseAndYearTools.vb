@@ -56,20 +56,20 @@ Partial Public Class MDIForm
         ss = Val(ss) + 1
         str = tt & ss
 
-        dbname = Mid(dbname, 1, 5)
-        destination = Application.StartupPath & "\BackUp" & "\" & dbname & " " & str & ".Accdb"  ' Permits you to change file names.
-        destination2 = Application.StartupPath & "\" & dbname & " " & str & ".Accdb"  ' Permits you to change file names.
-        destination3 = "C:\MyDBFolder\BackUp" & "\" & dbname & " " & str & ".Accdb"  ' Permits you to change file names.
-        destination4 = "D:\MyDBFolder\BackUp" & "\" & dbname & " " & str & ".Accdb"  ' Permits you to change file names.
+        Dim firstFive As String = Mid(dbname, 1, 5)
+        destination = Application.StartupPath & "\BackUp" & "\" & firstFive & " " & str & ".Accdb"  ' Permits you to change file names.
+        destination2 = Application.StartupPath & "\" & firstFive & " " & str & ".Accdb"  ' Permits you to change file names.
+        destination3 = "C:\MyDBFolder\BackUp" & "\" & firstFive & " " & str & ".Accdb"  ' Permits you to change file names.
+        destination4 = "D:\MyDBFolder\BackUp" & "\" & firstFive & " " & str & ".Accdb"  ' Permits you to change file names.
 
         ' The new year's working file goes beside the program first. The others are backups. If
-        ' any copy throws, the later copies are skipped and dbname stays cut to five characters.
+        ' any copy throws, the later copies are skipped and dbname keeps the current year's name.
         FileCopy(source, destination2)  ' Copy mydatabase.accdb to backup.accdb in another directory.
         FileCopy(source, destination)  ' Copy mydatabase.accdb to backup.accdb in another directory.
         FileCopy(source, destination3)  ' Copy mydatabase.accdb to backup.accdb in another directory.
         FileCopy(source, destination4)  ' Copy mydatabase.accdb to backup.accdb in another directory.
 
-        NewDbName = dbname & " " & str
+        NewDbName = firstFive & " " & str
         ' dbname switches to the new file only after all copies succeed. The connection is then
         ' closed and reopened through StartingConnection1.
         dbname = NewDbName
@@ -178,7 +178,7 @@ Partial Public Class MDIForm
     End Sub
     ''' <summary>
     ''' Jet compacts only a closed file, so the connection is closed first. The compacted copy is
-    ''' then written over the live .Accdb and the connection is reopened.
+    ''' then written over the live .Accdb and the connection is reopened, as it is after a failure.
     ''' </summary>
     Public Function Repair()
         Try
@@ -206,6 +206,7 @@ Partial Public Class MDIForm
             MsgBox("Repair successfully.")
         Catch ex As Exception
             MsgBox(Err.Description)
+            StartingConnection1()
         End Try
     End Function
 

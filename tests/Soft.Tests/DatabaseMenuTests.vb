@@ -107,6 +107,12 @@ Public Class DatabaseMenuTests
         Assert.Contains("Repair successfully.", Messages)
         Assert.True(File.Exists(Path.Combine(Application.StartupPath, "BackUp", "RpSoft.mdb")))
         Assert.Equal("Lab", Scalar("select Name from tblPhoneMaster"))
+        ' A repair that fails (the BackUp folder is gone) says so and leaves the database open.
+        Directory.Delete(Path.Combine(Application.StartupPath, "BackUp"), True)
+        Messages.Clear()
+        Mdi.mnuRepairDatabase.PerformClick()
+        Assert.DoesNotContain("Repair successfully.", Messages)
+        Assert.Equal(ConnectionState.Open, Soft.ModConnectivity.conSoft.State)
     End Sub
 
     <Fact>
