@@ -123,9 +123,9 @@ Partial Public Class MDIForm
 
 
         Catch ex As Exception
-            ' On any failure the error is only shown, and CurrentQty keeps whatever value it
-            ' held before.
-            MsgBox(ex.Message)
+            ' On any failure the error is passed on to the caller, which then writes no quantity
+            ' for this batch.
+            Throw
 
         End Try
 
@@ -197,8 +197,8 @@ Partial Public Class MDIForm
                 DuesId = mytable.Rows(i).Item(0).ToString
                 DrAmount = mytable.Rows(i).Item(1).ToString
                 InvNo = mytable.Rows(i).Item(2).ToString
-                ' InvNo must be set before this call. If the call fails, PaidAmount still
-                ' holds the previous row's total.
+                ' InvNo must be set before this call. If the call fails, the run stops here and
+                ' this due is not written.
                 TotalPaidSales()
                 ' Val reads only leading digits and a period, so text such as "1,000" would be
                 ' read as 1.
@@ -224,8 +224,8 @@ Partial Public Class MDIForm
     End Sub
     ''' <summary>
     ''' Adds up CrAmount over the cash-book rows against InvNo and stores the sum in PaidAmount.
-    ''' With no rows the sum is 0. A null CrAmount makes CDec throw, and PaidAmount is then left
-    ''' unchanged.
+    ''' With no rows the sum is 0. A null CrAmount makes CDec throw, and the error is passed on to
+    ''' the caller.
     ''' </summary>
     Private Sub TotalPaidSales()
         Try
@@ -239,7 +239,7 @@ Partial Public Class MDIForm
             Next
             PaidAmount = PayAmount
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -259,7 +259,7 @@ Partial Public Class MDIForm
             Next
             PaidAmount = PayAmount
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -289,8 +289,8 @@ Partial Public Class MDIForm
                 DuesId = mytable.Rows(i).Item(0).ToString
                 CrAmount = mytable.Rows(i).Item(1).ToString
                 InvNo = mytable.Rows(i).Item(2).ToString
-                ' InvNo must be set first. A failure here leaves PaidAmount from the previous
-                ' row.
+                ' InvNo must be set first. A failure here stops the run before this due is
+                ' written.
                 TotalPaidPurchase()
                 CurrBalance = Val(CrAmount) - Val(PaidAmount)
                 CurrBalance = Format(CDec(CurrBalance), "0.00")
