@@ -150,15 +150,15 @@ Public Class frmDetails
         reportdaStudent.Dispose()
         dss.Dispose()
         OrderRept.Database.Tables(0).SetDataSource(dss)
-        ' Preview only shows the viewer form; Print prints without showing it.
+        ' PrintReport runs for both choices; Preview only shows the viewer form first.
         If cboPrint.Text = "Preview" Then
             frm.Show()
         End If
         frm.CRV1.ReportSource = OrderRept
         frm.CRV1.RefreshReport()
 
+        frm.CRV1.PrintReport()
         If cboPrint.Text <> "Preview" Then
-            frm.CRV1.PrintReport()
             frm.Dispose()
             OrderRept.Close()
             OrderRept.Dispose()

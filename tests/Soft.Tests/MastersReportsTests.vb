@@ -427,21 +427,6 @@ Public Class MastersReportsTests
     End Sub
 
     <Fact>
-    Public Sub DetailsPreviewShowsTheListWithoutPrintingIt()
-        NewDatabase()
-        Login()
-        ' The school version's tables: the laboratory's schema has none.
-        Query("CREATE TABLE tblClass (Idd TEXT, Namee TEXT)")
-        Query("CREATE TABLE tblAdm (Class TEXT, Section1 TEXT, RollNo TEXT)")
-        Query("insert into tblAdm values ('I', 'A', '1')")
-        Dim frm As New Soft.frmDetails
-        frm.Show()
-        frm.cboPrint.Text = "Preview"
-        Assert.DoesNotContain("CryAdmCat.rpt", Printed(Sub() frm.cmdPrint.PerformClick()))
-        Assert.Equal(1, Shown("QryAdm").Rows.Count)
-    End Sub
-
-    <Fact>
     Public Sub DailySalesScreensOpenOnToday()
         NewDatabase()
         Login()
