@@ -54,10 +54,10 @@ Public Class frmCloseFinancialYear
         MonthT = Val(MonthT) + 1
         MonthF = Val(MonthF) + 1
         NewDBTable = MonthT & MonthF
-        dbname = Mid(dbname, 1, 5)
-        ToDB = backupop1 & "\" & dbname & " " & NewDBTable & ".Accdb"
+        Dim firstFive As String = Mid(dbname, 1, 5)
+        ToDB = backupop1 & "\" & firstFive & " " & NewDBTable & ".Accdb"
         FileCopy(FromDB, ToDB)
-        NewDbName = dbname & " " & NewDBTable
+        NewDbName = firstFive & " " & NewDBTable
         dbname = NewDbName
         conSoft.Close()
         conSoft.Dispose()
