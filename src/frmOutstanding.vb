@@ -478,6 +478,7 @@ Public Class frmOutstanding
                 For j = 0 To myrowscount1 - 1
                     AccountNo = mytable.Rows(j)(0).ToString()
                     cboAccountName.Text = mytable.Rows(j)(1).ToString()
+                    AccountName = mytable.Rows(j)(1).ToString()
                     InvNo = mytable.Rows(j)(2).ToString()
                     Dated = mytable.Rows(j)(3).ToString()
                     PaybleAmount = mytable.Rows(j)(4).ToString()
