@@ -114,12 +114,12 @@ Partial Public Class frmAdmissionMaster
 #End Region
 
 #Region "Select command function for tblFeeStructure"
-    Private Sub loadFee(ByVal strsql As String)
+    Private Sub loadFee(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim adoFee As OleDbDataAdapter
             Dim dsFee As New DataSet
             dsFee.Clear()
-            adoFee = New OleDbDataAdapter(strsql, conSoft)
+            adoFee = New OleDbDataAdapter(CreateAdmissionCommand(strsql, values))
             adoFee.Fill(dsFee, "tblFeeStructure")
 
             ' Only the first row is used. With no row, Annual, Tution and Exam keep whatever they

@@ -6,27 +6,32 @@ Partial Public Class frmAdmissionMaster
     Inherits System.Windows.Forms.Form
 
     Private Sub FeeEntryUpdation()
-        Call loadFee("Select * from tblFeeStructure where Class='" & cboClass.Text & "'")
+        Dim values() As Object
+        Call loadFee("Select * from tblFeeStructure where Class=?", cboClass.Text)
         If txtContinue.Text = "Y" Then
             If txtRebate.Text <> "" And txtRebate.Text <> "0.00" Then
                 Tution = Val(Tution) - Val(txtRebate.Text)
             End If
-            If Not isidexist("select count(AdmNo) from tblFeeStatus where  AdmNo = '" & txtAdmNo.Text & "' ") Then
+            If GetParamResult("select count(AdmNo) from tblFeeStatus where  AdmNo = ? ", txtAdmNo.Text).Rows(0)(0) = 0 Then
                 AutoCodeFee()
-                strQuery = "Insert into tblFeeStatus(Id,AdmNo,Name,Class,S,Roll,Annual,Apr1,May1,Jun1,Jul1,Aug1,Sep1,Oct1,Nov1,Dec1,Jan1,Feb1,Mar1,Ex1,Ex2,Ex3,PaidPrev,Status) values('" & var & "','" & txtAdmNo.Text & "','" & txtCandidate.Text & "','" & cboClass.Text & "','" & cboSection.Text & "','" & txtRollNo.Text & "','" & Annual & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Exam & "','" & Exam & "','" & Exam & "','Y','" & cboStatus.Text & "')"
+                strQuery = "Insert into tblFeeStatus(Id,AdmNo,Name,Class,S,Roll,Annual,Apr1,May1,Jun1,Jul1,Aug1,Sep1,Oct1,Nov1,Dec1,Jan1,Feb1,Mar1,Ex1,Ex2,Ex3,PaidPrev,Status) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'Y',?)"
+                values = New Object() {var, txtAdmNo.Text, txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, "" & Annual, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Exam, "" & Exam, "" & Exam, cboStatus.Text}
             Else
-                strQuery = "Update tblFeeStatus set Name='" & txtCandidate.Text & "',Class='" & cboClass.Text & "',S='" & cboSection.Text & "',Roll='" & txtRollNo.Text & "',Annual='" & Annual & "',Apr1='" & Tution & "',May1='" & Tution & "',Jun1='" & Tution & "',Jul1='" & Tution & "',Aug1='" & Tution & "',Sep1='" & Tution & "',Oct1='" & Tution & "',Nov1='" & Tution & "',Dec1='" & Tution & "',Jan1='" & Tution & "',Feb1='" & Tution & "',Mar1='" & Tution & "',Ex1='" & Exam & "',Ex2='" & Exam & "',Ex3='" & Exam & "',Status='" & cboStatus.Text & "'  where AdmNo='" & txtAdmNo.Text & "'"
+                strQuery = "Update tblFeeStatus set Name=?,Class=?,S=?,Roll=?,Annual=?,Apr1=?,May1=?,Jun1=?,Jul1=?,Aug1=?,Sep1=?,Oct1=?,Nov1=?,Dec1=?,Jan1=?,Feb1=?,Mar1=?,Ex1=?,Ex2=?,Ex3=?,Status=?  where AdmNo=?"
+                values = New Object() {txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, "" & Annual, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Exam, "" & Exam, "" & Exam, cboStatus.Text, txtAdmNo.Text}
             End If
-            Call getSQLResult(strQuery, False)
+            Call GetParamResult(strQuery, values)
         ElseIf txtContinue.Text = "F" Then
             Tution = "0.00"
-            If Not isidexist("select count(AdmNo) from tblFeeStatus where  AdmNo = '" & txtAdmNo.Text & "' ") Then
+            If GetParamResult("select count(AdmNo) from tblFeeStatus where  AdmNo = ? ", txtAdmNo.Text).Rows(0)(0) = 0 Then
                 AutoCodeFee()
-                strQuery = "Insert into tblFeeStatus(Id,AdmNo,Name,Class,S,Roll,Annual,Apr1,May1,Jun1,Jul1,Aug1,Sep1,Oct1,Nov1,Dec1,Jan1,Feb1,Mar1,Ex1,Ex2,Ex3,PaidApr,PaidMay,PaidJun,PaidJul,PaidAug,PaidSep,PaidOct,PaidNov,PaidDec,PaidJan,PaidFeb,PaidMar,Status) values('" & var & "','" & txtAdmNo.Text & "','" & txtCandidate.Text & "','" & cboClass.Text & "','" & cboSection.Text & "','" & txtRollNo.Text & "','" & Annual & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Tution & "','" & Exam & "','" & Exam & "','" & Exam & "','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','" & cboStatus.Text & "')"
+                strQuery = "Insert into tblFeeStatus(Id,AdmNo,Name,Class,S,Roll,Annual,Apr1,May1,Jun1,Jul1,Aug1,Sep1,Oct1,Nov1,Dec1,Jan1,Feb1,Mar1,Ex1,Ex2,Ex3,PaidApr,PaidMay,PaidJun,PaidJul,PaidAug,PaidSep,PaidOct,PaidNov,PaidDec,PaidJan,PaidFeb,PaidMar,Status) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y',?)"
+                values = New Object() {var, txtAdmNo.Text, txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, "" & Annual, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Exam, "" & Exam, "" & Exam, cboStatus.Text}
             Else
-                strQuery = "Update tblFeeStatus set Class='" & cboClass.Text & "',S='" & cboSection.Text & "',Roll='" & txtRollNo.Text & "',Annual='" & Annual & "',Apr1='" & Tution & "',May1='" & Tution & "',Jun1='" & Tution & "',Jul1='" & Tution & "',Aug1='" & Tution & "',Sep1='" & Tution & "',Oct1='" & Tution & "',Nov1='" & Tution & "',Dec1='" & Tution & "',Jan1='" & Tution & "',Feb1='" & Tution & "',Mar1='" & Tution & "',Ex1='" & Exam & "',Ex2='" & Exam & "',Ex3='" & Exam & "',PaidApr='Y',PaidMay='Y',PaidJun='Y',PaidJul='Y',PaidAug='Y',PaidSep='Y',PaidOct='Y',PaidNov='Y',PaidDec='Y',PaidJan='Y',PaidFeb='Y',PaidMar='Y',Status='" & cboStatus.Text & "'  where AdmNo='" & txtAdmNo.Text & "'"
+                strQuery = "Update tblFeeStatus set Class=?,S=?,Roll=?,Annual=?,Apr1=?,May1=?,Jun1=?,Jul1=?,Aug1=?,Sep1=?,Oct1=?,Nov1=?,Dec1=?,Jan1=?,Feb1=?,Mar1=?,Ex1=?,Ex2=?,Ex3=?,PaidApr='Y',PaidMay='Y',PaidJun='Y',PaidJul='Y',PaidAug='Y',PaidSep='Y',PaidOct='Y',PaidNov='Y',PaidDec='Y',PaidJan='Y',PaidFeb='Y',PaidMar='Y',Status=?  where AdmNo=?"
+                values = New Object() {cboClass.Text, cboSection.Text, txtRollNo.Text, "" & Annual, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Exam, "" & Exam, "" & Exam, cboStatus.Text, txtAdmNo.Text}
             End If
-            Call getSQLResult(strQuery, False)
+            Call GetParamResult(strQuery, values)
         End If
     End Sub
     Private Sub DeleteMode()
@@ -139,6 +144,7 @@ Partial Public Class frmAdmissionMaster
         Return IDValue
     End Function
     Private Sub Submit()
+        Dim values() As Object
         Try
             If txtSecurity.Text = "" Then
                 txtSecurity.Text = "0.00"
@@ -146,14 +152,14 @@ Partial Public Class frmAdmissionMaster
                 txtSecurity.Text = Format(CDec(txtSecurity.Text), "0.00")
             End If
             If flagInsert = True Then
-                If isidexist("select count(Id) from tblAdm where  Id = '" & txtAdmNo.Text & "' ") Then
+                If GetParamResult("select count(Id) from tblAdm where  Id = ? ", txtAdmNo.Text).Rows(0)(0) > 0 Then
                     MsgBox("Admission No is already exists.")
                     txtCandidate.Focus()
                     Exit Sub
                 End If
                 If txtRollNo.Text <> "0" Then
-                    strQuery = "select count(RollNo) from tblAdm where  Class = '" & cboClass.Text & "' and Section1 = '" & cboSection.Text & "' and RollNo = " & txtRollNo.Text & " "
-                    If isidexist(strQuery) Then
+                    strQuery = "select count(RollNo) from tblAdm where  Class = ? and Section1 = ? and RollNo = ? "
+                    If GetParamResult(strQuery, cboClass.Text, cboSection.Text, txtRollNo.Text).Rows(0)(0) > 0 Then
                         MsgBox("This Roll No is already exists.")
                         txtRollNo.Focus()
                         Exit Sub
@@ -163,25 +169,27 @@ Partial Public Class frmAdmissionMaster
                 If var <> "A" Then
                     txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
                 End If
-                If txtAdmNo.TextLength = "8" And Not isidexist("select count(Id) from tblAdm where  Id = '" & txtAdmNo.Text & "' ") Then
+                If txtAdmNo.TextLength = "8" And GetParamResult("select count(Id) from tblAdm where  Id = ? ", txtAdmNo.Text).Rows(0)(0) = 0 Then
                     txtCandidate.Focus()
                 Else
                     MsgBox("Please verify Admission No.")
                 End If
-                strQuery = "insert into tblAdm(UserIdNew,Id,Dated,Candidate,Father,Mother,DOB,Gender,Class,Section1,RollNo,Address1,Address2,Contact1,Contact2,Continuee,Rebate,Bus,Category,FatherOccup,MotherOccup,Religion,Caste,ACardNo,BPLNo,Age,BSAdmNo,SecurityMoney,Status,Result) values( '" & UserId & "','" & txtAdmNo.Text & "','" & dtpDated.Text & "','" & txtCandidate.Text & "','" & txtFather.Text & "','" & txtMother.Text & "','" & dtpDob.Text & "','" & cboGender.Text & "','" & cboClass.Text & "','" & cboSection.Text & "'," & txtRollNo.Text & ",'" & txtAddress1.Text & "','" & txtAddress2.Text & "','" & txtContact1.Text & "','" & txtContact2.Text & "','" & txtContinue.Text & "','" & txtRebate.Text & "','" & txtBus.Text & "','" & cboCategory.Text & "','" & txtFatherOccup.Text & "','" & txtMotherOccup.Text & "','" & txtReligion.Text & "','" & txtCaste.Text & "','" & txtAcardNo.Text & "','" & txtBPLNo.Text & "','" & txtAge.Text & "','" & txtBSAdmNo.Text & "','" & txtSecurity.Text & "','" & cboStatus.Text & "','" & cboResult.Text & "')"
+                strQuery = "insert into tblAdm(UserIdNew,Id,Dated,Candidate,Father,Mother,DOB,Gender,Class,Section1,RollNo,Address1,Address2,Contact1,Contact2,Continuee,Rebate,Bus,Category,FatherOccup,MotherOccup,Religion,Caste,ACardNo,BPLNo,Age,BSAdmNo,SecurityMoney,Status,Result) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+                values = New Object() {"" & UserId, txtAdmNo.Text, dtpDated.Text, txtCandidate.Text, txtFather.Text, txtMother.Text, dtpDob.Text, cboGender.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, txtAddress1.Text, txtAddress2.Text, txtContact1.Text, txtContact2.Text, txtContinue.Text, txtRebate.Text, txtBus.Text, cboCategory.Text, txtFatherOccup.Text, txtMotherOccup.Text, txtReligion.Text, txtCaste.Text, txtAcardNo.Text, txtBPLNo.Text, txtAge.Text, txtBSAdmNo.Text, txtSecurity.Text, cboStatus.Text, cboResult.Text}
                 If cboStatus.Text = "New Student" Then Call SMS()
             Else
                 If flagInsert = False Then
-                    strQuery = "update tblAdm set UserIdUpdate='" & UserId & "',Id='" & txtAdmNo.Text & "',Dated='" & dtpDated.Text & "',Candidate='" & txtCandidate.Text & "',Father='" & txtFather.Text & "',Mother='" & txtMother.Text & "',Dob='" & dtpDob.Text & "',Gender='" & cboGender.Text & "',Class='" & cboClass.Text & "',Section1='" & cboSection.Text & "',RollNo=" & txtRollNo.Text & ",Address1='" & txtAddress1.Text & "',Address2='" & txtAddress2.Text & "',Contact1='" & txtContact1.Text & "',Contact2='" & txtContact2.Text & "',Continuee='" & txtContinue.Text & "',Rebate='" & txtRebate.Text & "',Bus='" & txtBus.Text & "',Category='" & cboCategory.Text & "',FatherOccup='" & txtFatherOccup.Text & "',MotherOccup='" & txtMotherOccup.Text & "',Religion='" & txtReligion.Text & "',Caste='" & txtCaste.Text & "',ACardNo='" & txtAcardNo.Text & "',BPLNo='" & txtBPLNo.Text & "',Age='" & txtAge.Text & "',BSAdmNo='" & txtBSAdmNo.Text & "',SecurityMoney='" & txtSecurity.Text & "',Status='" & cboStatus.Text & "',Result='" & cboResult.Text & "' where Id='" & txtAdmNo.Text & "'  "
-                    Call getSQLResult("Update  tblMarks1 set Name1='" & txtCandidate.Text & "',Class1='" & cboClass.Text & "',Sec1='" & cboSection.Text & "',Roll1=" & txtRollNo.Text & "  where Id='" & txtAdmNo.Text & "'", False)
-                    Call getSQLResult("Update  tblMarks2 set Name2='" & txtCandidate.Text & "',Class2='" & cboClass.Text & "',Sec2='" & cboSection.Text & "',Roll2=" & txtRollNo.Text & "  where Id='" & txtAdmNo.Text & "'", False)
-                    Call getSQLResult("Update  tblMarks3 set Name3='" & txtCandidate.Text & "',Class3='" & cboClass.Text & "',Sec3='" & cboSection.Text & "',Roll3=" & txtRollNo.Text & "  where Id='" & txtAdmNo.Text & "'", False)
-                    Call getSQLResult("Update  tblMarks4 set Name4='" & txtCandidate.Text & "',Class4='" & cboClass.Text & "',Sec4='" & cboSection.Text & "',Roll4=" & txtRollNo.Text & "  where Id='" & txtAdmNo.Text & "'", False)
-                    Call getSQLResult("Update  tblMarks5 set Name5='" & txtCandidate.Text & "',Class5='" & cboClass.Text & "',Sec5='" & cboSection.Text & "',Roll5=" & txtRollNo.Text & "  where Id='" & txtAdmNo.Text & "'", False)
-                    Call getSQLResult("Update  tblMarks6 set Name6='" & txtCandidate.Text & "',Class6='" & cboClass.Text & "',Sec6='" & cboSection.Text & "',Roll6=" & txtRollNo.Text & "  where Id='" & txtAdmNo.Text & "'", False)
+                    strQuery = "update tblAdm set UserIdUpdate=?,Id=?,Dated=?,Candidate=?,Father=?,Mother=?,Dob=?,Gender=?,Class=?,Section1=?,RollNo=?,Address1=?,Address2=?,Contact1=?,Contact2=?,Continuee=?,Rebate=?,Bus=?,Category=?,FatherOccup=?,MotherOccup=?,Religion=?,Caste=?,ACardNo=?,BPLNo=?,Age=?,BSAdmNo=?,SecurityMoney=?,Status=?,Result=? where Id=?  "
+                    values = New Object() {"" & UserId, txtAdmNo.Text, dtpDated.Text, txtCandidate.Text, txtFather.Text, txtMother.Text, dtpDob.Text, cboGender.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, txtAddress1.Text, txtAddress2.Text, txtContact1.Text, txtContact2.Text, txtContinue.Text, txtRebate.Text, txtBus.Text, cboCategory.Text, txtFatherOccup.Text, txtMotherOccup.Text, txtReligion.Text, txtCaste.Text, txtAcardNo.Text, txtBPLNo.Text, txtAge.Text, txtBSAdmNo.Text, txtSecurity.Text, cboStatus.Text, cboResult.Text, txtAdmNo.Text}
+                    Call GetParamResult("Update  tblMarks1 set Name1=?,Class1=?,Sec1=?,Roll1=?  where Id=?", txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, txtAdmNo.Text)
+                    Call GetParamResult("Update  tblMarks2 set Name2=?,Class2=?,Sec2=?,Roll2=?  where Id=?", txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, txtAdmNo.Text)
+                    Call GetParamResult("Update  tblMarks3 set Name3=?,Class3=?,Sec3=?,Roll3=?  where Id=?", txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, txtAdmNo.Text)
+                    Call GetParamResult("Update  tblMarks4 set Name4=?,Class4=?,Sec4=?,Roll4=?  where Id=?", txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, txtAdmNo.Text)
+                    Call GetParamResult("Update  tblMarks5 set Name5=?,Class5=?,Sec5=?,Roll5=?  where Id=?", txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, txtAdmNo.Text)
+                    Call GetParamResult("Update  tblMarks6 set Name6=?,Class6=?,Sec6=?,Roll6=?  where Id=?", txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, txtAdmNo.Text)
                 End If
             End If
-            Call getSQLResult(strQuery, False)
+            Call GetParamResult(strQuery, values)
             cmdNew.Enabled = True
             cmdUpdate.Enabled = True
             cmdDelete.Enabled = True
@@ -196,8 +204,8 @@ Partial Public Class frmAdmissionMaster
                 lblMsg.Text = "Save Successfully."
                 cmdNew.Focus()
             Else
-                strQuery = "update tblFeeStatus set Continuee='" & txtContinue.Text & "',Status='" & cboStatus.Text & "' where AdmNo='" & txtAdmNo.Text & "'  "
-                Call getSQLResult(strQuery, False)
+                strQuery = "update tblFeeStatus set Continuee=?,Status=? where AdmNo=?  "
+                Call GetParamResult(strQuery, txtContinue.Text, cboStatus.Text, txtAdmNo.Text)
                 lblMsg.Text = "Update Successfully."
                 cmdUpdate.Focus()
             End If

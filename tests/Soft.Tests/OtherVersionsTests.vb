@@ -38,4 +38,46 @@ Public Class OtherVersionsTests
         Soft.ModFunction.NumToWordNew()
         Assert.Equal(words, Soft.ModFunction.Inwords)
     End Sub
+
+    <Fact>
+    Public Sub AdmissionSavesAndUpdatesNamesWithApostrophes()
+        Dim frm As Soft.frmAdmissionMaster = AdmissionMaster()
+        frm.cmdNew.PerformClick()
+        frm.txtAddress1.Text = "St. Mary's Road"
+        Admit(frm, "Ann O'Neil", "1")
+        Query("INSERT INTO tblMarks1 (Id) VALUES ('A0000001')")
+        frm.cmdUpdate.PerformClick()
+        frm.txtCandidate.Text = "Ann D'Souza"
+        frm.cmdSubmit.PerformClick()
+        Assert.Equal("Ann D'Souza", Scalar("select Candidate from tblAdm where Id='A0000001'"))
+        Assert.Equal("St. Mary's Road", Scalar("select Address1 from tblAdm where Id='A0000001'"))
+        Assert.Equal("Ann D'Souza", Scalar("select Name from tblFeeStatus where AdmNo='A0000001'"))
+        Assert.Equal("Ann D'Souza", Scalar("select Name1 from tblMarks1 where Id='A0000001'"))
+        Assert.Empty(Messages)
+    End Sub
+
+    ''' <summary>The school version's admission screen on its own tables, which the laboratory's schema lacks.</summary>
+    Private Function AdmissionMaster() As Soft.frmAdmissionMaster
+        NewDatabase()
+        Login()
+        Query("CREATE TABLE tblAdm (UserIdNew, UserIdUpdate, Id, Dated, Candidate, Father, Mother, DOB, Gender, Class, Section1, RollNo INTEGER, Address1, Address2, Contact1, Contact2, " &
+              "Continuee, Rebate, Bus, Category, FatherOccup, MotherOccup, Religion, Caste, ACardNo, BPLNo, Age, BSAdmNo, SecurityMoney, Status, Result)")
+        Query("CREATE TABLE tblFeeStatus (Id, AdmNo, Name, Class, S, Roll, Annual, Apr1, May1, Jun1, Jul1, Aug1, Sep1, Oct1, Nov1, Dec1, Jan1, Feb1, Mar1, Ex1, Ex2, Ex3, PaidPrev, Status, Continuee)")
+        Query("CREATE TABLE tblFeeStructure (Class, Annual, Tution, Exam)")
+        For n As Integer = 1 To 6
+            Query("CREATE TABLE tblMarks" & n & " (Id, Name" & n & ", Class" & n & ", Sec" & n & ", Roll" & n & ")")
+        Next
+        Dim frm As New Soft.frmAdmissionMaster
+        frm.Show()
+        Return frm
+    End Function
+
+    ''' <summary>Fills the name, class I, section A and the roll number of a new admission, then submits it.</summary>
+    Private Sub Admit(ByVal frm As Soft.frmAdmissionMaster, ByVal name As String, ByVal roll As String)
+        frm.txtCandidate.Text = name
+        frm.cboClass.Text = "I"
+        frm.cboSection.Text = "A"
+        frm.txtRollNo.Text = roll
+        frm.cmdSubmit.PerformClick()
+    End Sub
 End Class
