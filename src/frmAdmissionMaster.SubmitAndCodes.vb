@@ -13,7 +13,7 @@ Partial Public Class frmAdmissionMaster
                 Tution = Val(Tution) - Val(txtRebate.Text)
             End If
             If GetParamResult("select count(AdmNo) from tblFeeStatus where  AdmNo = ? ", txtAdmNo.Text).Rows(0)(0) = 0 Then
-                AutoCodeFee()
+                var = AutoCodeFee()
                 strQuery = "Insert into tblFeeStatus(Id,AdmNo,Name,Class,S,Roll,Annual,Apr1,May1,Jun1,Jul1,Aug1,Sep1,Oct1,Nov1,Dec1,Jan1,Feb1,Mar1,Ex1,Ex2,Ex3,PaidPrev,Status) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'Y',?)"
                 values = New Object() {var, txtAdmNo.Text, txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, "" & Annual, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Exam, "" & Exam, "" & Exam, cboStatus.Text}
             Else
@@ -24,7 +24,7 @@ Partial Public Class frmAdmissionMaster
         ElseIf txtContinue.Text = "F" Then
             Tution = "0.00"
             If GetParamResult("select count(AdmNo) from tblFeeStatus where  AdmNo = ? ", txtAdmNo.Text).Rows(0)(0) = 0 Then
-                AutoCodeFee()
+                var = AutoCodeFee()
                 strQuery = "Insert into tblFeeStatus(Id,AdmNo,Name,Class,S,Roll,Annual,Apr1,May1,Jun1,Jul1,Aug1,Sep1,Oct1,Nov1,Dec1,Jan1,Feb1,Mar1,Ex1,Ex2,Ex3,PaidApr,PaidMay,PaidJun,PaidJul,PaidAug,PaidSep,PaidOct,PaidNov,PaidDec,PaidJan,PaidFeb,PaidMar,Status) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y',?)"
                 values = New Object() {var, txtAdmNo.Text, txtCandidate.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, "" & Annual, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Tution, "" & Exam, "" & Exam, "" & Exam, cboStatus.Text}
             Else

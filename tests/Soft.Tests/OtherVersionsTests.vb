@@ -56,6 +56,17 @@ Public Class OtherVersionsTests
         Assert.Empty(Messages)
     End Sub
 
+    <Fact>
+    Public Sub SecondAdmissionGetsItsFeeStatus()
+        Dim frm As Soft.frmAdmissionMaster = AdmissionMaster()
+        frm.cmdNew.PerformClick()
+        Admit(frm, "Ann", "1")
+        frm.cmdNew.PerformClick()
+        Admit(frm, "Bob", "2")
+        Assert.Empty(Messages)
+        Assert.Equal("E0000002", Scalar("select Id from tblFeeStatus where AdmNo='A0000002'"))
+    End Sub
+
     ''' <summary>The school version's admission screen on its own tables, which the laboratory's schema lacks.</summary>
     Private Function AdmissionMaster() As Soft.frmAdmissionMaster
         NewDatabase()
