@@ -50,7 +50,7 @@ Public Class FRMsms
     End Sub
 
     Private Sub cmdSMS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSMS.Click
-        Dim i As Integer
+        Dim i As Integer, Unsent As Integer
         '*************************************************************
         If Not cboClass.Text = "" Then
             Where = " where Class='" & Replace(cboClass.Text, "'", "''") & "'"
@@ -69,12 +69,15 @@ Public Class FRMsms
             MobileNo = mytable.Rows(i).Item(0).ToString
             CandidateName = mytable.Rows(i).Item(1).ToString
             If Not MobileNo = "" Then
-                Call SMS()
+                If Not SMS() Then Unsent += 1
             End If
         Next
-        MsgBox("Send SMS successfully.")
+        If Unsent = 0 Then MsgBox("Send SMS successfully.") Else MsgBox("SMS not sent to " & Unsent & " number(s).")
     End Sub
-    Private Sub SMS()
+    ''' <summary>
+    ''' True once the gateway's address has been read; what the gateway replies is not looked at.
+    ''' </summary>
+    Private Function SMS() As Boolean
         Dim inStream As System.IO.Stream, mymessage As String
         Dim objReader As System.IO.StreamReader
         Dim mystring As String
@@ -83,16 +86,20 @@ Public Class FRMsms
             If MobileNo.Length = 10 Then
                 mymessage = TextBox1.Text
                 mystring = "http://203.0.113.10/blank/sms/user/urlsmstemp.php?username=" & SMSUsername & "&pass=" & SMSPassword & "&senderid=" & SenderID & "&message=" & Uri.EscapeDataString(mymessage) & "&dest_mobileno=" & MobileNo & "&response=Y"
-                inStream = objRequest.OpenRead(mystring)
-                objReader = New System.IO.StreamReader(inStream)
-                Dim mymymsg As String
-                mymymsg = objReader.ReadToEnd()
-                inStream.Close()
-                objReader.Close()
+                Try
+                    inStream = objRequest.OpenRead(mystring)
+                    objReader = New System.IO.StreamReader(inStream)
+                    Dim mymymsg As String
+                    mymymsg = objReader.ReadToEnd()
+                    inStream.Close()
+                    objReader.Close()
+                    SMS = True
+                Catch
+                End Try
             End If
         Else
             MsgBox("Internet is not connected.")
         End If
-    End Sub
+    End Function
 
 End Class

@@ -226,7 +226,7 @@ Partial Public Class frmFeeNotice
         ' SMS() takes no arguments and reads Name, Total, Months and ContactNo, so all of them
         ' must be set for each row before the call.
         mytable3 = getSQLResult("Select * from tblDemandSlip  order by AdmNo ", False)
-        Dim I As Integer
+        Dim I As Integer, Unsent As Integer
         For I = 0 To mytable3.Rows.Count - 1
             Me.Name = mytable3.Rows(I)("Candidate")
             Father = mytable3.Rows(I)("Father")
@@ -234,26 +234,27 @@ Partial Public Class frmFeeNotice
             ContactNo = mytable3.Rows(I)("ContactNo")
             Months = mytable3.Rows(I)("Months")
 
-            SMS()
+            If Not SMS() Then Unsent += 1
         Next
-        MsgBox("Message send successfully")
+        If Unsent = 0 Then MsgBox("Message send successfully") Else MsgBox("Message not sent to " & Unsent & " number(s).")
 
     End Sub
-    Private Sub SMS()
+    ' True once the gateway's address has been read; what the gateway replies is not looked at.
+    Private Function SMS() As Boolean
 
         Dim SMSAPI As String
 
         Dim WC As New Net.WebClient
 
         If My.Computer.Network.IsAvailable = True Then
-            ' Only 10-digit numbers get a message; any other length is skipped with no notice.
+            ' Only 10-digit numbers get a message; any other length is skipped and counted as not sent.
             If ContactNo.Length = 10 Then  'cell no should be in proper format length must be 10
             Else
-                Exit Sub
+                Exit Function
             End If
         Else
             MsgBox("Internet is not connected.")
-            Exit Sub
+            Exit Function
         End If
 
         Dim Msg As String = "URGENT : Dear Parents, Fee Dues Rs." & Total & " of Month " & Months & " on A/c of your child " & Name & ". " & "Please clear Fee immediately. From Riverside Academy, Hillview"
@@ -272,7 +273,7 @@ Partial Public Class frmFeeNotice
                 Using SR As New StreamReader(Str)
 
                     Dim StrReply As String = SR.ReadToEnd()
-
+                    SMS = True
                 End Using
 
             End Using
@@ -282,7 +283,7 @@ Partial Public Class frmFeeNotice
             WC.Dispose()
         End Try
 
-    End Sub
+    End Function
 #End Region
 
 End Class

@@ -67,6 +67,26 @@ Public Class OtherVersionsTests
         Assert.Equal("E0000002", Scalar("select Id from tblFeeStatus where AdmNo='A0000002'"))
     End Sub
 
+    <Fact>
+    Public Sub SmsToANumberNotTenDigitsIsNotReportedSent()
+        NewDatabase()
+        Login()
+        ' Five digits: the program opens no gateway address for such a number.
+        Query("CREATE TABLE tblAdm (Id, Class, Section1, RollNo, Candidate, Contact1)")
+        Query("INSERT INTO tblAdm VALUES ('A0000001', 'I', 'A', 1, 'Ann', '98765')")
+        Dim sms As New Soft.FRMsms
+        sms.Show()
+        sms.TextBox1.Text = "School is closed tomorrow."
+        sms.cmdSMS.PerformClick()
+        Query("CREATE TABLE tblDemandSlip (AdmNo, Candidate, Father, Total, ContactNo, Months)")
+        Query("INSERT INTO tblDemandSlip VALUES ('A0000001', 'Ann', 'Tom', '500', '98765', 'April')")
+        Dim notice As New Soft.frmFeeNotice
+        notice.Show()
+        notice.cmdSMS.PerformClick()
+        Assert.Contains("SMS not sent to 1 number(s).", Messages)
+        Assert.DoesNotContain("Message send successfully", Messages)
+    End Sub
+
     ''' <summary>The school version's admission screen on its own tables, which the laboratory's schema lacks.</summary>
     Private Function AdmissionMaster() As Soft.frmAdmissionMaster
         NewDatabase()
