@@ -223,12 +223,17 @@ Partial Public Class frmAdmissionMaster
             If txtContact1.Text <> "" Then
                 Dim msg As String = "Dear " & txtCandidate.Text & ", welcome to Greenfield Academy, Riverside"
                 str = "http://203.0.113.10/blank/sms/user/urlsmstemp.php?username=" & SMSUsername & "&pass=" & SMSPassword & "&senderid=" & SenderID & "&message=" & msg & "&dest_mobileno=" & txtContact1.Text & "&response=Y"
-                sourceStream = wClient.OpenRead(str)
-                reader = New System.IO.StreamReader(sourceStream)
-                result = reader.ReadToEnd()
-                sourceStream.Close()
-                reader.Close()
-                lblMsg.Text = "Message send successfully"
+                ' A message that cannot be sent is shown, and the admission is still saved.
+                Try
+                    sourceStream = wClient.OpenRead(str)
+                    reader = New System.IO.StreamReader(sourceStream)
+                    result = reader.ReadToEnd()
+                    sourceStream.Close()
+                    reader.Close()
+                    lblMsg.Text = "Message send successfully"
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
             End If
         Else
             MsgBox("Internet is not connected.")
