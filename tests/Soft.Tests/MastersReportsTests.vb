@@ -2,7 +2,7 @@
 ''' The masters and registers MDIForm's menus open: Test Master, Remarks,
 ''' Drugs List, Account Master, General Master, Phone Master, Letter Pad, Spl Report, Pending Report,
 ''' Outstanding and Ledger, each started from its menu as a user does; and the report screens of
-''' other versions (Details, daily sales) that nothing opens, opened directly.
+''' other versions (daily sales) that nothing opens, opened directly.
 ''' </summary>
 Public Class MastersReportsTests
 
