@@ -101,7 +101,9 @@ Partial Public Class frmInvestigation
     End Sub
     Private Sub FillComboUpdate()
         Try
-            FillCombo(cboUpdate, conSoft, "Select InvNo from tblInvestigationMaster  order by InvNo", "InvNo", "")
+            ' Only the numbers of the search date are listed, as InvNo starts again each day.
+            cboUpdate.DisplayMember = "InvNo"
+            cboUpdate.DataSource = GetParamResult("Select InvNo from tblInvestigationMaster where Dated=? order by InvNo", dtpSearchDate.Value.Date)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -6,8 +6,8 @@ Partial Public Class frmInvestigation
 
     ''' <summary>
     ''' Digit keys 1 to 9, on the top row or the number pad, replace the whole box with the stored
-    ''' remark whose Shortcut equals that digit, for example 3 loads the row with Shortcut '3'. Key
-    ''' 0 and all other keys leave the text alone.
+    ''' remark whose Shortcut equals that digit, for example 3 loads the row with Shortcut '3'; the
+    ''' digit itself is not typed. Key 0 and all other keys leave the text alone.
     ''' </summary>
     Private Sub txtRemarks1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRemarks1.KeyDown
         If e.KeyCode = Keys.NumPad1 Or e.KeyCode = Keys.D1 Then
@@ -38,6 +38,7 @@ Partial Public Class frmInvestigation
             loadRemarks("Select * from tblRemarks where Shortcut='9'")
             txtRemarks1.Text = Remarks
         End If
+        If (e.KeyCode >= Keys.D1 And e.KeyCode <= Keys.D9) Or (e.KeyCode >= Keys.NumPad1 And e.KeyCode <= Keys.NumPad9) Then e.SuppressKeyPress = True
 
         ' Enter writes the text of txtRemarks1 to column R1 of the tblInvestigationMaster row
         ' picked by txtId. Single quotes are doubled so the SQL literal stays closed, e.g.
@@ -83,6 +84,7 @@ Partial Public Class frmInvestigation
             loadRemarks("Select * from tblRemarks where Shortcut='9'")
             txtRemarks2.Text = Remarks
         End If
+        If (e.KeyCode >= Keys.D1 And e.KeyCode <= Keys.D9) Or (e.KeyCode >= Keys.NumPad1 And e.KeyCode <= Keys.NumPad9) Then e.SuppressKeyPress = True
 
         If e.KeyCode = Keys.Enter Then
             strQuery = "update tblInvestigationMaster set R2='" & txtRemarks2.Text.Replace("'", "''") & "' where  Id=" &
@@ -122,6 +124,7 @@ Partial Public Class frmInvestigation
             loadRemarks("Select * from tblRemarks where Shortcut='9'")
             txtRemarks3.Text = Remarks
         End If
+        If (e.KeyCode >= Keys.D1 And e.KeyCode <= Keys.D9) Or (e.KeyCode >= Keys.NumPad1 And e.KeyCode <= Keys.NumPad9) Then e.SuppressKeyPress = True
 
         If e.KeyCode = Keys.Enter Then
             strQuery = "update tblInvestigationMaster set R3='" & txtRemarks3.Text.Replace("'", "''") & "' where  Id=" &

@@ -274,8 +274,8 @@ Partial Public Class frmInvestigation
     End Sub
 
     Private Sub txtRemarks_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRemarks.KeyDown
-        ' Only numeric-keypad digits 1 to 9 pick stock remarks. The top-row digit keys type
-        ' normally and never trigger a lookup.
+        ' Only numeric-keypad digits 1 to 9 pick stock remarks, and are not typed themselves. The
+        ' top-row digit keys type normally and never trigger a lookup.
         If e.KeyCode = System.Windows.Forms.Keys.NumPad1 Then
             ' loadRemarks is given the query for the Shortcut value matching the key, and
             ' txtRemarks is then filled from Remarks.
@@ -306,6 +306,7 @@ Partial Public Class frmInvestigation
             Call loadRemarks("Select * from tblRemarks where Shortcut='9'")
             txtRemarks.Text = Remarks
         End If
+        If e.KeyCode >= System.Windows.Forms.Keys.NumPad1 And e.KeyCode <= System.Windows.Forms.Keys.NumPad9 Then e.SuppressKeyPress = True
         ' This is a separate If rather than another ElseIf, so Enter is checked on its own. It
         ' saves whatever text the box holds, including a remark just loaded by a keypad key.
         If e.KeyCode = System.Windows.Forms.Keys.Enter Then

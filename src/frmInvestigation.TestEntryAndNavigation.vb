@@ -416,8 +416,10 @@ Partial Public Class frmInvestigation
 
     Private Sub cboUpdate_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboUpdate.SelectedIndexChanged
         txtInvNo.Text = cboUpdate.Text
-        ' This looks up the record by InvNo only, without the date used in the search.
-        load("select * from tblInvestigationMaster where InvNo='" & txtInvNo.Text.Replace("'", "''") & "' ")
+        ' InvNo starts again each day, so the record is looked up by InvNo on the search date, the
+        ' date whose numbers the list holds.
+        Dim found As DataTable = GetParamResult("select Id from tblInvestigationMaster where InvNo=? and Dated=?", txtInvNo.Text, dtpSearchDate.Value.Date)
+        load("select * from tblInvestigationMaster where Id=" & If(found.Rows.Count > 0, found.Rows(0)("Id"), 0) & " ")
         fillgrid()
     End Sub
     

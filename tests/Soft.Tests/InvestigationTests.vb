@@ -323,6 +323,24 @@ Public Class InvestigationTests
     End Sub
 
     <Fact>
+    Public Sub UpdateListLoadsTheNumberOfTheSearchDate()
+        Dim frm = Start()
+        Book(frm, "first", "CBC")
+        ' The first was booked the day before; numbers start again each day, so today's is A01 too.
+        Dim yesterday As String = Today.AddDays(-1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        Query("update tblInvestigationMaster set Dated=#" & yesterday & "#, Dated2=#" & yesterday & "# where Id=1")
+        Book(frm, "second", "Urine")
+        Assert.Equal("A01", Scalar("select InvNo from tblInvestigationMaster where Id=2"))
+        frm.dtpSearchDate.Value = Today
+        Raise(frm.cboUpdate, "OnGotFocus")
+        Assert.Equal(1, frm.cboUpdate.Items.Count)
+        frm.cboUpdate.SelectedIndex = -1
+        frm.cboUpdate.Text = "A01"
+        Assert.Equal("2", frm.txtId.Text)
+        Assert.Equal("Second", frm.txtPatient.Text)
+    End Sub
+
+    <Fact>
     Public Sub TransferCopiesTheInvestigationWhileUnderTheDaysQuota()
         Dim frm = Start()
         Book(frm, "first", "CBC")
@@ -488,14 +506,30 @@ Public Class InvestigationTests
     Public Sub RemarksKeysFillAndSaveTheRemark()
         Dim frm = Start()
         Book(frm, "ravi", "CBC")
-        Press(frm.txtRemarks, Keys.NumPad1)
+        TypeKey(frm.txtRemarks, Keys.NumPad1, "1"c)
         Assert.Equal("Fasting sample", frm.txtRemarks.Text)
         Press(frm.txtRemarks, Keys.Enter)
         Assert.Equal("Fasting sample", Scalar("select Remarks from tblInvestigationMaster where Id=1"))
-        ' The second remarks box writes its own text to R2.
+        ' The second remarks box writes its own text to R2, the third to R3.
         frm.txtRemarks2.Text = "Second line"
         Press(frm.txtRemarks2, Keys.Enter)
         Assert.Equal("Second line", Scalar("select R2 from tblInvestigationMaster where Id=1"))
+        frm.txtRemarks3.Text = "Third line"
+        Press(frm.txtRemarks3, Keys.Enter)
+        Assert.Equal("Third line", Scalar("select R3 from tblInvestigationMaster where Id=1"))
+        ' A top-row digit loads the remark without typing the digit too.
+        For Each box As TextBox In {frm.txtRemarks1, frm.txtRemarks2, frm.txtRemarks3}
+            TypeKey(box, Keys.D1, "1"c)
+            Assert.Equal("Fasting sample", box.Text)
+        Next
+    End Sub
+
+    ''' <summary>A key typed in the box as the window system sends it: the key down, then its character.</summary>
+    Private Sub TypeKey(ByVal box As Control, ByVal key As Keys, ByVal ch As Char)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        wndProc.Invoke(box, New Object() {Message.Create(box.Handle, &H100, New IntPtr(key), IntPtr.Zero)})
+        wndProc.Invoke(box, New Object() {Message.Create(box.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+        Application.DoEvents()
     End Sub
 
     <Fact>
