@@ -25,6 +25,7 @@ Partial Public Class frmAccountMaster
                 DuesId = Rw("DuesId").ToString
                 Me.txtInvNo.Text = Rw("InvoiceNo").ToString
                 If Not IsDBNull(Rw("Dated")) Then Me.dtpDated.Value = Rw("Dated")
+                DuesDated = Me.dtpDated.Text
                 If Not IsDBNull(Rw("DueDate")) Then Me.dtpDueDate.Value = Rw("DueDate")
                 Me.txtDrAmt.Text = Rw("DrAmount").ToString
                 Me.txtCrAmt.Text = Rw("CrAmount").ToString

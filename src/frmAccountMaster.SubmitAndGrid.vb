@@ -133,7 +133,7 @@ Partial Public Class frmAccountMaster
 				End If
 				strQuery = "insert into tblDuesMaster(UserIdNew,AccountNo,AccountName,Detailsfrom,DuesId,InvoiceNo,Dated,DueDate,DrAmount,CrAmount,Remarks,TransactionDate) values('" & UserId & "','" & SqlText(txtNo.Text) & "','" & SqlText(txtName.Text) & "','" & DetailsFromAccount & "','" & DuesId & "','" & SqlText(txtInvNo.Text) & "','" & dtpDated.Text & "','" & dtpDueDate.Text & "','" & SqlText(txtDrAmt.Text) & "','" & SqlText(txtCrAmt.Text) & "','" & SqlText(txtRemarks.Text) & "','" & dtpOpDate2.Text & "')"
 			ElseIf flagInsertDues = False Then 'Update mode
-				strQuery = "update tblDuesMaster set UserIdUpdate='" & UserId & "',Dated='" & dtpDated.Text & "',DueDate='" & dtpDueDate.Text & "',AccountNo='" & SqlText(txtNo.Text) & "',AccountName='" & SqlText(txtName.Text) & "',DrAmount='" & SqlText(txtDrAmt.Text) & "',CrAmount='" & SqlText(txtCrAmt.Text) & "',Remarks='" & SqlText(txtRemarks.Text) & "',TransactionDate='" & dtpOpDate2.Text & "'  where InvoiceNo='" & SqlText(txtInvNo.Text) & "' and Dated=#" & dtpDated.Text & "#   "
+				strQuery = "update tblDuesMaster set UserIdUpdate='" & UserId & "',Dated='" & dtpDated.Text & "',DueDate='" & dtpDueDate.Text & "',AccountNo='" & SqlText(txtNo.Text) & "',AccountName='" & SqlText(txtName.Text) & "',DrAmount='" & SqlText(txtDrAmt.Text) & "',CrAmount='" & SqlText(txtCrAmt.Text) & "',Remarks='" & SqlText(txtRemarks.Text) & "',TransactionDate='" & dtpOpDate2.Text & "'  where InvoiceNo='" & SqlText(txtInvNo.Text) & "' and Dated=#" & DuesDated & "#   "
 			End If
 			If conSoft.State = ConnectionState.Closed Then
 				conSoft.Open()
@@ -142,7 +142,11 @@ Partial Public Class frmAccountMaster
 			dbSqlCommand.Connection = conSoft
 			dbSqlCommand.CommandText = strQuery
 			dbSqlCommand.CommandType = CommandType.Text
-			dbSqlCommand.ExecuteNonQuery()
+			If dbSqlCommand.ExecuteNonQuery() = 0 Then
+				MsgBox("This Dues is not found, nothing is updated.")
+				Exit Sub
+			End If
+			DuesDated = dtpDated.Text
 			fillgridDues()
 			cmdAdd.Enabled = True
 			cmdModify.Enabled = True
@@ -176,7 +180,7 @@ Partial Public Class frmAccountMaster
 		If gridDues.VisibleRowCount > 0 Then
 			i = gridDues.CurrentRowIndex
 			rowcounter = i
-			strQuery = "select * from tblDuesMaster where InvoiceNo ='" & Me.gridDues.Item(i, 0) & "' order by DuesId"
+			strQuery = "select * from tblDuesMaster where InvoiceNo ='" & Me.gridDues.Item(i, 0) & "' and AccountNo = '" & SqlText(txtNo.Text) & "' order by DuesId"
 			Call LoadDues(strQuery)
 			flagInsert = False
 		Else
@@ -247,7 +251,7 @@ Partial Public Class frmAccountMaster
 			If response = System.Windows.Forms.DialogResult.No Then
 				Exit Sub
 			End If
-			strQuery = "Delete * from tblDuesMaster where InvoiceNo='" & SqlText(txtInvNo.Text) & "' and Dated=#" & dtpDated.Text & "#  "
+			strQuery = "Delete * from tblDuesMaster where InvoiceNo='" & SqlText(txtInvNo.Text) & "' and Dated=#" & DuesDated & "#  "
 			getSQLResult(strQuery, False)
 			Call LoadDues("SELECT * FROM tblDuesMaster where AccountNo='" & SqlText(txtNo.Text) & "'")
 			Me.lblMsg.Text = "Delete successfully."

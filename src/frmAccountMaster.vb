@@ -90,6 +90,11 @@ Partial Public Class frmAccountMaster
     Dim SalesManId As String
     Dim DuesId As String
     ''' <summary>
+    ''' The date of the dues entry as loaded or last saved; its update and delete find the entry by
+    ''' it, so a date changed on the screen is saved to that entry.
+    ''' </summary>
+    Dim DuesDated As String
+    ''' <summary>
     ''' Starts False and keeps its last value between key events unless code clears it.
     ''' </summary>
     Dim nonNumberEntered As Boolean = False

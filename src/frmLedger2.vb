@@ -275,7 +275,7 @@ Public Class frmLedger2
         Dim RDC As Decimal
         Dim Drc As String
         Try
-            strQuery = "Select DrAmount,CrAmount,InvNo from tblLedger order by Dated,InvNo "
+            strQuery = "Select DrAmount,CrAmount,InvNo,Dated,Narration from tblLedger order by Dated,InvNo "
             mytable = Nothing
             mytable = getSQLResult(strQuery, False)
             For I As Integer = 0 To mytable.Rows.Count - 1
@@ -295,10 +295,10 @@ Public Class frmLedger2
                 Else
                     r = "Dr"
                 End If
-                ' Rows are matched by InvNo alone, so rows sharing an InvNo all end up with the
-                ' balance computed for the last of them in this order.
-                strQuery = "Update tblLedger set CurrBalance = '" & Res & " ' ,AreaSl='" & r & "' where InvNo='" & SqlText(InvNo) & "' "
-                getSQLResult(strQuery, False)
+                ' tblLedger has no row key, so a row is found by its InvNo, date, amounts and
+                ' narration: a receipt numbered as a bill, or two bills of one number, keep their
+                ' own balances. Only rows alike in all of these share the last one's balance.
+                GetParamResult("Update tblLedger set CurrBalance=?,AreaSl=? where InvNo=? and Dated=? and DrAmount=? and CrAmount=? and Narration=?", Res, r, InvNo, mytable.Rows(I).Item(3), mytable.Rows(I).Item(0), mytable.Rows(I).Item(1), mytable.Rows(I).Item(4))
             Next
             Exit Sub
         Catch ex As Exception

@@ -543,7 +543,7 @@ Public Class frmOutstanding
     End Sub
     ''' <summary>
     ''' Paid amount for one sales invoice: cash receipts against it plus adjustment entries. It
-    ''' reads the InvNo field and txtAccountNo, so callers set both first. An error is passed on to
+    ''' reads the InvNo and AccountNo fields, so callers set both first. An error is passed on to
     ''' the caller.
     ''' </summary>
     Private Function CurrentLedger()
@@ -551,14 +551,14 @@ Public Class frmOutstanding
         Dim i, myc As Decimal
         Try
             strQuery1 = "select CrAmount from tblCashBook where AgainstInvNo =? and AccountNo=? "
-            mytable1 = GetParamResult(strQuery1, InvNo, txtAccountNo.Text)
+            mytable1 = GetParamResult(strQuery1, InvNo, AccountNo)
             myc = New Decimal
             For i = 0 To mytable1.Rows.Count - 1
                 myc = myc + CDec(mytable1.Rows(i)("CrAmount").ToString())
             Next
             mya = myc
             strQuery1 = "select Amount from tblAdjust where InvNo =? and AccountNo=? "
-            mytable1 = GetParamResult(strQuery1, InvNo, txtAccountNo.Text)
+            mytable1 = GetParamResult(strQuery1, InvNo, AccountNo)
             myc = New Decimal
             For i = 0 To mytable1.Rows.Count - 1
                 myc = myc + CDec(mytable1.Rows(i)("Amount").ToString())
@@ -572,8 +572,8 @@ Public Class frmOutstanding
         End Try
     End Function
     ''' <summary>
-    ''' Purchase counterpart of CurrentLedger. It reads the InvNo and AccountNo fields rather than
-    ''' the text box, and likewise passes an error on.
+    ''' Purchase counterpart of CurrentLedger. It reads the same InvNo and AccountNo fields, and
+    ''' likewise passes an error on.
     ''' </summary>
     Private Function CurrentLedgerPurchase()
         Dim myb As String

@@ -154,6 +154,26 @@ Public Class MastersReportsTests
         Assert.Equal("Account", due("DetailsFrom"))
         Assert.Equal("B-101", due("InvoiceNo"))
         Assert.Equal(500D, CDec(due("CrAmount")))
+        ' A changed date is saved to the entry loaded from the dues list, not to another
+        ' party's bill of the same number.
+        Query("insert into tblDuesMaster (DuesId, AccountNo, AccountName, InvoiceNo, Dated, CrAmount) values ('D00000', 'A00009', 'Shyam Agency', 'B-101', '2026-10-01', 70)")
+        frm.gridDues.Focus()
+        Raise(frm.gridDues, "OnClick")
+        frm.cmdModify.PerformClick()
+        frm.dtpDated.Value = New Date(2026, 11, 15)
+        frm.cmdOk.PerformClick()
+        Assert.Equal(New Date(2026, 11, 15), CDate(Scalar("select Dated from tblDuesMaster where DuesId='D00001'")))
+        Assert.Equal("A00009", Scalar("select AccountNo from tblDuesMaster where DuesId='D00000'"))
+        Assert.Equal("Update Successfully.", frm.lblMsg.Text)
+        ' An entry that is not found is not reported as updated.
+        frm.cmdModify.PerformClick()
+        frm.txtInvNo.Text = "b-102"
+        frm.cmdOk.PerformClick()
+        Assert.Contains("This Dues is not found, nothing is updated.", Messages)
+        Assert.Equal("", frm.lblMsg.Text)
+        frm.txtInvNo.Text = "b-101"
+        frm.cmdOk.PerformClick()
+        Assert.Equal("Update Successfully.", frm.lblMsg.Text)
         ' An amount that is no number shows the error when its box is left.
         Dim shown As Integer = Messages.Count
         frm.txtCrAmt.Text = "5..0"
@@ -391,6 +411,13 @@ Public Class MastersReportsTests
         ' The sales choice (hidden on the screen) lists a debtor's open bills under his name.
         Query("insert into tblAccountMaster (AccountNo, AccountName, Groupp) values ('A00003', 'Asha Clinic', 'Sundry Debtor')")
         Query("insert into tblDuesMaster (DuesId, AccountNo, AccountName, InvoiceNo, Dated, DrAmount, CrAmount) values ('D00004', 'A00003', 'Asha Clinic', 'I1', '2026-11-03', 70, 0)")
+        ' The all-parties run (hidden too) counts each party's own receipts against its bills.
+        Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount, AgainstInvNo) values ('R3', '2026-12-03', 'A00003', 'Asha Clinic', 'Receipt', 'Cash', 0, 30, 'I1')")
+        frm.rdoAll.Checked = True
+        frm.rdoAllAccount.Checked = True
+        frm.cmdBalance.PerformClick()
+        Assert.Equal(40D, CDec(Scalar("select CurrBalance from tblLedger where InvNo='I1'")))
+        frm.rdoAccountWise.Checked = True
         frm.rdoSales.Checked = True
         Pick(frm.cboAccountName, "Asha Clinic")
         frm.cmdBalance.PerformClick()
@@ -424,6 +451,12 @@ Public Class MastersReportsTests
         Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount) values ('R2', '2026-12-02', 'A00001', 'Ram Traders', 'Payment', 'Cash', 10.5, 0)")
         frm.cmdGo.PerformClick()
         Assert.Equal("49.50 Cr", frm.LnkBalance.Text)
+        ' A receipt numbered as a bill: each keeps its own running balance.
+        Query("insert into tblCashBook (RNo, Date1, AccountNo, AccountName, Category, PaymentMode, DrAmount, CrAmount) values ('B2', '2026-12-05', 'A00001', 'Ram Traders', 'Payment', 'Cash', 9.5, 0)")
+        frm.cmdGo.PerformClick()
+        rows = CType(frm.gridLedger.DataSource, DataTable)
+        Assert.Equal(180D, CDec(rows.Rows(1)("Balance")))
+        Assert.Equal(40D, CDec(rows.Rows(4)("Balance")))
     End Sub
 
     <Fact>
