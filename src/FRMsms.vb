@@ -56,9 +56,9 @@ Public Class FRMsms
             Where = " where Class='" & Replace(cboClass.Text, "'", "''") & "'"
             If Not cboSection.Text = "" Then
                 Where = " where Class='" & Replace(cboClass.Text, "'", "''") & "' and Section1='" & Replace(cboSection.Text, "'", "''") & "'"
-                If Not txtRollNo.Text = "" Then
-                    Where = " where Class='" & Replace(cboClass.Text, "'", "''") & "' and Section1='" & Replace(cboSection.Text, "'", "''") & "' and RollNo=" & Val(txtRollNo.Text) & ""
-                End If
+            End If
+            If Not txtRollNo.Text = "" Then
+                Where = Where & " and RollNo=" & Val(txtRollNo.Text) & ""
             End If
         Else
             Where = ""

@@ -173,10 +173,11 @@ Partial Public Class frmAdmissionMaster
                     txtCandidate.Focus()
                 Else
                     MsgBox("Please verify Admission No.")
+                    txtAdmNo.Focus()
+                    Exit Sub
                 End If
                 strQuery = "insert into tblAdm(UserIdNew,Id,Dated,Candidate,Father,Mother,DOB,Gender,Class,Section1,RollNo,Address1,Address2,Contact1,Contact2,Continuee,Rebate,Bus,Category,FatherOccup,MotherOccup,Religion,Caste,ACardNo,BPLNo,Age,BSAdmNo,SecurityMoney,Status,Result) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
                 values = New Object() {"" & UserId, txtAdmNo.Text, dtpDated.Text, txtCandidate.Text, txtFather.Text, txtMother.Text, dtpDob.Text, cboGender.Text, cboClass.Text, cboSection.Text, txtRollNo.Text, txtAddress1.Text, txtAddress2.Text, txtContact1.Text, txtContact2.Text, txtContinue.Text, txtRebate.Text, txtBus.Text, cboCategory.Text, txtFatherOccup.Text, txtMotherOccup.Text, txtReligion.Text, txtCaste.Text, txtAcardNo.Text, txtBPLNo.Text, txtAge.Text, txtBSAdmNo.Text, txtSecurity.Text, cboStatus.Text, cboResult.Text}
-                If cboStatus.Text = "New Student" Then Call SMS()
             Else
                 If flagInsert = False Then
                     strQuery = "update tblAdm set UserIdUpdate=?,Id=?,Dated=?,Candidate=?,Father=?,Mother=?,Dob=?,Gender=?,Class=?,Section1=?,RollNo=?,Address1=?,Address2=?,Contact1=?,Contact2=?,Continuee=?,Rebate=?,Bus=?,Category=?,FatherOccup=?,MotherOccup=?,Religion=?,Caste=?,ACardNo=?,BPLNo=?,Age=?,BSAdmNo=?,SecurityMoney=?,Status=?,Result=? where Id=?  "
@@ -190,6 +191,7 @@ Partial Public Class frmAdmissionMaster
                 End If
             End If
             Call GetParamResult(strQuery, values)
+            If flagInsert = True And cboStatus.Text = "New Student" Then Call SMS()
             cmdNew.Enabled = True
             cmdUpdate.Enabled = True
             cmdDelete.Enabled = True

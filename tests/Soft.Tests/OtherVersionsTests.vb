@@ -148,6 +148,30 @@ Public Class OtherVersionsTests
         Assert.DoesNotContain("Message send successfully", Messages)
     End Sub
 
+    <Fact>
+    Public Sub SmsToARollNumberOfAClassWithoutSectionGoesToThatPupilAlone()
+        NewDatabase()
+        Login()
+        Query("CREATE TABLE tblAdm (Id, Class, Section1, RollNo, Candidate, Contact1)")
+        Query("INSERT INTO tblAdm VALUES ('A0000001', 'I', 'A', 1, 'Ann', '98765'), ('A0000002', 'I', 'B', 2, 'Bob', '98766')")
+        Dim sms As New Soft.FRMsms
+        sms.Show()
+        sms.cboClass.Text = "I"
+        sms.txtRollNo.Text = "2"
+        sms.cmdSMS.PerformClick()
+        Assert.Contains("SMS not sent to 1 number(s).", Messages)
+    End Sub
+
+    <Fact>
+    Public Sub AdmissionWithAnAdmissionNoOfWrongLengthIsNotSaved()
+        Dim frm As Soft.frmAdmissionMaster = AdmissionMaster()
+        frm.cmdNew.PerformClick()
+        frm.txtAdmNo.Text = "A12"
+        Admit(frm, "Ann", "1")
+        Assert.Contains("Please verify Admission No.", Messages)
+        Assert.Equal(0L, CLng(Scalar("select count(*) from tblAdm")))
+    End Sub
+
     ''' <summary>The school version's admission screen on its own tables, which the laboratory's schema lacks.</summary>
     Private Function AdmissionMaster() As Soft.frmAdmissionMaster
         NewDatabase()
