@@ -211,11 +211,15 @@ Partial Public Class MDIForm
     End Function
 
     Private Sub cmdTransfer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdTransfer.Click
-        Dim fso, f1
-        fso = CreateObject("Scripting.FileSystemObject")
-        ' GetFile raises an error if this file does not exist.
-        f1 = fso.GetFile("c:\MyDbFolder\Backup\1.txt")
-        f1.Delete()
+        Try
+            Dim fso, f1
+            fso = CreateObject("Scripting.FileSystemObject")
+            ' GetFile raises an error if this file does not exist; the Catch shows it.
+            f1 = fso.GetFile("c:\MyDbFolder\Backup\1.txt")
+            f1.Delete()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
 
     End Sub

@@ -4,7 +4,7 @@ Imports System.IO
 ''' MDIForm's database menu (Tools) and its own load and timers, run as a user runs them from the
 ''' login: Backup, the automatic backup, Repair, Restore, Backup Email, Delete All Data, Recycle Bin,
 ''' Updation, Control Room, Close Year, Financial Year, Log Off, Update Now, Close All, Scrolling,
-''' Turn off, Update, and the time-over window.
+''' Turn off, Update, Transfer, and the time-over window.
 ''' </summary>
 Public Class DatabaseMenuTests
 
@@ -357,6 +357,15 @@ Public Class DatabaseMenuTests
         Soft.My.MyProject.Forms.frmUpdateNow.cmdUpdate.PerformClick()
         Assert.Equal(1, Messages.Count)
         Assert.DoesNotContain("Update successfully.", Messages)
+    End Sub
+
+    <Fact>
+    Public Sub TransferWithoutItsFileSaysSo()
+        NewDatabase()
+        Login()
+        ' The button is hidden on the main window; its click runs as a click on it would.
+        Raise(Mdi.cmdTransfer, "OnClick")
+        Assert.Equal({"File not found"}, Messages.ToArray())
     End Sub
 
     <Fact>
