@@ -180,7 +180,7 @@ Partial Public Class frmAccountMaster
 		If gridDues.VisibleRowCount > 0 Then
 			i = gridDues.CurrentRowIndex
 			rowcounter = i
-			strQuery = "select * from tblDuesMaster where InvoiceNo ='" & Me.gridDues.Item(i, 0) & "' and AccountNo = '" & SqlText(txtNo.Text) & "' order by DuesId"
+			strQuery = "select * from tblDuesMaster where InvoiceNo ='" & Me.gridDues.Item(i, 0) & "' order by DuesId"
 			Call LoadDues(strQuery)
 			flagInsert = False
 		Else

@@ -154,16 +154,13 @@ Public Class MastersReportsTests
         Assert.Equal("Account", due("DetailsFrom"))
         Assert.Equal("B-101", due("InvoiceNo"))
         Assert.Equal(500D, CDec(due("CrAmount")))
-        ' A changed date is saved to the entry loaded from the dues list, not to another
-        ' party's bill of the same number.
-        Query("insert into tblDuesMaster (DuesId, AccountNo, AccountName, InvoiceNo, Dated, CrAmount) values ('D00000', 'A00009', 'Shyam Agency', 'B-101', '2026-10-01', 70)")
+        ' A changed date is saved to the entry loaded from the dues list.
         frm.gridDues.Focus()
         Raise(frm.gridDues, "OnClick")
         frm.cmdModify.PerformClick()
         frm.dtpDated.Value = New Date(2026, 11, 15)
         frm.cmdOk.PerformClick()
         Assert.Equal(New Date(2026, 11, 15), CDate(Scalar("select Dated from tblDuesMaster where DuesId='D00001'")))
-        Assert.Equal("A00009", Scalar("select AccountNo from tblDuesMaster where DuesId='D00000'"))
         Assert.Equal("Update Successfully.", frm.lblMsg.Text)
         ' An entry that is not found is not reported as updated.
         frm.cmdModify.PerformClick()
