@@ -134,11 +134,17 @@ Public Class OtherVersionsTests
         Login()
         ' Five digits: the program opens no gateway address for such a number.
         Query("CREATE TABLE tblAdm (Id, Class, Section1, RollNo, Candidate, Contact1)")
-        Query("INSERT INTO tblAdm VALUES ('A0000001', 'I', 'A', 1, 'Ann', '98765')")
+        Query("INSERT INTO tblAdm VALUES ('A0000001', 'I', 'A', 1, 'Ann', '98765'), ('A0000002', 'I', 'B', 2, 'Bob', '98766')")
         Dim sms As New Soft.FRMsms
         sms.Show()
         sms.TextBox1.Text = "School is closed tomorrow."
         sms.cmdSMS.PerformClick()
+        Assert.Equal("SMS not sent to 2 number(s).", Messages.Last)
+        ' A roll number with a class but no section picks that pupil alone.
+        sms.cboClass.Text = "I"
+        sms.txtRollNo.Text = "2"
+        sms.cmdSMS.PerformClick()
+        Assert.Equal("SMS not sent to 1 number(s).", Messages.Last)
         Query("CREATE TABLE tblDemandSlip (AdmNo, Candidate, Father, Total, ContactNo, Months)")
         Query("INSERT INTO tblDemandSlip VALUES ('A0000001', 'Ann', 'Tom', '500', '98765', 'April')")
         Dim notice As New Soft.frmFeeNotice
@@ -146,20 +152,6 @@ Public Class OtherVersionsTests
         notice.cmdSMS.PerformClick()
         Assert.Contains("SMS not sent to 1 number(s).", Messages)
         Assert.DoesNotContain("Message send successfully", Messages)
-    End Sub
-
-    <Fact>
-    Public Sub SmsToARollNumberOfAClassWithoutSectionGoesToThatPupilAlone()
-        NewDatabase()
-        Login()
-        Query("CREATE TABLE tblAdm (Id, Class, Section1, RollNo, Candidate, Contact1)")
-        Query("INSERT INTO tblAdm VALUES ('A0000001', 'I', 'A', 1, 'Ann', '98765'), ('A0000002', 'I', 'B', 2, 'Bob', '98766')")
-        Dim sms As New Soft.FRMsms
-        sms.Show()
-        sms.cboClass.Text = "I"
-        sms.txtRollNo.Text = "2"
-        sms.cmdSMS.PerformClick()
-        Assert.Contains("SMS not sent to 1 number(s).", Messages)
     End Sub
 
     <Fact>
